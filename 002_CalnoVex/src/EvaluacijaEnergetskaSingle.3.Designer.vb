@@ -1,0 +1,55 @@
+Partial Class EvaluacijaEnergetskaSingle
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtEF2_BB As ELTextVS8
+    Friend WithEvents txtEF2_PO As ELTextVS8
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtEF21_BB As ELTextVS8
+    Friend WithEvents txtEF21_PO As ELTextVS8
+    Friend WithEvents cboEF21_Primjenjenost As ELComboVS8
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents chkEF22_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtEF22_BB As ELTextVS8
+    Friend WithEvents txtEF22_PO As ELTextVS8
+    Friend WithEvents chkEF22_06 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF22_07 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF22_08 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF22_09 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF22_05 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtEF23_BB As ELTextVS8
+    Friend WithEvents txtEF23_PO As ELTextVS8
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents chkEF23_05 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF23_06 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF23_07 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF23_08 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF23_09 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF23_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF24_05 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF24_06 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF24_07 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF24_08 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF24_09 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF24_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtEF24_BB As ELTextVS8
+    Friend WithEvents txtEF24_PO As ELTextVS8
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents cboEF25_Stepen As ELComboVS8
+    Friend WithEvents txtEF25_PO As ELTextVS8
+    Friend WithEvents txtEF25_BB As ELTextVS8
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents chkEF26_05 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF26_06 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF26_07 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF26_08 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF26_09 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF26_10 As System.Windows.Forms.CheckBox
+    Friend WithEvents txtEF26_BB As ELTextVS8
+    Friend WithEvents txtEF26_PO As ELTextVS8
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents chkEF27_05 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF27_06 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF27_07 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEF27_08 As System.Windows.Forms.CheckBox
+End Class

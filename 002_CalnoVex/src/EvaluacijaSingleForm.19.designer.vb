@@ -1,0 +1,69 @@
+Partial Class EvaluacijaSingleForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label211 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV6_03MAX As ELTextVS8
+    Friend WithEvents txtN_EV6_02BODOVI As ELTextVS8
+    Friend WithEvents txtN_EV6_02PROS As ELTextVS8
+    Friend WithEvents Label212 As System.Windows.Forms.Label
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV6_02B As ELTextVS8
+    Friend WithEvents txtN_EV6_02A As ELTextVS8
+    Friend WithEvents Label214 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV6_02MAX As ELTextVS8
+    Friend WithEvents txtN_EV6_01BODOVI As ELTextVS8
+    Friend WithEvents txtN_EV6_01PROS As ELTextVS8
+    Friend WithEvents Label215 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV6_01D As ELTextVS8
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Label218 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV6_01C As ELTextVS8
+    Friend WithEvents txtN_EV6_01B As ELTextVS8
+    Friend WithEvents txtN_EV6_01A As ELTextVS8
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV6_01MAX As ELTextVS8
+    Friend WithEvents txtN_EV7_IME As ELTextVS8
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_NAPOMENA As ELTextVS8
+    Friend WithEvents txtN_EV7_BODOVI As ELTextVS8
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_05BODOVI As ELTextVS8
+    Friend WithEvents txtN_EV7_05PROS As ELTextVS8
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_05C As ELTextVS8
+    Friend WithEvents txtN_EV7_05B As ELTextVS8
+    Friend WithEvents txtN_EV7_05A As ELTextVS8
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_05MAX As ELTextVS8
+    Friend WithEvents txtN_EV7_04BODOVI As ELTextVS8
+    Friend WithEvents txtN_EV7_04PROS As ELTextVS8
+    Friend WithEvents Label226 As System.Windows.Forms.Label
+    Friend WithEvents Label227 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_04B As ELTextVS8
+    Friend WithEvents txtN_EV7_04A As ELTextVS8
+    Friend WithEvents Label228 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_04MAX As ELTextVS8
+    Friend WithEvents Label229 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_03E As ELTextVS8
+    Friend WithEvents txtN_EV7_03BODOVI As ELTextVS8
+    Friend WithEvents txtN_EV7_03PROS As ELTextVS8
+    Friend WithEvents Label230 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_03D As ELTextVS8
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents Label233 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_03C As ELTextVS8
+    Friend WithEvents txtN_EV7_03B As ELTextVS8
+    Friend WithEvents txtN_EV7_03A As ELTextVS8
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+    Friend WithEvents txtN_EV7_03MAX As ELTextVS8
+    Friend WithEvents txtN_EV7_02BODOVI As ELTextVS8
+    Friend WithEvents txtN_EV7_02PROS As ELTextVS8
+    Friend WithEvents Label235 As System.Windows.Forms.Label
+    Friend WithEvents Label236 As System.Windows.Forms.Label
+
+
+End Class

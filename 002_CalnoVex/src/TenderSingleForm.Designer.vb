@@ -1,0 +1,76 @@
+Partial Class TenderSingleForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents cmdExit As System.Windows.Forms.Button
+    Friend WithEvents cmdSave As System.Windows.Forms.Button
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents v As System.Windows.Forms.TabPage
+    Friend WithEvents lblArchived As System.Windows.Forms.Label
+    Friend WithEvents lblSigned As System.Windows.Forms.Label
+    Friend WithEvents lblNODate As System.Windows.Forms.Label
+    Friend WithEvents lblReceived As System.Windows.Forms.Label
+    Friend WithEvents txtArchived As CalnoVex.ELTextVS8
+    Friend WithEvents txtSigned As CalnoVex.ELTextVS8
+    Friend WithEvents txtNODate As CalnoVex.ELTextVS8
+    Friend WithEvents txtReceived As CalnoVex.ELTextVS8
+    Friend WithEvents lblAktivnost As System.Windows.Forms.Label
+    Friend WithEvents lblTrosak As System.Windows.Forms.Label
+    Friend WithEvents lblGrad As System.Windows.Forms.Label
+    Friend WithEvents lblPartner As System.Windows.Forms.Label
+    Friend WithEvents cboAktivnost As CalnoVex.ELComboVS8
+    Friend WithEvents cboTrosak As CalnoVex.ELComboVS8
+    Friend WithEvents cboGrad As CalnoVex.ELComboVS8
+    Friend WithEvents cboPartner As CalnoVex.ELComboVS8
+    Friend WithEvents lblNazivLoc As System.Windows.Forms.Label
+    Friend WithEvents lblNazivEng As System.Windows.Forms.Label
+    Friend WithEvents txtNazivLoc As CalnoVex.ELTextVS8
+    Friend WithEvents lblProject As System.Windows.Forms.Label
+    Friend WithEvents cboProject As CalnoVex.ELComboVS8
+    Friend WithEvents txtNazivEng As CalnoVex.ELTextVS8
+    Friend WithEvents lblWBCode As System.Windows.Forms.Label
+    Friend WithEvents txtWBCode As CalnoVex.ELTextVS8
+    Friend WithEvents lblTenderID As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents txtZabiljeske As CalnoVex.ELTextVS8
+    Friend WithEvents cmdModify As System.Windows.Forms.Button
+    Friend WithEvents LVOstalo As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents pnlOstalo As System.Windows.Forms.Panel
+    Friend WithEvents txtOstalo As CalnoVex.ELTextVS8
+    Friend WithEvents lblOstalo As System.Windows.Forms.Label
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents txtNapomena As CalnoVex.ELTextVS8
+    Friend WithEvents lblNapomena As System.Windows.Forms.Label
+    Friend WithEvents txtUkupno As CalnoVex.ELTextVS8
+    Friend WithEvents txtAneks As CalnoVex.ELTextVS8
+    Friend WithEvents txtUgovoreno As CalnoVex.ELTextVS8
+    Friend WithEvents LVFinansije As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents txtObaveze As CalnoVex.ELTextVS8
+    Friend WithEvents txtNeplaceno As CalnoVex.ELTextVS8
+    Friend WithEvents txtNeFakturirano As CalnoVex.ELTextVS8
+    Friend WithEvents lblObaveze As System.Windows.Forms.Label
+    Friend WithEvents lblNeplaceno As System.Windows.Forms.Label
+    Friend WithEvents lblNeFakturirano As System.Windows.Forms.Label
+    Friend WithEvents lblUkupno As System.Windows.Forms.Label
+    Friend WithEvents lblAneks As System.Windows.Forms.Label
+    Friend WithEvents lblUgovoreno As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+
+    Friend WithEvents lblTipUgovora As System.Windows.Forms.Label
+    Friend WithEvents cboTipUgovora As CalnoVex.ELComboVS8
+
+    Friend WithEvents lblJM As System.Windows.Forms.Label
+    Friend WithEvents txtKol As CalnoVex.ELTextVS8
+    Friend WithEvents txtJM As CalnoVex.ELTextVS8
+    Friend WithEvents lblKol As System.Windows.Forms.Label
+End Class
