@@ -36,7 +36,7 @@ Public Class Form1
             lblTip.Refresh()
             Try
                 'izvrši update
-                Process.Start(My.Application.Info.DirectoryPath & "\" & GdjeSam)
+                Process.Start(System.IO.Path.Combine(My.Application.Info.DirectoryPath, GdjeSam))
             Catch ex As Exception
 
             End Try
