@@ -5,12 +5,6 @@ Imports CalnoVex.SinglesStuff
 Partial Public Class OptionsForm
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Used only by Ambalaza, where it is appended to the title and selects which variants stay
-    ''' visible.
-    ''' </summary>
-    Friend MyPrijenos As String
-
     Private Sub Resursi()
         ' Esc acts like the exit button.
         Me.CancelButton = Me.cmdExit

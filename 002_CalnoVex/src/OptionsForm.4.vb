@@ -1,9 +1,6 @@
 Partial Public Class OptionsForm
     Inherits System.Windows.Forms.Form
 
-    Private MyArr() As String
-    Friend MyVrsta As String
-
 
     ''' <summary>
     ''' Clears the list first, so calling this again does not duplicate entries. The IDs 0 to 2 are
