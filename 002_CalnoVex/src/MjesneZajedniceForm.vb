@@ -116,7 +116,7 @@ Public Class MjesneZajedniceForm
             ' The region name is both the text and the key. The town lookup below,
             ' PopulateLV_Opcine and Print all compare against it as a string.
             NodeX.Tag = NullToPrazno(drMyRecords("Regija"))
-            NodeX.NodeFont = New Drawing.Font("Tahoma", 8, FontStyle.Bold)
+            NodeX.NodeFont = New System.Drawing.Font("Tahoma", 8, FontStyle.Bold)
             TV.Nodes.Add(NodeX)
             NodeX = Nothing
         Loop
@@ -137,7 +137,7 @@ Public Class MjesneZajedniceForm
                     NodeX = New TreeNode
                     NodeX.Text = NullToPrazno(drMyRecords("GradNaziv"))
                     NodeX.Tag = drMyRecords("GradID")
-                    NodeX.NodeFont = New Drawing.Font("Tahoma", 8, FontStyle.Regular)
+                    NodeX.NodeFont = New System.Drawing.Font("Tahoma", 8, FontStyle.Regular)
                     TV.Nodes(i).Nodes.Add(NodeX)
                     NodeX = Nothing
                 End If
@@ -162,7 +162,7 @@ Public Class MjesneZajedniceForm
                         NodeX = New TreeNode
                         NodeX.Text = NullToPrazno(drMyRecords("Naziv"))
                         NodeX.Tag = drMyRecords("MZID")
-                        NodeX.NodeFont = New Drawing.Font("Tahoma", 8, FontStyle.Italic)
+                        NodeX.NodeFont = New System.Drawing.Font("Tahoma", 8, FontStyle.Italic)
                         TV.Nodes(i).Nodes(j).Nodes.Add(NodeX)
                         NodeX = Nothing
                     End If

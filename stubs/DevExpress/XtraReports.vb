@@ -523,18 +523,15 @@ Namespace DevExpress.XtraReports.UI
                     Loop
                     ctx.Row = rows(i)
                     ctx.GroupRows = rows.GetRange(i, last - i + 1)
-                    ctx.Running = False
                     out.AddRange(groups(j).RenderLines(ctx))
                 Next
                 ctx.Row = rows(i)
                 Dim gs As Integer = If(groups.Count > 0, starts(groups.Count - 1), 0)
                 ctx.GroupRows = rows.GetRange(gs, i - gs + 1)
                 ctx.ReportRows = rows.GetRange(0, i + 1)
-                ctx.Running = True
                 For Each b As Band In details : out.AddRange(b.RenderLines(ctx)) : Next
             Next
             ctx.ReportRows = rows
-            ctx.Running = False
             If rows.Count > 0 Then
                 For j As Integer = groups.Count - 1 To 0 Step -1
                     out.AddRange(GroupFooterLines(footers, groups(j), ctx, rows, starts(j), rows.Count - 1))
@@ -553,7 +550,11 @@ Namespace DevExpress.XtraReports.UI
             For Each f As GroupField In g.GroupFields
                 If r.Table.Columns.Contains(f.FieldName) Then
                     Dim v As Object = r(f.FieldName)
-                    If TypeOf v Is IComparable AndAlso g.GroupFields.Count = 1 Then Return DirectCast(v, IComparable)
+                    If g.GroupFields.Count = 1 Then
+                        ' One field sorts by its own value (numbers as numbers); an empty value first.
+                        If IsDBNull(v) Then Return Nothing
+                        If TypeOf v Is IComparable Then Return DirectCast(v, IComparable)
+                    End If
                     parts.Add(Convert.ToString(v))
                 End If
             Next
@@ -572,7 +573,6 @@ Namespace DevExpress.XtraReports.UI
             Dim lines As New List(Of String)
             ctx.Row = rows(last)
             ctx.GroupRows = rows.GetRange(first, last - first + 1)
-            ctx.Running = False
             For Each f As GroupFooterBand In footers
                 If f.Level = header.Level Then lines.AddRange(f.RenderLines(ctx))
             Next
@@ -586,8 +586,6 @@ Namespace DevExpress.XtraReports.UI
         Friend Row As DataRow
         Friend GroupRows As List(Of DataRow)
         Friend ReportRows As List(Of DataRow)
-        ''' <summary>True in the detail band, where summaries run up to the current row.</summary>
-        Friend Running As Boolean
 
         Friend Sub New(ByVal table As DataTable, ByVal rows As List(Of DataRow))
             Me.Table = table
