@@ -106,15 +106,15 @@ Public Class BrowseForm
         ' Determine if clicked column is already the column that is being sorted.
         If e.Column = lvwColumnSorter.SortColumn Then
             ' Reverse the current sort direction for this column.
-            If (lvwColumnSorter.Order = SortOrder.Ascending) Then
-                lvwColumnSorter.Order = SortOrder.None
+            If (lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending) Then
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
             Else
-                lvwColumnSorter.Order = SortOrder.Ascending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             ' Set the column number that is to be sorted.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
         End If
 
         ' Perform the sort with these new sort options.

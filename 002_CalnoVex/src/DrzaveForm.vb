@@ -165,15 +165,15 @@ Public Class DrzaveForm
         ' another column starts at None.
         If e.Column = lvwColumnSorter.SortColumn Then
             ' Toggle the sort order for this column.
-            If lvwColumnSorter.Order = SortOrder.Ascending Then
-                lvwColumnSorter.Order = SortOrder.None
+            If lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending Then
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
             Else
-                lvwColumnSorter.Order = SortOrder.Ascending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             ' Set the column number that is to be sorted.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
         End If
 
         ' Perform the sort with these new sort options.

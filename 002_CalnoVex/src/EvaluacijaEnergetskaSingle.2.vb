@@ -5,7 +5,7 @@ Partial Public Class EvaluacijaEnergetskaSingle
 	''' Stays True through every step below, including the load or first calculation, and is cleared
 	''' only at the very end.
 	''' </summary>
-	Private Sub EvaluacijaEnergetskaSingle_Load(sender As Object, e As EventArgs)
+	Private Sub EvaluacijaEnergetskaSingle_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 		MyLoading = True
 		Resursi()
 		UserRights()

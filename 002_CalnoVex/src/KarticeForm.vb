@@ -1377,7 +1377,7 @@ Public Class KarticeForm
                     Mjesec = Month(CDate(myDS.Tables(0).Rows(Counter).Item("DatDok")))
                     If Mjesec.Length = 1 Then Mjesec = "0" & Mjesec
 
-                    Dan = Day(CDate(myDS.Tables(0).Rows(Counter).Item("DatDok")))
+                    Dan = DateAndTime.Day(CDate(myDS.Tables(0).Rows(Counter).Item("DatDok")))
                     If Dan.Length = 1 Then Dan = "0" & Dan
 
                     myDS.Tables(0).Rows(Counter).Item("Jezik") = Rok & "-" & Mjesec & "-" & Dan & "  (" & FormatDateTime(CDate(myDS.Tables(0).Rows(Counter).Item("DatDok")), DateFormat.ShortDate) & ")"

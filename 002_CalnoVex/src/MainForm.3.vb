@@ -409,13 +409,15 @@ Partial Public Class MainForm
     Private Sub KUFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KUFToolStripMenuItem.Click
 
         Try     'ako forma nije otvorena, desi se exception na .close, pa da ne puca , try catch
-            KUF.Close()
+            UpitnaDatumiFrom.Close()
         Catch ex As Exception
         End Try
 
-        KUF.MdiParent = Me
-        KUF.Show()
-        KUF.BringToFront()
+        ' The purchase VAT ledger is the "KUF" report of UpitnaDatumiFrom.
+        UpitnaDatumiFrom.MdiParent = Me
+        UpitnaDatumiFrom.SetPosiljalac("KUF")
+        UpitnaDatumiFrom.Show()
+        UpitnaDatumiFrom.BringToFront()
 
     End Sub
 

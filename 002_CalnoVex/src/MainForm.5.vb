@@ -64,15 +64,16 @@ Partial Public Class MainForm
 
     Private Sub SOEOLDToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SOEOLDToolStripMenuItem.Click
         Try
-            SOEOldForm.Close()
+            UpitnaDatumiFrom.Close()
         Catch ex As Exception
 
         End Try
-        ' No sender is set for SOEOldForm, so the new instance opens with only its own defaults.
-        SOEOldForm.MdiParent = Me
-
-        SOEOldForm.Show()
-        SOEOldForm.BringToFront()
+        ' The old statement of expenditure is the "SOE" report of UpitnaDatumiFrom (one project,
+        ' FMR_SOE); SOEForm is the new one.
+        UpitnaDatumiFrom.MdiParent = Me
+        UpitnaDatumiFrom.SetPosiljalac("SOE")
+        UpitnaDatumiFrom.Show()
+        UpitnaDatumiFrom.BringToFront()
     End Sub
 
     Private Sub ObrjedToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ObrjedToolStripMenuItem.Click

@@ -139,13 +139,14 @@ Partial Public Class MainForm
 
     Private Sub KontoPartner2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
         Try
-            KontoPartnerUpitna.Close()
+            KarticaPartner.Close()
         Catch ex As Exception
 
         End Try
-        KontoPartnerUpitna.MdiParent = Me
-        KontoPartnerUpitna.Show()
-        KontoPartnerUpitna.BringToFront()
+        ' The account-partner query is the KarticaPartner screen, as in the Konto-Partner menu.
+        KarticaPartner.MdiParent = Me
+        KarticaPartner.Show()
+        KarticaPartner.BringToFront()
     End Sub
     Private Sub KontoObrJedToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KontoObrJedToolStripMenuItem.Click
         Try
@@ -285,12 +286,14 @@ Partial Public Class MainForm
     End Sub
     Private Sub ToolStripMenuItemPrometKonta2_Click(sender As Object, e As EventArgs)
         Try
-            PrometKonta2.Close()
+            PrometKontaForm.Close()
         Catch ex As Exception
         End Try
-        PrometKonta2.MdiParent = Me
-        PrometKonta2.Show()
-        PrometKonta2.BringToFront()
+        ' The account turnover screen, as in the Promet konta menu.
+        PrometKontaForm.MdiParent = Me
+        PrometKontaForm.MyPosiljalac = "PrometKonta"
+        PrometKontaForm.Show()
+        PrometKontaForm.BringToFront()
     End Sub
 
     Private Sub IFADIFRToolStripMenuItem_Click(sender As Object, e As EventArgs)

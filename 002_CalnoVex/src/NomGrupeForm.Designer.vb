@@ -170,7 +170,7 @@ Partial Class NomGrupeForm
         Me.txtNaziv.LeaveFocusColor = System.Drawing.Color.White
         Me.txtNaziv.Location = New System.Drawing.Point(180, 20)
         Me.txtNaziv.MandatoryErrorText = Nothing
-        Me.txtNaziv.MaxLength = 64
+        Me.txtNaziv.MaxLength = 50
         Me.txtNaziv.Name = "txtNaziv"
         Me.txtNaziv.Size = New System.Drawing.Size(300, 21)
         Me.txtNaziv.TabIndex = 1

@@ -338,7 +338,7 @@ Partial Public Class OptionsForm
         Else
             lGod = CStr(Year(Datum))
             lMje = CStr(Month(Datum))
-            lDan = CStr(Day(Datum))
+            lDan = CStr(DateAndTime.Day(Datum))
 
             ' A two-digit year gets the prefix "20".
             If (lGod.Length = 2) Then

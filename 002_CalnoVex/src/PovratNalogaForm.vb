@@ -148,7 +148,7 @@ Public Class PovratNalogaForm
         _tmpSorter = Me.lvwColumnSorter
         Me.LV.ListViewItemSorter = Nothing
         Me.lvwColumnSorter = Nothing
-        Me.LV.Sorting = SortOrder.None
+        Me.LV.Sorting = Windows.Forms.SortOrder.None
         While mySqlRDR.Read
             myRedak = New ListViewItem
             myRedak.Text = CStr(mySqlRDR("VNID"))
@@ -167,7 +167,7 @@ Public Class PovratNalogaForm
         Me.lvwColumnSorter = New ListViewColumnSorter
         Me.lvwColumnSorter = _tmpSorter
         Me.LV.ListViewItemSorter = Me.lvwColumnSorter
-        Me.LV.Sorting = SortOrder.None
+        Me.LV.Sorting = Windows.Forms.SortOrder.None
         Me.LV.Sort()
         _tmpSorter = Nothing
         ' The first row is preselected so that Enter or the action button works without a click.
@@ -312,15 +312,15 @@ Public Class PovratNalogaForm
         ' Determine if clicked column is already the column that is being sorted.
         If (e.Column = lvwColumnSorter.SortColumn) Then
             ' Reverse the current sort direction for this column.
-            If (lvwColumnSorter.Order = SortOrder.Descending) Then
-                lvwColumnSorter.Order = SortOrder.Ascending
+            If (lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending) Then
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             Else
-                lvwColumnSorter.Order = SortOrder.Descending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
             End If
         Else
             ' Set the column number that is to be sorted; default to ascending.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.Ascending
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
         End If
 
         ' Perform the sort with these new sort options.

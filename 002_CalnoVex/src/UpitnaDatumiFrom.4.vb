@@ -342,11 +342,11 @@ Partial Public Class UpitnaDatumiFrom
         xPar = New SqlParameter("@OdDat", SqlDbType.SmallDateTime)
         ' The forecast window starts the day after the period end and runs to three months after
         ' it. DateAdd clamps month ends, so a 31st becomes the last day of a shorter month.
-        xPar.Value = DateAdd(DateInterval.Day, 1, txtDoDat.Text)
+        xPar.Value = DateAdd(DateInterval.Day, 1, CDate(txtDoDat.Text))
         xCMD.Parameters.Add(xPar)
 
         xPar = New SqlParameter("@DoDat", SqlDbType.SmallDateTime)
-        xPar.Value = DateAdd(DateInterval.Month, 3, txtDoDat.Text)
+        xPar.Value = DateAdd(DateInterval.Month, 3, CDate(txtDoDat.Text))
         xCMD.Parameters.Add(xPar)
 
         xPar = New SqlParameter("@ProjectID", SqlDbType.NVarChar, 16)
@@ -392,11 +392,11 @@ Partial Public Class UpitnaDatumiFrom
         xPar = New SqlParameter("@OdDatForeCast", SqlDbType.SmallDateTime)
         ' This uses the same forecast window as FMR_01_Forecast above. Change both together or the
         ' two forecast parts will cover different periods.
-        xPar.Value = DateAdd(DateInterval.Day, 1, txtDoDat.Text)
+        xPar.Value = DateAdd(DateInterval.Day, 1, CDate(txtDoDat.Text))
         xCMD.Parameters.Add(xPar)
 
         xPar = New SqlParameter("@DoDatForeCast", SqlDbType.SmallDateTime)
-        xPar.Value = DateAdd(DateInterval.Month, 3, txtDoDat.Text)
+        xPar.Value = DateAdd(DateInterval.Month, 3, CDate(txtDoDat.Text))
 
         xCMD.Parameters.Add(xPar)
         xPar = New SqlParameter("@ProjectID", SqlDbType.NVarChar, 16)

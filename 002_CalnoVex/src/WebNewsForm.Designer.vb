@@ -293,7 +293,7 @@ Partial Class WebNewsForm
         Me.txtTekst.LeaveFocusColor = System.Drawing.Color.White
         Me.txtTekst.Location = New System.Drawing.Point(180, 155)
         Me.txtTekst.MandatoryErrorText = Nothing
-        Me.txtTekst.MaxLength = 32000
+        Me.txtTekst.MaxLength = 4000
         Me.txtTekst.Multiline = True
         Me.txtTekst.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtTekst.Name = "txtTekst"

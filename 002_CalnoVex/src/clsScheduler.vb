@@ -255,8 +255,8 @@ Public Class clsScheduler
 
 		datGrejsRateKamata = m_dtPrvaKamata
 		datGrejsRateGlavnice = m_dtPrvaGlavnica
-		Dim intDanGrejsKamata As Short = Day(m_dtPrvaKamata)
-		Dim intDanGrejsGlavnica As Short = Day(m_dtPrvaGlavnica)
+		Dim intDanGrejsKamata As Short = DateAndTime.Day(m_dtPrvaKamata)
+		Dim intDanGrejsGlavnica As Short = DateAndTime.Day(m_dtPrvaGlavnica)
 
 		' Each pass is one calendar day. The loop stops when the instalment count reaches the
 		' remaining term.
@@ -545,8 +545,8 @@ Public Class clsScheduler
 
 		datGrejsRateKamata = m_dtPrvaKamata
 		datGrejsRateGlavnice = m_dtPrvaGlavnica
-		Dim intDanGrejsKamata As Short = Day(m_dtPrvaKamata)
-		Dim intDanGrejsGlavnica As Short = Day(m_dtPrvaGlavnica)
+		Dim intDanGrejsKamata As Short = DateAndTime.Day(m_dtPrvaKamata)
+		Dim intDanGrejsGlavnica As Short = DateAndTime.Day(m_dtPrvaGlavnica)
 
 		Do While intTerm > intD
 			dblPayAmount = 0
@@ -878,7 +878,7 @@ Public Class clsScheduler
 		Dim lngTemp As Long
 
 		datPom = tDate
-		iDayPart = Day(tDate)
+		iDayPart = DateAndTime.Day(tDate)
 		iMonthPart = Month(tDate)
 
 		lngTemp = iDan - iDayPart

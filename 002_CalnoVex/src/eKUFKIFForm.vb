@@ -205,7 +205,7 @@ Public Class eKUFKIFForm
         ZAG &= iMJESEC.ToString.PadLeft(2, "0"c) & ";"
         ZAG &= izOBR.ToString & ";"
         ZAG &= "01" & ";"
-        ZAG &= Year(myDAT1).ToString & "-" & Month(myDAT1).ToString.PadLeft(2, "0"c) & "-" & Day(myDAT1).ToString.PadLeft(2, "0"c) & ";"
+        ZAG &= Year(myDAT1).ToString & "-" & Month(myDAT1).ToString.PadLeft(2, "0"c) & "-" & DateAndTime.Day(myDAT1).ToString.PadLeft(2, "0"c) & ";"
         ' Header ends with the current time as hh:mm:ss, taken once in myDAT2 before the loop.
         ZAG &= Hour(myDAT2).ToString.PadLeft(2, "0"c) & ":" & Minute(myDAT2).ToString.PadLeft(2, "0"c) & ":" & Second(myDAT2).ToString.PadLeft(2, "0"c)
         ZAG &= vbCrLf
@@ -436,7 +436,7 @@ Public Class eKUFKIFForm
         Else
             MYMJESEC = Month(Ulaz).ToString.PadLeft(2, "0"c)
             MYGODINA = Year(Ulaz).ToString
-            MYDAN = Day(Ulaz).ToString.PadLeft(2, "0"c)
+            MYDAN = DateAndTime.Day(Ulaz).ToString.PadLeft(2, "0"c)
             EKK_DATUM = MYGODINA & "-" & MYMJESEC & "-" & MYDAN
         End If
 

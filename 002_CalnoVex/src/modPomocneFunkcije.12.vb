@@ -114,7 +114,7 @@ Partial Module modPomocneFunkcije
         End If
         ' Returns the day before, so the first of a month gives the last day of the previous
         ' month.
-        Return FormatDateTime(DateAdd(DateInterval.Day, -1, ulaz), DateFormat.ShortDate)
+        Return FormatDateTime(DateAdd(DateInterval.Day, -1, CDate(ulaz)), DateFormat.ShortDate)
     End Function
 
 #End Region

@@ -790,7 +790,7 @@ Partial Module modPomocneFunkcije
             Exit Function
         Else
             datum = CDate(Value)
-            DatumSQL = Month(datum) & "/" & Day(datum) & "/" & Year(datum)
+            DatumSQL = Month(datum) & "/" & DateAndTime.Day(datum) & "/" & Year(datum)
         End If
 
 

@@ -766,3 +766,68 @@ FROM dbo.tblKontaBudget LEFT OUTER JOIN dbo.tblKonta ON dbo.tblKontaBudget.Konto
 WHERE dbo.tblKontaBudget.Godina = @Godina
 ORDER BY dbo.tblKontaBudget.Konto
 GO
+
+-- Main form ---------------------------------------------------------------------------------------
+
+-- Customers' (1) or suppliers' (2) quick account: posted turnover and balance of each partner.
+IF OBJECT_ID(N'dbo.BrziPartnerReport', N'P') IS NOT NULL DROP PROCEDURE dbo.BrziPartnerReport
+GO
+CREATE PROCEDURE dbo.BrziPartnerReport
+	@KontoTypeID int
+AS
+SET NOCOUNT ON
+SELECT dbo.tblPartners.PartnerID, dbo.tblPartners.PartnerName, SUM(dbo.tblGkMaster.DUGUJE) AS DUGUJE,
+	SUM(dbo.tblGkMaster.POTRAZUJE) AS POTRAZUJE, SUM(dbo.tblGkMaster.DUGUJE - dbo.tblGkMaster.POTRAZUJE) AS SALDO
+FROM dbo.tblGkMaster
+	INNER JOIN dbo.tblKonta ON dbo.tblGkMaster.KONTO = dbo.tblKonta.Konto
+	INNER JOIN dbo.tblPartners ON dbo.tblGkMaster.PartnerID = dbo.tblPartners.PartnerID
+WHERE dbo.tblGkMaster.Knjizeno = 1 AND dbo.tblKonta.KontoTypeID = @KontoTypeID
+GROUP BY dbo.tblPartners.PartnerID, dbo.tblPartners.PartnerName
+ORDER BY dbo.tblPartners.PartnerName
+GO
+
+-- Tenders grouped by contract type, with their funding sources, for one project.
+IF OBJECT_ID(N'dbo.TEH_IzvjestajneGrupe', N'P') IS NOT NULL DROP PROCEDURE dbo.TEH_IzvjestajneGrupe
+GO
+CREATE PROCEDURE dbo.TEH_IzvjestajneGrupe
+	@ProjectID int
+AS
+SET NOCOUNT ON
+SELECT dbo.tblTipUgovora.TipUgovoraNazivEng AS GRUPA, dbo.tblIzvori.IzvorNazivEng AS IZVOR, dbo.tblIzvori.IzvorNazivLoc,
+	dbo.tblTenderi.NazivEng AS NAZIV, dbo.tblTenderi.NazivLoc, dbo.tblTenderi.WBCode AS TENDER
+FROM dbo.tblTenderi
+	LEFT OUTER JOIN dbo.tblTipUgovora ON dbo.tblTenderi.TipUgovorID = dbo.tblTipUgovora.TipUgovoraID
+	LEFT OUTER JOIN dbo.tblTenderiPosto ON dbo.tblTenderi.TenderID = dbo.tblTenderiPosto.TenderID
+	LEFT OUTER JOIN dbo.tblIzvori ON dbo.tblTenderiPosto.IzvorID = dbo.tblIzvori.IzvorID
+WHERE dbo.tblTenderi.ProjectID = @ProjectID
+ORDER BY dbo.tblTipUgovora.TipUgovoraNazivEng, dbo.tblTenderi.WBCode
+GO
+
+-- Customers' contracts (tenders) with their customer data; all years, or the year given.
+IF OBJECT_ID(N'dbo.TenderiKupciPrint', N'P') IS NOT NULL DROP PROCEDURE dbo.TenderiKupciPrint
+GO
+CREATE PROCEDURE dbo.TenderiKupciPrint
+	@Godina int = NULL
+AS
+SET NOCOUNT ON
+SELECT dbo.tblProjects.ProjectShortName, dbo.tblPartners.PartnerName, dbo.tblTenderiKupci.*
+FROM dbo.tblTenderiKupci
+	INNER JOIN dbo.tblTenderi ON dbo.tblTenderiKupci.TenderID = dbo.tblTenderi.TenderID
+	LEFT OUTER JOIN dbo.tblProjects ON dbo.tblTenderi.ProjectID = dbo.tblProjects.ProjectID
+	LEFT OUTER JOIN dbo.tblPartners ON dbo.tblTenderi.PartnerID = dbo.tblPartners.PartnerID
+WHERE @Godina IS NULL OR YEAR(dbo.tblTenderiKupci.Z_DATUM) = @Godina
+ORDER BY dbo.tblProjects.ProjectShortName, dbo.tblPartners.PartnerName
+GO
+
+-- Fixed-asset tags: inventory number, asset (B) and project (C), in English and local names.
+IF OBJECT_ID(N'dbo.Stalna_Plocice', N'P') IS NOT NULL DROP PROCEDURE dbo.Stalna_Plocice
+GO
+CREATE PROCEDURE dbo.Stalna_Plocice
+AS
+SET NOCOUNT ON
+SELECT dbo.tblStalnaSredstva.InvBroj AS A, dbo.tblStalnaSredstva.NazivEng AS B, dbo.tblProjects.ProjectLongNameEng AS C,
+	dbo.tblStalnaSredstva.NazivLoc AS BLoc, dbo.tblProjects.ProjectLongNameLoc AS CLoc, dbo.tblStalnaSredstva.Sifra,
+	dbo.tblStalnaSredstva.DatNabavke
+FROM dbo.tblStalnaSredstva LEFT OUTER JOIN dbo.tblProjects ON dbo.tblStalnaSredstva.ProjekatID = dbo.tblProjects.ProjectID
+ORDER BY dbo.tblStalnaSredstva.InvBroj
+GO
