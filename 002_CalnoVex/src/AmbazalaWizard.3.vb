@@ -120,7 +120,7 @@ Partial Public Class AmbazalaWizard
             ' The date is written in the current culture's short format and parsed back before it
             ' is split into parts.
             DatumUplate = FormatDateTime(CDate(DatumUplate), DateFormat.ShortDate)
-            DatumUplate = Day(CDate(DatumUplate)) & "." & Month(CDate(DatumUplate)) & "." & Year(CDate(DatumUplate)).ToString.Substring(2, 2)
+            DatumUplate = DateAndTime.Day(CDate(DatumUplate)) & "." & Month(CDate(DatumUplate)) & "." & Year(CDate(DatumUplate)).ToString.Substring(2, 2)
         End If
 
         Return DatumUplate
@@ -139,7 +139,7 @@ Partial Public Class AmbazalaWizard
             DDatum = "-"
         Else
             If IsDate(Datum) = True Then
-                DDatum = Day(CDate(Datum)) & "." & Month(CDate(Datum)) & "." & Year(CDate(Datum)).ToString.Substring(2, 2)
+                DDatum = DateAndTime.Day(CDate(Datum)) & "." & Month(CDate(Datum)) & "." & Year(CDate(Datum)).ToString.Substring(2, 2)
             Else
                 DDatum = "-"
             End If

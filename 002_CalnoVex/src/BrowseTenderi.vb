@@ -306,7 +306,7 @@ Public Class BrowseTenderi
         ' column always starts at None.
         If e.Column = lvwColumnSorter.SortColumn Then
             ' Switch the sort order for this column.
-            If (lvwColumnSorter.Order = SortOrder.Ascending) Then
+            If (lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending) Then
                 lvwColumnSorter.Order = Windows.Forms.SortOrder.None
             Else
                 lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending

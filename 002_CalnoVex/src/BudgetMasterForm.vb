@@ -75,7 +75,7 @@ Public Class BudgetMasterForm
     End Sub
 
     Private Sub UserRights()
-        Dim xUser As User
+        Dim xUser As clsUSER
 
         xUser = CurrentUser
         With xUser

@@ -11,7 +11,7 @@ Partial Public Class EvaluacijaSingleForm
     ''' Fills every pick-list, then either loads a saved evaluation or prepares a new one. MyID = -1
     ''' marks a new evaluation, and any other value is taken as an existing EvID.
     ''' </summary>
-    Private Sub EvaluacijaSingleForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EvaluacijaSingleForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
 
         ' Stays True through every fill and load step below and is cleared only after DynamicTabs.

@@ -3,8 +3,8 @@ Imports System.Data.SqlClient
 ''' <summary>
 ''' Chart of accounts (tblKonta): account code, names, account type (customers, suppliers,
 ''' expenses, revenues) and the project the account belongs to (none = every project). The code
-''' is the key, so it is entered only for a new account. After a save DYNAMIC_BUDGET_KONTA gives
-''' the account its budget rows.
+''' is the key, so it is entered only for a new account. The budget rows of a new account are
+''' made by the refresh of the budget chart of accounts (BudgetKontaForm).
 ''' </summary>
 Public Class KontaForm
     Dim MyReadOnly As Boolean = False
@@ -220,14 +220,14 @@ Public Class KontaForm
 
     Private Sub LV_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles LV.ColumnClick
         If e.Column = lvwColumnSorter.SortColumn Then
-            If lvwColumnSorter.Order = SortOrder.Ascending Then
-                lvwColumnSorter.Order = SortOrder.None
+            If lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending Then
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
             Else
-                lvwColumnSorter.Order = SortOrder.Ascending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
         End If
         LV.Sort()
         If LV.Items.Count > 0 Then
@@ -302,9 +302,6 @@ Public Class KontaForm
         Konto = txtKonto.Text
         Log("Save Account:" & lblCode.Text & "-" & Konto)
 
-        'kreiraj strukturu
-        DYNAMIC_BUDGET_KONTA()
-
         PopulateLV()
         For i = 0 To LV.Items.Count - 1
             If LV.Items(i).Text = Konto Then
@@ -344,9 +341,6 @@ Public Class KontaForm
         cmd.ExecuteNonQuery()
         cmd.Dispose()
         Log("Delete Account:" & LV.SelectedItems(0).Text & "-" & LV.SelectedItems(0).SubItems(1).Text)
-
-        'obrisi strukturu
-        DYNAMIC_BUDGET_KONTA()
 
         PopulateLV()
     End Sub

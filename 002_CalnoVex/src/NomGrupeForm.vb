@@ -160,14 +160,14 @@ Public Class NomGrupeForm
 
     Private Sub LV_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles LV.ColumnClick
         If e.Column = lvwColumnSorter.SortColumn Then
-            If lvwColumnSorter.Order = SortOrder.Ascending Then
-                lvwColumnSorter.Order = SortOrder.None
+            If lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending Then
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
             Else
-                lvwColumnSorter.Order = SortOrder.Ascending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
         End If
         LV.Sort()
         If LV.Items.Count > 0 Then

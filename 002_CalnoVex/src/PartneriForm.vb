@@ -30,11 +30,6 @@ Public Class PartneriForm
         LV.ListViewItemSorter = lvwColumnSorter
     End Sub
 
-    Private Sub PartneriForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
-        ' The next opening from the menu is not the picker's.
-        MyPosiljalac = ""
-    End Sub
-
     Private Sub Resursi()
         Me.Text = LoadRes(66, -1)
         Me.CancelButton = cmdExit
@@ -218,14 +213,14 @@ Public Class PartneriForm
 
     Private Sub LV_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles LV.ColumnClick
         If e.Column = lvwColumnSorter.SortColumn Then
-            If lvwColumnSorter.Order = SortOrder.Ascending Then
-                lvwColumnSorter.Order = SortOrder.None
+            If lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending Then
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
             Else
-                lvwColumnSorter.Order = SortOrder.Ascending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
         End If
         LV.Sort()
         If LV.Items.Count > 0 Then

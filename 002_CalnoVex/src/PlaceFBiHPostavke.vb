@@ -523,7 +523,7 @@ Pusti_me_dalje:
     Friend Function nNow() As String
         Dim nVratiMi As String
 
-        nVratiMi = CStr(Day(Now)) & "_" & CStr(Month(Now)) & "_" & CStr(Year(Now)) & "_" & CStr(Hour(Now)) & "_" & CStr(Minute(Now)) & "_" & CStr(Second(Now))
+        nVratiMi = CStr(DateAndTime.Day(Now)) & "_" & CStr(Month(Now)) & "_" & CStr(Year(Now)) & "_" & CStr(Hour(Now)) & "_" & CStr(Minute(Now)) & "_" & CStr(Second(Now))
         nNow = nVratiMi
     End Function
 

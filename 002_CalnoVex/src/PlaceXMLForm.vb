@@ -696,7 +696,7 @@ Public Class PlaceXMLForm
         Else
             Dim MyYear As String = Year(Datum)
             Dim MyMonth As String = Month(Datum)
-            Dim MyDay As String = Day(Datum)
+            Dim MyDay As String = DateAndTime.Day(Datum)
             If MyYear.Length = 2 Then MyYear = "20" & MyYear
             If MyMonth.Length = 1 Then MyMonth = "0" & MyMonth
             If MyDay.Length = 1 Then MyDay = "0" & MyDay

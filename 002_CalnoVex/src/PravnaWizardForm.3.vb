@@ -28,7 +28,7 @@ Partial Public Class PravnaWizardForm
                 itm.Text = FormatDateTime(dr("F08_DATUM_DOSTAVE"), Microsoft.VisualBasic.DateFormat.ShortDate)
                 ' The key is built from the date parts, not from the culture-dependent caption,
                 ' e.g. 5 March 2021 gives "2021-03-05".
-                itm.SubItems.Add(Year(dr("F08_DATUM_DOSTAVE")) & "-" & Month(dr("F08_DATUM_DOSTAVE")).ToString().PadLeft(2, "0"c) & "-" & Day(dr("F08_DATUM_DOSTAVE")).ToString().PadLeft(2, "0"c))
+                itm.SubItems.Add(Year(dr("F08_DATUM_DOSTAVE")) & "-" & Month(dr("F08_DATUM_DOSTAVE")).ToString().PadLeft(2, "0"c) & "-" & DateAndTime.Day(dr("F08_DATUM_DOSTAVE")).ToString().PadLeft(2, "0"c))
             End If
 
             ' Every entry starts checked, so a fresh list excludes nothing.
@@ -60,7 +60,7 @@ Partial Public Class PravnaWizardForm
                 itm.SubItems.Add("2000-01-01")
             Else
                 itm.Text = FormatDateTime(dr("F10_DATUM"), Microsoft.VisualBasic.DateFormat.ShortDate)
-                itm.SubItems.Add(Year(dr("F10_DATUM")) & "-" & Month(dr("F10_DATUM")).ToString().PadLeft(2, "0"c) & "-" & Day(dr("F10_DATUM")).ToString().PadLeft(2, "0"c))
+                itm.SubItems.Add(Year(dr("F10_DATUM")) & "-" & Month(dr("F10_DATUM")).ToString().PadLeft(2, "0"c) & "-" & DateAndTime.Day(dr("F10_DATUM")).ToString().PadLeft(2, "0"c))
             End If
 
             itm.Checked = True
@@ -90,7 +90,7 @@ Partial Public Class PravnaWizardForm
                 itm.SubItems.Add("2000-01-01")
             Else
                 itm.Text = FormatDateTime(dr("F05_DATUM_DOC"), Microsoft.VisualBasic.DateFormat.ShortDate)
-                itm.SubItems.Add(Year(dr("F05_DATUM_DOC")) & "-" & Month(dr("F05_DATUM_DOC")).ToString().PadLeft(2, "0"c) & "-" & Day(dr("F05_DATUM_DOC")).ToString().PadLeft(2, "0"c))
+                itm.SubItems.Add(Year(dr("F05_DATUM_DOC")) & "-" & Month(dr("F05_DATUM_DOC")).ToString().PadLeft(2, "0"c) & "-" & DateAndTime.Day(dr("F05_DATUM_DOC")).ToString().PadLeft(2, "0"c))
             End If
 
             itm.Checked = True
@@ -120,7 +120,7 @@ Partial Public Class PravnaWizardForm
                 itm.SubItems.Add("2000-01-01")
             Else
                 itm.Text = FormatDateTime(dr("F12_DATUM_IZDAVANJA"), Microsoft.VisualBasic.DateFormat.ShortDate)
-                itm.SubItems.Add(Year(dr("F12_DATUM_IZDAVANJA")) & "-" & Month(dr("F12_DATUM_IZDAVANJA")).ToString().PadLeft(2, "0"c) & "-" & Day(dr("F12_DATUM_IZDAVANJA")).ToString().PadLeft(2, "0"c))
+                itm.SubItems.Add(Year(dr("F12_DATUM_IZDAVANJA")) & "-" & Month(dr("F12_DATUM_IZDAVANJA")).ToString().PadLeft(2, "0"c) & "-" & DateAndTime.Day(dr("F12_DATUM_IZDAVANJA")).ToString().PadLeft(2, "0"c))
             End If
 
             itm.Checked = True
@@ -150,7 +150,7 @@ Partial Public Class PravnaWizardForm
                 itm.SubItems.Add("2000-01-01")
             Else
                 itm.Text = FormatDateTime(dr("F12_DATUM_PRIJEMA"), Microsoft.VisualBasic.DateFormat.ShortDate)
-                itm.SubItems.Add(Year(dr("F12_DATUM_PRIJEMA")) & "-" & Month(dr("F12_DATUM_PRIJEMA")).ToString().PadLeft(2, "0"c) & "-" & Day(dr("F12_DATUM_PRIJEMA")).ToString().PadLeft(2, "0"c))
+                itm.SubItems.Add(Year(dr("F12_DATUM_PRIJEMA")) & "-" & Month(dr("F12_DATUM_PRIJEMA")).ToString().PadLeft(2, "0"c) & "-" & DateAndTime.Day(dr("F12_DATUM_PRIJEMA")).ToString().PadLeft(2, "0"c))
             End If
 
             itm.Checked = True
@@ -180,7 +180,7 @@ Partial Public Class PravnaWizardForm
                 itm.SubItems.Add("2000-01-01")
             Else
                 itm.Text = FormatDateTime(dr("F12_DATUM_DOSTAVA"), Microsoft.VisualBasic.DateFormat.ShortDate)
-                itm.SubItems.Add(Year(dr("F12_DATUM_DOSTAVA")) & "-" & Month(dr("F12_DATUM_DOSTAVA")).ToString().PadLeft(2, "0"c) & "-" & Day(dr("F12_DATUM_DOSTAVA")).ToString().PadLeft(2, "0"c))
+                itm.SubItems.Add(Year(dr("F12_DATUM_DOSTAVA")) & "-" & Month(dr("F12_DATUM_DOSTAVA")).ToString().PadLeft(2, "0"c) & "-" & DateAndTime.Day(dr("F12_DATUM_DOSTAVA")).ToString().PadLeft(2, "0"c))
             End If
 
             itm.Checked = True
@@ -322,7 +322,7 @@ Partial Public Class PravnaWizardForm
                 itm.SubItems.Add("2000-01-01")
             Else
                 itm.Text = FormatDateTime(dr("F17_DATUM"), Microsoft.VisualBasic.DateFormat.ShortDate)
-                itm.SubItems.Add(Year(dr("F17_DATUM")) & "-" & Month(dr("F17_DATUM")).ToString().PadLeft(2, "0"c) & "-" & Day(dr("F17_DATUM")).ToString().PadLeft(2, "0"c))
+                itm.SubItems.Add(Year(dr("F17_DATUM")) & "-" & Month(dr("F17_DATUM")).ToString().PadLeft(2, "0"c) & "-" & DateAndTime.Day(dr("F17_DATUM")).ToString().PadLeft(2, "0"c))
             End If
 
             itm.Checked = True

@@ -166,4 +166,25 @@ Partial Public Class SqlExplorer
         PopulateCBOSQL()
     End Sub
 
+    ''' <summary>
+    ''' Lists the saved queries of tblSQLExplorer by name; each item carries its SQL in Naziv2.
+    ''' </summary>
+    Private Sub PopulateCBOSQL()
+        Dim SQLCom As New SqlClient.SqlCommand("SELECT Naziv, Tekst FROM dbo.tblSQLExplorer WHERE Naziv IS NOT NULL ORDER BY Naziv", AppGetDB)
+        Dim SQLReader As SqlClient.SqlDataReader
+        Dim cboh As clsComboHolder
+
+        cboSQL.Items.Clear()
+        SQLCom.CommandType = CommandType.Text
+        SQLReader = SQLCom.ExecuteReader()
+        SQLCom.Dispose()
+        Do While SQLReader.Read
+            cboh = New clsComboHolder
+            cboh.Naziv = NullToPrazno(SQLReader("Naziv"))
+            cboh.Naziv2 = NullToPrazno(SQLReader("Tekst"))
+            cboSQL.Items.Add(cboh)
+        Loop
+        SQLReader.Close()
+    End Sub
+
 End Class

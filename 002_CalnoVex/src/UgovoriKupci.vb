@@ -568,7 +568,7 @@ Public Class UgovoriKupci
 
             ShowYesNo(LoadRes(58), .SelectedItems(0).Text & " " & .SelectedItems(0).SubItems(1).Text, LoadRes(17))
             ' gYesNo holds the answer from ShowYesNo just above.
-            If gYesNo = YESNO.No Then Exit Sub
+            If gYesNo = enuYesNo.No Then Exit Sub
             Komanda = "DELETE FROM dbo.tblTenderiKupci WHERE TenderID=@TenderID"
             Dim cm As New SqlClient.SqlCommand(Komanda, AppGetDB)
             cm.CommandType = CommandType.Text

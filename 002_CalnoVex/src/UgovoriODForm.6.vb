@@ -45,10 +45,10 @@ Partial Public Class UgovoriODForm
 
         If take = True Then
             ShowYesNo(LoadRes(920), LoadRes(527), LoadRes(133))
-            If gYesNo = YesNoResult.No Then Exit Sub
+            If gYesNo = enuYesNo.No Then Exit Sub
         Else
             ShowYesNo(LoadRes(917), LoadRes(527), LoadRes(133))
-            If gYesNo = YesNoResult.No Then GoTo Golaruka
+            If gYesNo = enuYesNo.No Then GoTo Golaruka
         End If
 
         Dim f As PovratNalogaForm = New PovratNalogaForm
@@ -271,10 +271,10 @@ Golaruka:
 
         If take = True Then
             ShowYesNo(LoadRes(920), LoadRes(527), LoadRes(133))
-            If gYesNo = YesNoResult.No Then Exit Sub
+            If gYesNo = enuYesNo.No Then Exit Sub
         Else
             ShowYesNo(LoadRes(917), LoadRes(527), LoadRes(133))
-            If gYesNo = YesNoResult.No Then GoTo Golaruka
+            If gYesNo = enuYesNo.No Then GoTo Golaruka
         End If
 
         Dim f As PovratNalogaForm = New PovratNalogaForm

@@ -9,19 +9,20 @@
 IF OBJECT_ID(N'dbo.tblAktivnosti', N'U') IS NULL
 CREATE TABLE dbo.tblAktivnosti (
 	[AktivnostID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-	[TrosakGrupaID] int NULL,
-	[TrosakGrupaEng] nvarchar(255) NULL,
 	[AktivnostNazivEng] nvarchar(64) NULL,
 	[ProjectID] int NULL,
+	[TrosakGrupaID] int NULL,
+	[TrosakGrupaEng] nvarchar(64) NULL,
 	[AktivnostNazivLOC] nvarchar(255) NULL
 )
 GO
 
 IF OBJECT_ID(N'dbo.tblAktivnostiBudget', N'U') IS NULL
 CREATE TABLE dbo.tblAktivnostiBudget (
-	[PAD] nvarchar(255) NULL,
+	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[AktivnostID] int NULL,
-	[Datum] datetime NULL
+	[Datum] datetime NULL,
+	[PAD] float NULL
 )
 GO
 
@@ -29,10 +30,10 @@ IF OBJECT_ID(N'dbo.tblAktivnostiSub', N'U') IS NULL
 CREATE TABLE dbo.tblAktivnostiSub (
 	[SubActivnostID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[AktivnostID] int NULL,
-	[SubAktivnostNazivLOC] nvarchar(255) NULL,
 	[SubAktivnostNazivENG] nvarchar(255) NULL,
-	[ProjectID] int NULL,
-	[Pasivan] bit NULL
+	[SubAktivnostNazivLOC] nvarchar(255) NULL,
+	[Pasivan] bit NULL,
+	[ProjectID] int NULL
 )
 GO
 
@@ -546,6 +547,7 @@ CREATE TABLE dbo.tblEvaluacijaEfikasnost (
 	[EF24_Nacin07] tinyint NULL,
 	[EF24_Nacin06] tinyint NULL,
 	[EF24_Nacin05] tinyint NULL,
+	[TenderID] int NULL,
 	[JP_TroskoviElEnergije] decimal(18, 4) NULL,
 	[JP_PotrosnjaElEnergije] decimal(18, 4) NULL,
 	[VrijednostProjekta] decimal(18, 4) NULL,
@@ -560,7 +562,6 @@ CREATE TABLE dbo.tblEvaluacijaEfikasnost (
 	[JR21_Tip08] tinyint NULL,
 	[JR21_Tip07] tinyint NULL,
 	[JR21_Tip06] tinyint NULL,
-	[TenderID] int NULL,
 	[EvalID] int NULL,
 	[DatumMaila] datetime NULL,
 	[Link] nvarchar(200) NULL,
@@ -775,9 +776,9 @@ CREATE TABLE dbo.tblGkMaster (
 	[ObrJedID] int NULL,
 	[DOK] nvarchar(32) NULL,
 	[OpisLoc] nvarchar(64) NULL,
+	[Knjizeno] bit NULL,
 	[VNID] nvarchar(4) NULL,
 	[Nalog] int NULL,
-	[knjizeno] bit NULL,
 	[SOE] int NULL,
 	[PDVDA] float NULL,
 	[PDVNE] float NULL,
@@ -1028,9 +1029,17 @@ GO
 IF OBJECT_ID(N'dbo.tblNewPlaZag_RS', N'U') IS NULL
 CREATE TABLE dbo.tblNewPlaZag_RS (
 	[PLZID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-	[GODINA] int NULL,
-	[MJESEC] int NULL,
-	[DIO] int NULL
+	[Godina] int NULL,
+	[Mjesec] int NULL,
+	[Dio] int NULL,
+	[FOND] float NULL,
+	[OSNOV] float NULL,
+	[PIO_POSTO] float NULL,
+	[ZDR_POSTO] float NULL,
+	[NEZ_POSTO] float NULL,
+	[POR_POSTO] float NULL,
+	[DJE_POSTO] float NULL,
+	[LICNIODBITAK] float NULL
 )
 GO
 
@@ -1118,7 +1127,7 @@ CREATE TABLE dbo.tblPartners (
 	[IDD] nvarchar(255) NULL,
 	[PartnerPhone] nvarchar(255) NULL,
 	[PartnerEMail] nvarchar(255) NULL,
-	[OZNAKA] nvarchar(4000) NULL
+	[OZNAKA] nvarchar(64) NULL
 )
 GO
 
@@ -1230,12 +1239,12 @@ CREATE TABLE dbo.tblPlaZag_FBIH (
 	[PIOR_POSTO] float NULL,
 	[ZDRR_POSTO] float NULL,
 	[NEZR_POSTO] float NULL,
-	[POREZ_POSTO] float NULL,
-	[POREZN_POSTO] float NULL,
-	[POREZV_POSTO] float NULL,
 	[PIOF_POSTO] float NULL,
 	[ZDRF_POSTO] float NULL,
-	[NEZF_POSTO] float NULL
+	[NEZF_POSTO] float NULL,
+	[POREZ_POSTO] float NULL,
+	[POREZN_POSTO] float NULL,
+	[POREZV_POSTO] float NULL
 )
 GO
 
@@ -1385,7 +1394,8 @@ CREATE TABLE dbo.tblRevolving (
 	[IzvorID] int NULL,
 	[SVE] nvarchar(255) NULL,
 	[Korisnik] decimal(18, 4) NULL,
-	[UGOVORENO] float NULL
+	[UGOVORENO] float NULL,
+	[FIN_TOTAL] float NULL
 )
 GO
 
@@ -1404,13 +1414,13 @@ CREATE TABLE dbo.tblSheme (
 	[PROJECTID] int NULL,
 	[PARTNERID] int NULL,
 	[POSTO] float NULL,
-	[DP] nvarchar(255) NULL,
+	[DP] int NULL,
 	[OPIS] nvarchar(64) NULL,
-	[TRANSAKCIJA] nvarchar(255) NULL,
+	[TRANSAKCIJA] int NULL,
 	[IZVORID] int NULL,
 	[UgovorID] int NULL,
 	[TROSAKID] int NULL,
-	[AKTIVNOST] nvarchar(150) NULL,
+	[AKTIVNOST] int NULL,
 	[OBRJEDID] int NULL
 )
 GO
@@ -1441,20 +1451,21 @@ CREATE TABLE dbo.tblSingles (
 	[Zdr2TR] nvarchar(255) NULL,
 	[Nez2OB] nvarchar(255) NULL,
 	[Nez2TR] nvarchar(255) NULL,
-	[WEB_OrganizationID] int NULL,
-	[WEB_SendType] nvarchar(255) NULL,
 	[WEB_NoteEng] nvarchar(255) NULL,
 	[WEB_NoteLoc] nvarchar(255) NULL,
-	[WEB_NoteEngHTML] nvarchar(4000) NULL,
-	[WEB_NoteLocHTML] nvarchar(4000) NULL,
-	[WEB_NoteEngRTF] nvarchar(4000) NULL,
-	[WEB_NoteLocRTF] nvarchar(4000) NULL,
+	[WEB_NoteEngRTF] nvarchar(255) NULL,
+	[WEB_NoteLocRTF] nvarchar(255) NULL,
 	[WEB_ImageFile] nvarchar(255) NULL,
+	[WEB_NoteEngHTML] nvarchar(255) NULL,
+	[WEB_NoteLocHTML] nvarchar(255) NULL,
+	[WEB_OrganizationID] int NULL,
+	[WEB_SendType] nvarchar(255) NULL,
 	[ShortName] nvarchar(32) NULL,
 	[Major] int NULL,
 	[Minor] int NULL,
 	[Build] int NULL,
 	[AppNo] nvarchar(16) NULL,
+	[NadleznoMinistarstvo] nvarchar(64) NULL,
 	[Name] nvarchar(1024) NULL,
 	[Address] nvarchar(64) NULL,
 	[City] nvarchar(64) NULL,
@@ -1510,7 +1521,6 @@ CREATE TABLE dbo.tblSingles (
 	[KR_KNS] float NULL,
 	[KR_KNSDani] int NULL,
 	[SIF_DJELAT] nvarchar(20) NULL,
-	[NadleznoMinistarstvo] nvarchar(64) NULL,
 	[PotrosackaJedinica] nvarchar(64) NULL,
 	[SjedistePotrosackeJedinice] nvarchar(64) NULL,
 	[OrganizacijskiKod] nvarchar(16) NULL,
@@ -1546,21 +1556,22 @@ GO
 
 IF OBJECT_ID(N'dbo.tblSQLExplorer', N'U') IS NULL
 CREATE TABLE dbo.tblSQLExplorer (
-	[Tekst] nvarchar(4000) NULL
+	[Tekst] nvarchar(4000) NULL,
+	[Naziv] nvarchar(50) NULL
 )
 GO
 
 IF OBJECT_ID(N'dbo.tblSSMaster', N'U') IS NULL
 CREATE TABLE dbo.tblSSMaster (
 	[SSID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	[Duguje] float NULL,
+	[Potrazuje] float NULL,
+	[DatDok] datetime NULL,
 	[VNID] nvarchar(4) NULL,
 	[Nalog] int NULL,
 	[knjizeno] bit NULL,
 	[DatNalog] datetime NULL,
 	[Dok] nvarchar(32) NULL,
-	[DatDok] datetime NULL,
-	[Duguje] float NULL,
-	[Potrazuje] float NULL,
 	[OpisLoc] nvarchar(64) NULL,
 	[OpisEng] nvarchar(64) NULL,
 	[Sifra] int NULL,
@@ -2189,7 +2200,28 @@ GO
 IF OBJECT_ID(N'dbo.tblUgovori_O_Djelu_MN', N'U') IS NULL
 CREATE TABLE dbo.tblUgovori_O_Djelu_MN (
 	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-	[knjizeno] bit NULL
+	[knjizeno] bit NULL,
+	[Godina] int NULL,
+	[Mjesec] int NULL,
+	[ProjekatID] int NULL,
+	[PripremioID] int NULL,
+	[UgovorID] int NULL,
+	[IzvorID] int NULL,
+	[IzvorID2] int NULL,
+	[Bruto] float NULL,
+	[StOdbitci_Posto] float NULL,
+	[StOdbitci] float NULL,
+	[Oporezivo_Posto] float NULL,
+	[Oporezivo] float NULL,
+	[PIO_Posto] float NULL,
+	[PIO_Iznos] float NULL,
+	[Porez_Posto] float NULL,
+	[Porez_Iznos] float NULL,
+	[Prirez_Posto] float NULL,
+	[Prirez_Iznos] float NULL,
+	[Neto] float NULL,
+	[Datum] datetime NULL,
+	[KontoNaloga] nvarchar(16) NULL
 )
 GO
 
@@ -2336,8 +2368,8 @@ IF OBJECT_ID(N'dbo.tblUsersProjects', N'U') IS NULL
 CREATE TABLE dbo.tblUsersProjects (
 	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[ProjectID] int NULL,
-	[AccessLevel] tinyint NULL,
-	[UserID] int NULL
+	[UserID] int NULL,
+	[AccessLevel] tinyint NULL
 )
 GO
 

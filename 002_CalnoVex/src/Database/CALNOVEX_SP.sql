@@ -1,5 +1,5 @@
--- CALNOVEX database: stored procedures and functions of the start, the login, the main form, the
--- system menu (users, users' rights and projects, my company) and the code lists.
+-- CALNOVEX database: stored procedures and functions of the start, the main form, the system
+-- menu (users, users' rights and projects, my company) and the code lists.
 -- clsKreiranjeBaze runs this script after CALNOVEX.sql, and alone when only the procedures are
 -- updated. Each object is dropped and created again, so the script may run over an existing database.
 
@@ -568,6 +568,327 @@ AS
 SET NOCOUNT ON
 UPDATE dbo.tblValute SET Valuta = @Valuta, Datum = @Datum, Kurs = @Kurs
 WHERE ID = @ID
+GO
+
+IF OBJECT_ID(N'dbo.AktivnostiNew', N'P') IS NOT NULL DROP PROCEDURE dbo.AktivnostiNew
+GO
+CREATE PROCEDURE dbo.AktivnostiNew
+	@AktivnostID int OUTPUT,
+	@ProjectID int,
+	@AktivnostNazivEng nvarchar(64),
+	@AktivnostNazivLOC nvarchar(255)
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblAktivnosti (ProjectID, AktivnostNazivEng, AktivnostNazivLOC) VALUES (@ProjectID, @AktivnostNazivEng, @AktivnostNazivLOC)
+SET @AktivnostID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.AktivnostiModify', N'P') IS NOT NULL DROP PROCEDURE dbo.AktivnostiModify
+GO
+CREATE PROCEDURE dbo.AktivnostiModify
+	@AktivnostID int,
+	@ProjectID int,
+	@AktivnostNazivEng nvarchar(64),
+	@AktivnostNazivLOC nvarchar(255)
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblAktivnosti SET ProjectID = @ProjectID, AktivnostNazivEng = @AktivnostNazivEng, AktivnostNazivLOC = @AktivnostNazivLOC
+WHERE AktivnostID = @AktivnostID
+GO
+
+IF OBJECT_ID(N'dbo.AktivnostiSubNew', N'P') IS NOT NULL DROP PROCEDURE dbo.AktivnostiSubNew
+GO
+CREATE PROCEDURE dbo.AktivnostiSubNew
+	@SubActivnostID int OUTPUT,
+	@AktivnostID int,
+	@SubAktivnostNazivLOC nvarchar(255),
+	@SubAktivnostNazivENG nvarchar(255),
+	@Pasivan bit
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblAktivnostiSub (AktivnostID, SubAktivnostNazivLOC, SubAktivnostNazivENG, Pasivan) VALUES (@AktivnostID, @SubAktivnostNazivLOC, @SubAktivnostNazivENG, @Pasivan)
+SET @SubActivnostID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.AktivnostiSubModify', N'P') IS NOT NULL DROP PROCEDURE dbo.AktivnostiSubModify
+GO
+CREATE PROCEDURE dbo.AktivnostiSubModify
+	@SubActivnostID int,
+	@AktivnostID int,
+	@SubAktivnostNazivLOC nvarchar(255),
+	@SubAktivnostNazivENG nvarchar(255),
+	@Pasivan bit
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblAktivnostiSub SET AktivnostID = @AktivnostID, SubAktivnostNazivLOC = @SubAktivnostNazivLOC, SubAktivnostNazivENG = @SubAktivnostNazivENG, Pasivan = @Pasivan
+WHERE SubActivnostID = @SubActivnostID
+GO
+
+IF OBJECT_ID(N'dbo.AktivnostiBudgetNew', N'P') IS NOT NULL DROP PROCEDURE dbo.AktivnostiBudgetNew
+GO
+CREATE PROCEDURE dbo.AktivnostiBudgetNew
+	@ID int OUTPUT,
+	@AktivnostID int,
+	@Datum smalldatetime,
+	@PAD float
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblAktivnostiBudget (AktivnostID, Datum, PAD) VALUES (@AktivnostID, @Datum, @PAD)
+SET @ID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.AktivnostiBudgetModify', N'P') IS NOT NULL DROP PROCEDURE dbo.AktivnostiBudgetModify
+GO
+CREATE PROCEDURE dbo.AktivnostiBudgetModify
+	@ID int,
+	@AktivnostID int,
+	@Datum smalldatetime,
+	@PAD float
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblAktivnostiBudget SET AktivnostID = @AktivnostID, Datum = @Datum, PAD = @PAD
+WHERE ID = @ID
+GO
+
+IF OBJECT_ID(N'dbo.KontaNew', N'P') IS NOT NULL DROP PROCEDURE dbo.KontaNew
+GO
+CREATE PROCEDURE dbo.KontaNew
+	@Konto nvarchar(16),
+	@KontoTypeID int,
+	@ProjectID int,
+	@KontoEng nvarchar(64),
+	@KontoLoc nvarchar(64)
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblKonta (Konto, KontoTypeID, ProjectID, KontoEng, KontoLoc) VALUES (@Konto, @KontoTypeID, @ProjectID, @KontoEng, @KontoLoc)
+GO
+
+IF OBJECT_ID(N'dbo.KontaModify', N'P') IS NOT NULL DROP PROCEDURE dbo.KontaModify
+GO
+CREATE PROCEDURE dbo.KontaModify
+	@Konto nvarchar(16),
+	@KontoTypeID int,
+	@ProjectID int,
+	@KontoEng nvarchar(64),
+	@KontoLoc nvarchar(64)
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblKonta SET KontoTypeID = @KontoTypeID, ProjectID = @ProjectID, KontoEng = @KontoEng, KontoLoc = @KontoLoc
+WHERE Konto = @Konto
+GO
+
+IF OBJECT_ID(N'dbo.PartnersNew', N'P') IS NOT NULL DROP PROCEDURE dbo.PartnersNew
+GO
+CREATE PROCEDURE dbo.PartnersNew
+	@PartnerID int OUTPUT,
+	@PartnerName nvarchar(255),
+	@PartnerAddress nvarchar(255),
+	@PartnerZip nvarchar(255),
+	@PartnerCityID int,
+	@PartnerJIB nvarchar(255),
+	@PartnerPhone nvarchar(255),
+	@PartnerFax nvarchar(255),
+	@PartnerEMail nvarchar(255),
+	@PartnerBankAccount1 nvarchar(255),
+	@OZNAKA nvarchar(64)
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerZip, PartnerCityID, PartnerJIB, PartnerPhone, PartnerFax, PartnerEMail, PartnerBankAccount1, OZNAKA) VALUES (@PartnerName, @PartnerAddress, @PartnerZip, @PartnerCityID, @PartnerJIB, @PartnerPhone, @PartnerFax, @PartnerEMail, @PartnerBankAccount1, @OZNAKA)
+SET @PartnerID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.PartnersModify', N'P') IS NOT NULL DROP PROCEDURE dbo.PartnersModify
+GO
+CREATE PROCEDURE dbo.PartnersModify
+	@PartnerID int,
+	@PartnerName nvarchar(255),
+	@PartnerAddress nvarchar(255),
+	@PartnerZip nvarchar(255),
+	@PartnerCityID int,
+	@PartnerJIB nvarchar(255),
+	@PartnerPhone nvarchar(255),
+	@PartnerFax nvarchar(255),
+	@PartnerEMail nvarchar(255),
+	@PartnerBankAccount1 nvarchar(255),
+	@OZNAKA nvarchar(64)
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblPartners SET PartnerName = @PartnerName, PartnerAddress = @PartnerAddress, PartnerZip = @PartnerZip, PartnerCityID = @PartnerCityID, PartnerJIB = @PartnerJIB, PartnerPhone = @PartnerPhone, PartnerFax = @PartnerFax, PartnerEMail = @PartnerEMail, PartnerBankAccount1 = @PartnerBankAccount1, OZNAKA = @OZNAKA
+WHERE PartnerID = @PartnerID
+GO
+
+IF OBJECT_ID(N'dbo.ProjectsNew', N'P') IS NOT NULL DROP PROCEDURE dbo.ProjectsNew
+GO
+CREATE PROCEDURE dbo.ProjectsNew
+	@ProjectID int OUTPUT,
+	@ProjectShortName nvarchar(16),
+	@ProjectLongNameEng nvarchar(255),
+	@ProjectLongNameLoc nvarchar(255),
+	@BrRacunSpec nvarchar(255),
+	@BrRacunLoc nvarchar(255),
+	@PrimaryLoanNo nvarchar(255),
+	@ProjectManager nvarchar(255),
+	@PosebnoTroskovi int,
+	@Krediti int,
+	@Web int
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblProjects (ProjectShortName, ProjectLongNameEng, ProjectLongNameLoc, BrRacunSpec, BrRacunLoc, PrimaryLoanNo, ProjectManager, PosebnoTroskovi, Krediti, Web) VALUES (@ProjectShortName, @ProjectLongNameEng, @ProjectLongNameLoc, @BrRacunSpec, @BrRacunLoc, @PrimaryLoanNo, @ProjectManager, @PosebnoTroskovi, @Krediti, @Web)
+SET @ProjectID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.ProjectsModify', N'P') IS NOT NULL DROP PROCEDURE dbo.ProjectsModify
+GO
+CREATE PROCEDURE dbo.ProjectsModify
+	@ProjectID int,
+	@ProjectShortName nvarchar(16),
+	@ProjectLongNameEng nvarchar(255),
+	@ProjectLongNameLoc nvarchar(255),
+	@BrRacunSpec nvarchar(255),
+	@BrRacunLoc nvarchar(255),
+	@PrimaryLoanNo nvarchar(255),
+	@ProjectManager nvarchar(255),
+	@PosebnoTroskovi int,
+	@Krediti int,
+	@Web int
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblProjects SET ProjectShortName = @ProjectShortName, ProjectLongNameEng = @ProjectLongNameEng, ProjectLongNameLoc = @ProjectLongNameLoc, BrRacunSpec = @BrRacunSpec, BrRacunLoc = @BrRacunLoc, PrimaryLoanNo = @PrimaryLoanNo, ProjectManager = @ProjectManager, PosebnoTroskovi = @PosebnoTroskovi, Krediti = @Krediti, Web = @Web
+WHERE ProjectID = @ProjectID
+GO
+
+IF OBJECT_ID(N'dbo.ShemeNew', N'P') IS NOT NULL DROP PROCEDURE dbo.ShemeNew
+GO
+CREATE PROCEDURE dbo.ShemeNew
+	@ID int OUTPUT,
+	@NAZIV nvarchar(50),
+	@KONTO nvarchar(16),
+	@PROJECTID int,
+	@PARTNERID int,
+	@POSTO float,
+	@DP int,
+	@OPIS nvarchar(64),
+	@TRANSAKCIJA int,
+	@IZVORID int,
+	@UgovorID int,
+	@TROSAKID int,
+	@AKTIVNOST int,
+	@OBRJEDID int
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblSheme (NAZIV, KONTO, PROJECTID, PARTNERID, POSTO, DP, OPIS, TRANSAKCIJA, IZVORID, UgovorID, TROSAKID, AKTIVNOST, OBRJEDID) VALUES (@NAZIV, @KONTO, @PROJECTID, @PARTNERID, @POSTO, @DP, @OPIS, @TRANSAKCIJA, @IZVORID, @UgovorID, @TROSAKID, @AKTIVNOST, @OBRJEDID)
+SET @ID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.ShemeModify', N'P') IS NOT NULL DROP PROCEDURE dbo.ShemeModify
+GO
+CREATE PROCEDURE dbo.ShemeModify
+	@ID int,
+	@NAZIV nvarchar(50),
+	@KONTO nvarchar(16),
+	@PROJECTID int,
+	@PARTNERID int,
+	@POSTO float,
+	@DP int,
+	@OPIS nvarchar(64),
+	@TRANSAKCIJA int,
+	@IZVORID int,
+	@UgovorID int,
+	@TROSAKID int,
+	@AKTIVNOST int,
+	@OBRJEDID int
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblSheme SET NAZIV = @NAZIV, KONTO = @KONTO, PROJECTID = @PROJECTID, PARTNERID = @PARTNERID, POSTO = @POSTO, DP = @DP, OPIS = @OPIS, TRANSAKCIJA = @TRANSAKCIJA, IZVORID = @IZVORID, UgovorID = @UgovorID, TROSAKID = @TROSAKID, AKTIVNOST = @AKTIVNOST, OBRJEDID = @OBRJEDID
+WHERE ID = @ID
+GO
+
+IF OBJECT_ID(N'dbo.TroskoviNew', N'P') IS NOT NULL DROP PROCEDURE dbo.TroskoviNew
+GO
+CREATE PROCEDURE dbo.TroskoviNew
+	@TrosakID int OUTPUT,
+	@TrosakGrupaID int,
+	@TrosakNazivLOC nvarchar(255),
+	@TrosakNazivENG nvarchar(255)
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblTroskovi (TrosakGrupaID, TrosakNazivLOC, TrosakNazivENG) VALUES (@TrosakGrupaID, @TrosakNazivLOC, @TrosakNazivENG)
+SET @TrosakID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.TroskoviModify', N'P') IS NOT NULL DROP PROCEDURE dbo.TroskoviModify
+GO
+CREATE PROCEDURE dbo.TroskoviModify
+	@TrosakID int,
+	@TrosakGrupaID int,
+	@TrosakNazivLOC nvarchar(255),
+	@TrosakNazivENG nvarchar(255)
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblTroskovi SET TrosakGrupaID = @TrosakGrupaID, TrosakNazivLOC = @TrosakNazivLOC, TrosakNazivENG = @TrosakNazivENG
+WHERE TrosakID = @TrosakID
+GO
+
+IF OBJECT_ID(N'dbo.TroskoviGrupeNew', N'P') IS NOT NULL DROP PROCEDURE dbo.TroskoviGrupeNew
+GO
+CREATE PROCEDURE dbo.TroskoviGrupeNew
+	@TrosakGrupaID int OUTPUT,
+	@TrosakGrupaEng nvarchar(64),
+	@TrosakGrupaLoc nvarchar(255),
+	@ProjectID int
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblTroskoviGrupe (TrosakGrupaEng, TrosakGrupaLoc, ProjectID) VALUES (@TrosakGrupaEng, @TrosakGrupaLoc, @ProjectID)
+SET @TrosakGrupaID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.TroskoviGrupeModify', N'P') IS NOT NULL DROP PROCEDURE dbo.TroskoviGrupeModify
+GO
+CREATE PROCEDURE dbo.TroskoviGrupeModify
+	@TrosakGrupaID int,
+	@TrosakGrupaEng nvarchar(64),
+	@TrosakGrupaLoc nvarchar(255),
+	@ProjectID int
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblTroskoviGrupe SET TrosakGrupaEng = @TrosakGrupaEng, TrosakGrupaLoc = @TrosakGrupaLoc, ProjectID = @ProjectID
+WHERE TrosakGrupaID = @TrosakGrupaID
+GO
+
+IF OBJECT_ID(N'dbo.VrsteNalogaNew', N'P') IS NOT NULL DROP PROCEDURE dbo.VrsteNalogaNew
+GO
+CREATE PROCEDURE dbo.VrsteNalogaNew
+	@VNID nvarchar(4),
+	@VNLOC nvarchar(255),
+	@VNENG nvarchar(255),
+	@ProjectID int
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblVrsteNaloga (VNID, VNLOC, VNENG, ProjectID) VALUES (@VNID, @VNLOC, @VNENG, @ProjectID)
+GO
+
+IF OBJECT_ID(N'dbo.VrsteNalogaModify', N'P') IS NOT NULL DROP PROCEDURE dbo.VrsteNalogaModify
+GO
+CREATE PROCEDURE dbo.VrsteNalogaModify
+	@VNID nvarchar(4),
+	@VNLOC nvarchar(255),
+	@VNENG nvarchar(255),
+	@ProjectID int
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblVrsteNaloga SET VNLOC = @VNLOC, VNENG = @VNENG, ProjectID = @ProjectID
+WHERE VNID = @VNID
+GO
+
+IF OBJECT_ID(N'dbo.BudgetObrJedModify', N'P') IS NOT NULL DROP PROCEDURE dbo.BudgetObrJedModify
+GO
+CREATE PROCEDURE dbo.BudgetObrJedModify
+	@ID int,
+	@IznosKM float,
+	@IznosVal float
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblBudgetObrJed SET IznosKM = @IznosKM, IznosVal = @IznosVal WHERE ID = @ID
 GO
 
 IF OBJECT_ID(N'dbo.LokacijeLV', N'P') IS NOT NULL DROP PROCEDURE dbo.LokacijeLV

@@ -1,0 +1,436 @@
+' Stand-in for Microsoft SQL Server: rewrites T-SQL statements (names, literals, TOP, built-in functions, + on
+' strings, CREATE TABLE with IDENTITY, ALTER TABLE, CREATE INDEX) into SQLite's dialect.
+Public Module TSqlRewrite
+
+    ' Functions whose result is text, so that + next to them joins strings.
+    Private ReadOnly TextFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "LTRIM", "RTRIM", "UPPER", "LOWER", "SUBSTRING", "LEFT", "RIGHT", "REPLACE", "STR", "SPACE", "REPLICATE",
+        "DATENAME", "NEWID", "TSQL_LEFT", "TSQL_RIGHT", "TSQL_SUBSTRING", "substr", "DB_NAME", "HOST_NAME", "USER_NAME", "SUSER_SNAME",
+        "APP_NAME", "REVERSE", "QUOTENAME", "CHAR", "NCHAR"}
+
+    Private Function W(ByVal text As String, Optional ByVal space As Boolean = True) As Token
+        Return New Token(TokKind.Word, text, space)
+    End Function
+
+    Private Function S(ByVal text As String, Optional ByVal space As Boolean = False) As Token
+        Return New Token(TokKind.Sym, text, space)
+    End Function
+
+    Private Function Lit(ByVal text As String, Optional ByVal space As Boolean = True) As Token
+        Return New Token(TokKind.Str, text, space)
+    End Function
+
+    Private Function IsTextType(ByVal typeText As String) As Boolean
+        Dim t = typeText.ToLowerInvariant
+        Return t.Contains("char") OrElse t.Contains("text") OrElse t.Contains("sysname")
+    End Function
+
+    ' A SELECT/INSERT/UPDATE/DELETE (or an expression after SELECT) in SQLite's words.
+    Public Function Dml(ByVal input As List(Of Token), ByVal session As SqlSession, ByVal scope As SqlSession.Scope) As String
+        Dim toks = TSql.StripSchemas(input)
+        Dim outp As New List(Of Token)
+        ' for each open bracket: the depth's pending LIMIT and whether it belongs to a text function
+        Dim limits As New Dictionary(Of Integer, List(Of Token))
+        Dim textParen As New Stack(Of Boolean)
+        Dim lastClosedText = False
+        Dim depth = 0
+        Dim i = 0
+        While i < toks.Count
+            Dim t = toks(i)
+            Dim nx = If(i + 1 < toks.Count, toks(i + 1), S(""))
+            Dim closedText = False
+
+            If t.IsSym("(") Then
+                Dim fn = If(outp.Count > 0 AndAlso outp(outp.Count - 1).Kind = TokKind.Word, outp(outp.Count - 1).Text, "")
+                textParen.Push(TextFunctions.Contains(fn))
+                depth += 1
+                outp.Add(t)
+                i += 1
+                Continue While
+            End If
+            If t.IsSym(")") Then
+                If limits.ContainsKey(depth) Then
+                    outp.AddRange(limits(depth))
+                    limits.Remove(depth)
+                End If
+                depth -= 1
+                If textParen.Count > 0 Then closedText = textParen.Pop
+                outp.Add(t)
+                lastClosedText = closedText
+                i += 1
+                Continue While
+            End If
+
+            ' SELECT TOP n [PERCENT] [WITH TIES]
+            If t.IsWord("SELECT") AndAlso nx.IsWord("TOP") Then
+                outp.Add(t)
+                Dim j = i + 2
+                If toks(j).IsWord("DISTINCT") Then j += 0
+                Dim limitToks As New List(Of Token)
+                If toks(j).IsSym("(") Then
+                    Dim c = TSql.Closing(toks, j)
+                    limitToks.AddRange(toks.GetRange(j, c - j + 1))
+                    j = c + 1
+                Else
+                    limitToks.Add(toks(j))
+                    j += 1
+                End If
+                Dim percent = False
+                If j < toks.Count AndAlso toks(j).IsWord("PERCENT") Then percent = True : j += 1
+                If j + 1 < toks.Count AndAlso toks(j).IsWord("WITH") AndAlso toks(j + 1).IsWord("TIES") Then j += 2
+                If Not percent Then
+                    Dim lt As New List(Of Token)
+                    lt.Add(W("LIMIT"))
+                    For Each x In Dml(limitToks, session, scope).Split(" "c)
+                        lt.Add(W(x))
+                    Next
+                    limits(depth) = lt
+                End If
+                i = j
+                Continue While
+            End If
+
+            ' WITH (NOLOCK) and other table hints
+            If (t.IsWord("WITH") AndAlso nx.IsSym("(") AndAlso i + 2 < toks.Count AndAlso toks(i + 2).IsWord("NOLOCK", "READPAST", "ROWLOCK", "UPDLOCK", "HOLDLOCK", "TABLOCK", "TABLOCKX", "NOWAIT", "READUNCOMMITTED", "PAGLOCK", "XLOCK", "INDEX")) OrElse
+               (t.IsSym("(") AndAlso nx.IsWord("NOLOCK")) Then
+                i = TSql.Closing(toks, If(t.IsSym("("), i, i + 1)) + 1
+                Continue While
+            End If
+
+            ' DELETE t WHERE ... and INSERT t (...) without FROM / INTO
+            If t.IsWord("DELETE") AndAlso nx.IsName AndAlso Not nx.IsWord("FROM") AndAlso outp.Count = 0 Then
+                outp.Add(t)
+                outp.Add(W("FROM"))
+                i += 1
+                Continue While
+            End If
+            If t.IsWord("INSERT") AndAlso nx.IsName AndAlso Not nx.IsWord("INTO") Then
+                outp.Add(t)
+                outp.Add(W("INTO"))
+                i += 1
+                Continue While
+            End If
+
+            If t.Kind = TokKind.Var AndAlso t.Text.StartsWith("@@") Then
+                outp.Add(GlobalVariable(t, session, scope))
+                i += 1
+                Continue While
+            End If
+
+            If t.Kind = TokKind.Word AndAlso t.IsWord("CURRENT_TIMESTAMP") Then
+                outp.Add(W("TSQL_GETDATE()", t.Space))
+                i += 1
+                Continue While
+            End If
+            If t.Kind = TokKind.Word AndAlso t.IsWord("CURRENT_USER", "SYSTEM_USER", "SESSION_USER") Then
+                outp.Add(Lit(session.User, t.Space))
+                i += 1
+                Continue While
+            End If
+
+            ' function calls
+            If t.Kind = TokKind.Word AndAlso nx.IsSym("(") AndAlso Not (outp.Count > 0 AndAlso outp(outp.Count - 1).IsSym(".")) Then
+                Dim close = TSql.Closing(toks, i + 1)
+                Dim inner = toks.GetRange(i + 2, close - i - 2)
+                Dim args = TSql.SplitCommas(inner)
+                Dim repl As String = Nothing
+                Select Case t.Upper
+                    Case "GETDATE", "SYSDATETIME" : repl = "TSQL_GETDATE()"
+                    Case "GETUTCDATE", "SYSUTCDATETIME" : repl = "TSQL_GETUTCDATE()"
+                    Case "ISNULL" : repl = "ifnull(" & Dml(inner, session, scope) & ")"
+                    Case "LEN" : repl = "TSQL_LEN(" & Dml(inner, session, scope) & ")"
+                    Case "DATALENGTH" : repl = "TSQL_DATALENGTH(" & Dml(inner, session, scope) & ")"
+                    Case "LEFT" : repl = "TSQL_LEFT(" & Dml(inner, session, scope) & ")"
+                    Case "RIGHT" : repl = "TSQL_RIGHT(" & Dml(inner, session, scope) & ")"
+                    Case "SUBSTRING" : repl = "TSQL_SUBSTRING(" & Dml(inner, session, scope) & ")"
+                    Case "SCOPE_IDENTITY", "IDENT_CURRENT" : repl = "last_insert_rowid()"
+                    Case "DB_NAME" : repl = SqlValues.Literal(session.Database)
+                    Case "USER_NAME", "SUSER_SNAME", "SUSER_NAME" : repl = SqlValues.Literal(session.User)
+                    Case "HOST_NAME" : repl = SqlValues.Literal(session.Host)
+                    Case "APP_NAME" : repl = SqlValues.Literal(session.App)
+                    Case "OBJECT_ID"
+                        repl = "(SELECT id FROM sysobjects WHERE name = TSQL_OBJNAME(" & Dml(args(0), session, scope) & ") COLLATE NOCASE)"
+                    Case "DB_ID"
+                        repl = If(args.Count = 0 OrElse inner.Count = 0, "(SELECT dbid FROM sysdatabases WHERE name = " & SqlValues.Literal(session.Database) & ")",
+                                  "(SELECT dbid FROM sysdatabases WHERE name = " & Dml(args(0), session, scope) & ")")
+                    Case "DATEADD", "DATEDIFF", "DATEPART", "DATENAME"
+                        Dim rest = If(args.Count > 1, inner.GetRange(args(0).Count + 1, inner.Count - args(0).Count - 1), New List(Of Token))
+                        repl = t.Upper & "(" & SqlValues.Literal(args(0)(0).Text) & ", " & Dml(rest, session, scope) & ")"
+                    Case "CONVERT", "TRY_CONVERT"
+                        Dim rest = inner.GetRange(args(0).Count + 1, inner.Count - args(0).Count - 1)
+                        repl = "TSQL_CONVERT(" & SqlValues.Literal(TSql.Join(args(0), False)) & ", " & Dml(rest, session, scope) & ")"
+                        If IsTextType(TSql.Join(args(0), False)) Then closedText = True
+                    Case "CAST", "TRY_CAST"
+                        Dim asAt = -1
+                        Dim d2 = 0
+                        For k = 0 To inner.Count - 1
+                            If inner(k).IsSym("(") Then d2 += 1
+                            If inner(k).IsSym(")") Then d2 -= 1
+                            If d2 = 0 AndAlso inner(k).IsWord("AS") Then asAt = k
+                        Next
+                        If asAt > 0 Then
+                            Dim typeText = TSql.Join(inner.GetRange(asAt + 1, inner.Count - asAt - 1), False)
+                            repl = "TSQL_CONVERT(" & SqlValues.Literal(typeText) & ", " & Dml(inner.GetRange(0, asAt), session, scope) & ")"
+                            If IsTextType(typeText) Then closedText = True
+                        End If
+                    Case Else
+                        Dim r = If(session IsNot Nothing, session.FindRoutine(t.Text), Nothing)
+                        If r IsNot Nothing AndAlso r.Kind = "FN" Then
+                            repl = "TSQL_UDF(" & SqlValues.Literal(r.Name) & If(inner.Count > 0, ", " & Dml(inner, session, scope), "") & ")"
+                            If r.Returns IsNot Nothing AndAlso (r.Returns.SqlType = "nvarchar" OrElse r.Returns.SqlType = "ntext") Then closedText = True
+                        ElseIf r IsNot Nothing AndAlso r.Kind = "IF" Then
+                            repl = "(" & InlineFunction(r, args, session, scope) & ")"
+                        End If
+                End Select
+                If repl IsNot Nothing Then
+                    If TextFunctions.Contains(t.Text) Then closedText = True
+                    outp.Add(W(repl, t.Space))
+                    lastClosedText = closedText
+                    i = close + 1
+                    Continue While
+                End If
+            End If
+
+            ' + between strings joins them
+            If t.IsSym("+") Then
+                Dim prev = If(outp.Count > 0, outp(outp.Count - 1), Nothing)
+                Dim prevText = prev IsNot Nothing AndAlso (prev.Kind = TokKind.Str OrElse (prev.IsSym(")") AndAlso lastClosedText) OrElse (prev.Kind = TokKind.Word AndAlso lastClosedText AndAlso prev.Text.EndsWith(")")))
+                Dim nextText = nx.Kind = TokKind.Str OrElse (nx.Kind = TokKind.Word AndAlso (TextFunctions.Contains(nx.Text) OrElse (nx.IsWord("CAST", "CONVERT") AndAlso NextCastIsText(toks, i + 1))))
+                If prevText OrElse nextText Then
+                    outp.Add(S("||", t.Space))
+                    i += 1
+                    Continue While
+                End If
+            End If
+
+            outp.Add(t)
+            If Not t.IsSym(")") Then lastClosedText = False
+            i += 1
+        End While
+        If limits.ContainsKey(0) Then outp.AddRange(limits(0))
+        Return TSql.Join(outp)
+    End Function
+
+    Private Function NextCastIsText(ByVal toks As List(Of Token), ByVal at As Integer) As Boolean
+        If at + 1 >= toks.Count OrElse Not toks(at + 1).IsSym("(") Then Return False
+        Dim close = TSql.Closing(toks, at + 1)
+        Dim inner = toks.GetRange(at + 2, close - at - 2)
+        If toks(at).IsWord("CONVERT") Then Return IsTextType(TSql.Join(TSql.SplitCommas(inner)(0), False))
+        Dim k = inner.FindLastIndex(Function(x) x.IsWord("AS"))
+        Return k >= 0 AndAlso IsTextType(TSql.Join(inner.GetRange(k + 1, inner.Count - k - 1), False))
+    End Function
+
+    Private Function GlobalVariable(ByVal t As Token, ByVal session As SqlSession, ByVal scope As SqlSession.Scope) As Token
+        Dim v As String
+        Select Case t.Upper
+            Case "@@IDENTITY" : v = "last_insert_rowid()"
+            Case "@@ROWCOUNT" : v = session.RowCount.ToString
+            Case "@@TRANCOUNT" : v = session.TranCount.ToString
+            Case "@@ERROR", "@@FETCH_STATUS", "@@NESTLEVEL" : v = "0"
+            Case "@@SPID" : v = session.Spid.ToString
+            Case "@@SERVERNAME", "@@SERVICENAME" : v = SqlValues.Literal(Environment.MachineName)
+            Case "@@VERSION" : v = SqlValues.Literal("Microsoft SQL Server " & Databases.ServerVersion & " (stand-in on SQLite) on " & Environment.OSVersion.VersionString)
+            Case "@@LANGUAGE" : v = "'us_english'"
+            Case "@@DATEFIRST" : v = "7"
+            Case "@@MAX_PRECISION" : v = "38"
+            Case Else : v = "NULL"
+        End Select
+        Return W(v, t.Space)
+    End Function
+
+    ' The body of an inline table-valued function with its parameters replaced by the call's arguments.
+    Private Function InlineFunction(ByVal r As SqlSession.Routine, ByVal args As List(Of List(Of Token)), ByVal session As SqlSession, ByVal scope As SqlSession.Scope) As String
+        Dim body As New List(Of Token)
+        For Each t In r.Body
+            Dim k = r.Params.FindIndex(Function(p) t.Kind = TokKind.Var AndAlso p.Name.Equals(t.Text, StringComparison.OrdinalIgnoreCase))
+            If k >= 0 Then
+                body.Add(S("(", t.Space))
+                If k < args.Count AndAlso args(k).Count > 0 Then
+                    body.AddRange(args(k))
+                ElseIf r.Defaults.ContainsKey(r.Params(k).Name) Then
+                    body.AddRange(r.Defaults(r.Params(k).Name))
+                Else
+                    body.Add(W("NULL"))
+                End If
+                body.Add(S(")"))
+            Else
+                body.Add(t)
+            End If
+        Next
+        Return Dml(body, session, scope)
+    End Function
+
+    ' CREATE TABLE: IDENTITY columns become SQLite's INTEGER PRIMARY KEY AUTOINCREMENT, text columns compare
+    ' without case as SQL Server's usual collation does, and storage options go.
+    Public Function CreateTable(ByVal input As List(Of Token)) As String
+        Dim toks = TSql.StripSchemas(input)
+        Dim open = toks.FindIndex(Function(t) t.IsSym("("))
+        If open < 0 Then Return TSql.Join(toks)
+        Dim close = TSql.Closing(toks, open)
+        Dim head = toks.GetRange(0, open)
+        Dim temp = head.Any(Function(t) t.Kind = TokKind.Word AndAlso t.Text.StartsWith("#"))
+        Dim defs = TSql.SplitCommas(toks.GetRange(open + 1, close - open - 1))
+        Dim identityCol As String = Nothing
+        For Each d In defs
+            If d.Count > 1 AndAlso Not d(0).IsWord("CONSTRAINT", "PRIMARY", "UNIQUE", "FOREIGN", "CHECK", "INDEX") AndAlso d.Any(Function(t) t.IsWord("IDENTITY")) Then identityCol = d(0).Text
+        Next
+        Dim parts As New List(Of String)
+        For Each d In defs
+            If d.Count = 0 Then Continue For
+            Dim isConstraint = d(0).IsWord("CONSTRAINT", "PRIMARY", "UNIQUE", "FOREIGN", "CHECK", "INDEX")
+            Dim cleaned = CleanOptions(d)
+            If isConstraint Then
+                Dim pk = cleaned.FindIndex(Function(t) t.IsWord("PRIMARY"))
+                If pk >= 0 AndAlso identityCol IsNot Nothing Then
+                    Dim cols = cleaned.Skip(pk).Where(Function(t) t.IsName AndAlso Not t.IsWord("PRIMARY", "KEY", "ASC", "DESC")).ToList
+                    If cols.Count = 1 AndAlso cols(0).Text.Equals(identityCol, StringComparison.OrdinalIgnoreCase) Then Continue For
+                    ' a key on other columns stays unique; the IDENTITY column is the row id
+                    cleaned(pk) = W("UNIQUE", cleaned(pk).Space)
+                    cleaned.RemoveAt(pk + 1)
+                End If
+                If cleaned.Any(Function(t) t.IsWord("INDEX")) Then Continue For
+                parts.Add(TSql.Join(cleaned))
+                Continue For
+            End If
+            ' a column: name type [options]
+            Dim name = cleaned(0)
+            Dim rest = cleaned.GetRange(1, cleaned.Count - 1)
+            Dim typeEnd = 0
+            If rest.Count > 0 AndAlso rest(0).IsName Then
+                typeEnd = 1
+                If rest.Count > 1 AndAlso rest(1).IsSym("(") Then typeEnd = TSql.Closing(rest, 1) + 1
+            End If
+            Dim typeText = TSql.Join(rest.GetRange(0, typeEnd), False)
+            Dim options = rest.GetRange(typeEnd, rest.Count - typeEnd)
+            Dim sb As New StringBuilder(name.Sqlite)
+            If name.Text.Equals(identityCol, StringComparison.OrdinalIgnoreCase) Then
+                sb.Append(" INTEGER PRIMARY KEY AUTOINCREMENT")
+                Dim o2 As New List(Of Token)
+                Dim k = 0
+                While k < options.Count
+                    If options(k).IsWord("IDENTITY") Then
+                        If k + 1 < options.Count AndAlso options(k + 1).IsSym("(") Then k = TSql.Closing(options, k + 1)
+                    ElseIf options(k).IsWord("PRIMARY") Then
+                        k += 1
+                    ElseIf Not options(k).IsWord("NULL") AndAlso Not (options(k).IsWord("NOT") AndAlso k + 1 < options.Count AndAlso options(k + 1).IsWord("NULL")) Then
+                        o2.Add(options(k))
+                    ElseIf options(k).IsWord("NOT") Then
+                        k += 1
+                    End If
+                    k += 1
+                End While
+                If o2.Count > 0 Then sb.Append(" " & DefaultsRewritten(o2))
+            Else
+                If typeText <> "" Then sb.Append(" " & typeText)
+                Dim o = DefaultsRewritten(options)
+                If o <> "" Then sb.Append(" " & o)
+                If IsTextType(typeText) AndAlso Not options.Any(Function(t) t.IsWord("COLLATE")) Then sb.Append(" COLLATE NOCASE")
+            End If
+            parts.Add(sb.ToString)
+        Next
+        Dim headText = TSql.Join(head)
+        If temp Then headText = System.Text.RegularExpressions.Regex.Replace(headText, "(?i)^CREATE\s+TABLE", "CREATE TEMP TABLE")
+        Return headText & " (" & String.Join(", ", parts) & ")"
+    End Function
+
+    ' The options of a column with their defaults in SQLite's words (GETDATE() and the like).
+    Private Function DefaultsRewritten(ByVal options As List(Of Token)) As String
+        Dim o As New List(Of Token)
+        Dim k = 0
+        While k < options.Count
+            Dim t = options(k)
+            If t.IsWord("GETDATE", "SYSDATETIME") AndAlso k + 2 < options.Count AndAlso options(k + 1).IsSym("(") AndAlso options(k + 2).IsSym(")") Then
+                o.Add(W("(strftime('%Y-%m-%d %H:%M:%f', 'now', 'localtime'))", t.Space))
+                k += 3
+                Continue While
+            End If
+            o.Add(t)
+            k += 1
+        End While
+        Return TSql.Join(o)
+    End Function
+
+    ' Drops what SQLite does not take: CLUSTERED, WITH (...), ON [PRIMARY], TEXTIMAGE_ON, NOT FOR REPLICATION, ROWGUIDCOL,
+    ' and turns SQL Server collations into NOCASE.
+    Public Function CleanOptions(ByVal toks As List(Of Token)) As List(Of Token)
+        Dim r As New List(Of Token)
+        Dim k = 0
+        While k < toks.Count
+            Dim t = toks(k)
+            Dim nx = If(k + 1 < toks.Count, toks(k + 1), S(""))
+            If t.IsWord("CLUSTERED", "NONCLUSTERED", "ROWGUIDCOL", "SPARSE") Then
+                k += 1
+                Continue While
+            End If
+            If t.IsWord("WITH") AndAlso nx.IsSym("(") Then
+                k = TSql.Closing(toks, k + 1) + 1
+                Continue While
+            End If
+            If t.IsWord("WITH") AndAlso nx.IsWord("FILLFACTOR") Then
+                k += 4
+                Continue While
+            End If
+            If (t.IsWord("ON") OrElse t.IsWord("TEXTIMAGE_ON")) AndAlso nx.IsName AndAlso (nx.Text.Equals("PRIMARY", StringComparison.OrdinalIgnoreCase) OrElse t.IsWord("TEXTIMAGE_ON")) Then
+                k += 2
+                Continue While
+            End If
+            If t.IsWord("NOT") AndAlso nx.IsWord("FOR") Then
+                k += 3
+                Continue While
+            End If
+            If t.IsWord("COLLATE") Then
+                r.Add(t)
+                r.Add(W("NOCASE"))
+                k += 2
+                Continue While
+            End If
+            If t.IsWord("INCLUDE") AndAlso nx.IsSym("(") Then
+                k = TSql.Closing(toks, k + 1) + 1
+                Continue While
+            End If
+            r.Add(t)
+            k += 1
+        End While
+        Return r
+    End Function
+
+    Public Function CreateIndex(ByVal input As List(Of Token)) As String
+        Dim toks = CleanOptions(TSql.StripSchemas(input))
+        ' cut a WHERE filter's trailing options already gone; SQLite takes the rest
+        Return TSql.Join(toks)
+    End Function
+
+    ' ALTER TABLE: ADD columns go through one by one; constraints, defaults added later and ALTER COLUMN are
+    ' left out (SQLite cannot add them to a table).
+    Public Function AlterTable(ByVal input As List(Of Token)) As List(Of String)
+        Dim toks = CleanOptions(TSql.StripSchemas(input))
+        Dim list As New List(Of String)
+        Dim k = 3
+        While k < toks.Count AndAlso toks(k).IsWord("WITH", "CHECK", "NOCHECK")
+            k += 1
+        End While
+        Dim table = toks(2).Sqlite
+        If k >= toks.Count Then Return list
+        Dim verb = toks(k)
+        If verb.IsWord("ADD") Then
+            Dim rest = toks.GetRange(k + 1, toks.Count - k - 1)
+            If rest.Count > 0 AndAlso rest(0).IsWord("CONSTRAINT", "PRIMARY", "FOREIGN", "UNIQUE", "CHECK", "DEFAULT") Then Return list
+            For Each col In TSql.SplitCommas(rest)
+                If col.Count = 0 OrElse col(0).IsWord("CONSTRAINT", "PRIMARY", "FOREIGN", "UNIQUE", "CHECK") Then Continue For
+                Dim typeText = If(col.Count > 1, col(1).Text, "")
+                Dim sql = "ALTER TABLE " & table & " ADD COLUMN " & DefaultsRewritten(col)
+                If IsTextType(typeText) AndAlso Not col.Any(Function(t) t.IsWord("COLLATE")) Then sql &= " COLLATE NOCASE"
+                list.Add(sql)
+            Next
+        ElseIf verb.IsWord("DROP") Then
+            Dim rest = toks.GetRange(k + 1, toks.Count - k - 1)
+            If rest.Count > 0 AndAlso rest(0).IsWord("COLUMN") Then
+                For Each col In TSql.SplitCommas(rest.GetRange(1, rest.Count - 1))
+                    list.Add("ALTER TABLE " & table & " DROP COLUMN " & TSql.Join(col))
+                Next
+            End If
+        End If
+        Return list
+    End Function
+
+End Module
