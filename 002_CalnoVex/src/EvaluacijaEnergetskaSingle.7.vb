@@ -1,6 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Text.RegularExpressions
-
 Partial Public Class EvaluacijaEnergetskaSingle
     Inherits System.Windows.Forms.Form
 
@@ -16,16 +13,16 @@ Partial Public Class EvaluacijaEnergetskaSingle
     ''' ticks and the stored ratings and points go into the controls of the same name.
     ''' </summary>
     Private Sub LoadFields()
-        Dim Cmd As New SqlCommand("SELECT * FROM dbo.tblEvaluacijaEfikasnost WHERE ID=@ID", AppGetDB)
+        Dim Cmd As New SqlClient.SqlCommand("SELECT * FROM dbo.tblEvaluacijaEfikasnost WHERE ID=@ID", AppGetDB)
         Cmd.CommandType = CommandType.Text
         Cmd.Parameters.Add("@ID", SqlDbType.Int).Value = MyID
-        Dim DR As SqlDataReader = Cmd.ExecuteReader
+        Dim DR As SqlClient.SqlDataReader = Cmd.ExecuteReader
         Cmd.Dispose()
 
         Dim i As Integer
         Dim Kolona As String
         Dim Polja() As Control
-        Dim M As Match
+        Dim M As System.Text.RegularExpressions.Match
         While DR.Read
             lblID.Text = DR("ID")
             SelectText(cboTip, DR("TIP"))
@@ -73,7 +70,7 @@ Partial Public Class EvaluacijaEnergetskaSingle
             For i = 0 To DR.FieldCount - 1
                 Kolona = DR.GetName(i)
                 ' Ticks: EF22_Svojstva10 is chkEF22_10, JR12_Namjena10 is chkJP_12_10.
-                M = Regex.Match(Kolona, "^(EF|JR)(\d\d)_[A-Za-z]+(\d\d)$")
+                M = System.Text.RegularExpressions.Regex.Match(Kolona, "^(EF|JR)(\d\d)_[A-Za-z]+(\d\d)$")
                 If M.Success Then
                     If M.Groups(1).Value = "EF" Then
                         Polja = Me.Controls.Find("chkEF" & M.Groups(2).Value & "_" & M.Groups(3).Value, True)

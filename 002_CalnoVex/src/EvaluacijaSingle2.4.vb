@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Partial Public Class EvaluacijaSingle2
     Inherits System.Windows.Forms.Form
 
@@ -8,10 +6,10 @@ Partial Public Class EvaluacijaSingle2
     ''' writes. The lists are matched on ID (project, applicant, location) or on their text.
     ''' </summary>
     Private Sub LoadFields()
-        Dim cmd As New SqlCommand("SELECT * FROM dbo.tblEvaluacija2 WHERE EVID=@EVID", AppGetDB)
+        Dim cmd As New SqlClient.SqlCommand("SELECT * FROM dbo.tblEvaluacija2 WHERE EVID=@EVID", AppGetDB)
         cmd.CommandType = CommandType.Text
         cmd.Parameters.AddWithValue("@EVID", MyID)
-        Dim myReader As SqlDataReader = cmd.ExecuteReader
+        Dim myReader As SqlClient.SqlDataReader = cmd.ExecuteReader
         cmd.Dispose()
 
         Dim intI As Integer
@@ -70,10 +68,10 @@ Partial Public Class EvaluacijaSingle2
     ''' and Tag holds the sheet ID. The first sheet is selected and shown.
     ''' </summary>
     Private Sub PopulateLV()
-        Dim cmd As New SqlCommand("SELECT ID, RBR, EVALUATOR FROM dbo.tblEvaluacijaListovi2 WHERE EVID=@EVID ORDER BY RBR ", AppGetDB)
+        Dim cmd As New SqlClient.SqlCommand("SELECT ID, RBR, EVALUATOR FROM dbo.tblEvaluacijaListovi2 WHERE EVID=@EVID ORDER BY RBR ", AppGetDB)
         cmd.CommandType = CommandType.Text
         cmd.Parameters.AddWithValue("@EVID", MyID)
-        Dim DBRead As SqlDataReader = cmd.ExecuteReader
+        Dim DBRead As SqlClient.SqlDataReader = cmd.ExecuteReader
         cmd.Dispose()
 
         Dim LitItem As ListViewItem
@@ -102,7 +100,7 @@ Partial Public Class EvaluacijaSingle2
     Private Sub DynamicEvaluators(ID As Integer)
         Dim BrEv As Integer
         For BrEv = 1 To 7
-            Dim cmd As New SqlCommand("SELECT COUNT(ID) FROM dbo.tblEvaluacijaListovi2 WHERE EVID=@EVID AND RBR=@RBR", AppGetDB)
+            Dim cmd As New SqlClient.SqlCommand("SELECT COUNT(ID) FROM dbo.tblEvaluacijaListovi2 WHERE EVID=@EVID AND RBR=@RBR", AppGetDB)
             cmd.CommandType = CommandType.Text
             cmd.Parameters.AddWithValue("@EVID", ID)
             cmd.Parameters.AddWithValue("@RBR", BrEv)
@@ -110,7 +108,7 @@ Partial Public Class EvaluacijaSingle2
             cmd.Dispose()
 
             If bRecordsExists = 0 Then
-                Dim cmd1 As New SqlCommand("INSERT INTO dbo.tblEvaluacijaListovi2 (EVID, RBR) VALUES (@EVID, @RBR)", AppGetDB)
+                Dim cmd1 As New SqlClient.SqlCommand("INSERT INTO dbo.tblEvaluacijaListovi2 (EVID, RBR) VALUES (@EVID, @RBR)", AppGetDB)
                 cmd1.CommandType = CommandType.Text
                 cmd1.Parameters.AddWithValue("@EVID", ID)
                 cmd1.Parameters.AddWithValue("@RBR", BrEv)
@@ -135,10 +133,10 @@ Partial Public Class EvaluacijaSingle2
 
         If LV.SelectedItems.Count = 0 Then Exit Sub
 
-        Dim cmd As New SqlCommand("SELECT * FROM dbo.tblEvaluacijaListovi2 WHERE ID=@ID", AppGetDB)
+        Dim cmd As New SqlClient.SqlCommand("SELECT * FROM dbo.tblEvaluacijaListovi2 WHERE ID=@ID", AppGetDB)
         cmd.CommandType = CommandType.Text
         cmd.Parameters.AddWithValue("@ID", LV.SelectedItems(0).Tag)
-        Dim myReader As SqlDataReader = cmd.ExecuteReader
+        Dim myReader As SqlClient.SqlDataReader = cmd.ExecuteReader
         cmd.Dispose()
 
         Do While myReader.Read()

@@ -504,7 +504,7 @@ Partial Public Class MainForm
         BrzaForm.BringToFront()
     End Sub
     'EKUF/eKIF
-    Private Sub EKUFeKIFToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub EKUFeKIFToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EKUFeKIFToolStripMenuItem.Click
 
         ' This handler has no Handles clause, so this file does not connect it to any menu click.
         Try     'ako forma nije otvorena, desi se exception na .close, pa da ne puca , try catch

@@ -499,7 +499,7 @@ Partial Public Class MainForm
         UpitnaDatumiFrom.BringToFront()
     End Sub
 
-    Private Sub RočnostToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RočnostToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RočnostToolStripMenuItem.Click
         Try
             RocnostForm.Close()
         Catch ex As Exception
@@ -512,7 +512,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub RealizacijaToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub RealizacijaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RealizacijaToolStripMenuItem.Click
         Try
             RealizacijaForm.Close()
         Catch ex As Exception
@@ -524,7 +524,7 @@ Partial Public Class MainForm
         RealizacijaForm.BringToFront()
     End Sub
 
-    Private Sub PregledUgovoraToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PregledUgovoraToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PregledUgovoraToolStripMenuItem.Click
         Try
             PregledUgovoraForm.Close()
         Catch ex As Exception

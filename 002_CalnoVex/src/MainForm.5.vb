@@ -287,7 +287,7 @@ Partial Public Class MainForm
         ReconsiliationForm.BringToFront()
     End Sub
 
-    Private Sub ToolStripMenuItemStatementOfWithdrawal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItemStatementOfWithdrawal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItemStatementOfWithdrawal.Click
         Try
             StatementOfWithdrawal.Close()
         Catch

@@ -137,7 +137,7 @@ Partial Public Class MainForm
         KarticaPartner.BringToFront()
     End Sub
 
-    Private Sub KontoPartner2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub KontoPartner2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KontoPartner2ToolStripMenuItem.Click
         Try
             KarticaPartner.Close()
         Catch ex As Exception
@@ -194,7 +194,7 @@ Partial Public Class MainForm
         KamataManager.BringToFront()
     End Sub
 
-    Private Sub IOSFZOToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub IOSFZOToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IOSFZOToolStripMenuItem.Click
         Try
             UpitnaIOSFZO.Close()
         Catch ex As Exception
@@ -239,7 +239,7 @@ Partial Public Class MainForm
         RevolvingWizard.BringToFront()
     End Sub
 
-    Private Sub AmbPravnaZizzardToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AmbPravnaZizzardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AmbPravnaZizzardToolStripMenuItem.Click
         Try
             PravnaWizardForm.Close()
         Catch ex As Exception
@@ -252,7 +252,7 @@ Partial Public Class MainForm
         PravnaWizardForm.BringToFront()
     End Sub
 
-    Private Sub ImportObmetroToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ImportObmetroToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ImportObmetroToolStripMenuItem.Click
         Try
             ObmetroImport2.Close()
         Catch ex As Exception
@@ -262,7 +262,7 @@ Partial Public Class MainForm
         ObmetroImport2.BringToFront()
     End Sub
 
-    Private Sub ZagPravnaWizzardToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ZagPravnaWizzardToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZagPravnaWizzardToolStripMenuItem.Click
         Try
             PravnaWizardForm.Close()
         Catch ex As Exception
@@ -274,7 +274,7 @@ Partial Public Class MainForm
         PravnaWizardForm.BringToFront()
     End Sub
 
-    Private Sub WMSToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub WMSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles WMSToolStripMenuItem.Click
         Try
             WMSPredmetiForm.Close()
         Catch ex As Exception
@@ -284,7 +284,7 @@ Partial Public Class MainForm
         WMSPredmetiForm.Show()
         WMSPredmetiForm.BringToFront()
     End Sub
-    Private Sub ToolStripMenuItemPrometKonta2_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuItemPrometKonta2_Click(sender As Object, e As EventArgs) Handles ToolStripMenuItemPrometKonta2.Click
         Try
             PrometKontaForm.Close()
         Catch ex As Exception
@@ -296,7 +296,7 @@ Partial Public Class MainForm
         PrometKontaForm.BringToFront()
     End Sub
 
-    Private Sub IFADIFRToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub IFADIFRToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IFADIFRToolStripMenuItem.Click
         Try
             InterimForm.Close()
         Catch ex As Exception
@@ -306,7 +306,7 @@ Partial Public Class MainForm
         InterimForm.BringToFront()
     End Sub
 
-    Private Sub ToolStripMenuIteemIFRBudget_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripMenuIteemIFRBudget_Click(sender As Object, e As EventArgs) Handles ToolStripMenuIteemIFRBudget.Click
         Try
             BudgetDALDERIAForm.Close()
         Catch ex As Exception
@@ -316,7 +316,7 @@ Partial Public Class MainForm
         BudgetDALDERIAForm.BringToFront()
     End Sub
 
-    Private Sub PivotIzvoriIIToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PivotIzvoriIIToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PivotIzvoriIIToolStripMenuItem.Click
         Try
             PivotIzvoriForm2.Close()
         Catch ex As Exception

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Partial Public Class PlaceFBIH
     Inherits System.Windows.Forms.Form
 
@@ -21,18 +19,18 @@ Partial Public Class PlaceFBIH
         If txtDOD1Iznos.Text = "" Then txtDOD1Iznos.Text = FormatNumber(0, 2)
         If txtDOD2Iznos.Text = "" Then txtDOD2Iznos.Text = FormatNumber(0, 2)
 
-        Dim SQLComm As SqlCommand
+        Dim SQLComm As SqlClient.SqlCommand
         Dim StavkaID As Integer = 0
         Dim i As Integer = 0
 
         If lblCodeSta.Text = "-1" Then
-            SQLComm = New SqlCommand("PlaceFBIH_NewSta", AppGetDB)
+            SQLComm = New SqlClient.SqlCommand("PlaceFBIH_NewSta", AppGetDB)
         Else
-            SQLComm = New SqlCommand("PlaceFBIH_ModifySta", AppGetDB)
+            SQLComm = New SqlClient.SqlCommand("PlaceFBIH_ModifySta", AppGetDB)
         End If
         SQLComm.CommandType = CommandType.StoredProcedure
 
-        Dim Param As New SqlParameter("@PLSID", SqlDbType.Int)
+        Dim Param As New SqlClient.SqlParameter("@PLSID", SqlDbType.Int)
         If lblCodeSta.Text = "-1" Then
             Param.Direction = ParameterDirection.Output
         Else
@@ -123,10 +121,10 @@ Partial Public Class PlaceFBIH
             Exit Sub
         End If
 
-        Dim SQLComm As New SqlCommand("SELECT * FROM dbo.tblPlaZag_FBIH WHERE PLZID=@PLZID", AppGetDB)
+        Dim SQLComm As New SqlClient.SqlCommand("SELECT * FROM dbo.tblPlaZag_FBIH WHERE PLZID=@PLZID", AppGetDB)
         SQLComm.CommandType = CommandType.Text
         SQLComm.Parameters.Add("@PLZID", SqlDbType.Int).Value = LB.SelectedItems(0).Text
-        Dim DR As SqlDataReader = SQLComm.ExecuteReader
+        Dim DR As SqlClient.SqlDataReader = SQLComm.ExecuteReader
         SQLComm.Dispose()
 
         Dim i As Integer

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Partial Public Class PorezDetaljiForm
     Inherits System.Windows.Forms.Form
 
@@ -10,10 +8,10 @@ Partial Public Class PorezDetaljiForm
     ''' item with that ID in its list. NULL columns keep the cleared value.
     ''' </summary>
     Private Sub LoadFields()
-        Dim Cmd As New SqlCommand("SELECT * FROM dbo.tblUsers WHERE UserID=@UserID", AppGetDB)
+        Dim Cmd As New SqlClient.SqlCommand("SELECT * FROM dbo.tblUsers WHERE UserID=@UserID", AppGetDB)
         Cmd.CommandType = CommandType.Text
         Cmd.Parameters.Add("@UserID", SqlDbType.Int).Value = UserID
-        Dim DR As SqlDataReader = Cmd.ExecuteReader
+        Dim DR As SqlClient.SqlDataReader = Cmd.ExecuteReader
         Cmd.Dispose()
 
         Dim i, j As Integer

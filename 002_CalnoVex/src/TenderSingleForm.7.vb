@@ -129,7 +129,7 @@ Partial Public Class TenderSingleForm
         intAneks = intAneks + 1
         ' Needs at least three rows in LVKrediti. The start value is one month after the
         ' third-to-last row, and the loop below can only move it earlier.
-        dtDatumKamate = DateAdd(DateInterval.Month, 1, LVKrediti.Items(LVKrediti.Items.Count - 3).SubItems(2).Text)
+        dtDatumKamate = DateAdd(DateInterval.Month, 1, CDate(LVKrediti.Items(LVKrediti.Items.Count - 3).SubItems(2).Text))
         dtDatumGlavnice = dtDatumKamate
         For i = 0 To LVKrediti.Items.Count - 1
             ' Tag "0" rows are always new tranches; without amendments so is every row not tagged
@@ -385,7 +385,7 @@ Partial Public Class TenderSingleForm
         End If
         dsTempQ.AcceptChanges()
 
-        Dim lConnection As Data.SqlClient.SqlConnection = GetDBMaster("Ime Servera-Inace je gSrv", "Korisnicko Ime-Inace je gLogin", "Korisnicka Lozinka-Inace je gPWD", 60, "Baza-Inace je CALNOVEX")
+        Dim lConnection As Data.SqlClient.SqlConnection = AppGetDB()
 
         ' No column mappings are set, so SqlBulkCopy maps by ordinal and the DataTable order must
         ' match tblTenderiOtplatni. This only inserts rows.
@@ -558,7 +558,7 @@ Partial Public Class TenderSingleForm
 
             If Not intEurbor14Dana = -1 Then
                 ' First day of the rate date's month. Example: 15 Jul gives 1 Jul.
-                dtDatKam = DateAdd(DateInterval.Day, -Day(CDate(txtDatumEuriBor.Text)) + 1, CDate(txtDatumEuriBor.Text))
+                dtDatKam = DateAdd(DateInterval.Day, -DateAndTime.Day(CDate(txtDatumEuriBor.Text)) + 1, CDate(txtDatumEuriBor.Text))
 
 
                 ' Takes the last row before that day, or the first row inside that month.
@@ -603,14 +603,14 @@ Partial Public Class TenderSingleForm
                         End If
                     Else
                         If Month(CDate(LVKrediti.Items(i).SubItems(2).Text)) = Month(dtDatKam) And Year(CDate(LVKrediti.Items(i).SubItems(2).Text)) = Year(dtDatKam) Then
-                            If Day(CDate(LVKrediti.Items(i).SubItems(2).Text)) <= 14 Then
+                            If DateAndTime.Day(CDate(LVKrediti.Items(i).SubItems(2).Text)) <= 14 Then
                                 intDana14 = DateAndTime.DateDiff(DateInterval.Day, dtDatKamTek, CDate(LVKrediti.Items(i).SubItems(2).Text))
                                 dblKam = (CDbl(txtKamata.Text) + CDbl(txtEurBorOld.Text)) / 100 / 360
                                 dblKamataLibor = dblKamataLibor + FormatNumber(dblIzn14Dana * intDana14 * dblKam, 2)
                                 dtDatKamTek = CDate(LVKrediti.Items(i).SubItems(2).Text)
                                 dblIzn14Dana = CDbl(LVKrediti.Items(i).SubItems(8).Text)
                             Else
-                                If Day(dtDatKamTek) <= 14 Then
+                                If DateAndTime.Day(dtDatKamTek) <= 14 Then
                                     intDana14 = DateAndTime.DateDiff(DateInterval.Day, dtDatKamTek, CDate(txtDatumEuriBor.Text))
                                     If intDana14 < 0 Then intDana14 = 0
                                     dblKam = (CDbl(txtKamata.Text) + CDbl(txtEurBorOld.Text)) / 100 / 360
@@ -631,7 +631,7 @@ Partial Public Class TenderSingleForm
 
                             End If
                         Else
-                            If Day(dtDatKamTek) <= 14 Then
+                            If DateAndTime.Day(dtDatKamTek) <= 14 Then
                                 intDana14 = DateAndTime.DateDiff(DateInterval.Day, dtDatKamTek, CDate(txtDatumEuriBor.Text))
                                 If intDana14 < 0 Then intDana14 = 0
                                 dblKam = (CDbl(txtKamata.Text) + CDbl(txtEurBorOld.Text)) / 100 / 360

@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Partial Public Class UgovoriODjelu_MN
     Inherits System.Windows.Forms.Form
 
@@ -8,10 +6,10 @@ Partial Public Class UgovoriODjelu_MN
     ''' their items' ID; a value with no matching item leaves the combo without a selection.
     ''' </summary>
     Private Sub LoadFields(ByVal ID As Integer)
-        Dim Cmd As New SqlCommand("SELECT * FROM dbo.tblUgovori_O_Djelu_MN WHERE ID=@ID", AppGetDB)
+        Dim Cmd As New SqlClient.SqlCommand("SELECT * FROM dbo.tblUgovori_O_Djelu_MN WHERE ID=@ID", AppGetDB)
         Cmd.CommandType = CommandType.Text
         Cmd.Parameters.Add("@ID", SqlDbType.Int).Value = ID
-        Dim DR As SqlDataReader = Cmd.ExecuteReader
+        Dim DR As SqlClient.SqlDataReader = Cmd.ExecuteReader
         Cmd.Dispose()
 
         While DR.Read
@@ -77,7 +75,7 @@ Partial Public Class UgovoriODjelu_MN
         ShowYesNo(LoadRes(58, -1), LB.SelectedItems(0).SubItems(1).Text & " - " & LV.SelectedItems(0).SubItems(1).Text & "/" & LV.SelectedItems(0).SubItems(2).Text, LoadRes(17, -1))
         If gYesNo = 0 Then Exit Sub
 
-        Dim Cmd As New SqlCommand("DELETE FROM dbo.tblUgovori_O_Djelu_MN WHERE ID=@ID", AppGetDB)
+        Dim Cmd As New SqlClient.SqlCommand("DELETE FROM dbo.tblUgovori_O_Djelu_MN WHERE ID=@ID", AppGetDB)
         Cmd.CommandType = CommandType.Text
         Cmd.Parameters.Add("@ID", SqlDbType.Int).Value = LV.SelectedItems(0).Text
         Cmd.ExecuteNonQuery()

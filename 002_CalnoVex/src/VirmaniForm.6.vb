@@ -1,5 +1,3 @@
-Imports System.Data.SqlClient
-
 Partial Public Class VirmaniForm
     Inherits System.Windows.Forms.Form
 
@@ -25,11 +23,11 @@ Partial Public Class VirmaniForm
     End Sub
 
     Private Sub Izvoz(ByVal myQuery As String)
-        Dim myCommand As New SqlCommand(myQuery, AppGetDB())
+        Dim myCommand As New SqlClient.SqlCommand(myQuery, AppGetDB())
         myCommand.CommandType = CommandType.Text
         myCommand.Parameters.Add("@Vrsta", SqlDbType.Int).Value = TabControl1.SelectedIndex
         Dim DT As New DataTable
-        Dim da As New SqlDataAdapter(myCommand)
+        Dim da As New SqlClient.SqlDataAdapter(myCommand)
         da.Fill(DT)
         da.Dispose()
         myCommand.Dispose()

@@ -280,6 +280,15 @@ Public Class TdsSession
 
 End Class
 
+'' A data type as the client describes it.
+Public Class TdsType
+    Public Type As Integer
+    Public Size As Integer
+    Public Scale As Integer
+    Public Collation() As Byte = TdsWriter.Collation
+    Public Column As New SqlColumn("", "nvarchar")
+End Class
+
 ' A parameter of an RPC request.
 Public Class RpcParameter
     Public Name As String = ""
@@ -354,22 +363,93 @@ Public Class TdsReader
         Dim p As New RpcParameter
         p.Name = Unicode(Byte1())
         p.IsOutput = (Byte1() And 1) <> 0
-        Dim type = Byte1()
-        Dim c As New SqlColumn(p.Name, "nvarchar")
-        p.Column = c
+        Dim t = TypeInfo()
+        t.Column.Name = p.Name
+        p.Column = t.Column
+        p.Value = Value(t, False)
+        Return p
+    End Function
+
+    ' COLMETADATA of a bulk load: the columns' types and names.
+    Public Function ColumnMetadata() As List(Of TdsType)
+        Dim list As New List(Of TdsType)
+        Dim n = UInt16()
+        If n = &HFFFF Then Return list
+        For i = 1 To n
+            Int32()
+            UInt16()
+            Dim t = TypeInfo()
+            If t.Type = &H63 OrElse t.Type = &H23 OrElse t.Type = &H22 Then
+                Dim parts = Byte1()
+                For k = 1 To parts
+                    Unicode(UInt16())
+                Next
+            End If
+            t.Column.Name = Unicode(Byte1())
+            list.Add(t)
+        Next
+        Return list
+    End Function
+
+    ' TYPE_INFO of a parameter or column.
+    Public Function TypeInfo() As TdsType
+        Dim t As New TdsType
+        t.Type = Byte1()
+        Dim c = t.Column
+        Select Case t.Type
+            Case &H30 : t.Size = 1 : c.SqlType = "tinyint"
+            Case &H34 : t.Size = 2 : c.SqlType = "smallint"
+            Case &H38 : t.Size = 4 : c.SqlType = "int"
+            Case &H7F : t.Size = 8 : c.SqlType = "bigint"
+            Case &H26
+                t.Size = Byte1()
+                c.SqlType = If(t.Size = 1, "tinyint", If(t.Size = 2, "smallint", If(t.Size = 4, "int", "bigint")))
+            Case &H32 : t.Size = 1 : c.SqlType = "bit"
+            Case &H68 : t.Size = Byte1() : c.SqlType = "bit"
+            Case &H6A, &H6C
+                t.Size = Byte1()
+                c.SqlType = "decimal"
+                c.Precision = Byte1()
+                c.Scale = Byte1()
+            Case &H3C : t.Size = 8 : c.SqlType = "money"
+            Case &H7A : t.Size = 4 : c.SqlType = "money"
+            Case &H6E : t.Size = Byte1() : c.SqlType = "money"
+            Case &H3E : t.Size = 8 : c.SqlType = "float"
+            Case &H3B : t.Size = 4 : c.SqlType = "real"
+            Case &H6D
+                t.Size = Byte1()
+                c.SqlType = If(t.Size = 4, "real", "float")
+            Case &H3D : t.Size = 8 : c.SqlType = "datetime"
+            Case &H3A : t.Size = 4 : c.SqlType = "datetime"
+            Case &H6F : t.Size = Byte1() : c.SqlType = "datetime"
+            Case &H28 : c.SqlType = "datetime"
+            Case &H29, &H2A, &H2B
+                t.Scale = Byte1()
+                c.SqlType = If(t.Type = &H29, "nvarchar", "datetime")
+            Case &H24 : t.Size = Byte1() : c.SqlType = "uniqueidentifier"
+            Case &HE7, &HEF, &HA7, &HAF
+                t.Size = UInt16()
+                t.Collation = Bytes(5)
+                c.SqlType = If(t.Size = &HFFFF, "ntext", "nvarchar")
+            Case &HA5, &HAD
+                t.Size = UInt16()
+                c.SqlType = If(t.Size = &HFFFF, "image", "varbinary")
+            Case &H63, &H23, &H22
+                t.Size = Int32()
+                If t.Type <> &H22 Then t.Collation = Bytes(5)
+                c.SqlType = If(t.Type = &H22, "image", "ntext")
+            Case Else
+                Throw New NotSupportedException("data type 0x" & t.Type.ToString("X2"))
+        End Select
+        Return t
+    End Function
+
+    ' A value of that type; inRow for a bulk load's ROW, where text, ntext and image carry a text pointer.
+    Public Function Value(ByVal t As TdsType, ByVal inRow As Boolean) As Object
         Dim v As Object = DBNull.Value
-        Select Case type
-            Case &H26, &H30, &H34, &H38, &H7F ' INTN, INT1, INT2, INT4, INT8
-                Dim size As Integer
-                Select Case type
-                    Case &H30 : size = 1
-                    Case &H34 : size = 2
-                    Case &H38 : size = 4
-                    Case &H7F : size = 8
-                    Case Else : size = Byte1()
-                End Select
-                c.SqlType = If(size = 1, "tinyint", If(size = 2, "smallint", If(size = 4, "int", "bigint")))
-                Dim n = If(type = &H26, Byte1(), size)
+        Select Case t.Type
+            Case &H26, &H30, &H34, &H38, &H7F
+                Dim n = If(t.Type = &H26, Byte1(), t.Size)
                 If n > 0 Then
                     Dim raw = Bytes(n)
                     Select Case n
@@ -379,142 +459,106 @@ Public Class TdsReader
                         Case Else : v = BitConverter.ToInt64(raw, 0)
                     End Select
                 End If
-            Case &H68, &H32 ' BITN, BIT
-                c.SqlType = "bit"
-                Dim n = 1
-                If type = &H68 Then Byte1() : n = Byte1()
+            Case &H68, &H32
+                Dim n = If(t.Type = &H68, Byte1(), 1)
                 If n > 0 Then v = Byte1() <> 0
-            Case &H6A, &H6C ' DECIMALN, NUMERICN
-                c.SqlType = "decimal"
-                Byte1()
-                c.Precision = Byte1()
-                c.Scale = Byte1()
+            Case &H6A, &H6C
                 Dim n = Byte1()
                 If n > 0 Then
                     Dim sign = Byte1()
-                    Dim mag = Bytes(n - 1)
                     Dim m = New Byte(n - 1) {}
-                    Array.Copy(mag, m, n - 1)
+                    Array.Copy(Bytes(n - 1), m, n - 1)
                     Dim big As New System.Numerics.BigInteger(m)
-                    Dim d = CDec(big) / CDec(Math.Pow(10, c.Scale))
+                    Dim d = CDec(big) / CDec(Math.Pow(10, t.Column.Scale))
                     v = If(sign = 0, -d, d)
                 End If
-            Case &H6E, &H3C, &H7A ' MONEYN, MONEY, SMALLMONEY
-                c.SqlType = "money"
-                Dim n = If(type = &H6E, Byte1(), If(type = &H3C, 8, 4))
-                If type = &H6E Then n = Byte1()
+            Case &H6E, &H3C, &H7A
+                Dim n = If(t.Type = &H6E, Byte1(), t.Size)
                 If n = 8 Then
                     Dim hi = CLng(Int32())
-                    Dim lo = CLng(CUInt(BitConverter.ToUInt32(Bytes(4), 0)))
+                    Dim lo = CLng(BitConverter.ToUInt32(Bytes(4), 0))
                     v = CDec((hi << 32) Or lo) / 10000D
                 ElseIf n = 4 Then
                     v = CDec(Int32()) / 10000D
                 End If
-            Case &H6D, &H3E, &H3B ' FLTN, FLT8, FLT4
-                Dim n As Integer
-                If type = &H6D Then
-                    Dim size = Byte1()
-                    c.SqlType = If(size = 4, "real", "float")
-                    n = Byte1()
-                Else
-                    n = If(type = &H3E, 8, 4)
-                    c.SqlType = If(n = 4, "real", "float")
-                End If
+            Case &H6D, &H3E, &H3B
+                Dim n = If(t.Type = &H6D, Byte1(), t.Size)
                 If n = 8 Then v = BitConverter.ToDouble(Bytes(8), 0)
                 If n = 4 Then v = CDbl(BitConverter.ToSingle(Bytes(4), 0))
-            Case &H6F, &H3D, &H3A ' DATETIMN, DATETIME, SMALLDATETIME
-                c.SqlType = "datetime"
-                Dim n As Integer
-                If type = &H6F Then
-                    Byte1()
-                    n = Byte1()
-                Else
-                    n = If(type = &H3D, 8, 4)
-                End If
+            Case &H6F, &H3D, &H3A
+                Dim n = If(t.Type = &H6F, Byte1(), t.Size)
                 If n = 8 Then
                     Dim days = Int32()
-                    Dim ticks = CUInt(BitConverter.ToUInt32(Bytes(4), 0))
+                    Dim ticks = BitConverter.ToUInt32(Bytes(4), 0)
                     v = New DateTime(1900, 1, 1).AddDays(days).AddMilliseconds(Math.Round(ticks / 0.3))
                 ElseIf n = 4 Then
                     Dim days = UInt16()
                     Dim mins = UInt16()
                     v = New DateTime(1900, 1, 1).AddDays(days).AddMinutes(mins)
                 End If
-            Case &H28 ' DATEN
-                c.SqlType = "datetime"
+            Case &H28
                 Dim n = Byte1()
                 If n = 3 Then
                     Dim raw = Bytes(3)
                     v = New DateTime(1, 1, 1).AddDays(raw(0) Or (raw(1) << 8) Or (raw(2) << 16))
                 End If
-            Case &H29, &H2A, &H2B ' TIMEN, DATETIME2N, DATETIMEOFFSETN
-                c.SqlType = If(type = &H29, "nvarchar", "datetime")
-                Dim scale = Byte1()
+            Case &H29, &H2A, &H2B
                 Dim n = Byte1()
                 If n > 0 Then
                     Dim raw = Bytes(n)
-                    Dim tlen = If(scale <= 2, 3, If(scale <= 4, 4, 5))
-                    Dim t As Long = 0
+                    Dim tlen = If(t.Scale <= 2, 3, If(t.Scale <= 4, 4, 5))
+                    Dim ticks As Long = 0
                     For i = tlen - 1 To 0 Step -1
-                        t = (t << 8) Or raw(i)
+                        ticks = (ticks << 8) Or raw(i)
                     Next
-                    Dim span = TimeSpan.FromTicks(t * CLng(Math.Pow(10, 7 - scale)))
-                    If type = &H29 Then
+                    Dim span = TimeSpan.FromTicks(ticks * CLng(Math.Pow(10, 7 - t.Scale)))
+                    If t.Type = &H29 Then
                         v = span.ToString
                     Else
                         Dim days = raw(tlen) Or (raw(tlen + 1) << 8) Or (raw(tlen + 2) << 16)
                         v = New DateTime(1, 1, 1).AddDays(days).Add(span)
                     End If
                 End If
-            Case &H24 ' GUIDN
-                c.SqlType = "uniqueidentifier"
-                Byte1()
+            Case &H24
                 Dim n = Byte1()
                 If n = 16 Then v = New Guid(Bytes(16))
-            Case &HE7, &HEF, &HA7, &HAF ' NVARCHAR, NCHAR, BIGVARCHAR, BIGCHAR
-                Dim unicodeType = (type = &HE7 OrElse type = &HEF)
-                Dim maxLen = UInt16()
-                Dim coll = Bytes(5)
-                c.SqlType = If(maxLen = &HFFFF, "ntext", "nvarchar")
+            Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD
                 Dim raw() As Byte
-                If maxLen = &HFFFF Then
+                If t.Size = &HFFFF Then
                     raw = Plp()
                 Else
                     Dim n = UInt16()
                     raw = If(n = &HFFFF, Nothing, Bytes(n))
                 End If
-                If raw IsNot Nothing Then v = If(unicodeType, Encoding.Unicode.GetString(raw), CodePageEncoding(coll).GetString(raw))
-            Case &HA5, &HAD ' BIGVARBINARY, BIGBINARY
-                Dim maxLen = UInt16()
-                c.SqlType = If(maxLen = &HFFFF, "image", "varbinary")
-                Dim raw() As Byte
-                If maxLen = &HFFFF Then
-                    raw = Plp()
-                Else
-                    Dim n = UInt16()
-                    raw = If(n = &HFFFF, Nothing, Bytes(n))
-                End If
-                If raw IsNot Nothing Then v = raw
-            Case &H63, &H23, &H22 ' NTEXT, TEXT, IMAGE
-                Int32()
-                Dim coll() As Byte = Nothing
-                If type <> &H22 Then coll = Bytes(5)
-                c.SqlType = If(type = &H22, "image", "ntext")
-                Dim n = Int32()
-                If n >= 0 Then
-                    Dim raw = Bytes(n)
-                    If type = &H63 Then
+                If raw IsNot Nothing Then
+                    If t.Type = &HE7 OrElse t.Type = &HEF Then
                         v = Encoding.Unicode.GetString(raw)
-                    ElseIf type = &H23 Then
-                        v = CodePageEncoding(coll).GetString(raw)
+                    ElseIf t.Type = &HA7 OrElse t.Type = &HAF Then
+                        v = CodePageEncoding(t.Collation).GetString(raw)
                     Else
                         v = raw
                     End If
                 End If
-            Case Else
-                Throw New NotSupportedException("parameter type 0x" & type.ToString("X2"))
+            Case &H63, &H23, &H22
+                Dim n As Integer
+                If inRow Then
+                    Dim ptr = Byte1()
+                    If ptr = 0 Then Return DBNull.Value
+                    Bytes(ptr)
+                    Bytes(8)
+                End If
+                n = Int32()
+                If n >= 0 Then
+                    Dim raw = Bytes(n)
+                    If t.Type = &H63 Then
+                        v = Encoding.Unicode.GetString(raw)
+                    ElseIf t.Type = &H23 Then
+                        v = CodePageEncoding(t.Collation).GetString(raw)
+                    Else
+                        v = raw
+                    End If
+                End If
         End Select
-        p.Value = v
-        Return p
+        Return v
     End Function
 End Class
