@@ -111,7 +111,7 @@ Partial Public Class MainForm
             aCMD3.Dispose()
             ' The dataset is passed to the report routine and disposed only after the routine
             ' returns.
-            TenderiKupciPrint(aNewDataSet)
+            OpenReport("TenderiKupciPrint", aNewDataSet, MojaFirma.ShortName, "False", CStr(gGodina), "")
             aNewDataSet.Dispose()
         Else
 

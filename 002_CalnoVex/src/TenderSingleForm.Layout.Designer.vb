@@ -788,6 +788,7 @@ Partial Class TenderSingleForm
         '
         Me.lblNODatePlan.Location = New System.Drawing.Point(440, 322)
         Me.lblNODatePlan.Name = "lblNODatePlan"
+        Me.lblNODatePlan.Visible = False
         Me.lblNODatePlan.Size = New System.Drawing.Size(120, 21)
         Me.lblNODatePlan.TabIndex = 43
         Me.lblNODatePlan.Text = "lblNODatePlan"
@@ -826,6 +827,7 @@ Partial Class TenderSingleForm
         '
         Me.lblSignedPlan.Location = New System.Drawing.Point(440, 347)
         Me.lblSignedPlan.Name = "lblSignedPlan"
+        Me.lblSignedPlan.Visible = False
         Me.lblSignedPlan.Size = New System.Drawing.Size(120, 21)
         Me.lblSignedPlan.TabIndex = 47
         Me.lblSignedPlan.Text = "lblSignedPlan"
@@ -913,29 +915,28 @@ Partial Class TenderSingleForm
         '
         Me.lblCompletedPlan.Location = New System.Drawing.Point(440, 397)
         Me.lblCompletedPlan.Name = "lblCompletedPlan"
+        Me.lblCompletedPlan.Visible = False
         Me.lblCompletedPlan.Size = New System.Drawing.Size(120, 21)
         Me.lblCompletedPlan.TabIndex = 56
         Me.lblCompletedPlan.Text = "lblCompletedPlan"
         '
         'lblNapomena
         '
-        Me.lblNapomena.Location = New System.Drawing.Point(8, 425)
+        Me.lblNapomena.Location = New System.Drawing.Point(420, 26)
         Me.lblNapomena.Name = "lblNapomena"
-        Me.lblNapomena.Size = New System.Drawing.Size(150, 13)
-        Me.lblNapomena.TabIndex = 57
+        Me.lblNapomena.Size = New System.Drawing.Size(90, 13)
+        Me.lblNapomena.TabIndex = 3
         Me.lblNapomena.Text = "lblNapomena"
         '
         'txtNapomena
         '
         Me.txtNapomena.InputDataType = CalnoVex.ELTextVS8.TipPodataka.Tekst
-        Me.txtNapomena.Multiline = True
-        Me.txtNapomena.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
         Me.txtNapomena.EnterFocusColor = System.Drawing.Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(190, Byte), Integer), CType(CType(214, Byte), Integer))
         Me.txtNapomena.LeaveFocusColor = System.Drawing.Color.White
-        Me.txtNapomena.Location = New System.Drawing.Point(163, 422)
+        Me.txtNapomena.Location = New System.Drawing.Point(515, 23)
         Me.txtNapomena.Name = "txtNapomena"
-        Me.txtNapomena.Size = New System.Drawing.Size(269, 60)
-        Me.txtNapomena.TabIndex = 58
+        Me.txtNapomena.Size = New System.Drawing.Size(330, 21)
+        Me.txtNapomena.TabIndex = 4
         '
         'lblOpisLoc
         '
@@ -1163,9 +1164,9 @@ Partial Class TenderSingleForm
         '
         'lblOstalo
         '
-        Me.lblOstalo.Location = New System.Drawing.Point(8, 11)
+        Me.lblOstalo.Location = New System.Drawing.Point(8, 26)
         Me.lblOstalo.Name = "lblOstalo"
-        Me.lblOstalo.Size = New System.Drawing.Size(150, 13)
+        Me.lblOstalo.Size = New System.Drawing.Size(190, 13)
         Me.lblOstalo.TabIndex = 0
         Me.lblOstalo.Text = "lblOstalo"
         '
@@ -1174,17 +1175,17 @@ Partial Class TenderSingleForm
         Me.txtOstalo.InputDataType = CalnoVex.ELTextVS8.TipPodataka.Tekst
         Me.txtOstalo.EnterFocusColor = System.Drawing.Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(190, Byte), Integer), CType(CType(214, Byte), Integer))
         Me.txtOstalo.LeaveFocusColor = System.Drawing.Color.White
-        Me.txtOstalo.Location = New System.Drawing.Point(163, 8)
+        Me.txtOstalo.Location = New System.Drawing.Point(202, 23)
         Me.txtOstalo.Name = "txtOstalo"
-        Me.txtOstalo.Size = New System.Drawing.Size(128, 21)
+        Me.txtOstalo.Size = New System.Drawing.Size(200, 21)
         Me.txtOstalo.TabIndex = 1
         '
         'cboOstalo
         '
         Me.cboOstalo.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.cboOstalo.Location = New System.Drawing.Point(295, 8)
+        Me.cboOstalo.Location = New System.Drawing.Point(202, 23)
         Me.cboOstalo.Name = "cboOstalo"
-        Me.cboOstalo.Size = New System.Drawing.Size(128, 21)
+        Me.cboOstalo.Size = New System.Drawing.Size(200, 21)
         Me.cboOstalo.TabIndex = 2
         '
         'lblCodeDok
@@ -1265,7 +1266,7 @@ Partial Class TenderSingleForm
         Me.cmdSaveDok.Name = "cmdSaveDok"
         Me.cmdSaveDok.Size = New System.Drawing.Size(120, 24)
         Me.cmdSaveDok.TabIndex = 8
-        Me.cmdSaveDok.Text = "cmdSaveDok"
+        Me.cmdSaveDok.Text = "Spremi"
         '
         'LVOstalo
         '
@@ -1289,11 +1290,11 @@ Partial Class TenderSingleForm
         '
         'pnlOstalo
         '
-        Me.pnlOstalo.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblOstalo, Me.txtOstalo, Me.cboOstalo})
+        Me.pnlOstalo.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblOstalo, Me.txtOstalo, Me.cboOstalo, Me.lblNapomena, Me.txtNapomena})
         Me.pnlOstalo.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.pnlOstalo.Location = New System.Drawing.Point(8, 212)
+        Me.pnlOstalo.Location = New System.Drawing.Point(8, 210)
         Me.pnlOstalo.Name = "pnlOstalo"
-        Me.pnlOstalo.Size = New System.Drawing.Size(856, 37)
+        Me.pnlOstalo.Size = New System.Drawing.Size(856, 46)
         Me.pnlOstalo.TabIndex = 2
         Me.pnlOstalo.Visible = False
         '
@@ -1355,7 +1356,7 @@ Partial Class TenderSingleForm
         Me.lnkNewDocument.Name = "lnkNewDocument"
         Me.lnkNewDocument.Size = New System.Drawing.Size(120, 21)
         Me.lnkNewDocument.TabIndex = 8
-        Me.lnkNewDocument.Text = "lnkNewDocument"
+        Me.lnkNewDocument.Text = "Novi dokument"
         '
         'pnlDokumenti
         '
@@ -1363,6 +1364,7 @@ Partial Class TenderSingleForm
         Me.pnlDokumenti.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pnlDokumenti.Location = New System.Drawing.Point(8, 704)
         Me.pnlDokumenti.Name = "pnlDokumenti"
+        Me.pnlDokumenti.Visible = False
         Me.pnlDokumenti.Size = New System.Drawing.Size(856, 90)
         Me.pnlDokumenti.TabIndex = 9
         '
@@ -1483,6 +1485,7 @@ Partial Class TenderSingleForm
         'LVMonitoring
         '
         Me.LVMonitoring.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader21, Me.ColumnHeader23, Me.ColumnHeader24})
+        Me.LVMonitoring.CheckBoxes = True
         Me.LVMonitoring.FullRowSelect = True
         Me.LVMonitoring.HideSelection = False
         Me.LVMonitoring.MultiSelect = False
@@ -1525,7 +1528,7 @@ Partial Class TenderSingleForm
         Me.cmdStatusNew.Name = "cmdStatusNew"
         Me.cmdStatusNew.Size = New System.Drawing.Size(120, 24)
         Me.cmdStatusNew.TabIndex = 4
-        Me.cmdStatusNew.Text = "cmdStatusNew"
+        Me.cmdStatusNew.Text = "Dodaj"
         '
         'lblVrstaObracuna
         '
@@ -1679,7 +1682,7 @@ Partial Class TenderSingleForm
         Me.cmdKamata.Name = "cmdKamata"
         Me.cmdKamata.Size = New System.Drawing.Size(120, 24)
         Me.cmdKamata.TabIndex = 15
-        Me.cmdKamata.Text = "cmdKamata"
+        Me.cmdKamata.Text = "Izračunaj"
         '
         'lblDatumPrveGlavnice
         '
@@ -1942,7 +1945,7 @@ Partial Class TenderSingleForm
         '
         'LVKrediti
         '
-        Me.LVKrediti.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader25, Me.ColumnHeader26, Me.ColumnHeader28, Me.ColumnHeader29, Me.ColumnHeader30, Me.ColumnHeader31, Me.ColumnHeader32, Me.ColumnHeader33, Me.ColumnHeader34, Me.ColumnHeader35, Me.ColumnHeader36, Me.kns})
+        Me.LVKrediti.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader25, Me.ColumnHeader26, Me.ColumnHeader28, Me.ColumnHeader29, Me.ColumnHeader30, Me.ColumnHeader31, Me.kns, Me.ColumnHeader32, Me.ColumnHeader33, Me.ColumnHeader34, Me.ColumnHeader35, Me.ColumnHeader36})
         Me.LVKrediti.FullRowSelect = True
         Me.LVKrediti.HideSelection = False
         Me.LVKrediti.MultiSelect = False
@@ -1990,6 +1993,7 @@ Partial Class TenderSingleForm
         Me.PNLKrediti.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PNLKrediti.Location = New System.Drawing.Point(8, 386)
         Me.PNLKrediti.Name = "PNLKrediti"
+        Me.PNLKrediti.Visible = False
         Me.PNLKrediti.Size = New System.Drawing.Size(856, 162)
         Me.PNLKrediti.TabIndex = 6
         '
@@ -2238,6 +2242,7 @@ Partial Class TenderSingleForm
         Me.PNLKOEF.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PNLKOEF.Location = New System.Drawing.Point(8, 315)
         Me.PNLKOEF.Name = "PNLKOEF"
+        Me.PNLKOEF.Visible = False
         Me.PNLKOEF.Size = New System.Drawing.Size(856, 151)
         Me.PNLKOEF.TabIndex = 12
         '
@@ -2441,6 +2446,7 @@ Partial Class TenderSingleForm
         Me.PNLBudget.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PNLBudget.Location = New System.Drawing.Point(8, 212)
         Me.PNLBudget.Name = "PNLBudget"
+        Me.PNLBudget.Visible = False
         Me.PNLBudget.Size = New System.Drawing.Size(856, 87)
         Me.PNLBudget.TabIndex = 3
         '
@@ -2478,6 +2484,7 @@ Partial Class TenderSingleForm
         Me.pnlKvartal.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.pnlKvartal.Location = New System.Drawing.Point(8, 506)
         Me.pnlKvartal.Name = "pnlKvartal"
+        Me.pnlKvartal.Visible = False
         Me.pnlKvartal.Size = New System.Drawing.Size(856, 65)
         Me.pnlKvartal.TabIndex = 7
         '
@@ -3269,7 +3276,7 @@ Partial Class TenderSingleForm
         '
         'v
         '
-        Me.v.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblTenderID, Me.lblProject, Me.cboProject, Me.lblWBCode, Me.txtWBCode, Me.lblNazivEng, Me.txtNazivEng, Me.lblNazivLoc, Me.txtNazivLoc, Me.lblPartner, Me.cboPartner, Me.lblGrad, Me.cboGrad, Me.lblTrosak, Me.cboTrosak, Me.lblAktivnost, Me.cboAktivnost, Me.lblTipUgovora, Me.cboTipUgovora, Me.lblJM, Me.txtJM, Me.lblKol, Me.txtKol, Me.lblObrJed, Me.cboObrJed, Me.lblDefaultSOE, Me.cboSOE, Me.lblKorisnik, Me.cboKorisnik, Me.lblFond, Me.txtFond, Me.lblUpozorenje, Me.txtUpozorenje, Me.cbPrivremeni, Me.txtTrajanje, Me.lblPlan, Me.lblActual, Me.lblReceived, Me.txtReceivedPlan, Me.txtReceived, Me.lblNODate, Me.txtNODatePlan, Me.txtNODate, Me.lblNODatePlan, Me.lblSigned, Me.txtSignedPlan, Me.txtSigned, Me.lblSignedPlan, Me.lblArchived, Me.txtArchivedPlan, Me.txtArchived, Me.lblCanceled, Me.txtCanceled, Me.lblCompleted, Me.txtCompletedPlan, Me.txtCompleted, Me.lblCompletedPlan, Me.lblNapomena, Me.txtNapomena, Me.lblOpisLoc, Me.txtOpisLoc, Me.lblOpisEng, Me.txtOpisEng, Me.cmdSlika, Me.lnkPrikaziSliku, Me.cmdSlika2, Me.lnkPrikaziSliku2, Me.PictureBox1})
+        Me.v.Controls.AddRange(New System.Windows.Forms.Control() {Me.lblTenderID, Me.lblProject, Me.cboProject, Me.lblWBCode, Me.txtWBCode, Me.lblNazivEng, Me.txtNazivEng, Me.lblNazivLoc, Me.txtNazivLoc, Me.lblPartner, Me.cboPartner, Me.lblGrad, Me.cboGrad, Me.lblTrosak, Me.cboTrosak, Me.lblAktivnost, Me.cboAktivnost, Me.lblTipUgovora, Me.cboTipUgovora, Me.lblJM, Me.txtJM, Me.lblKol, Me.txtKol, Me.lblObrJed, Me.cboObrJed, Me.lblDefaultSOE, Me.cboSOE, Me.lblKorisnik, Me.cboKorisnik, Me.lblFond, Me.txtFond, Me.lblUpozorenje, Me.txtUpozorenje, Me.cbPrivremeni, Me.txtTrajanje, Me.lblPlan, Me.lblActual, Me.lblReceived, Me.txtReceivedPlan, Me.txtReceived, Me.lblNODate, Me.txtNODatePlan, Me.txtNODate, Me.lblNODatePlan, Me.lblSigned, Me.txtSignedPlan, Me.txtSigned, Me.lblSignedPlan, Me.lblArchived, Me.txtArchivedPlan, Me.txtArchived, Me.lblCanceled, Me.txtCanceled, Me.lblCompleted, Me.txtCompletedPlan, Me.txtCompleted, Me.lblCompletedPlan, Me.lblOpisLoc, Me.txtOpisLoc, Me.lblOpisEng, Me.txtOpisEng, Me.cmdSlika, Me.lnkPrikaziSliku, Me.cmdSlika2, Me.lnkPrikaziSliku2, Me.PictureBox1})
         Me.v.Name = "v"
         Me.v.Padding = New System.Windows.Forms.Padding(3)
         Me.v.AutoScroll = True
@@ -3401,6 +3408,7 @@ Partial Class TenderSingleForm
         Me.ClientSize = New System.Drawing.Size(900, 608)
         Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.TabControl1, Me.cmdSave, Me.cmdExit})
         Me.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.KeyPreview = True
         Me.Name = "TenderSingleForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "TenderSingleForm"

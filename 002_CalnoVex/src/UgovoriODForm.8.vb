@@ -108,7 +108,7 @@ Partial Public Class UgovoriODForm
     ''' A change of the contract type recalculates the amounts shown in the edit panel.
     ''' </summary>
     Private Sub rbUgovor_CheckedChanged(sender As Object, e As EventArgs) Handles rbUgovorODjelu.CheckedChanged, rbUgovorAH.CheckedChanged, rbUgovorASD.CheckedChanged
-        If MyLoading Or Not PN.Visible Then Exit Sub
+        If MyLoading Or Not PN.Visible Or Not CType(sender, RadioButton).Checked Then Exit Sub
         Racunaj()
     End Sub
 

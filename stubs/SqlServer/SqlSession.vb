@@ -134,6 +134,7 @@ Public Class SqlSession
         Dim low = m.ToLowerInvariant
         If low.Contains("no such table:") Then Return New TSqlError(208, "Invalid object name '" & After(m, "no such table:") & "'.")
         If low.Contains("no such column:") Then Return New TSqlError(207, "Invalid column name '" & After(m, "no such column:") & "'.")
+        If low.Contains("has no column named") Then Return New TSqlError(207, "Invalid column name '" & After(m, "has no column named") & "'.")
         If low.Contains("no such function:") Then Return New TSqlError(195, "'" & After(m, "no such function:") & "' is not a recognized built-in function name.", 15)
         If low.Contains("unique constraint failed") Then Return New TSqlError(2627, "Violation of PRIMARY KEY or UNIQUE constraint. Cannot insert duplicate key (" & After(m, "failed:") & "). The statement has been terminated.", 14)
         If low.Contains("not null constraint failed") Then Return New TSqlError(515, "Cannot insert the value NULL into column '" & After(m, "failed:") & "'; column does not allow nulls. INSERT fails. The statement has been terminated.")
@@ -396,6 +397,8 @@ Public Class SqlSession
                 End If
                 If first = "CREATE" AndAlso (second = "TABLE") Then
                     RunSql(TSqlRewrite.CreateTable(toks), scope, w, False)
+                    Dim named = TSql.StripSchemas(toks)
+                    If named.Count > 2 AndAlso Not named(2).Text.StartsWith("#") Then DateTriggers(named(2).Text)
                     Return
                 End If
                 If first = "CREATE" AndAlso (second = "INDEX" OrElse second = "UNIQUE" OrElse second = "NONCLUSTERED" OrElse second = "CLUSTERED") Then
@@ -437,6 +440,9 @@ Public Class SqlSession
             Case "ROLLBACK"
                 RollbackTransaction(w)
                 Return
+            Case "BACKUP"
+                Backup(toks, scope, w)
+                Return
             Case "SAVE", "GRANT", "DBCC", "GO", "DENY", "REVOKE", "CHECKPOINT"
                 Return
             Case "EXEC", "EXECUTE"
@@ -465,7 +471,17 @@ Public Class SqlSession
                 Return
             Case "SELECT"
                 If SelectAssign(toks, scope) Then Return
+            Case "INSERT"
+                If second = "BULK" Then
+                    Dim p = 2
+                    Dim st = p
+                    BareName(toks, p)
+                    bulkTable = toks(p - 1).Text
+                    Return
+                End If
         End Select
+        ' SET FMTONLY ON (a client asking only for the shape of the results) changes nothing
+        If FmtOnly AndAlso (first = "INSERT" OrElse first = "UPDATE" OrElse first = "DELETE") Then Return
         RunSql(TSqlRewrite.Dml(toks, Me, scope), scope, w, True, toks)
     End Sub
 
@@ -481,9 +497,59 @@ Public Class SqlSession
         End Select
     End Sub
 
+    ' BACKUP DATABASE name TO DISK = 'file' [WITH ...]: a copy of the database's SQLite file.
+    Private Sub Backup(ByVal toks As List(Of Token), ByVal scope As Scope, ByVal w As TdsWriter)
+        Dim name = If(toks(2).Kind = TokKind.Var, SqlValues.ToText(scope.Vars(toks(2).Text).Value), toks(2).Text)
+        Dim eq = toks.FindIndex(Function(t) t.IsSym("="))
+        Dim withAt = toks.FindIndex(Function(t) t.IsWord("WITH"))
+        If eq < 0 Then Throw New TSqlError(102, "Incorrect syntax near 'BACKUP'.", 15)
+        Dim target = SqlValues.ToText(Evaluate(toks.GetRange(eq + 1, If(withAt > eq, withAt, toks.Count) - eq - 1), scope))
+        If Not Databases.Exists(name) Then Throw New TSqlError(911, "Database '" & name & "' does not exist. Make sure that the name is entered correctly.")
+        Try
+            If File.Exists(target) Then File.Delete(target)
+            Using c = Databases.Open(name)
+                Using cmd = c.CreateCommand
+                    cmd.CommandText = "VACUUM INTO @f"
+                    cmd.Parameters.Add(New SqliteParameter("@f", target))
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+        Catch ex As TSqlError
+            Throw
+        Catch ex As Exception
+            Throw New TSqlError(3201, "Cannot open backup device '" & target & "'. " & ex.Message)
+        End Try
+        w.Info(3014, "BACKUP DATABASE successfully processed (database " & name & ", file " & target & ").")
+    End Sub
+
+    ' Dates are kept as text that sorts ('yyyy-MM-dd HH:mm:ss.fff'); triggers bring any other form a datetime
+    ' column is given ('20240105', '2024-01-05', ...) to that one, so that comparisons keep T-SQL's results.
+    Private Sub DateTriggers(ByVal table As String)
+        Dim cols As New List(Of String)
+        Using cmd = conn.CreateCommand
+            cmd.CommandText = "SELECT name, type FROM pragma_table_info(@t)"
+            cmd.Parameters.Add(New SqliteParameter("@t", table))
+            Using r = cmd.ExecuteReader
+                While r.Read
+                    Dim p = 0, sc = 0
+                    If SqlValues.FromDeclared(r.GetString(1), p, sc) = "datetime" Then cols.Add(r.GetString(0))
+                End While
+            End Using
+        End Using
+        For Each c In cols
+            Dim q = """" & c.Replace("""", """""") & """"
+            Dim t = """" & table.Replace("""", """""") & """"
+            For Each ev In {"INSERT", "UPDATE OF " & q}
+                Dim name = """__date_" & table & "_" & c & If(ev = "INSERT", "_i", "_u") & """"
+                Exec("CREATE TRIGGER IF NOT EXISTS " & name & " AFTER " & ev & " ON " & t & " FOR EACH ROW WHEN NEW." & q & " IS NOT NULL AND NEW." & q & " IS NOT TSQL_DATE(NEW." & q & ") " &
+                     "BEGIN UPDATE " & t & " SET " & q & " = TSQL_DATE(NEW." & q & ") WHERE rowid = NEW.rowid; END")
+            Next
+        Next
+    End Sub
+
     Private Function ObjectExists(ByVal name As String) As Boolean
         Using cmd = conn.CreateCommand
-            cmd.CommandText = "SELECT COUNT(*) FROM sysobjects WHERE name = @n COLLATE NOCASE"
+            cmd.CommandText = "SELECT COUNT(*) FROM (SELECT name FROM sysobjects UNION ALL SELECT name FROM sqlite_temp_master WHERE type = 'table') WHERE name = @n COLLATE NOCASE"
             cmd.Parameters.Add(New SqliteParameter("@n", name))
             Return CLng(cmd.ExecuteScalar) > 0
         End Using
@@ -607,7 +673,7 @@ Public Class SqlSession
             For Each name In used
                 Dim v As Variable = Nothing
                 If Not scope.Vars.TryGetValue(name, v) Then Throw New TSqlError(137, "Must declare the scalar variable """ & name & """.", 15, 2)
-                cmd.Parameters.Add(New SqliteParameter(name, SqlValues.ToSqlite(v.Value)))
+                cmd.Parameters.Add(New SqliteParameter(name.ToLowerInvariant, SqlValues.ToSqlite(v.Value)))
             Next
         End If
         If sql.IndexOf("sysdatabases", StringComparison.OrdinalIgnoreCase) >= 0 OrElse sql.IndexOf("sys_databases", StringComparison.OrdinalIgnoreCase) >= 0 Then RefreshDatabaseList()
@@ -651,6 +717,8 @@ Public Class SqlSession
                         End Try
                         declared(i) = SqlValues.FromDeclared(decl, prec, scale)
                         rs.Columns.Add(New SqlColumn(r.GetName(i), declared(i), prec, scale))
+                        ' CREATE TABLE gives an IDENTITY column this declared type (and T-SQL scripts write int)
+                        rs.Columns(i).Identity = decl = "INTEGER"
                     Next
                     While r.Read
                         Dim row(n - 1) As Object
@@ -749,6 +817,57 @@ Public Class SqlSession
         Dim v = Evaluate(e, scope)
         Return Not IsDBNull(v) AndAlso SqlValues.ToDouble(v) <> 0
     End Function
+
+#End Region
+
+#Region "Bulk load"
+
+    Private bulkTable As String
+
+    ' The rows of a bulk load (after INSERT BULK): COLMETADATA, ROW tokens, DONE.
+    Public Sub BulkLoad(ByVal body() As Byte, ByVal w As TdsWriter)
+        Current = Me
+        Dim count = 0
+        Try
+            If bulkTable Is Nothing Then Throw New TSqlError(4804, "The bulk load has no INSERT BULK before it.")
+            Dim r As New TdsReader(body)
+            Dim cols As List(Of TdsType) = Nothing
+            Dim insert As String = Nothing
+            Dim own = TranCount = 0
+            If own Then Exec("BEGIN")
+            Try
+                Do While r.Pos < body.Length
+                    Dim token = r.Byte1
+                    If token = &H81 Then
+                        cols = r.ColumnMetadata
+                        insert = "INSERT INTO """ & bulkTable & """ (" & String.Join(", ", cols.Select(Function(c) """" & c.Column.Name & """")) & ") VALUES (" &
+                                 String.Join(", ", cols.Select(Function(c, i) "@p" & i)) & ")"
+                    ElseIf token = &HD1 Then
+                        Using cmd = conn.CreateCommand
+                            cmd.CommandText = insert
+                            For i = 0 To cols.Count - 1
+                                cmd.Parameters.Add(New SqliteParameter("@p" & i, SqlValues.ToSqlite(r.Value(cols(i), True))))
+                            Next
+                            cmd.ExecuteNonQuery()
+                        End Using
+                        count += 1
+                    Else
+                        Exit Do
+                    End If
+                Loop
+                If own Then Exec("COMMIT")
+            Catch
+                If own Then Exec("ROLLBACK")
+                Throw
+            End Try
+            w.Done(&HFD, TdsWriter.DONE_COUNT, 0, count)
+        Catch ex As Exception
+            Dim e = Translate(ex)
+            w.ErrorMessage(e.Number, e.Message, e.Severity, e.State)
+            w.Done(&HFD, TdsWriter.DONE_ERROR, 0, 0)
+        End Try
+        bulkTable = Nothing
+    End Sub
 
 #End Region
 
@@ -922,8 +1041,11 @@ Public Class SqlSession
             name = SqlValues.ToText(scope.Vars(toks(pos).Text).Value)
             pos += 1
         Else
+            ' name, db.schema.name, db..name or ..name
             Dim st = pos
-            BareName(toks, pos)
+            While pos < toks.Count AndAlso (toks(pos).IsSym(".") OrElse (toks(pos).IsName AndAlso (pos = st OrElse toks(pos - 1).IsSym("."))))
+                pos += 1
+            End While
             name = TSql.Join(toks.GetRange(st, pos - st), False)
         End If
         Dim args As New List(Of KeyValuePair(Of String, Object))
@@ -1100,6 +1222,25 @@ Public Class SqlSession
                 For Each n In Databases.Names
                     rs.Rows.Add(New Object() {n, CInt(New FileInfo(Databases.FileOf(n)).Length \ 1024), DBNull.Value})
                 Next
+            Case "sp_tablecollations_100", "sp_tablecollations_90", "sp_tablecollations"
+                Dim table = SqlValues.ToText(args(0).Value).Replace("[", "").Replace("]", "")
+                If table.Contains(".") Then table = table.Substring(table.LastIndexOf("."c) + 1)
+                rs.Columns.Add(New SqlColumn("colid", "int"))
+                rs.Columns.Add(New SqlColumn("name", "nvarchar"))
+                rs.Columns.Add(New SqlColumn("tds_collation", "varbinary"))
+                rs.Columns.Add(New SqlColumn("collation_name", "nvarchar"))
+                Using cmd = conn.CreateCommand
+                    cmd.CommandText = "SELECT cid, name, type FROM pragma_table_info(@t)"
+                    cmd.Parameters.Add(New SqliteParameter("@t", table))
+                    Using r = cmd.ExecuteReader
+                        While r.Read
+                            Dim p = 0, sc = 0
+                            Dim t = SqlValues.FromDeclared(r.GetString(2), p, sc)
+                            Dim isText = t = "nvarchar" OrElse t = "ntext"
+                            rs.Rows.Add(New Object() {r.GetInt32(0) + 1, r.GetString(1), If(isText, CObj(TdsWriter.Collation), DBNull.Value), If(isText, CObj("SQL_Latin1_General_CP1_CI_AS"), DBNull.Value)})
+                        End While
+                    End Using
+                End Using
             Case "sp_reset_connection"
                 Reset(w)
                 Return 0

@@ -65,6 +65,9 @@ Public Class Token
             Case TokKind.Word
                 If Text.StartsWith("#") Then Return """" & Text & """"
                 Return Text
+            Case TokKind.Var
+                ' T-SQL's variables ignore case, SQLite's parameters do not
+                Return Text.ToLowerInvariant
             Case Else : Return Text
         End Select
     End Function

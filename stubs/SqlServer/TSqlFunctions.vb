@@ -153,6 +153,49 @@ Public Module TSqlFunctions
 
 End Module
 
+' T-SQL's +: numbers add, strings join, a date and a number give the date that many days on.
+<SqliteFunction(Name:="TSQL_PLUS", Arguments:=2, FuncType:=FunctionType.Scalar)>
+Public Class FnPlus
+    Inherits SqliteFunction
+    Private Shared Function IsNumber(ByVal v As Object) As Boolean
+        Return TypeOf v Is Long OrElse TypeOf v Is Double OrElse TypeOf v Is Integer OrElse TypeOf v Is Decimal
+    End Function
+    Public Overrides Function Invoke(ByVal args() As Object) As Object
+        Dim a = args(0), b = args(1)
+        If IsNull(a) OrElse IsNull(b) Then Return DBNull.Value
+        If IsNumber(a) AndAlso IsNumber(b) Then
+            If TypeOf a Is Long AndAlso TypeOf b Is Long Then Return CLng(a) + CLng(b)
+            Return SqlValues.ToDouble(a) + SqlValues.ToDouble(b)
+        End If
+        If TypeOf a Is Byte() AndAlso TypeOf b Is Byte() Then Return CType(a, Byte()).Concat(CType(b, Byte())).ToArray
+        If IsNumber(a) OrElse IsNumber(b) Then
+            Dim text = CStr(If(IsNumber(a), b, a))
+            Dim num = If(IsNumber(a), a, b)
+            If SqlValues.FromValue(text) = "datetime" Then Return DateText(SqlValues.ToDate(text).AddDays(SqlValues.ToDouble(num)))
+            Dim d As Double
+            If Double.TryParse(text.Trim, NumberStyles.Float, CultureInfo.InvariantCulture, d) Then
+                If TypeOf num Is Long AndAlso d = Math.Truncate(d) AndAlso Not text.Contains(".") Then Return CLng(num) + CLng(d)
+                Return SqlValues.ToDouble(num) + d
+            End If
+        End If
+        Return SqlValues.ToText(a) & SqlValues.ToText(b)
+    End Function
+End Class
+
+' A value of a datetime column in the one text form dates are kept in; a value that is no date stays as it is.
+<SqliteFunction(Name:="TSQL_DATE", Arguments:=1, FuncType:=FunctionType.Scalar)>
+Public Class FnDate
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(ByVal args() As Object) As Object
+        If IsNull(args(0)) Then Return DBNull.Value
+        Try
+            Return DateText(SqlValues.ToDate(args(0)))
+        Catch ex As Exception
+            Return args(0)
+        End Try
+    End Function
+End Class
+
 <SqliteFunction(Name:="TSQL_GETDATE", Arguments:=0, FuncType:=FunctionType.Scalar)>
 Public Class FnGetDate
     Inherits SqliteFunction

@@ -28,6 +28,7 @@ Public Module TSqlRewrite
     ' A SELECT/INSERT/UPDATE/DELETE (or an expression after SELECT) in SQLite's words.
     Public Function Dml(ByVal input As List(Of Token), ByVal session As SqlSession, ByVal scope As SqlSession.Scope) As String
         Dim toks = TSql.StripSchemas(input)
+        If toks.Count > 0 AndAlso toks(0).IsWord("UPDATE") Then toks = UnqualifySet(toks)
         Dim outp As New List(Of Token)
         ' for each open bracket: the depth's pending LIMIT and whether it belongs to a text function
         Dim limits As New Dictionary(Of Integer, List(Of Token))
@@ -191,24 +192,153 @@ Public Module TSqlRewrite
                 End If
             End If
 
-            ' + between strings joins them
-            If t.IsSym("+") Then
-                Dim prev = If(outp.Count > 0, outp(outp.Count - 1), Nothing)
-                Dim prevText = prev IsNot Nothing AndAlso (prev.Kind = TokKind.Str OrElse (prev.IsSym(")") AndAlso lastClosedText) OrElse (prev.Kind = TokKind.Word AndAlso lastClosedText AndAlso prev.Text.EndsWith(")")))
-                Dim nextText = nx.Kind = TokKind.Str OrElse (nx.Kind = TokKind.Word AndAlso (TextFunctions.Contains(nx.Text) OrElse (nx.IsWord("CAST", "CONVERT") AndAlso NextCastIsText(toks, i + 1))))
-                If prevText OrElse nextText Then
-                    outp.Add(S("||", t.Space))
-                    i += 1
-                    Continue While
-                End If
-            End If
-
             outp.Add(t)
             If Not t.IsSym(")") Then lastClosedText = False
             i += 1
         End While
         If limits.ContainsKey(0) Then outp.AddRange(limits(0))
-        Return TSql.Join(outp)
+        Return TSql.Join(Plus(outp))
+    End Function
+
+    Private ReadOnly Boundaries As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "AND", "OR", "NOT", "AS", "FROM", "WHERE", "THEN", "ELSE", "WHEN", "END", "CASE", "SELECT", "BY", "ON", "IS", "IN",
+        "LIKE", "BETWEEN", "SET", "VALUES", "DISTINCT", "TOP", "ALL", "ORDER", "GROUP", "HAVING", "UNION", "JOIN", "INNER",
+        "LEFT", "RIGHT", "OUTER", "CROSS", "FULL", "INTO", "UPDATE", "DELETE", "INSERT", "EXISTS", "LIMIT", "ASC", "DESC",
+        "WITH", "COLLATE", "ESCAPE", "EXCEPT", "INTERSECT", "OFFSET", "RETURN", "PRINT", "DEFAULT"}
+
+    Private Function IsBoundary(ByVal item As List(Of Token)) As Boolean
+        If item.Count <> 1 Then Return False
+        Dim t = item(0)
+        If t.Kind = TokKind.Sym Then Return t.Text <> "*" AndAlso t.Text <> "/" AndAlso t.Text <> "%" AndAlso t.Text <> "." AndAlso t.Text <> "||" AndAlso t.Text <> "&" AndAlso t.Text <> "|" AndAlso t.Text <> "^"
+        Return t.Kind = TokKind.Word AndAlso Boundaries.Contains(t.Text)
+    End Function
+
+    ' T-SQL's + adds numbers, joins strings and adds days to a date: each a + b becomes TSQL_PLUS(a, b).
+    Public Function Plus(ByVal toks As List(Of Token)) As List(Of Token)
+        If Not toks.Any(Function(x) x.IsSym("+")) Then Return toks
+        Dim items As New List(Of List(Of Token))
+        Dim i = 0
+        While i < toks.Count
+            Dim t = toks(i)
+            If t.IsSym("(") Then
+                Dim c = TSql.Closing(toks, i)
+                Dim group As New List(Of Token)
+                group.Add(t)
+                group.AddRange(Plus(toks.GetRange(i + 1, c - i - 1)))
+                group.Add(toks(c))
+                If items.Count > 0 AndAlso items(items.Count - 1).Count >= 1 AndAlso Not t.Space AndAlso
+                   (items(items.Count - 1).Last.Kind = TokKind.Word OrElse items(items.Count - 1).Last.Kind = TokKind.Quoted) AndAlso Not IsBoundary(items(items.Count - 1)) Then
+                    items(items.Count - 1).AddRange(group)
+                Else
+                    items.Add(group)
+                End If
+                i = c + 1
+            ElseIf t.IsWord("CASE") Then
+                Dim depth = 0, e = i
+                For e = i To toks.Count - 1
+                    If toks(e).IsWord("CASE") Then depth += 1
+                    If toks(e).IsWord("END") Then
+                        depth -= 1
+                        If depth = 0 Then Exit For
+                    End If
+                Next
+                If e >= toks.Count Then e = toks.Count - 1
+                Dim group As New List(Of Token)
+                group.Add(t)
+                group.AddRange(Plus(toks.GetRange(i + 1, e - i - 1)))
+                group.Add(toks(e))
+                items.Add(group)
+                i = e + 1
+            ElseIf t.IsSym(".") AndAlso items.Count > 0 AndAlso i + 1 < toks.Count Then
+                items(items.Count - 1).Add(t)
+                items(items.Count - 1).Add(toks(i + 1))
+                i += 2
+            Else
+                items.Add(New List(Of Token) From {t})
+                i += 1
+            End If
+        End While
+        Do
+            Dim k = items.FindIndex(Function(it) it.Count = 1 AndAlso it(0).IsSym("+") AndAlso Not it(0).Text.StartsWith("+ "))
+            If k < 0 Then Exit Do
+            Dim st = k - 1
+            Do While st >= 0
+                If Not IsBoundary(items(st)) Then
+                    st -= 1
+                    Continue Do
+                End If
+                If items(st)(0).IsSym("-") Then
+                    ' a minus of the chain (a - b + c) or a sign in front of the operand
+                    If st > 0 AndAlso Not IsBoundary(items(st - 1)) Then
+                        st -= 1
+                        Continue Do
+                    End If
+                    st -= 1
+                End If
+                Exit Do
+            Loop
+            st += 1
+            Dim en = k + 1
+            If en < items.Count AndAlso items(en).Count = 1 AndAlso items(en)(0).IsSym("-") Then en += 1
+            While en < items.Count AndAlso Not IsBoundary(items(en))
+                en += 1
+            End While
+            en -= 1
+            If st >= k OrElse en <= k Then
+                ' a unary plus stays as it is
+                items(k)(0) = New Token(TokKind.Sym, "+ ", items(k)(0).Space)
+                Continue Do
+            End If
+            Dim merged As New List(Of Token)
+            merged.Add(New Token(TokKind.Word, "TSQL_PLUS(", items(st)(0).Space))
+            For j = st To k - 1
+                merged.AddRange(items(j))
+            Next
+            merged.Add(S(","))
+            For j = k + 1 To en
+                merged.AddRange(items(j))
+            Next
+            merged.Add(S(")"))
+            items.RemoveRange(st, en - st + 1)
+            items.Insert(st, merged)
+        Loop
+        Dim r As New List(Of Token)
+        For Each it In items
+            r.AddRange(it)
+        Next
+        Return r
+    End Function
+
+    ' UPDATE t SET t.a = 1: SQLite takes only the bare column name on the left of SET's assignments.
+    Private Function UnqualifySet(ByVal toks As List(Of Token)) As List(Of Token)
+        Dim r As New List(Of Token)
+        Dim depth = 0
+        Dim inSet = False
+        Dim startOfItem = False
+        Dim i = 0
+        While i < toks.Count
+            Dim t = toks(i)
+            If t.IsSym("(") Then depth += 1
+            If t.IsSym(")") Then depth -= 1
+            If depth = 0 AndAlso t.IsWord("SET") Then
+                inSet = True
+                startOfItem = True
+                r.Add(t)
+                i += 1
+                Continue While
+            End If
+            If depth = 0 AndAlso t.IsWord("WHERE", "FROM", "OUTPUT") Then inSet = False
+            If inSet AndAlso startOfItem AndAlso t.IsName AndAlso i + 3 < toks.Count AndAlso toks(i + 1).IsSym(".") AndAlso toks(i + 2).IsName AndAlso toks(i + 3).IsSym("=") Then
+                r.Add(New Token(toks(i + 2).Kind, toks(i + 2).Text, t.Space))
+                i += 3
+                startOfItem = False
+                Continue While
+            End If
+            startOfItem = inSet AndAlso depth = 0 AndAlso t.IsSym(",")
+            r.Add(t)
+            i += 1
+        End While
+        Return r
     End Function
 
     Private Function NextCastIsText(ByVal toks As List(Of Token), ByVal at As Integer) As Boolean

@@ -27,6 +27,10 @@ Public Class TdsSession
                     Case &H1 : Batch(body, status)
                     Case &H3 : Rpc(body, status)
                     Case &HE : TransactionManager(body)
+                    Case &H7
+                        Dim w As New TdsWriter
+                        session.BulkLoad(body, w)
+                        Send(w)
                     Case &H6
                         Dim w As New TdsWriter
                         w.Done(&HFD, TdsWriter.DONE_ATTN, 0, 0)

@@ -1152,3 +1152,200 @@ SELECT dbo.tblStalnaSredstva.InvBroj AS A, dbo.tblStalnaSredstva.NazivEng AS B, 
 FROM dbo.tblStalnaSredstva LEFT OUTER JOIN dbo.tblProjects ON dbo.tblStalnaSredstva.ProjekatID = dbo.tblProjects.ProjectID
 ORDER BY dbo.tblStalnaSredstva.InvBroj
 GO
+
+-- Fixed assets, nomenclature groups, web news and the fixed asset journal ----------------------------
+
+IF OBJECT_ID(N'dbo.StalnaNew', N'P') IS NOT NULL DROP PROCEDURE dbo.StalnaNew
+GO
+CREATE PROCEDURE dbo.StalnaNew
+	@Sifra int OUTPUT,
+	@NazivLoc nvarchar(64),
+	@NazivEng nvarchar(64),
+	@InvBroj nvarchar(255),
+	@ProjekatID int,
+	@DatNabavke datetime,
+	@NomGrupaID int
+AS
+SET NOCOUNT ON
+SELECT @Sifra = ISNULL(MAX(Sifra), 0) + 1 FROM dbo.tblStalnaSredstva
+INSERT INTO dbo.tblStalnaSredstva (Sifra, NazivLoc, NazivEng, InvBroj, ProjekatID, DatNabavke, NomGrupaID)
+VALUES (@Sifra, @NazivLoc, @NazivEng, @InvBroj, @ProjekatID, @DatNabavke, @NomGrupaID)
+GO
+
+IF OBJECT_ID(N'dbo.StalnaModify', N'P') IS NOT NULL DROP PROCEDURE dbo.StalnaModify
+GO
+CREATE PROCEDURE dbo.StalnaModify
+	@Sifra int,
+	@NazivLoc nvarchar(64),
+	@NazivEng nvarchar(64),
+	@InvBroj nvarchar(255),
+	@ProjekatID int,
+	@DatNabavke datetime,
+	@NomGrupaID int
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblStalnaSredstva SET NazivLoc = @NazivLoc, NazivEng = @NazivEng, InvBroj = @InvBroj,
+	ProjekatID = @ProjekatID, DatNabavke = @DatNabavke, NomGrupaID = @NomGrupaID
+WHERE Sifra = @Sifra
+GO
+
+IF OBJECT_ID(N'dbo.NomGrupeNew', N'P') IS NOT NULL DROP PROCEDURE dbo.NomGrupeNew
+GO
+CREATE PROCEDURE dbo.NomGrupeNew
+	@NomenklaturaID int OUTPUT,
+	@Naziv nvarchar(50),
+	@Konto nvarchar(16),
+	@KONTOISP nvarchar(16),
+	@KONTOAMO nvarchar(16),
+	@KONTORAS nvarchar(16)
+AS
+SET NOCOUNT ON
+SELECT @NomenklaturaID = ISNULL(MAX(NomenklaturaID), 0) + 1 FROM dbo.tblNomGrupe
+INSERT INTO dbo.tblNomGrupe (NomenklaturaID, Naziv, Konto, KONTOISP, KONTOAMO, KONTORAS)
+VALUES (@NomenklaturaID, @Naziv, @Konto, @KONTOISP, @KONTOAMO, @KONTORAS)
+GO
+
+IF OBJECT_ID(N'dbo.NomGrupeModify', N'P') IS NOT NULL DROP PROCEDURE dbo.NomGrupeModify
+GO
+CREATE PROCEDURE dbo.NomGrupeModify
+	@NomenklaturaID int,
+	@Naziv nvarchar(50),
+	@Konto nvarchar(16),
+	@KONTOISP nvarchar(16),
+	@KONTOAMO nvarchar(16),
+	@KONTORAS nvarchar(16)
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblNomGrupe SET Naziv = @Naziv, Konto = @Konto, KONTOISP = @KONTOISP, KONTOAMO = @KONTOAMO, KONTORAS = @KONTORAS
+WHERE NomenklaturaID = @NomenklaturaID
+GO
+
+IF OBJECT_ID(N'dbo.NewsNew', N'P') IS NOT NULL DROP PROCEDURE dbo.NewsNew
+GO
+CREATE PROCEDURE dbo.NewsNew
+	@NewsID int OUTPUT,
+	@ProjectID int,
+	@Datum datetime,
+	@Traje datetime,
+	@TitleLoc nvarchar(255),
+	@SubTitleLoc nvarchar(255),
+	@TekstLoc nvarchar(4000)
+AS
+SET NOCOUNT ON
+INSERT INTO dbo.tblNews (ProjectID, Datum, Traje, TitleLoc, SubTitleLoc, TekstLoc)
+VALUES (@ProjectID, @Datum, @Traje, @TitleLoc, @SubTitleLoc, @TekstLoc)
+SET @NewsID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.NewsModify', N'P') IS NOT NULL DROP PROCEDURE dbo.NewsModify
+GO
+CREATE PROCEDURE dbo.NewsModify
+	@NewsID int,
+	@ProjectID int,
+	@Datum datetime,
+	@Traje datetime,
+	@TitleLoc nvarchar(255),
+	@SubTitleLoc nvarchar(255),
+	@TekstLoc nvarchar(4000)
+AS
+SET NOCOUNT ON
+UPDATE dbo.tblNews SET ProjectID = @ProjectID, Datum = @Datum, Traje = @Traje, TitleLoc = @TitleLoc,
+	SubTitleLoc = @SubTitleLoc, TekstLoc = @TekstLoc
+WHERE NewsID = @NewsID
+GO
+
+IF OBJECT_ID(N'dbo.SSMasterNew', N'P') IS NOT NULL DROP PROCEDURE dbo.SSMasterNew
+GO
+CREATE PROCEDURE dbo.SSMasterNew
+	@SSID int OUTPUT,
+	@VNID nvarchar(4),
+	@NALOG int,
+	@DATNALOG smalldatetime,
+	@Sifra int,
+	@DOK nvarchar(32),
+	@DATDOK smalldatetime,
+	@DUGUJE float,
+	@POTRAZUJE float,
+	@OPISLOC nvarchar(64),
+	@OPISENG nvarchar(64),
+	@PartnerID int,
+	@PROTUKONTO nvarchar(16),
+	@PDVDa float,
+	@PDVNe float,
+	@Knjizeno bit
+AS
+INSERT INTO dbo.tblSSMaster (VNID, Nalog, DatNalog, Sifra, Dok, DatDok, Duguje, Potrazuje, OpisLoc, OpisEng, PartnerID, PROTUKONTO, PDVDA, PDVNE, knjizeno)
+VALUES (@VNID, @NALOG, @DATNALOG, @Sifra, @DOK, @DATDOK, @DUGUJE, @POTRAZUJE, @OPISLOC, @OPISENG, @PartnerID, @PROTUKONTO, @PDVDa, @PDVNe, @Knjizeno)
+SET @SSID = SCOPE_IDENTITY()
+GO
+
+IF OBJECT_ID(N'dbo.SSMasterModify', N'P') IS NOT NULL DROP PROCEDURE dbo.SSMasterModify
+GO
+CREATE PROCEDURE dbo.SSMasterModify
+	@SSID int,
+	@VNID nvarchar(4),
+	@NALOG int,
+	@DATNALOG smalldatetime,
+	@Sifra int,
+	@DOK nvarchar(32),
+	@DATDOK smalldatetime,
+	@DUGUJE float,
+	@POTRAZUJE float,
+	@OPISLOC nvarchar(64),
+	@OPISENG nvarchar(64),
+	@PartnerID int,
+	@PROTUKONTO nvarchar(16),
+	@PDVDa float,
+	@PDVNe float,
+	@Knjizeno bit
+AS
+UPDATE dbo.tblSSMaster SET VNID = @VNID, Nalog = @NALOG, DatNalog = @DATNALOG, Sifra = @Sifra, Dok = @DOK, DatDok = @DATDOK,
+	Duguje = @DUGUJE, Potrazuje = @POTRAZUJE, OpisLoc = @OPISLOC, OpisEng = @OPISENG, PartnerID = @PartnerID,
+	PROTUKONTO = @PROTUKONTO, PDVDA = @PDVDa, PDVNE = @PDVNe, knjizeno = @Knjizeno
+WHERE SSID = @SSID
+GO
+
+IF OBJECT_ID(N'dbo.SSMasterKnjizi', N'P') IS NOT NULL DROP PROCEDURE dbo.SSMasterKnjizi
+GO
+CREATE PROCEDURE dbo.SSMasterKnjizi
+	@VNID nvarchar(4),
+	@NALOG int,
+	@KNJIZENO bit
+AS
+UPDATE dbo.tblSSMaster SET knjizeno = @KNJIZENO WHERE VNID = @VNID AND Nalog = @NALOG
+GO
+
+IF OBJECT_ID(N'dbo.SSDnevniReport', N'P') IS NOT NULL DROP PROCEDURE dbo.SSDnevniReport
+GO
+CREATE PROCEDURE dbo.SSDnevniReport
+	@Jezik nvarchar(16),
+	@VNID nvarchar(4),
+	@Nalog int
+AS
+SELECT dbo.tblSSMaster.SSID, dbo.tblSSMaster.VNID,
+	CASE WHEN @Jezik = N'English' THEN dbo.tblVrsteNaloga.VNENG ELSE dbo.tblVrsteNaloga.VNLOC END AS VNNAZIV,
+	dbo.tblSSMaster.Nalog AS NALOG, dbo.tblSSMaster.DatNalog AS DATNALOG, dbo.tblSSMaster.Sifra AS SIFRA,
+	CASE WHEN @Jezik = N'English' THEN dbo.tblStalnaSredstva.NazivEng ELSE dbo.tblStalnaSredstva.NazivLoc END AS NAZIV,
+	dbo.tblSSMaster.PartnerID, dbo.tblPartners.PartnerName, dbo.tblSSMaster.Dok AS DOK, dbo.tblSSMaster.DatDok AS DATDOK,
+	dbo.tblSSMaster.Duguje AS DUGUJE, dbo.tblSSMaster.Potrazuje AS POTRAZUJE,
+	CASE WHEN @Jezik = N'English' THEN dbo.tblSSMaster.OpisEng ELSE dbo.tblSSMaster.OpisLoc END AS OPIS,
+	dbo.tblSSMaster.PROTUKONTO, dbo.tblSSMaster.PDVDA, dbo.tblSSMaster.PDVNE
+FROM dbo.tblSSMaster LEFT OUTER JOIN
+	dbo.tblVrsteNaloga ON dbo.tblSSMaster.VNID = dbo.tblVrsteNaloga.VNID LEFT OUTER JOIN
+	dbo.tblStalnaSredstva ON dbo.tblSSMaster.Sifra = dbo.tblStalnaSredstva.Sifra LEFT OUTER JOIN
+	dbo.tblPartners ON dbo.tblSSMaster.PartnerID = dbo.tblPartners.PartnerID
+WHERE dbo.tblSSMaster.VNID = @VNID AND dbo.tblSSMaster.Nalog = @Nalog
+ORDER BY dbo.tblSSMaster.SSID
+GO
+
+IF OBJECT_ID(N'dbo.ProjectsFilterWeb', N'P') IS NOT NULL DROP PROCEDURE dbo.ProjectsFilterWeb
+GO
+CREATE PROCEDURE dbo.ProjectsFilterWeb
+	@UserID int
+AS
+SET NOCOUNT ON
+SELECT dbo.tblProjects.*
+FROM dbo.tblProjects INNER JOIN dbo.tblUsersProjects ON dbo.tblProjects.ProjectID = dbo.tblUsersProjects.ProjectID
+WHERE dbo.tblUsersProjects.UserID = @UserID AND dbo.tblUsersProjects.AccessLevel > 0 AND dbo.tblProjects.Web = 1
+ORDER BY dbo.tblProjects.ProjectShortName
+GO
