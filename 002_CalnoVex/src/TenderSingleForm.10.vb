@@ -530,6 +530,39 @@ Partial Public Class TenderSingleForm
 
 #End Region
 
+#Region " Finansirane aktivnosti "
+
+    ''' <summary>
+    ''' A financed activity is edited in its own dialog, which calls back after a save so that the
+    ''' list is filled again.
+    ''' </summary>
+    Private Sub OtvoriFinansiranuAktivnost(ByVal ID As Integer)
+        If MyReadOnly Or MyID = 0 Then Exit Sub
+        Dim frm As New TenderSingleFinansiraneAktivnosti
+        frm.myID = ID
+        frm.TenderID = MyID
+        frm.myCallback = AddressOf FinansiranaAktivnostSpremljena
+        frm.ShowDialog(Me)
+        frm.Dispose()
+    End Sub
+
+    Private Sub FinansiranaAktivnostSpremljena(ByVal Tekst As String)
+        PopulateLVFinansiranaAktivnost()
+    End Sub
+
+    Private Sub lnkNovaFinansiranaAktivnost_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkNovaFinansiranaAktivnost.LinkClicked
+        OtvoriFinansiranuAktivnost(-1)
+    End Sub
+
+    Private Sub LVFinansiraneAktivnosti_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles LVFinansiraneAktivnosti.DoubleClick
+        If LVFinansiraneAktivnosti.SelectedItems.Count = 0 Then Exit Sub
+        ' The UKUPNO row carries -1.
+        If LVFinansiraneAktivnosti.SelectedItems(0).Text = "-1" Then Exit Sub
+        OtvoriFinansiranuAktivnost(CInt(LVFinansiraneAktivnosti.SelectedItems(0).Text))
+    End Sub
+
+#End Region
+
 #Region " Slike i partner "
 
     ''' <summary>

@@ -1154,7 +1154,7 @@ Partial Module modPomocneFunkcije
         Dim strConnMaster As String
         strConnMaster = GetDBMaster("Ime Servera-Inace je gSrv", "Korisnicko Ime-Inace je gLogin", "Korisnicka Lozinka-Inace je gPWD", 60, "Baza-Inace je CALNOVEX")
         Dim oConn2 As New SqlClient.SqlConnection(strConnMaster)
-        gRegistrovanaApp = True
+        gRegistrovanaApp = False
         Dim StrSQL As String
         StrSQL = ""
         StrSQL = "SELECT * FROM dbo.tblSingles"

@@ -30,7 +30,7 @@ Module Databases
         c.Open()
         Using cmd = c.CreateCommand
             cmd.CommandText = "PRAGMA busy_timeout = 15000; " &
-                "CREATE TABLE IF NOT EXISTS __procedures (name TEXT PRIMARY KEY COLLATE NOCASE, kind TEXT, definition TEXT)"
+                "CREATE TABLE IF NOT EXISTS __procedures (name nvarchar(128) PRIMARY KEY COLLATE NOCASE, kind nvarchar(2), definition ntext)"
             cmd.ExecuteNonQuery()
         End Using
         Return c

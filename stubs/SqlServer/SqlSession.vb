@@ -39,8 +39,8 @@ Public Class SqlSession
         Using cmd = conn.CreateCommand
             cmd.CommandText = "CREATE TEMP VIEW sysobjects AS SELECT CAST(name AS nvarchar) AS name, TSQL_ID(name) AS id, CASE type WHEN 'table' THEN 'U' ELSE 'V' END AS xtype, " &
                 "CASE type WHEN 'table' THEN 'U' ELSE 'V' END AS type, 0 AS uid, 0 AS parent_obj FROM main.sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%' AND name <> '__procedures' " &
-                "UNION ALL SELECT CAST(name AS nvarchar), TSQL_ID(name), kind, kind, 0, 0 FROM main.__procedures;" &
-                "CREATE TEMP VIEW sys_objects AS SELECT name, id AS object_id, xtype AS type, CASE xtype WHEN 'U' THEN 'USER_TABLE' WHEN 'V' THEN 'VIEW' WHEN 'P' THEN 'SQL_STORED_PROCEDURE' WHEN 'FN' THEN 'SQL_SCALAR_FUNCTION' ELSE 'SQL_INLINE_TABLE_VALUED_FUNCTION' END AS type_desc, 1 AS schema_id, 0 AS parent_object_id FROM sysobjects;" &
+                "UNION ALL SELECT CAST(name AS nvarchar), TSQL_ID(name), CAST(kind AS nvarchar), CAST(kind AS nvarchar), 0, 0 FROM main.__procedures;" &
+                "CREATE TEMP VIEW sys_objects AS SELECT name, id AS object_id, CAST(xtype AS nvarchar) AS type, CASE xtype WHEN 'U' THEN 'USER_TABLE' WHEN 'V' THEN 'VIEW' WHEN 'P' THEN 'SQL_STORED_PROCEDURE' WHEN 'FN' THEN 'SQL_SCALAR_FUNCTION' ELSE 'SQL_INLINE_TABLE_VALUED_FUNCTION' END AS type_desc, 1 AS schema_id, 0 AS parent_object_id FROM sysobjects;" &
                 "CREATE TEMP VIEW sys_tables AS SELECT * FROM sys_objects WHERE type = 'U';" &
                 "CREATE TEMP VIEW sys_views AS SELECT * FROM sys_objects WHERE type = 'V';" &
                 "CREATE TEMP VIEW sys_procedures AS SELECT * FROM sys_objects WHERE type = 'P';" &

@@ -88,6 +88,11 @@ Module SqlValues
     Public Function ToDate(ByVal v As Object) As DateTime
         If TypeOf v Is DateTime Then Return CDate(v)
         If TypeOf v Is String Then Return ParseDate(CStr(v))
+        If TypeOf v Is Long AndAlso CLng(v) >= 17530101L AndAlso CLng(v) <= 99991231L Then
+            ' 'yyyyMMdd' written into a datetime column, which SQLite kept as a number
+            Dim ymd As DateTime
+            If DateTime.TryParseExact(CLng(v).ToString(Inv), "yyyyMMdd", Inv, DateTimeStyles.None, ymd) Then Return ymd
+        End If
         Dim d = ToDouble(v)
         ' a julian day number as SQLite's date functions give it, else days since 1900-01-01 as T-SQL counts
         If d > 1000000 Then Return New DateTime(1900, 1, 1).AddDays(d - 2415020.5)
@@ -148,11 +153,7 @@ Module SqlValues
     Public Function ToSqlite(ByVal v As Object) As Object
         If v Is Nothing OrElse IsDBNull(v) Then Return DBNull.Value
         If TypeOf v Is DateTime Then Return CDate(v).ToString(DateFormat, Inv)
-        If TypeOf v Is Decimal Then
-            Dim d = CDec(v)
-            If d = Decimal.Truncate(d) AndAlso Math.Abs(d) < 1000000000000000D Then Return CLng(d)
-            Return CDbl(d)
-        End If
+        If TypeOf v Is Decimal Then Return CDbl(v)
         If TypeOf v Is Boolean Then Return If(CBool(v), 1L, 0L)
         If TypeOf v Is Guid Then Return v.ToString.ToUpperInvariant
         If TypeOf v Is Integer OrElse TypeOf v Is Short OrElse TypeOf v Is Byte Then Return CLng(v)

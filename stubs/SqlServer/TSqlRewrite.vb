@@ -62,11 +62,9 @@ Public Module TSqlRewrite
                 Continue While
             End If
 
-            ' SELECT TOP n [PERCENT] [WITH TIES]
-            If t.IsWord("SELECT") AndAlso nx.IsWord("TOP") Then
-                outp.Add(t)
-                Dim j = i + 2
-                If toks(j).IsWord("DISTINCT") Then j += 0
+            ' SELECT [DISTINCT] TOP n [PERCENT] [WITH TIES]
+            If t.IsWord("TOP") AndAlso outp.Count > 0 AndAlso outp(outp.Count - 1).IsWord("SELECT", "DISTINCT", "ALL") AndAlso i + 1 < toks.Count Then
+                Dim j = i + 1
                 Dim limitToks As New List(Of Token)
                 If toks(j).IsSym("(") Then
                     Dim c = TSql.Closing(toks, j)
@@ -430,7 +428,7 @@ Public Module TSqlRewrite
                 typeEnd = 1
                 If rest.Count > 1 AndAlso rest(1).IsSym("(") Then typeEnd = TSql.Closing(rest, 1) + 1
             End If
-            Dim typeText = TSql.Join(rest.GetRange(0, typeEnd), False)
+            Dim typeText = RealAffinity(TSql.Join(rest.GetRange(0, typeEnd), False))
             Dim options = rest.GetRange(typeEnd, rest.Count - typeEnd)
             Dim sb As New StringBuilder(name.Sqlite)
             If name.Text.Equals(identityCol, StringComparison.OrdinalIgnoreCase) Then
@@ -461,6 +459,14 @@ Public Module TSqlRewrite
         Dim headText = TSql.Join(head)
         If temp Then headText = System.Text.RegularExpressions.Regex.Replace(headText, "(?i)^CREATE\s+TABLE", "CREATE TEMP TABLE")
         Return headText & " (" & String.Join(", ", parts) & ")"
+    End Function
+
+    ' decimal, numeric and money keep fractions in SQLite only with REAL affinity ("decimal float(18, 2)"); with
+    ' NUMERIC affinity 10.00 would be kept as the integer 10 and divide as one.
+    Public Function RealAffinity(ByVal typeText As String) As String
+        Dim m = Text.RegularExpressions.Regex.Match(typeText, "^\s*\[?(decimal|numeric|money|smallmoney|dec)\]?", Text.RegularExpressions.RegexOptions.IgnoreCase)
+        If Not m.Success Then Return typeText
+        Return m.Groups(1).Value & " float" & typeText.Substring(m.Length)
     End Function
 
     ' The options of a column with their defaults in SQLite's words (GETDATE() and the like).
@@ -548,7 +554,9 @@ Public Module TSqlRewrite
             For Each col In TSql.SplitCommas(rest)
                 If col.Count = 0 OrElse col(0).IsWord("CONSTRAINT", "PRIMARY", "FOREIGN", "UNIQUE", "CHECK") Then Continue For
                 Dim typeText = If(col.Count > 1, col(1).Text, "")
-                Dim sql = "ALTER TABLE " & table & " ADD COLUMN " & DefaultsRewritten(col)
+                Dim colToks = New List(Of Token)(col)
+                If colToks.Count > 1 Then colToks(1) = New Token(TokKind.Word, RealAffinity(colToks(1).Text), colToks(1).Space)
+                Dim sql = "ALTER TABLE " & table & " ADD COLUMN " & DefaultsRewritten(colToks)
                 If IsTextType(typeText) AndAlso Not col.Any(Function(t) t.IsWord("COLLATE")) Then sql &= " COLLATE NOCASE"
                 list.Add(sql)
             Next
