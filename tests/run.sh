@@ -3,7 +3,11 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
-runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+# Mono keeps the registry under HOME: every run starts with none. Sounds go to a null device.
+runner_home="${NUGET_PACKAGES:-$HOME/.nuget/packages}"
+export HOME="$(mktemp -d)"
+export ALSA_CONFIG_PATH="/usr/share/alsa/alsa.conf:$(pwd)/asound-null.conf"
+runner="$runner_home/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 passed=0; failed=0; rc=0
 for proj in */*.Tests.vbproj; do
   name="$(basename "$proj" .vbproj)"

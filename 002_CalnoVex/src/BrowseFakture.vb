@@ -238,7 +238,7 @@ Public Class BrowseFakture
       Try
         PaymentOrderForm.txtIznos.Text = FormatNumber(NullToNula(DR("POTRAZUJE")), 2)
         PartnerID = NullToNula(DR("PartnerID"))
-        TenderID = NullToNula(DR("PartnerID"))
+        TenderID = NullToNula(DR("UgovorID"))
       Catch ex As Exception
       End Try
     Loop

@@ -156,7 +156,9 @@ Partial Public Class clsKreiranjeBaze
       If bSamoSP = False Then
         Call PokreniSkriptu(con, SKRIPTA_TABELE, "Creating Tables...")
       End If
-      Call PokreniSkriptu(con, SKRIPTA_PROCEDURE, "Creating Stored Procedures...")
+      For Each sSkripta As String In SkripteProcedura()
+        Call PokreniSkriptu(con, sSkripta, "Creating Stored Procedures...")
+      Next
 
       Call Napredak("Initialisation of Data...", BAZA)
       cmd = New SqlClient.SqlCommand("UPDATE dbo.tblSingles SET Major=@Major, Minor=@Minor, Build=@Build", con)
@@ -198,6 +200,19 @@ Partial Public Class clsKreiranjeBaze
       cmd.Dispose()
     End If
   End Sub
+
+  ' CALNOVEX_SP.sql, then the procedures of each part of the program (CALNOVEX_SP_*.sql), in name order.
+  Private Function SkripteProcedura() As List(Of String)
+    Dim lSkripte As New List(Of String)
+    Dim sIme As String
+
+    For Each sIme In Reflection.Assembly.GetExecutingAssembly.GetManifestResourceNames
+      sIme = sIme.Substring(sIme.IndexOf(".") + 1)
+      If sIme.StartsWith(SKRIPTA_PROCEDURE.Replace(".sql", ""), StringComparison.OrdinalIgnoreCase) AndAlso sIme.EndsWith(".sql") Then lSkripte.Add(sIme)
+    Next
+    lSkripte.Sort(StringComparer.Ordinal)
+    Return lSkripte
+  End Function
 
   Private Function PrvaLinija(ByVal sBatch As String) As String
     For Each sLinija As String In sBatch.Split(ControlChars.Lf)

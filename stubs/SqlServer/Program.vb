@@ -38,6 +38,9 @@ Module Program
                 End If
             End Try
         Next
+        Dim browser As New Thread(AddressOf BrowserLoop)
+        browser.IsBackground = True
+        browser.Start()
         Console.WriteLine("SQL Server stand-in " & Databases.ServerVersion & " listening on 127.0.0.1:" & Port & ", data folder " & DataFolder)
         Console.Out.Flush()
         Thread.Sleep(Timeout.Infinite)
@@ -58,6 +61,35 @@ Module Program
         If Socket.OSSupportsIPv6 Then list.Add(IPAddress.IPv6Loopback)
         Return list
     End Function
+
+    ' The SQL Server Browser's answer on UDP 1434 (loopback only), so that a server name with an instance
+    ' (.\SQLEXPRESS, (local)\NAME) finds this stand-in's port. Skipped when the port is taken.
+    Private Sub BrowserLoop()
+        Dim udp As UdpClient
+        Try
+            udp = New UdpClient(New IPEndPoint(IPAddress.Loopback, 1434))
+        Catch ex As SocketException
+            Return
+        End Try
+        Do
+            Try
+                Dim from As New IPEndPoint(IPAddress.Any, 0)
+                Dim req = udp.Receive(from)
+                If req.Length = 0 OrElse req(0) < 2 OrElse req(0) > 4 Then Continue Do
+                Dim instance = "MSSQLSERVER"
+                If req(0) = 4 AndAlso req.Length > 1 Then instance = Encoding.ASCII.GetString(req, 1, req.Length - 1).TrimEnd(ChrW(0))
+                Dim text = "ServerName;" & Environment.MachineName & ";InstanceName;" & instance & ";IsClustered;No;Version;" & Databases.ServerVersion & ";tcp;" & Port & ";;"
+                Dim body = Encoding.ASCII.GetBytes(text)
+                Dim resp(body.Length + 2) As Byte
+                resp(0) = 5
+                resp(1) = CByte(body.Length And &HFF)
+                resp(2) = CByte(body.Length >> 8)
+                Array.Copy(body, 0, resp, 3, body.Length)
+                udp.Send(resp, resp.Length, from)
+            Catch ex As Exception
+            End Try
+        Loop
+    End Sub
 
     Private Sub AcceptLoop(ByVal state As Object)
         Dim listener As TcpListener = CType(state, TcpListener)

@@ -120,7 +120,7 @@ Public Class SqlSession
         Inherits Exception
         Public ReadOnly IsBreak As Boolean
         Public Sub New(ByVal isBreak As Boolean)
-            IsBreak = isBreak
+            Me.IsBreak = isBreak
         End Sub
     End Class
 
@@ -290,7 +290,7 @@ Public Class SqlSession
 
     Public Sub BeginTransaction(ByVal w As TdsWriter)
         If TranCount = 0 Then
-            Exec("BEGIN")
+            Exec("BEGIN IMMEDIATE")
             tranId = Interlocked.Increment(nextTranId)
             w.EnvChangeBytes(8, TranBytes(tranId), Nothing)
         End If
@@ -494,6 +494,7 @@ Public Class SqlSession
                 If Not Databases.Exists(name) Then Throw New TSqlError(3701, "Cannot drop the database '" & name & "', because it does not exist or you do not have permission.", 11)
                 If name.Equals(Database, StringComparison.OrdinalIgnoreCase) Then Throw New TSqlError(3702, "Cannot drop database """ & name & """ because it is currently in use.")
                 Databases.Drop(name)
+                ForgetRoutines()
         End Select
     End Sub
 
@@ -616,7 +617,12 @@ Public Class SqlSession
     ' SELECT @a = expr, @b = expr FROM ... : assigns from the last row, sends no result.
     Private Function SelectAssign(ByVal toks As List(Of Token), ByVal scope As Scope) As Boolean
         Dim i = 1
-        If i < toks.Count AndAlso toks(i).IsWord("TOP") Then Return False
+        ' SELECT TOP n @a = ...: the TOP stays with the query
+        If i < toks.Count AndAlso toks(i).IsWord("TOP") Then
+            i += 1
+            If i < toks.Count AndAlso toks(i).IsSym("(") Then i = TSql.Closing(toks, i)
+            i += 1
+        End If
         If Not (i + 1 < toks.Count AndAlso toks(i).Kind = TokKind.Var AndAlso toks(i + 1).IsSym("=")) Then Return False
         ' the select list ends at FROM at depth 0
         Dim depth = 0
@@ -631,8 +637,8 @@ Public Class SqlSession
         Next
         Dim names As New List(Of String)
         Dim exprs As New List(Of Token)
-        exprs.Add(toks(0))
-        Dim items = TSql.SplitCommas(toks.GetRange(1, stop1 - 1))
+        exprs.AddRange(toks.GetRange(0, i))
+        Dim items = TSql.SplitCommas(toks.GetRange(i, stop1 - i))
         For k = 0 To items.Count - 1
             Dim it = items(k)
             If it.Count < 3 OrElse it(0).Kind <> TokKind.Var OrElse Not it(1).IsSym("=") Then Return False
@@ -834,7 +840,7 @@ Public Class SqlSession
             Dim cols As List(Of TdsType) = Nothing
             Dim insert As String = Nothing
             Dim own = TranCount = 0
-            If own Then Exec("BEGIN")
+            If own Then Exec("BEGIN IMMEDIATE")
             Try
                 Do While r.Pos < body.Length
                     Dim token = r.Byte1
@@ -881,6 +887,14 @@ Public Class SqlSession
         Public Outputs As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
         Public Body As New List(Of Token)
         Public Returns As SqlColumn
+        Private parsed As List(Of Stmt)
+
+        Public ReadOnly Property Statements As List(Of Stmt)
+            Get
+                If parsed Is Nothing Then parsed = TSql.Parse(Body)
+                Return parsed
+            End Get
+        End Property
     End Class
 
     Private Shared Function BareName(ByVal toks As List(Of Token), ByRef pos As Integer) As String
@@ -894,6 +908,7 @@ Public Class SqlSession
     End Function
 
     Private Sub CreateRoutine(ByVal verb As String, ByVal kindWord As String, ByVal toks As List(Of Token))
+        ForgetRoutines()
         Dim pos = 2
         Dim name = BareName(toks, pos)
         If kindWord = "VIEW" Then
@@ -919,9 +934,11 @@ Public Class SqlSession
             cmd.Parameters.Add(New SqliteParameter("@d", TSql.Join(toks, False)))
             cmd.ExecuteNonQuery()
         End Using
+        ForgetRoutines()
     End Sub
 
     Private Sub DropRoutine(ByVal kindWord As String, ByVal toks As List(Of Token))
+        ForgetRoutines()
         Dim pos = 2
         Dim ifExists = False
         If toks(pos).IsWord("IF") Then
@@ -942,8 +959,30 @@ Public Class SqlSession
         End Using
     End Sub
 
+    ' Routines as read and parsed, by database file and name (Nothing for a name that is none); emptied whenever a
+    ' routine is created, changed or dropped.
+    Private Shared ReadOnly routineCache As New Dictionary(Of String, Routine)
+
+    Private Shared Sub ForgetRoutines()
+        SyncLock routineCache
+            routineCache.Clear()
+        End SyncLock
+    End Sub
+
     ' The stored routine of that name (kind P, FN or IF), or Nothing.
     Public Function FindRoutine(ByVal name As String) As Routine
+        Dim key = Databases.FileOf(Database) & "|" & name.ToLowerInvariant
+        SyncLock routineCache
+            If routineCache.ContainsKey(key) Then Return routineCache(key)
+        End SyncLock
+        Dim r = ReadRoutine(name)
+        SyncLock routineCache
+            routineCache(key) = r
+        End SyncLock
+        Return r
+    End Function
+
+    Private Function ReadRoutine(ByVal name As String) As Routine
         Using cmd = conn.CreateCommand
             cmd.CommandText = "SELECT definition, kind FROM __procedures WHERE name = @n"
             cmd.Parameters.Add(New SqliteParameter("@n", name))
@@ -1121,7 +1160,7 @@ Public Class SqlSession
             Next
             Dim saveNoCount = NoCount
             Try
-                RunList(TSql.Parse(r.Body), inner, w)
+                RunList(r.Statements, inner, w)
             Catch ex As ReturnSignal
             Finally
                 NoCount = saveNoCount
@@ -1152,8 +1191,7 @@ Public Class SqlSession
         Next
         Dim w As New TdsWriter
         Try
-            Dim body = r.Body
-            RunList(TSql.Parse(body), inner, w)
+            RunList(r.Statements, inner, w)
         Catch ex As ReturnSignal
         End Try
         If inner.ReturnValue Is Nothing OrElse IsDBNull(inner.ReturnValue) Then Return DBNull.Value

@@ -20,7 +20,8 @@ Module SqlValues
         End If
         d = d.Trim
         If d.Contains(" ") Then d = d.Substring(0, d.IndexOf(" "c))
-        Dim isMax = args.Trim = "max"
+        Dim size As Long = 0
+        Dim isMax = args.Trim = "max" OrElse (Long.TryParse(args.Trim, size) AndAlso size > 8000)
         Select Case d
             Case "bigint" : Return "bigint"
             Case "int", "integer" : Return "int"

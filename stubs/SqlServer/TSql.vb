@@ -1,5 +1,5 @@
-' Stand-in for Microsoft SQL Server: reads T-SQL (tokens, statements, IF/ELSE/BEGIN/END blocks) and rewrites a
-' statement into SQLite's dialect.
+' Stand-in for Microsoft SQL Server: reads T-SQL into tokens and statements (with IF/ELSE, WHILE, BEGIN/END and
+' TRY/CATCH blocks) and joins tokens back into text.
 Public Enum TokKind
     Word
     Quoted

@@ -464,6 +464,8 @@ Public Module TSqlRewrite
     ' decimal, numeric and money keep fractions in SQLite only with REAL affinity ("decimal float(18, 2)"); with
     ' NUMERIC affinity 10.00 would be kept as the integer 10 and divide as one.
     Public Function RealAffinity(ByVal typeText As String) As String
+        ' SQLite takes only numbers as a type's size: (max) becomes the largest size
+        typeText = Text.RegularExpressions.Regex.Replace(typeText, "\(\s*max\s*\)", "(2147483647)", Text.RegularExpressions.RegexOptions.IgnoreCase)
         Dim m = Text.RegularExpressions.Regex.Match(typeText, "^\s*\[?(decimal|numeric|money|smallmoney|dec)\]?", Text.RegularExpressions.RegexOptions.IgnoreCase)
         If Not m.Success Then Return typeText
         Return m.Groups(1).Value & " float" & typeText.Substring(m.Length)
@@ -556,6 +558,9 @@ Public Module TSqlRewrite
                 Dim typeText = If(col.Count > 1, col(1).Text, "")
                 Dim colToks = New List(Of Token)(col)
                 If colToks.Count > 1 Then colToks(1) = New Token(TokKind.Word, RealAffinity(colToks(1).Text), colToks(1).Space)
+                ' SQLite adds a NOT NULL column only with a default
+                Dim nn = colToks.FindIndex(Function(t) t.IsWord("NOT"))
+                If nn > 0 AndAlso nn + 1 < colToks.Count AndAlso colToks(nn + 1).IsWord("NULL") AndAlso Not colToks.Any(Function(t) t.IsWord("DEFAULT")) Then colToks.RemoveRange(nn, 2)
                 Dim sql = "ALTER TABLE " & table & " ADD COLUMN " & DefaultsRewritten(colToks)
                 If IsTextType(typeText) AndAlso Not col.Any(Function(t) t.IsWord("COLLATE")) Then sql &= " COLLATE NOCASE"
                 list.Add(sql)

@@ -1,0 +1,68 @@
+' The world the in-process tests run in: the SQL Server stand-in (stubs/SqlServer) on a free port of 127.0.0.1 with
+' a data folder of its own, the CALNOVEX database created through the program's own clsKreiranjeBaze, the program's
+' globals pointed at it and the seeded administrator logged in, as F_AppInit leaves them.
+Public Class StandIn
+    Implements IDisposable
+
+    Public ReadOnly Port As Integer
+    Public ReadOnly Server As String
+    Public ReadOnly DataFolder As String
+    Private ReadOnly Proc As Process
+
+    Public Sub New()
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Server = "127.0.0.1," & Port
+        DataFolder = Path.Combine(Path.GetTempPath(), "calnovex-tests-" & Guid.NewGuid().ToString("N"))
+        Proc = StartServer(Port, DataFolder)
+
+        gSQLServer = Server
+        gSQLLogIn = "sa"
+        gSQLPassword = "password"
+        gSQLConnType = 0
+        Assert.True(New clsKreiranjeBaze().TryCreateDatabase(Server, True, "sa", "password"), "the database was not created")
+        AppOpenNewDB(gSQLServer)
+        SinglesStuff.RefreshMojaFirma()
+        Using f As New LogInForm
+            Assert.True(f.ProvjeriKorisnika("admin", "admin"))
+        End Using
+        UserStuff.RefreshCurrentUser(gUserID)
+    End Sub
+
+    ' Starts the stand-in and waits until it listens.
+    Public Shared Function StartServer(port As Integer, folder As String) As Process
+        Dim psi As New ProcessStartInfo("mono", String.Format("SqlServer.exe {0} ""{1}""", port, folder))
+        psi.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory
+        psi.UseShellExecute = False
+        Dim p = Process.Start(psi)
+        Dim limit = DateTime.Now.AddSeconds(30)
+        Do
+            Try
+                Using c As New Net.Sockets.TcpClient("127.0.0.1", port)
+                    Return p
+                End Using
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(200)
+            End Try
+        Loop Until DateTime.Now > limit
+        Throw New TimeoutException("the SQL Server stand-in did not start")
+    End Function
+
+    ' Runs one SQL text against CALNOVEX with the program's own connection and gives its first value.
+    Public Function Scalar(sql As String) As Object
+        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not Proc.HasExited Then Proc.Kill()
+    End Sub
+End Class
+
+<CollectionDefinition("StandIn")>
+Public Class StandInCollection
+    Implements ICollectionFixture(Of StandIn)
+End Class
