@@ -411,15 +411,15 @@ Public Class EvaluacijaForm
         ' Determine if clicked column is already the column that is being sorted.
         If (e.Column = lvwColumnSorter.SortColumn) Then
             ' Reverse the current sort direction for this column.
-            If (lvwColumnSorter.Order = SortOrder.Descending) Then
-                lvwColumnSorter.Order = SortOrder.Ascending
+            If (lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending) Then
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             Else
-                lvwColumnSorter.Order = SortOrder.Descending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
             End If
         Else
             ' Set the column number that is to be sorted; default to ascending.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.Ascending
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
         End If
 
         ' Perform the sort with these new sort options.

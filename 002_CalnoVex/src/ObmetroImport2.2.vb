@@ -90,15 +90,15 @@ Partial Public Class ObmetroImport2
 
         If e.Column = lvwColumnSorter.SortColumn Then
             'Reverse the current sort direction for this column.
-            If lvwColumnSorter.Order = SortOrder.Descending Then
-                lvwColumnSorter.Order = SortOrder.Ascending
+            If lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending Then
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             Else
-                lvwColumnSorter.Order = SortOrder.Descending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
             End If
         Else
             'Set the column number that is to be sorted. Default to ascending.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.Ascending
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
         End If
 
         'Perform the sort with these new sort options.

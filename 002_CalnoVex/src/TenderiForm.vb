@@ -271,14 +271,14 @@ Public Class TenderiForm
             lvwColumnSorter.SetType = CStr(LV.Items(0).SubItems(e.Column).Tag)
         End If
         If e.Column = lvwColumnSorter.SortColumn Then
-            If (lvwColumnSorter.Order = SortOrder.Descending) Then
-                lvwColumnSorter.Order = SortOrder.Ascending
+            If (lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending) Then
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             Else
-                lvwColumnSorter.Order = SortOrder.Descending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
             End If
         Else
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.Ascending
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
         End If
         LV.Sort()
         If LV.Items.Count > 0 Then

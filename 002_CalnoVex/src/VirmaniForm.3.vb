@@ -337,15 +337,15 @@ Partial Public Class VirmaniForm
 
             If e.Column = lvwColumnSorter.SortColumn Then
                 ' Reverse the current sort direction for this column.
-                If lvwColumnSorter.Order = SortOrder.Descending Then
-                    lvwColumnSorter.Order = SortOrder.Ascending
+                If lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending Then
+                    lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
                 Else
-                    lvwColumnSorter.Order = SortOrder.Descending
+                    lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
                 End If
             Else
                 ' Set the column number that is to be sorted; default to ascending.
                 lvwColumnSorter.SortColumn = e.Column
-                lvwColumnSorter.Order = SortOrder.Ascending
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
 
             ' Perform the sort with these new sort options.
@@ -432,15 +432,15 @@ Partial Public Class VirmaniForm
 
             If e.Column = lvwColumnSorter2.SortColumn Then
                 ' Reverse the current sort direction for this column.
-                If lvwColumnSorter2.Order = SortOrder.Descending Then
-                    lvwColumnSorter2.Order = SortOrder.Ascending
+                If lvwColumnSorter2.Order = Windows.Forms.SortOrder.Descending Then
+                    lvwColumnSorter2.Order = Windows.Forms.SortOrder.Ascending
                 Else
-                    lvwColumnSorter2.Order = SortOrder.Descending
+                    lvwColumnSorter2.Order = Windows.Forms.SortOrder.Descending
                 End If
             Else
                 ' Set the column number that is to be sorted; default to ascending.
                 lvwColumnSorter2.SortColumn = e.Column
-                lvwColumnSorter2.Order = SortOrder.Ascending
+                lvwColumnSorter2.Order = Windows.Forms.SortOrder.Ascending
             End If
 
             ' Perform the sort with these new sort options.
@@ -520,15 +520,15 @@ Partial Public Class VirmaniForm
 
             If e.Column = lvwColumnSorter3.SortColumn Then
                 ' Reverse the current sort direction for this column.
-                If lvwColumnSorter3.Order = SortOrder.Descending Then
-                    lvwColumnSorter3.Order = SortOrder.Ascending
+                If lvwColumnSorter3.Order = Windows.Forms.SortOrder.Descending Then
+                    lvwColumnSorter3.Order = Windows.Forms.SortOrder.Ascending
                 Else
-                    lvwColumnSorter3.Order = SortOrder.Descending
+                    lvwColumnSorter3.Order = Windows.Forms.SortOrder.Descending
                 End If
             Else
                 ' Set the column number that is to be sorted; default to ascending.
                 lvwColumnSorter3.SortColumn = e.Column
-                lvwColumnSorter3.Order = SortOrder.Ascending
+                lvwColumnSorter3.Order = Windows.Forms.SortOrder.Ascending
             End If
 
             ' Perform the sort with these new sort options.
@@ -605,15 +605,15 @@ Partial Public Class VirmaniForm
 
             If e.Column = lvwColumnSorter4.SortColumn Then
                 ' Reverse the current sort direction for this column.
-                If lvwColumnSorter4.Order = SortOrder.Descending Then
-                    lvwColumnSorter4.Order = SortOrder.Ascending
+                If lvwColumnSorter4.Order = Windows.Forms.SortOrder.Descending Then
+                    lvwColumnSorter4.Order = Windows.Forms.SortOrder.Ascending
                 Else
-                    lvwColumnSorter4.Order = SortOrder.Descending
+                    lvwColumnSorter4.Order = Windows.Forms.SortOrder.Descending
                 End If
             Else
                 ' Set the column number that is to be sorted; default to ascending.
                 lvwColumnSorter4.SortColumn = e.Column
-                lvwColumnSorter4.Order = SortOrder.Ascending
+                lvwColumnSorter4.Order = Windows.Forms.SortOrder.Ascending
             End If
 
             ' Perform the sort with these new sort options.
@@ -690,15 +690,15 @@ Partial Public Class VirmaniForm
 
             If e.Column = lvwColumnSorter5.SortColumn Then
                 ' Reverse the current sort direction for this column.
-                If lvwColumnSorter5.Order = SortOrder.Descending Then
-                    lvwColumnSorter5.Order = SortOrder.Ascending
+                If lvwColumnSorter5.Order = Windows.Forms.SortOrder.Descending Then
+                    lvwColumnSorter5.Order = Windows.Forms.SortOrder.Ascending
                 Else
-                    lvwColumnSorter5.Order = SortOrder.Descending
+                    lvwColumnSorter5.Order = Windows.Forms.SortOrder.Descending
                 End If
             Else
                 ' Set the column number that is to be sorted; default to ascending.
                 lvwColumnSorter5.SortColumn = e.Column
-                lvwColumnSorter5.Order = SortOrder.Ascending
+                lvwColumnSorter5.Order = Windows.Forms.SortOrder.Ascending
             End If
 
             ' Perform the sort with these new sort options.

@@ -722,7 +722,11 @@ Public Class SqlSession
                         Catch ex As Exception
                         End Try
                         declared(i) = SqlValues.FromDeclared(decl, prec, scale)
-                        rs.Columns.Add(New SqlColumn(r.GetName(i), declared(i), prec, scale))
+                        ' SQLite names a repeated column of a bracketed join "name:1"; SQL Server repeats the name
+                        Dim colName = r.GetName(i)
+                        Dim m = Text.RegularExpressions.Regex.Match(colName, "^(.+):\d+$")
+                        If m.Success AndAlso rs.Columns.Any(Function(c) c.Name.Equals(m.Groups(1).Value, StringComparison.OrdinalIgnoreCase)) Then colName = m.Groups(1).Value
+                        rs.Columns.Add(New SqlColumn(colName, declared(i), prec, scale))
                         ' CREATE TABLE gives an IDENTITY column this declared type (and T-SQL scripts write int)
                         rs.Columns(i).Identity = decl = "INTEGER"
                     Next

@@ -5,7 +5,7 @@ Module SqlValues
     Private ReadOnly DateText As New Text.RegularExpressions.Regex("^\d{4}-\d\d-\d\d \d\d:\d\d:\d\d\.\d{3}$")
     Private ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
     Private ReadOnly DateFormats() As String = {"yyyy-MM-dd HH:mm:ss.FFFFFFF", "yyyy-MM-dd HH:mm:ss", "yyyy-MM-dd HH:mm", "yyyy-MM-dd",
-        "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-ddTHH:mm:ss", "yyyyMMdd", "yyyyMMdd HH:mm:ss", "yyyyMMdd HH:mm:ss.FFF", "yyyy-MM-dd HH:mm:ss.FFFFFFFzzz"}
+        "yyyy-MM-ddTHH:mm:ss.FFFFFFF", "yyyy-MM-ddTHH:mm:ss", "yyyyMMdd", "yyyyMMdd HH:mm:ss", "yyyyMMdd HH:mm:ss.FFFFFFF", "yyyyMMdd HH:mm", "yyyy-MM-ddTHH:mm", "yyyy-MM-dd HH:mm:ss.FFFFFFFzzz"}
 
     ' The SQL Server type of a declared type such as "decimal(18, 2)", "nvarchar(50)" or "INTEGER"; "" when unknown.
     Public Function FromDeclared(ByVal decl As String, ByRef precision As Integer, ByRef scale As Integer) As String

@@ -57,7 +57,10 @@ Public Class Token
     ' The token as SQLite reads it.
     Public Function Sqlite() As String
         Select Case Kind
-            Case TokKind.Quoted : Return """" & Text.Replace("""", """""") & """"
+            Case TokKind.Quoted
+                ' in brackets SQLite never takes an unknown name for a string, as it does with "name"
+                If Not Text.Contains("]") Then Return "[" & Text & "]"
+                Return """" & Text.Replace("""", """""") & """"
             Case TokKind.Str : Return "'" & Text.Replace("'", "''") & "'"
             Case TokKind.Num
                 If Text.StartsWith("0x", StringComparison.OrdinalIgnoreCase) Then Return "X'" & Text.Substring(2) & If(Text.Length Mod 2 = 1, "0", "") & "'"
@@ -335,7 +338,7 @@ Public Module TSql
                             Case "SET"
                                 goOn = (first = "UPDATE" AndAlso Not sawSet) OrElse (prev IsNot Nothing AndAlso prev.IsWord("DELETE", "UPDATE"))
                             Case "DELETE", "UPDATE", "INSERT"
-                                goOn = (prev IsNot Nothing AndAlso prev.IsWord("ON", "FOR")) OrElse (first = "WITH" AndAlso Not sawMain)
+                                goOn = (first <> "SET" AndAlso prev IsNot Nothing AndAlso prev.IsWord("ON", "FOR")) OrElse (first = "WITH" AndAlso Not sawMain)
                             Case "EXEC", "EXECUTE"
                                 goOn = first = "INSERT" AndAlso Not sawValues AndAlso Not sawSelect
                             Case "DROP", "ALTER"

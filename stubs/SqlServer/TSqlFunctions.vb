@@ -106,6 +106,8 @@ Public Module TSqlFunctions
             baseName = baseName.Substring(0, p).Trim
         End If
         Dim st = If(IsNull(style), -1, CInt(SqlValues.ToDouble(style)))
+        ' a datetime as a number: days since 1900-01-01 with the time as a fraction
+        If TypeOf v Is String AndAlso t <> "datetime" AndAlso t <> "nvarchar" AndAlso t <> "ntext" AndAlso SqlValues.FromValue(v) = "datetime" Then v = SqlValues.ToDouble(SqlValues.ToDate(v))
         Select Case t
             Case "tinyint", "smallint", "int", "bigint", "bit"
                 Dim r = SqlValues.ConvertTo(v, t)
@@ -132,7 +134,12 @@ Public Module TSqlFunctions
                 Return Encoding.Unicode.GetBytes(SqlValues.ToText(v))
             Case Else
                 Dim s As String
-                If st >= 0 AndAlso StyleFormats.ContainsKey(st) AndAlso Not (TypeOf v Is Long OrElse TypeOf v Is Double) Then
+                If (st = 0 OrElse st = 100 OrElse (st = -1 AndAlso SqlValues.FromValue(v) = "datetime")) AndAlso Not (TypeOf v Is Long OrElse TypeOf v Is Double) Then
+                    ' a datetime's default text: "Jan  5 2024  1:45PM"
+                    Dim d = SqlValues.ToDate(v)
+                    s = d.ToString("MMM", Inv) & " " & d.Day.ToString(Inv).PadLeft(2) & " " & d.Year.ToString(Inv) & " " &
+                        d.ToString("%h", Inv).PadLeft(2) & ":" & d.ToString("mm", Inv) & d.ToString("tt", Inv)
+                ElseIf st >= 0 AndAlso StyleFormats.ContainsKey(st) AndAlso Not (TypeOf v Is Long OrElse TypeOf v Is Double) Then
                     Try
                         s = SqlValues.ToDate(v).ToString(StyleFormats(st), Inv)
                     Catch ex As Exception
@@ -527,5 +534,120 @@ Public Class FnObjName
         Dim s = CStr(args(0)).Replace("[", "").Replace("]", "")
         Dim p = s.LastIndexOf("."c)
         Return If(p >= 0, s.Substring(p + 1), s)
+    End Function
+End Class
+
+' T-SQL's LIKE (SQL Server's usual collation): without case for every letter, with [a-z] and [^a-z] sets; SQLite calls
+' like(pattern, text[, escape]) for "text LIKE pattern [ESCAPE e]".
+Public Class TSqlLike
+    Private Shared ReadOnly cache As New Dictionary(Of String, Text.RegularExpressions.Regex)
+
+    Public Shared Function Matches(ByVal args() As Object) As Object
+        If IsNull(args(0)) OrElse IsNull(args(1)) Then Return DBNull.Value
+        Dim pattern = SqlValues.ToText(args(0))
+        Dim esc = If(args.Length > 2 AndAlso Not IsNull(args(2)), SqlValues.ToText(args(2)), "")
+        Dim key = esc & ChrW(0) & pattern
+        Dim re As Text.RegularExpressions.Regex = Nothing
+        SyncLock cache
+            If Not cache.TryGetValue(key, re) Then
+                If cache.Count > 2000 Then cache.Clear()
+                re = New Text.RegularExpressions.Regex(ToRegex(pattern, esc), Text.RegularExpressions.RegexOptions.IgnoreCase Or Text.RegularExpressions.RegexOptions.CultureInvariant Or Text.RegularExpressions.RegexOptions.Singleline)
+                cache(key) = re
+            End If
+        End SyncLock
+        Return If(re.IsMatch(SqlValues.ToText(args(1))), 1L, 0L)
+    End Function
+
+    Private Shared Function ToRegex(ByVal p As String, ByVal esc As String) As String
+        Dim sb As New StringBuilder("^")
+        Dim i = 0
+        While i < p.Length
+            Dim c = p(i)
+            If esc <> "" AndAlso c = esc(0) AndAlso i + 1 < p.Length Then
+                sb.Append(Text.RegularExpressions.Regex.Escape(p(i + 1).ToString))
+                i += 2
+                Continue While
+            End If
+            Dim close = If(c = "["c, p.IndexOf("]"c, i + 1), -1)
+            If c = "%"c Then
+                sb.Append(".*")
+            ElseIf c = "_"c Then
+                sb.Append(".")
+            ElseIf close > i + 1 Then
+                Dim inner = p.Substring(i + 1, close - i - 1)
+                sb.Append("["c)
+                If inner.StartsWith("^") Then
+                    sb.Append("^"c)
+                    inner = inner.Substring(1)
+                End If
+                For Each ch In inner
+                    sb.Append(If(ch = "-"c, "-", Text.RegularExpressions.Regex.Escape(ch.ToString).Replace("]", "\]")))
+                Next
+                sb.Append("]"c)
+                i = close
+            Else
+                sb.Append(Text.RegularExpressions.Regex.Escape(c.ToString))
+            End If
+            i += 1
+        End While
+        Return sb.Append("$").ToString
+    End Function
+End Class
+
+<SqliteFunction(Name:="LIKE", Arguments:=2, FuncType:=FunctionType.Scalar)>
+Public Class FnLike2
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(ByVal args() As Object) As Object
+        Return TSqlLike.Matches(args)
+    End Function
+End Class
+
+<SqliteFunction(Name:="LIKE", Arguments:=3, FuncType:=FunctionType.Scalar)>
+Public Class FnLike3
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(ByVal args() As Object) As Object
+        Return TSqlLike.Matches(args)
+    End Function
+End Class
+
+' The text columns' collation (COLLATE NOCASE): SQL Server's usual one compares without case for every letter (not
+' only ASCII's), in the language's order, and ignores trailing spaces.
+<SqliteFunction(Name:="NOCASE", FuncType:=FunctionType.Collation)>
+Public Class CollNoCase
+    Inherits SqliteFunction
+    Public Overrides Function Compare(ByVal param1 As String, ByVal param2 As String) As Integer
+        Return String.Compare(If(param1, "").TrimEnd(" "c), If(param2, "").TrimEnd(" "c), CultureInfo.InvariantCulture, CompareOptions.IgnoreCase)
+    End Function
+End Class
+
+' COL_LENGTH's answer for a column's declared type: its length in bytes (-1 for max).
+<SqliteFunction(Name:="TSQL_COLLENGTH", Arguments:=1, FuncType:=FunctionType.Scalar)>
+Public Class FnColLength
+    Inherits SqliteFunction
+    Public Overrides Function Invoke(ByVal args() As Object) As Object
+        If IsNull(args(0)) Then Return 4L
+        Dim d = CStr(args(0)).Trim.ToLowerInvariant.Replace("[", "").Replace("]", "")
+        Dim size = 0L
+        Dim p = d.IndexOf("("c)
+        If p >= 0 Then
+            Long.TryParse(d.Substring(p + 1).Split(","c, ")"c)(0).Trim, size)
+            d = d.Substring(0, p)
+        End If
+        d = d.Trim
+        If d.Contains(" ") Then d = d.Substring(0, d.IndexOf(" "c))
+        Dim prec = If(size > 0, size, 18)
+        Select Case d
+            Case "tinyint", "bit" : Return 1L
+            Case "smallint" : Return 2L
+            Case "int", "integer", "real", "smalldatetime", "smallmoney" : Return 4L
+            Case "bigint", "float", "double", "datetime", "money", "timestamp", "rowversion" : Return 8L
+            Case "date" : Return 3L
+            Case "uniqueidentifier" : Return 16L
+            Case "ntext", "text", "image" : Return 16L
+            Case "decimal", "numeric", "dec" : Return If(prec <= 9, 5L, If(prec <= 19, 9L, If(prec <= 28, 13L, 17L)))
+            Case "nvarchar", "nchar" : Return If(size <= 0, 2L, If(size > 4000, -1L, size * 2))
+            Case "varchar", "char", "varbinary", "binary" : Return If(size <= 0, 1L, If(size > 8000, -1L, size))
+        End Select
+        Return If(size > 0, size, 4L)
     End Function
 End Class

@@ -28,6 +28,7 @@ Public Module TSqlRewrite
     ' A SELECT/INSERT/UPDATE/DELETE (or an expression after SELECT) in SQLite's words.
     Public Function Dml(ByVal input As List(Of Token), ByVal session As SqlSession, ByVal scope As SqlSession.Scope) As String
         Dim toks = TSql.StripSchemas(input)
+        If toks.Where(Function(x) x.IsWord("JOIN")).Count > 1 Then toks = NestJoins(toks)
         If toks.Count > 0 AndAlso toks(0).IsWord("UPDATE") Then toks = UnqualifySet(toks)
         Dim outp As New List(Of Token)
         ' for each open bracket: the depth's pending LIMIT and whether it belongs to a text function
@@ -149,6 +150,8 @@ Public Module TSqlRewrite
                     Case "APP_NAME" : repl = SqlValues.Literal(session.App)
                     Case "OBJECT_ID"
                         repl = "(SELECT id FROM sysobjects WHERE name = TSQL_OBJNAME(" & Dml(args(0), session, scope) & ") COLLATE NOCASE)"
+                    Case "COL_LENGTH"
+                        If args.Count = 2 Then repl = "(SELECT TSQL_COLLENGTH(p.type) FROM pragma_table_info(TSQL_OBJNAME(" & Dml(args(0), session, scope) & ")) p WHERE p.name = " & Dml(args(1), session, scope) & " COLLATE NOCASE)"
                     Case "DB_ID"
                         repl = If(args.Count = 0 OrElse inner.Count = 0, "(SELECT dbid FROM sysdatabases WHERE name = " & SqlValues.Literal(session.Database) & ")",
                                   "(SELECT dbid FROM sysdatabases WHERE name = " & Dml(args(0), session, scope) & ")")
@@ -304,6 +307,119 @@ Public Module TSqlRewrite
         For Each it In items
             r.AddRange(it)
         Next
+        Return r
+    End Function
+
+    ' FROM a JOIN b JOIN c ON x ON y: T-SQL pairs the inner ON with the inner JOIN; SQLite takes that only in
+    ' brackets: FROM a JOIN (b JOIN c ON x) ON y.
+    Private ReadOnly FromEnds As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "OPTION", "FOR"}
+
+    Private Function NestJoins(ByVal toks As List(Of Token)) As List(Of Token)
+        Dim r As New List(Of Token)
+        Dim i = 0
+        While i < toks.Count
+            Dim t = toks(i)
+            If t.IsSym("(") Then
+                Dim c = TSql.Closing(toks, i)
+                r.Add(t)
+                r.AddRange(NestJoins(toks.GetRange(i + 1, c - i - 1)))
+                If c < toks.Count AndAlso c > i Then r.Add(toks(c))
+                i = c + 1
+                Continue While
+            End If
+            r.Add(t)
+            i += 1
+            If t.IsWord("FROM") Then
+                Dim e = i, depth = 0
+                While e < toks.Count
+                    If toks(e).IsSym("(") Then depth += 1
+                    If toks(e).IsSym(")") Then depth -= 1
+                    If depth < 0 OrElse (depth = 0 AndAlso (toks(e).IsSym(";") OrElse (toks(e).Kind = TokKind.Word AndAlso FromEnds.Contains(toks(e).Text)))) Then Exit While
+                    e += 1
+                End While
+                Dim clause = toks.GetRange(i, e - i)
+                Dim pos = 0
+                Dim compound = False
+                r.AddRange(JoinSource(clause, pos, compound, True))
+                If pos < clause.Count Then r.AddRange(NestJoins(clause.GetRange(pos, clause.Count - pos)))
+                i = e
+            End If
+        End While
+        Return r
+    End Function
+
+    Private Function IsJoinStart(ByVal c As List(Of Token), ByVal pos As Integer) As Boolean
+        Dim t = c(pos)
+        Dim nx = If(pos + 1 < c.Count, c(pos + 1), S(""))
+        Return t.IsWord("JOIN", "INNER", "CROSS", "FULL") OrElse (t.IsWord("LEFT", "RIGHT") AndAlso nx.IsWord("JOIN", "OUTER")) OrElse
+               (t.IsWord("OUTER") AndAlso nx.IsWord("APPLY", "JOIN"))
+    End Function
+
+    ' Tokens from pos up to a join, ON or comma at depth 0 (brackets gone through NestJoins).
+    Private Function UpToJoin(ByVal c As List(Of Token), ByRef pos As Integer, ByVal stopAtComma As Boolean) As List(Of Token)
+        Dim r As New List(Of Token)
+        While pos < c.Count
+            If c(pos).IsSym("(") Then
+                Dim e = TSql.Closing(c, pos)
+                Dim inner = c.GetRange(pos + 1, e - pos - 1)
+                r.Add(c(pos))
+                If inner.Count > 0 AndAlso Not inner(0).IsWord("SELECT", "WITH") AndAlso inner.Any(Function(x) x.IsWord("JOIN")) Then
+                    Dim p2 = 0
+                    Dim cp = False
+                    r.AddRange(JoinSource(inner, p2, cp, True))
+                    If p2 < inner.Count Then r.AddRange(inner.GetRange(p2, inner.Count - p2))
+                Else
+                    r.AddRange(NestJoins(inner))
+                End If
+                r.Add(c(e))
+                pos = e + 1
+                Continue While
+            End If
+            If c(pos).IsWord("ON") OrElse IsJoinStart(c, pos) OrElse (stopAtComma AndAlso c(pos).IsSym(",")) Then Exit While
+            r.Add(c(pos))
+            pos += 1
+        End While
+        Return r
+    End Function
+
+    Private Function JoinSource(ByVal c As List(Of Token), ByRef pos As Integer, ByRef compound As Boolean, ByVal top As Boolean) As List(Of Token)
+        Dim r = UpToJoin(c, pos, True)
+        compound = False
+        While pos < c.Count
+            If IsJoinStart(c, pos) Then
+                Dim noOn = c(pos).IsWord("CROSS") OrElse (c(pos).IsWord("OUTER") AndAlso pos + 1 < c.Count AndAlso c(pos + 1).IsWord("APPLY"))
+                While pos < c.Count AndAlso c(pos).IsWord("INNER", "LEFT", "RIGHT", "FULL", "OUTER", "CROSS")
+                    r.Add(c(pos))
+                    pos += 1
+                End While
+                If pos < c.Count Then
+                    r.Add(c(pos))
+                    pos += 1
+                End If
+                Dim rc = False
+                Dim right = JoinSource(c, pos, rc, False)
+                If rc Then
+                    r.Add(S("(", True))
+                    r.AddRange(right)
+                    r.Add(S(")"))
+                Else
+                    r.AddRange(right)
+                End If
+                If Not noOn AndAlso pos < c.Count AndAlso c(pos).IsWord("ON") Then
+                    r.Add(c(pos))
+                    pos += 1
+                    r.AddRange(UpToJoin(c, pos, True))
+                End If
+                compound = True
+            ElseIf top AndAlso c(pos).IsSym(",") Then
+                r.Add(c(pos))
+                pos += 1
+                r.AddRange(UpToJoin(c, pos, True))
+            Else
+                Exit While
+            End If
+        End While
         Return r
     End Function
 

@@ -1,6 +1,9 @@
 ' The world the in-process tests run in: the SQL Server stand-in (stubs/SqlServer) on a free port of 127.0.0.1 with
 ' a data folder of its own, the CALNOVEX database created through the program's own clsKreiranjeBaze, the program's
 ' globals pointed at it and the seeded administrator logged in, as F_AppInit leaves them.
+
+' The tests share the program's globals and its windows: they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 Public Class StandIn
     Implements IDisposable
 

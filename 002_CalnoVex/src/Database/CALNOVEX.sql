@@ -740,6 +740,7 @@ GO
 IF OBJECT_ID(N'dbo.tblEvidencija', N'U') IS NULL
 CREATE TABLE dbo.tblEvidencija (
 	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	[ZaposleniID] int NULL,
 	[Datum] datetime NULL,
 	[Napomena] nvarchar(4000) NULL,
 	[Sati] float NULL,
@@ -1133,7 +1134,14 @@ GO
 
 IF OBJECT_ID(N'dbo.tblPaymentOrders', N'U') IS NULL
 CREATE TABLE dbo.tblPaymentOrders (
-	[PartnerID] int NULL
+	[POID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	[Datum] datetime NULL,
+	[PartnerID] int NULL,
+	[Details] nvarchar(255) NULL,
+	[Ministar] nvarchar(128) NULL,
+	[Iznos] float NULL,
+	[Valuta] nvarchar(4) NULL,
+	[UserID] int NULL
 )
 GO
 
@@ -1379,7 +1387,7 @@ GO
 
 IF OBJECT_ID(N'dbo.tblRevolving', N'U') IS NULL
 CREATE TABLE dbo.tblRevolving (
-	[TenderID] int NULL,
+	[TenderID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[PartnerID] int NULL,
 	[LokacijaID] int NULL,
 	[VrstaKorisnika] nvarchar(255) NULL,
@@ -1717,7 +1725,7 @@ GO
 IF OBJECT_ID(N'dbo.tblTenderiKupci', N'U') IS NULL
 CREATE TABLE dbo.tblTenderiKupci (
 	[ProjectID] int NULL,
-	[TenderID] int NULL,
+	[TenderID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[WBCode] nvarchar(64) NULL,
 	[Z_BROJ] nvarchar(255) NULL,
 	[NazivLoc] nvarchar(64) NULL,

@@ -1349,3 +1349,31 @@ FROM dbo.tblProjects INNER JOIN dbo.tblUsersProjects ON dbo.tblProjects.ProjectI
 WHERE dbo.tblUsersProjects.UserID = @UserID AND dbo.tblUsersProjects.AccessLevel > 0 AND dbo.tblProjects.Web = 1
 ORDER BY dbo.tblProjects.ProjectShortName
 GO
+
+-- Tenders ------------------------------------------------------------------------------------------
+
+IF OBJECT_ID(N'dbo.UgovoriLV', N'P') IS NOT NULL DROP PROCEDURE dbo.UgovoriLV
+GO
+CREATE PROCEDURE dbo.UgovoriLV
+	@Project nvarchar(64) = N'%',
+	@Grad nvarchar(64) = N'%',
+	@Partner nvarchar(64) = N'%',
+	@Code nvarchar(64) = N'%',
+	@NazivEng nvarchar(64) = N'%',
+	@NazivLoc nvarchar(64) = N'%'
+AS
+SET NOCOUNT ON
+SELECT dbo.tblTenderi.TenderID, dbo.tblProjects.ProjectShortName, dbo.tblTenderi.WBCode, dbo.tblTenderi.NazivEng,
+	dbo.tblTenderi.NazivLoc, dbo.tblGradovi.GradNaziv, dbo.tblPartners.PartnerName, dbo.tblTenderi.Zabiljeske
+FROM dbo.tblTenderi
+	LEFT OUTER JOIN dbo.tblProjects ON dbo.tblTenderi.ProjectID = dbo.tblProjects.ProjectID
+	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblTenderi.GradID = dbo.tblGradovi.GradID
+	LEFT OUTER JOIN dbo.tblPartners ON dbo.tblTenderi.PartnerID = dbo.tblPartners.PartnerID
+WHERE ISNULL(dbo.tblProjects.ProjectShortName, N'') LIKE @Project
+	AND ISNULL(dbo.tblGradovi.GradNaziv, N'') LIKE @Grad
+	AND ISNULL(dbo.tblPartners.PartnerName, N'') LIKE @Partner
+	AND ISNULL(dbo.tblTenderi.WBCode, N'') LIKE @Code
+	AND ISNULL(dbo.tblTenderi.NazivEng, N'') LIKE @NazivEng
+	AND ISNULL(dbo.tblTenderi.NazivLoc, N'') LIKE @NazivLoc
+ORDER BY dbo.tblTenderi.TenderID
+GO
