@@ -1400,7 +1400,7 @@ CREATE TABLE dbo.tblRevolving (
 	[RedniBroj] nvarchar(255) NULL,
 	[BrojProtokola] nvarchar(40) NULL,
 	[IzvorID] int NULL,
-	[SVE] nvarchar(255) NULL,
+	[SVE] float NULL,
 	[Korisnik] decimal(18, 4) NULL,
 	[UGOVORENO] float NULL,
 	[FIN_TOTAL] float NULL
