@@ -310,7 +310,7 @@ Public Class WebLinksForm
         param.Value = (LB.SelectedItems(0).Text)
         cmd.Parameters.Add(param)
 
-        param = New SqlClient.SqlParameter("@LinkTitleEng ", SqlDbType.NVarChar, 64)
+        param = New SqlClient.SqlParameter("@LinkTitleEng", SqlDbType.NVarChar, 64)
         param.Value = (txtNazivEng.Text)
         cmd.Parameters.Add(param)
 

@@ -379,11 +379,11 @@ Public Class WebOglasiForm
 
     ' SmallDateTime holds dates from 1900 through 2079 at minute precision. The text value is
     ' converted when the command runs.
-    Param = New SqlClient.SqlParameter("@DatumObjave ", SqlDbType.SmallDateTime)
+    Param = New SqlClient.SqlParameter("@DatumObjave", SqlDbType.SmallDateTime)
     Param.Value = txtDatum.Text
     SQLComm.Parameters.Add(Param)
 
-    Param = New SqlClient.SqlParameter("@DatumZatvaranja ", SqlDbType.SmallDateTime)
+    Param = New SqlClient.SqlParameter("@DatumZatvaranja", SqlDbType.SmallDateTime)
     Param.Value = txtTraje.Text
     SQLComm.Parameters.Add(Param)
 

@@ -135,11 +135,14 @@ Public Class SqlSession
         If low.Contains("no such table:") Then Return New TSqlError(208, "Invalid object name '" & After(m, "no such table:") & "'.")
         If low.Contains("no such column:") Then Return New TSqlError(207, "Invalid column name '" & After(m, "no such column:") & "'.")
         If low.Contains("has no column named") Then Return New TSqlError(207, "Invalid column name '" & After(m, "has no column named") & "'.")
+        If low.Contains("ambiguous column name:") Then Return New TSqlError(209, "Ambiguous column name '" & After(m, "ambiguous column name:") & "'.")
+        If low.Contains("values were supplied") OrElse low.Contains("values for") Then Return New TSqlError(213, "Column name or number of supplied values does not match table definition.")
         If low.Contains("no such function:") Then Return New TSqlError(195, "'" & After(m, "no such function:") & "' is not a recognized built-in function name.", 15)
         If low.Contains("unique constraint failed") Then Return New TSqlError(2627, "Violation of PRIMARY KEY or UNIQUE constraint. Cannot insert duplicate key (" & After(m, "failed:") & "). The statement has been terminated.", 14)
         If low.Contains("not null constraint failed") Then Return New TSqlError(515, "Cannot insert the value NULL into column '" & After(m, "failed:") & "'; column does not allow nulls. INSERT fails. The statement has been terminated.")
         If low.Contains("foreign key constraint failed") Then Return New TSqlError(547, "The statement conflicted with a FOREIGN KEY constraint. The statement has been terminated.")
         If low.Contains("already exists") Then Return New TSqlError(2714, "There is already an object named " & m & " in the database.")
+        If low.Contains("incomplete input") Then Return New TSqlError(102, "Incorrect syntax near the end of the statement: it ends where a value or name is still needed.", 15)
         If low.Contains("syntax error") Then Return New TSqlError(102, "Incorrect syntax: " & m, 15)
         If low.Contains("database is locked") OrElse low.Contains("busy") Then Return New TSqlError(1222, "Lock request time out period exceeded.")
         Return New TSqlError(50000, m)
@@ -409,6 +412,9 @@ Public Class SqlSession
                     For Each alterSql In TSqlRewrite.AlterTable(toks)
                         RunSql(alterSql, scope, w, False)
                     Next
+                    ' an added datetime column keeps its values in the one text form too
+                    Dim altered = TSql.StripSchemas(toks)
+                    If altered.Count > 2 AndAlso Not altered(2).Text.StartsWith("#") Then DateTriggers(altered(2).Text)
                     Return
                 End If
                 If first = "DROP" AndAlso second = "INDEX" Then
@@ -730,6 +736,18 @@ Public Class SqlSession
                         ' CREATE TABLE gives an IDENTITY column this declared type (and T-SQL scripts write int)
                         rs.Columns(i).Identity = decl = "INTEGER"
                     Next
+                    ' a column of CAST, CONVERT or a literal has its T-SQL type also when no row comes back
+                    Dim listTypes = If(toks Is Nothing, Nothing, SelectListTypes(toks, scope))
+                    If listTypes IsNot Nothing AndAlso listTypes.Count = n Then
+                        For i = 0 To n - 1
+                            If declared(i) <> "" OrElse listTypes(i) = "" Then Continue For
+                            Dim prec = 18, scale = 0
+                            declared(i) = SqlValues.FromDeclared(listTypes(i), prec, scale)
+                            rs.Columns(i).SqlType = declared(i)
+                            rs.Columns(i).Precision = prec
+                            rs.Columns(i).Scale = scale
+                        Next
+                    End If
                     While r.Read
                         Dim row(n - 1) As Object
                         For i = 0 To n - 1
@@ -773,6 +791,77 @@ Public Class SqlSession
             Throw Translate(ex)
         End Try
         Return rs
+    End Function
+
+    ' The T-SQL type of each item of a SELECT's list that is a CAST, a CONVERT or a literal ("" for others); Nothing
+    ' when the statement is no SELECT or its list has a *.
+    Private Shared Function SelectListTypes(ByVal toks As List(Of Token), ByVal scope As Scope) As List(Of String)
+        If toks.Count = 0 OrElse Not toks(0).IsWord("SELECT") Then Return Nothing
+        Dim i = 1
+        If i < toks.Count AndAlso toks(i).IsWord("DISTINCT", "ALL") Then i += 1
+        If i < toks.Count AndAlso toks(i).IsWord("TOP") Then
+            i += 1
+            If i < toks.Count AndAlso toks(i).IsSym("(") Then i = TSql.Closing(toks, i)
+            i += 1
+            If i < toks.Count AndAlso toks(i).IsWord("PERCENT") Then i += 1
+            If i + 1 < toks.Count AndAlso toks(i).IsWord("WITH") AndAlso toks(i + 1).IsWord("TIES") Then i += 2
+        End If
+        Dim e = i, depth = 0
+        While e < toks.Count
+            If toks(e).IsSym("(") Then depth += 1
+            If toks(e).IsSym(")") Then depth -= 1
+            If depth = 0 AndAlso toks(e).IsWord("FROM", "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "INTO") Then Exit While
+            e += 1
+        End While
+        Dim types As New List(Of String)
+        For Each item In TSql.SplitCommas(toks.GetRange(i, e - i))
+            If item.Count = 0 OrElse item(item.Count - 1).IsSym("*") Then Return Nothing
+            Dim ex = item
+            Dim asAt = -1
+            depth = 0
+            For k = 0 To item.Count - 1
+                If item(k).IsSym("(") Then depth += 1
+                If item(k).IsSym(")") Then depth -= 1
+                If depth = 0 AndAlso item(k).IsWord("AS") Then asAt = k
+            Next
+            If asAt > 0 Then
+                ex = item.GetRange(0, asAt)
+            ElseIf item.Count > 2 AndAlso item(0).IsName AndAlso item(1).IsSym("=") Then
+                ex = item.GetRange(2, item.Count - 2)
+            ElseIf item.Count > 1 AndAlso item(item.Count - 1).IsName AndAlso (item(item.Count - 2).IsSym(")") OrElse item(item.Count - 2).Kind = TokKind.Num OrElse item(item.Count - 2).Kind = TokKind.Str) Then
+                ex = item.GetRange(0, item.Count - 1)
+            End If
+            Dim t = ""
+            If ex.Count = 1 AndAlso ex(0).Kind = TokKind.Num AndAlso Not ex(0).Text.StartsWith("0x", StringComparison.OrdinalIgnoreCase) Then
+                Dim p = ex(0).Text.IndexOf("."c)
+                If p >= 0 AndAlso Not ex(0).Text.ToLowerInvariant.Contains("e") Then
+                    Dim scale = ex(0).Text.Length - p - 1
+                    t = "decimal(" & Math.Max(ex(0).Text.Length - 1, scale + 1) & "," & scale & ")"
+                ElseIf p < 0 AndAlso ex(0).Text.Length < 10 Then
+                    t = "int"
+                End If
+            ElseIf ex.Count = 1 AndAlso ex(0).Kind = TokKind.Str Then
+                t = "nvarchar"
+            ElseIf ex.Count = 1 AndAlso ex(0).Kind = TokKind.Var AndAlso scope IsNot Nothing AndAlso scope.Vars.ContainsKey(ex(0).Text) Then
+                Dim c = scope.Vars(ex(0).Text).Column
+                t = c.SqlType & If(c.SqlType = "decimal" OrElse c.SqlType = "numeric", "(" & c.Precision & "," & c.Scale & ")", "")
+            ElseIf ex.Count > 3 AndAlso ex(0).IsWord("CAST", "TRY_CAST", "CONVERT", "TRY_CONVERT") AndAlso ex(1).IsSym("(") AndAlso TSql.Closing(ex, 1) = ex.Count - 1 Then
+                Dim inner = ex.GetRange(2, ex.Count - 3)
+                If ex(0).IsWord("CONVERT", "TRY_CONVERT") Then
+                    t = TSql.Join(TSql.SplitCommas(inner)(0), False)
+                Else
+                    Dim k = inner.FindLastIndex(Function(x) x.IsWord("AS"))
+                    If k >= 0 Then t = TSql.Join(inner.GetRange(k + 1, inner.Count - k - 1), False)
+                End If
+            ElseIf ex.Count = 3 AndAlso ex(0).IsWord("GETDATE", "GETUTCDATE", "SYSDATETIME") Then
+                t = "datetime"
+            ElseIf ex.Count > 2 AndAlso ex(1).IsSym("(") AndAlso TSql.Closing(ex, 1) = ex.Count - 1 Then
+                If ex(0).IsWord("LEFT", "RIGHT", "SUBSTRING", "LTRIM", "RTRIM", "UPPER", "LOWER", "REPLACE", "STR", "SPACE", "REPLICATE", "DATENAME") Then t = "nvarchar"
+                If ex(0).IsWord("COUNT", "LEN", "CHARINDEX", "DATEDIFF", "DATEPART", "YEAR", "MONTH", "DAY") Then t = "int"
+            End If
+            types.Add(t)
+        Next
+        Return types
     End Function
 
     ' Runs a rewritten statement: a result goes to the client as metadata, rows and DONE; a change counts its rows.

@@ -118,6 +118,8 @@ Module SqlValues
                 If TypeOf v Is String Then
                     Dim l As Long
                     If Long.TryParse(CStr(v).Trim, NumberStyles.Integer, Inv, l) Then Return l
+                    ' T-SQL takes an empty text as 0
+                    If CStr(v).Trim = "" Then Return 0L
                     Return CLng(Math.Truncate(ToDouble(v)))
                 End If
                 If TypeOf v Is Double OrElse TypeOf v Is Single OrElse TypeOf v Is Decimal Then Return CLng(Math.Truncate(ToDouble(v)))
@@ -135,6 +137,7 @@ Module SqlValues
             Case "decimal", "numeric", "money"
                 Return ToDecimal(v)
             Case "float", "real"
+                If TypeOf v Is String AndAlso CStr(v).Trim = "" Then Return 0.0
                 Return ToDouble(v)
             Case "datetime"
                 Return ToDate(v)

@@ -338,7 +338,12 @@ Public Module TSql
                             Case "SET"
                                 goOn = (first = "UPDATE" AndAlso Not sawSet) OrElse (prev IsNot Nothing AndAlso prev.IsWord("DELETE", "UPDATE"))
                             Case "DELETE", "UPDATE", "INSERT"
-                                goOn = (first <> "SET" AndAlso prev IsNot Nothing AndAlso prev.IsWord("ON", "FOR")) OrElse (first = "WITH" AndAlso Not sawMain)
+                                ' ON DELETE CASCADE / ON UPDATE SET NULL in a key, FOR INSERT in a trigger; after "SET NOCOUNT ON" or
+                                ' "... ON [PRIMARY]" the word starts the next statement
+                                Dim nx = Peek(tokens, pos + 1)
+                                goOn = (prev IsNot Nothing AndAlso prev.IsWord("ON") AndAlso nx.IsWord("CASCADE", "NO", "SET")) OrElse
+                                       (prev IsNot Nothing AndAlso prev.IsWord("FOR", "AFTER", ",") AndAlso (first = "CREATE" OrElse first = "ALTER")) OrElse
+                                       (first = "WITH" AndAlso Not sawMain)
                             Case "EXEC", "EXECUTE"
                                 goOn = first = "INSERT" AndAlso Not sawValues AndAlso Not sawSelect
                             Case "DROP", "ALTER"

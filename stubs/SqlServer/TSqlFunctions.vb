@@ -118,7 +118,7 @@ Public Module TSqlFunctions
                 If t = "money" Then scale = 4
                 Return CDbl(Math.Round(d, scale, MidpointRounding.AwayFromZero))
             Case "float", "real"
-                Return SqlValues.ToDouble(v)
+                Return SqlValues.ConvertTo(v, t)
             Case "datetime"
                 Dim d As DateTime
                 If TypeOf v Is String AndAlso st > 0 AndAlso StyleFormats.ContainsKey(st) Then

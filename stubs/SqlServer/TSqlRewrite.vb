@@ -29,6 +29,7 @@ Public Module TSqlRewrite
     Public Function Dml(ByVal input As List(Of Token), ByVal session As SqlSession, ByVal scope As SqlSession.Scope) As String
         Dim toks = TSql.StripSchemas(input)
         If toks.Where(Function(x) x.IsWord("JOIN")).Count > 1 Then toks = NestJoins(toks)
+        If scope IsNot Nothing AndAlso scope.Vars.Count > 0 Then toks = CompareAsNumbers(toks, scope)
         If toks.Count > 0 AndAlso toks(0).IsWord("UPDATE") Then toks = UnqualifySet(toks)
         Dim outp As New List(Of Token)
         ' for each open bracket: the depth's pending LIMIT and whether it belongs to a text function
@@ -423,6 +424,114 @@ Public Module TSqlRewrite
         Return r
     End Function
 
+    ' T-SQL compares a number with a text as numbers (the text is converted); SQLite does so only next to a column. So a
+    ' text variable compared with a numeric expression (ISNULL(ProjectID, 0) = @ProjectID), or a numeric variable with
+    ' a text expression (LEFT(Konto, 3) = @Konto), gets the text side in CAST(... AS float).
+    Private ReadOnly NumberFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "YEAR", "MONTH", "DAY", "DATEPART", "DATEDIFF", "LEN", "DATALENGTH", "COUNT", "SUM", "AVG", "ABS", "ROUND", "FLOOR",
+        "CEILING", "CHARINDEX", "SIGN"}
+    Private ReadOnly TextResultFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "LEFT", "RIGHT", "SUBSTRING", "LTRIM", "RTRIM", "UPPER", "LOWER", "REPLACE", "REPLICATE"}
+
+    ' "n" for a numeric expression, "t" for a text one, "" when not known (a column keeps its own affinity).
+    Private Function OperandKind(ByVal op As List(Of Token), ByVal scope As SqlSession.Scope) As String
+        If op.Count = 1 Then
+            If op(0).Kind = TokKind.Var AndAlso scope.Vars.ContainsKey(op(0).Text) Then
+                Dim t = scope.Vars(op(0).Text).Column.SqlType
+                If t = "nvarchar" OrElse t = "ntext" Then Return "t"
+                If t = "datetime" OrElse t = "varbinary" OrElse t = "image" OrElse t = "uniqueidentifier" Then Return ""
+                Return "n"
+            End If
+            If op(0).Kind = TokKind.Num Then Return "n"
+            Return ""
+        End If
+        If op.Count < 3 OrElse op(0).Kind <> TokKind.Word OrElse Not op(1).IsSym("(") Then Return ""
+        Dim inner = op.GetRange(2, op.Count - 3)
+        If op(0).IsWord("CAST", "CONVERT") Then
+            Dim typeText As String
+            If op(0).IsWord("CONVERT") Then
+                typeText = TSql.Join(TSql.SplitCommas(inner)(0), False)
+            Else
+                Dim k = inner.FindLastIndex(Function(x) x.IsWord("AS"))
+                If k < 0 Then Return ""
+                typeText = TSql.Join(inner.GetRange(k + 1, inner.Count - k - 1), False)
+            End If
+            Dim prec = 0, scale = 0
+            Dim t = SqlValues.FromDeclared(typeText, prec, scale)
+            If t = "nvarchar" Then Return "t"
+            If t = "" OrElse t = "datetime" OrElse t = "ntext" OrElse t = "varbinary" OrElse t = "image" OrElse t = "uniqueidentifier" Then Return ""
+            Return "n"
+        End If
+        If op(0).IsWord("ISNULL", "COALESCE") Then
+            Dim args = TSql.SplitCommas(inner)
+            Dim last = args(args.Count - 1)
+            Return If(last.Count = 1 AndAlso last(0).Kind = TokKind.Num, "n", "")
+        End If
+        If NumberFunctions.Contains(op(0).Text) Then Return "n"
+        If TextResultFunctions.Contains(op(0).Text) Then Return "t"
+        Return ""
+    End Function
+
+    Private Function CompareAsNumbers(ByVal toks As List(Of Token), ByVal scope As SqlSession.Scope) As List(Of Token)
+        If Not toks.Any(Function(x) x.Kind = TokKind.Var) Then Return toks
+        Dim r As New List(Of Token)(toks)
+        Dim k = 1
+        While k < r.Count - 1
+            Dim t = r(k)
+            If Not (t.Kind = TokKind.Sym AndAlso (t.Text = "=" OrElse t.Text = "<>" OrElse t.Text = "!=" OrElse t.Text = "<" OrElse t.Text = ">" OrElse t.Text = "<=" OrElse t.Text = ">=")) Then
+                k += 1
+                Continue While
+            End If
+            ' the operand on the left: a token, or name( ... )
+            Dim ls = k - 1
+            If r(ls).IsSym(")") Then
+                Dim depth = 0
+                For j = ls To 0 Step -1
+                    If r(j).IsSym(")") Then depth += 1
+                    If r(j).IsSym("(") Then depth -= 1
+                    If depth = 0 Then
+                        ls = j
+                        Exit For
+                    End If
+                Next
+                If ls > 0 AndAlso r(ls - 1).Kind = TokKind.Word AndAlso Not (ls > 1 AndAlso r(ls - 2).IsSym(".")) Then ls -= 1 Else ls = -1
+            ElseIf ls > 0 AndAlso r(ls - 1).IsSym(".") Then
+                ls = -1
+            End If
+            ' the operand on the right
+            Dim re = k + 1
+            If r(re).Kind = TokKind.Word AndAlso re + 1 < r.Count AndAlso r(re + 1).IsSym("(") Then
+                re = TSql.Closing(r, re + 1)
+            ElseIf re + 1 < r.Count AndAlso r(re + 1).IsSym(".") Then
+                re = -1
+            End If
+            If ls < 0 OrElse re < 0 Then
+                k += 1
+                Continue While
+            End If
+            Dim left = r.GetRange(ls, k - ls)
+            Dim right = r.GetRange(k + 1, re - k)
+            Dim lk = OperandKind(left, scope), rk = OperandKind(right, scope)
+            Dim textSide = If(lk = "t" AndAlso rk = "n", left, If(lk = "n" AndAlso rk = "t", right, Nothing))
+            If textSide Is Nothing OrElse Not (left.Count = 1 AndAlso left(0).Kind = TokKind.Var OrElse right.Count = 1 AndAlso right(0).Kind = TokKind.Var) Then
+                k += 1
+                Continue While
+            End If
+            Dim at = If(textSide Is left, ls, k + 1)
+            Dim wrapped As New List(Of Token)
+            wrapped.Add(W("CAST", textSide(0).Space))
+            wrapped.Add(S("("))
+            wrapped.AddRange(textSide)
+            wrapped.Add(W("AS"))
+            wrapped.Add(W("float"))
+            wrapped.Add(S(")"))
+            r.RemoveRange(at, textSide.Count)
+            r.InsertRange(at, wrapped)
+            k = If(textSide Is left, k + wrapped.Count - textSide.Count + 1, k + 1)
+        End While
+        Return r
+    End Function
+
     ' UPDATE t SET t.a = 1: SQLite takes only the bare column name on the left of SET's assignments.
     Private Function UnqualifySet(ByVal toks As List(Of Token)) As List(Of Token)
         Dim r As New List(Of Token)
@@ -673,6 +782,13 @@ Public Module TSqlRewrite
                 If col.Count = 0 OrElse col(0).IsWord("CONSTRAINT", "PRIMARY", "FOREIGN", "UNIQUE", "CHECK") Then Continue For
                 Dim typeText = If(col.Count > 1, col(1).Text, "")
                 Dim colToks = New List(Of Token)(col)
+                ' an IDENTITY column: SQLite adds no counting column, so the row id numbers the rows there are and a
+                ' trigger each new row (the row id is what SCOPE_IDENTITY gives)
+                Dim ident = colToks.FindIndex(Function(t) t.IsWord("IDENTITY"))
+                If ident > 0 Then
+                    Dim identEnd = If(ident + 1 < colToks.Count AndAlso colToks(ident + 1).IsSym("("), TSql.Closing(colToks, ident + 1), ident)
+                    colToks.RemoveRange(ident, identEnd - ident + 1)
+                End If
                 If colToks.Count > 1 Then colToks(1) = New Token(TokKind.Word, RealAffinity(colToks(1).Text), colToks(1).Space)
                 ' SQLite adds a NOT NULL column only with a default
                 Dim nn = colToks.FindIndex(Function(t) t.IsWord("NOT"))
@@ -680,6 +796,12 @@ Public Module TSqlRewrite
                 Dim sql = "ALTER TABLE " & table & " ADD COLUMN " & DefaultsRewritten(colToks)
                 If IsTextType(typeText) AndAlso Not col.Any(Function(t) t.IsWord("COLLATE")) Then sql &= " COLLATE NOCASE"
                 list.Add(sql)
+                If ident > 0 Then
+                    Dim c = col(0).Sqlite
+                    list.Add("UPDATE " & table & " SET " & c & " = rowid")
+                    list.Add("CREATE TRIGGER IF NOT EXISTS ""__identity_" & toks(2).Text & "_" & col(0).Text & """ AFTER INSERT ON " & table &
+                             " FOR EACH ROW WHEN NEW." & c & " IS NULL BEGIN UPDATE " & table & " SET " & c & " = NEW.rowid WHERE rowid = NEW.rowid; END")
+                End If
             Next
         ElseIf verb.IsWord("DROP") Then
             Dim rest = toks.GetRange(k + 1, toks.Count - k - 1)

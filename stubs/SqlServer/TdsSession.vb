@@ -356,7 +356,7 @@ Public Class TdsReader
     Private Shared Function CodePageEncoding(ByVal collation() As Byte) As Encoding
         Try
             If collation(4) <> 0 Then Return Encoding.GetEncoding(1252)
-            Dim lcid = collation(0) Or (collation(1) << 8) Or ((collation(2) And &HF) << 16)
+            Dim lcid = CInt(collation(0)) Or (CInt(collation(1)) << 8) Or ((collation(2) And &HF) << 16)
             Return Encoding.GetEncoding(New CultureInfo(lcid).TextInfo.ANSICodePage)
         Catch ex As Exception
             Return Encoding.GetEncoding(1252)
@@ -504,7 +504,7 @@ Public Class TdsReader
                 Dim n = Byte1()
                 If n = 3 Then
                     Dim raw = Bytes(3)
-                    v = New DateTime(1, 1, 1).AddDays(raw(0) Or (raw(1) << 8) Or (raw(2) << 16))
+                    v = New DateTime(1, 1, 1).AddDays(CInt(raw(0)) Or (CInt(raw(1)) << 8) Or (CInt(raw(2)) << 16))
                 End If
             Case &H29, &H2A, &H2B
                 Dim n = Byte1()
@@ -519,7 +519,7 @@ Public Class TdsReader
                     If t.Type = &H29 Then
                         v = span.ToString
                     Else
-                        Dim days = raw(tlen) Or (raw(tlen + 1) << 8) Or (raw(tlen + 2) << 16)
+                        Dim days = CInt(raw(tlen)) Or (CInt(raw(tlen + 1)) << 8) Or (CInt(raw(tlen + 2)) << 16)
                         v = New DateTime(1, 1, 1).AddDays(days).Add(span)
                     End If
                 End If
