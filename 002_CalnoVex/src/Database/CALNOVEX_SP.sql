@@ -1377,3 +1377,23 @@ WHERE ISNULL(dbo.tblProjects.ProjectShortName, N'') LIKE @Project
 	AND ISNULL(dbo.tblTenderi.NazivLoc, N'') LIKE @NazivLoc
 ORDER BY dbo.tblTenderi.TenderID
 GO
+
+-- Exchange rates -----------------------------------------------------------------------------------
+
+-- An amount in the currency @Valuta: divided by the currency's rate (tblValute) of the latest day on or before
+-- @Datum, or by its first rate when it has none so early; unchanged when the currency has no rate, 0 when the
+-- rate is 0 (as GetKurs does in the program).
+IF OBJECT_ID(N'dbo.VratiKurs_fn', N'FN') IS NOT NULL DROP FUNCTION dbo.VratiKurs_fn
+GO
+CREATE FUNCTION dbo.VratiKurs_fn (@Valuta nvarchar(16), @Datum datetime, @Iznos float)
+RETURNS float
+AS
+BEGIN
+	DECLARE @Kurs float
+	SET @Kurs = (SELECT TOP 1 Kurs FROM dbo.tblValute WHERE Valuta = @Valuta AND Datum <= @Datum ORDER BY Datum DESC)
+	IF @Kurs IS NULL SET @Kurs = (SELECT TOP 1 Kurs FROM dbo.tblValute WHERE Valuta = @Valuta ORDER BY Datum)
+	IF @Kurs IS NULL RETURN @Iznos
+	IF @Kurs = 0 RETURN 0
+	RETURN @Iznos / @Kurs
+END
+GO
