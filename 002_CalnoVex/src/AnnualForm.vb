@@ -22,9 +22,10 @@ Partial Public Class AnnualForm
     Private Sub DefaultDate()
         If txtDoDat.Text = "" Then
             Try
-                ' Fills in 31 December of the previous year, day first; if the text box rejects
-                ' that form, the catch retries it month first.
+                ' Fills in 31 December of the previous year, day first; if the current culture
+                ' reads no date in that form, the catch retries it month first.
                 txtDoDat.Text = "31-12-" & Year(Now) - 1
+                txtDoDat.Text = FormatDateTime(CDate(txtDoDat.Text), DateFormat.ShortDate)
             Catch ex As Exception
                 txtDoDat.Text = "12-31-" & Year(Now) - 1
             End Try

@@ -736,18 +736,6 @@ Public Class SqlSession
                         ' CREATE TABLE gives an IDENTITY column this declared type (and T-SQL scripts write int)
                         rs.Columns(i).Identity = decl = "INTEGER"
                     Next
-                    ' a column of CAST, CONVERT or a literal has its T-SQL type also when no row comes back
-                    Dim listTypes = If(toks Is Nothing, Nothing, SelectListTypes(toks, scope))
-                    If listTypes IsNot Nothing AndAlso listTypes.Count = n Then
-                        For i = 0 To n - 1
-                            If declared(i) <> "" OrElse listTypes(i) = "" Then Continue For
-                            Dim prec = 18, scale = 0
-                            declared(i) = SqlValues.FromDeclared(listTypes(i), prec, scale)
-                            rs.Columns(i).SqlType = declared(i)
-                            rs.Columns(i).Precision = prec
-                            rs.Columns(i).Scale = scale
-                        Next
-                    End If
                     While r.Read
                         Dim row(n - 1) As Object
                         For i = 0 To n - 1
@@ -755,6 +743,20 @@ Public Class SqlSession
                         Next
                         rs.Rows.Add(row)
                     End While
+                    ' a column of CAST, CONVERT or a variable has its T-SQL type (a literal's or a function's type
+                    ' only serves when no row comes back: the rows of a UNION's other parts may be wider)
+                    Dim listTypes = If(toks Is Nothing, Nothing, SelectListTypes(toks, scope))
+                    If listTypes IsNot Nothing AndAlso listTypes.Count = n Then
+                        For i = 0 To n - 1
+                            If declared(i) <> "" OrElse listTypes(i) = "" Then Continue For
+                            If Not listTypes(i).StartsWith("!") AndAlso rs.Rows.Count > 0 Then Continue For
+                            Dim prec = 18, scale = 0
+                            declared(i) = SqlValues.FromDeclared(listTypes(i).TrimStart("!"c), prec, scale)
+                            rs.Columns(i).SqlType = declared(i)
+                            rs.Columns(i).Precision = prec
+                            rs.Columns(i).Scale = scale
+                        Next
+                    End If
                     rs.Affected = r.RecordsAffected
                     For i = 0 To n - 1
                         Dim c = rs.Columns(i)
@@ -793,8 +795,9 @@ Public Class SqlSession
         Return rs
     End Function
 
-    ' The T-SQL type of each item of a SELECT's list that is a CAST, a CONVERT or a literal ("" for others); Nothing
-    ' when the statement is no SELECT or its list has a *.
+    ' The T-SQL type of each item of a SELECT's list that is a CAST, a CONVERT, a variable, a literal or a known
+    ' function ("" for others), "!" in front where the type holds for every row (CAST, CONVERT and variables outside a
+    ' UNION); Nothing when the statement is no SELECT or its list has a *.
     Private Shared Function SelectListTypes(ByVal toks As List(Of Token), ByVal scope As Scope) As List(Of String)
         If toks.Count = 0 OrElse Not toks(0).IsWord("SELECT") Then Return Nothing
         Dim i = 1
@@ -813,6 +816,13 @@ Public Class SqlSession
             If depth = 0 AndAlso toks(e).IsWord("FROM", "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "EXCEPT", "INTERSECT", "INTO") Then Exit While
             e += 1
         End While
+        Dim union = False
+        depth = 0
+        For Each x In toks
+            If x.IsSym("(") Then depth += 1
+            If x.IsSym(")") Then depth -= 1
+            If depth = 0 AndAlso x.IsWord("UNION", "EXCEPT", "INTERSECT") Then union = True
+        Next
         Dim types As New List(Of String)
         For Each item In TSql.SplitCommas(toks.GetRange(i, e - i))
             If item.Count = 0 OrElse item(item.Count - 1).IsSym("*") Then Return Nothing
@@ -836,7 +846,7 @@ Public Class SqlSession
                 Dim p = ex(0).Text.IndexOf("."c)
                 If p >= 0 AndAlso Not ex(0).Text.ToLowerInvariant.Contains("e") Then
                     Dim scale = ex(0).Text.Length - p - 1
-                    t = "decimal(" & Math.Max(ex(0).Text.Length - 1, scale + 1) & "," & scale & ")"
+                    t = "decimal(38," & scale & ")"
                 ElseIf p < 0 AndAlso ex(0).Text.Length < 10 Then
                     t = "int"
                 End If
@@ -844,7 +854,7 @@ Public Class SqlSession
                 t = "nvarchar"
             ElseIf ex.Count = 1 AndAlso ex(0).Kind = TokKind.Var AndAlso scope IsNot Nothing AndAlso scope.Vars.ContainsKey(ex(0).Text) Then
                 Dim c = scope.Vars(ex(0).Text).Column
-                t = c.SqlType & If(c.SqlType = "decimal" OrElse c.SqlType = "numeric", "(" & c.Precision & "," & c.Scale & ")", "")
+                t = "!" & c.SqlType & If(c.SqlType = "decimal" OrElse c.SqlType = "numeric", "(" & c.Precision & "," & c.Scale & ")", "")
             ElseIf ex.Count > 3 AndAlso ex(0).IsWord("CAST", "TRY_CAST", "CONVERT", "TRY_CONVERT") AndAlso ex(1).IsSym("(") AndAlso TSql.Closing(ex, 1) = ex.Count - 1 Then
                 Dim inner = ex.GetRange(2, ex.Count - 3)
                 If ex(0).IsWord("CONVERT", "TRY_CONVERT") Then
@@ -853,6 +863,7 @@ Public Class SqlSession
                     Dim k = inner.FindLastIndex(Function(x) x.IsWord("AS"))
                     If k >= 0 Then t = TSql.Join(inner.GetRange(k + 1, inner.Count - k - 1), False)
                 End If
+                If t <> "" AndAlso Not union Then t = "!" & t
             ElseIf ex.Count = 3 AndAlso ex(0).IsWord("GETDATE", "GETUTCDATE", "SYSDATETIME") Then
                 t = "datetime"
             ElseIf ex.Count > 2 AndAlso ex(1).IsSym("(") AndAlso TSql.Closing(ex, 1) = ex.Count - 1 Then

@@ -7,7 +7,9 @@ Public Class Ui
     Private ReadOnly Answers As New Dictionary(Of String, Action(Of Form))
     Private WithEvents Watch As New Timer With {.Interval = 100}
 
+    ' Each test starts with the program's connection opened anew, as at a start.
     Public Sub New()
+        If gSQLServer <> "" Then AppOpenNewDB(gSQLServer)
         Watch.Start()
     End Sub
 

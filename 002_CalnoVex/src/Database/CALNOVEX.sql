@@ -12,7 +12,6 @@ CREATE TABLE dbo.tblAktivnosti (
 	[AktivnostNazivEng] nvarchar(64) NULL,
 	[ProjectID] int NULL,
 	[TrosakGrupaID] int NULL,
-	[TrosakGrupaEng] nvarchar(64) NULL,
 	[AktivnostNazivLOC] nvarchar(255) NULL
 )
 GO
@@ -780,7 +779,7 @@ CREATE TABLE dbo.tblGkMaster (
 	[Knjizeno] bit NULL,
 	[VNID] nvarchar(4) NULL,
 	[Nalog] int NULL,
-	[SOE] int NULL,
+	[SOE] int NULL DEFAULT 0,
 	[PDVDA] float NULL,
 	[PDVNE] float NULL,
 	[PROTUKONTO] nvarchar(16) NULL,
@@ -2187,7 +2186,6 @@ IF OBJECT_ID(N'dbo.tblTroskoviGrupe', N'U') IS NULL
 CREATE TABLE dbo.tblTroskoviGrupe (
 	[TrosakGrupaID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[IzvorID] int NULL,
-	[IzvorNazivEng] nvarchar(64) NULL,
 	[TrosakGrupaEng] nvarchar(64) NULL,
 	[ProjectID] int NULL,
 	[TrosakGrupaLoc] nvarchar(255) NULL,
