@@ -9,13 +9,19 @@ export HOME="$(mktemp -d)"
 export ALSA_CONFIG_PATH="/usr/share/alsa/alsa.conf:$(pwd)/asound-null.conf"
 runner="$runner_home/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 passed=0; failed=0; rc=0
-for proj in */*.Tests.vbproj; do
-  name="$(basename "$proj" .vbproj)"
-  dotnet build "$proj" -nologo -v q -clp:ErrorsOnly
-  xml="$(mktemp)"
-  xvfb-run -a mono "$runner" "$(dirname "$proj")/bin/Debug/net48/$name.dll" -noshadow -xml "$xml" || rc=1
+# Runs one test assembly (with xunit.console's filters) on a display of its own and adds up its results.
+run() {
+  local xml; xml="$(mktemp)"
+  xvfb-run -a mono "$runner" "$@" -noshadow -xml "$xml" || rc=1
   passed=$((passed + $(grep -o 'passed="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)))
   failed=$((failed + $(grep -o 'failed="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)))
+}
+for proj in */*.Tests.vbproj; do
+  dotnet build "$proj" -nologo -v q -clp:ErrorsOnly
 done
+run Switch.Tests/bin/Debug/net48/Switch.Tests.dll
+# The start tests drive whole CalnoVex processes with xdotool: on a display apart from the in-process tests.
+run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -noclass CalnoVex.Tests.StartTests
+run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -class CalnoVex.Tests.StartTests
 echo "$passed passed, $failed failed"
 exit $rc

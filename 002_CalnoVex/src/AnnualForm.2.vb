@@ -78,7 +78,7 @@ Partial Public Class AnnualForm
         End While
 
         sqldr.Close()
-        cboIzvor.SelectedIndex = 0
+        If cboIzvor.Items.Count > 0 Then cboIzvor.SelectedIndex = 0
         cboIzvor2.SelectedIndex = 0
     End Sub
 

@@ -109,7 +109,7 @@ Partial Public Class PravnaWizardForm
         LVGodine.Items.Clear()
         While myReader.Read()
             lvItem = New ListViewItem
-            lvItem.Text = CStr(myReader.Item("WBCode"))
+            lvItem.Text = NullToPrazno(myReader.Item("WBCode"))
             lvItem.Checked = True
             LVGodine.Items.Add(lvItem)
         End While
@@ -145,7 +145,7 @@ Partial Public Class PravnaWizardForm
         LVVrste.Items.Clear()
         While myReader.Read()
             lvItem = New ListViewItem
-            lvItem.Text = CStr(myReader.Item("VRSTA"))
+            lvItem.Text = NullToPrazno(myReader.Item("VRSTA"))
             lvItem.Checked = True
             LVVrste.Items.Add(lvItem)
         End While
@@ -278,7 +278,7 @@ Partial Public Class PravnaWizardForm
         LVPolugodista.Items.Clear()
         While myReader.Read()
             lvItem = New ListViewItem
-            lvItem.Text = CStr(myReader.Item("E_POLUGOD"))
+            lvItem.Text = NullToPrazno(myReader.Item("E_POLUGOD"))
             lvItem.Checked = True
             LVPolugodista.Items.Add(lvItem)
         End While
@@ -345,7 +345,7 @@ Partial Public Class PravnaWizardForm
                 lvItem = New ListViewItem
                 ' The item shows the untrimmed value, so a number with leading spaces is tested on
                 ' its trimmed text but displayed with the spaces.
-                lvItem.Text = CStr(myReader.Item("Z_BROJ"))
+                lvItem.Text = NullToPrazno(myReader.Item("Z_BROJ"))
                 lvItem.Checked = True
                 LVBrojRjesenja.Items.Add(lvItem)
                 iCount = iCount + 1

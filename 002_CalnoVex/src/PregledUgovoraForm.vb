@@ -126,7 +126,7 @@ Public Class PregledUgovoraForm
             Dim query As String = ""
             Dim cmdPreview As SqlCommand
             Dim prmPreview As SqlParameter
-            Dim dtblRocnostVrati As New DataTable("DTX_ROCNOST")
+            Dim dtblRocnostVrati As New DataTable("DTX_PREGLED")
             Dim daRocnostVrati As SqlDataAdapter
             Dim pOrderBy As Integer = 0
             ' These conversions run before the Try, so text that is not a date raises out of
@@ -549,7 +549,7 @@ Public Class PregledUgovoraForm
                 End If
 
 
-                query = query & " ORDER BY TenderID "
+                query = query & " ORDER BY tblTenderi.TenderID "
 
 
                 cmdPreview = New SqlCommand(query, AppGetDB)

@@ -198,14 +198,14 @@ Public Class RevolvingSingle
 
         Dim strSQL As String
         If myID = -1 Then
-            strSQL = "INSERT INTO dbo.tblRevolving (ProjectID, RedniBroj, BrojProtokola, NazivProjekta, PartnerID, LokacijaID, "
+            strSQL = "INSERT INTO dbo.tblRevolving (ProjectID, RedniBroj, BrojProtokola, NazivProjekta, PartnerID, Korisnik, LokacijaID, "
             strSQL &= " VrstaKorisnika, VrstaProjekta, KvalifikacijaProjekta, KvalifikacijaPosto, IzvorID, SVE, UGOVORENO, Napomena) "
-            strSQL &= " VALUES (@ProjectID, @RedniBroj, @BrojProtokola, @NazivProjekta, @PartnerID, @LokacijaID, "
+            strSQL &= " VALUES (@ProjectID, @RedniBroj, @BrojProtokola, @NazivProjekta, @PartnerID, @Korisnik, @LokacijaID, "
             strSQL &= " @VrstaKorisnika, @VrstaProjekta, @KvalifikacijaProjekta, @KvalifikacijaPosto, @IzvorID, @SVE, @UGOVORENO, @Napomena) "
             strSQL &= " SELECT @ID=@@IDENTITY "
         Else
             strSQL = "UPDATE dbo.tblRevolving SET ProjectID=@ProjectID, RedniBroj=@RedniBroj, BrojProtokola=@BrojProtokola, "
-            strSQL &= " NazivProjekta=@NazivProjekta, PartnerID=@PartnerID, LokacijaID=@LokacijaID, VrstaKorisnika=@VrstaKorisnika, "
+            strSQL &= " NazivProjekta=@NazivProjekta, PartnerID=@PartnerID, Korisnik=@Korisnik, LokacijaID=@LokacijaID, VrstaKorisnika=@VrstaKorisnika, "
             strSQL &= " VrstaProjekta=@VrstaProjekta, KvalifikacijaProjekta=@KvalifikacijaProjekta, KvalifikacijaPosto=@KvalifikacijaPosto, "
             strSQL &= " IzvorID=@IzvorID, SVE=@SVE, UGOVORENO=@UGOVORENO, Napomena=@Napomena "
             strSQL &= " WHERE TenderID=@ID "
@@ -224,6 +224,8 @@ Public Class RevolvingSingle
         cmm.Parameters.Add("@BrojProtokola", SqlDbType.NVarChar, 40).Value = txtBrojProtokola.Text
         cmm.Parameters.Add("@NazivProjekta", SqlDbType.NVarChar, 255).Value = txtNaziv.Text
         cmm.Parameters.Add("@PartnerID", SqlDbType.Int).Value = cboPartner.SelectedItem.ID
+        ' The client's name goes to Korisnik too: RevolvingWizard lists, filters and groups the loans by it.
+        cmm.Parameters.Add("@Korisnik", SqlDbType.NVarChar, 255).Value = cboPartner.Text
         cmm.Parameters.Add("@LokacijaID", SqlDbType.Int).Value = cboLokacija.SelectedItem.ID
         cmm.Parameters.Add("@VrstaKorisnika", SqlDbType.NVarChar, 255).Value = cboVrstaKorisnika.Text
         cmm.Parameters.Add("@VrstaProjekta", SqlDbType.NVarChar, 255).Value = cboVrstaProjekta.Text

@@ -179,7 +179,7 @@ Public Class StatementOfWithdrawal
     ''' </summary>
     Private Sub Print()
         Try
-            Dim dt As New DataTable("DT")
+            Dim dt As New DataTable("DTX_StatementOfWithdrawal")
             dt.Columns.Add("GRUPA", GetType(String))
             dt.Columns.Add("NAZIV", GetType(String))
             dt.Columns.Add("IZNOS", GetType(Decimal))

@@ -180,7 +180,9 @@ Partial Public Class rptx_IOSFZOl
 
         '-------------------------------------------------------------------------------
         Me.DS_IZVJESTAJIX1.Tables.Clear()
-        ' A copy is added because data is disposed at the end of this constructor.
+        ' A copy is added because data is disposed at the end of this constructor. It goes in under the
+        ' report's DataMember, which its bindings name.
+        data.TableName = "DTIOSFZO"
         Me.DS_IZVJESTAJIX1.Tables.Add(data.Copy)
         ' The designer text carries a [DATUM] placeholder that is replaced with the report date.
         Me.lblGore.Text = Me.lblGore.Text.Replace("[DATUM]", vStanjeNaDan)

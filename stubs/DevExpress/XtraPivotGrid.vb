@@ -206,6 +206,7 @@ Namespace DevExpress.XtraPivotGrid
                 If dc.DataType Is GetType(Decimal) Then c.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 mGrid.Columns.Add(c)
             Next
+            If t.Columns.Count = 0 Then Return
             For Each r As DataRow In t.Rows
                 mGrid.Rows.Add(t.Columns.Cast(Of DataColumn).Select(Function(dc) DevExpress.XtraPrinting.DocumentText.CellText(r, dc.Ordinal)).ToArray())
             Next

@@ -1073,6 +1073,21 @@ Public Class SqlSession
         End SyncLock
     End Sub
 
+    ' Whether one of the tables has a datetime column of that name.
+    Public Function IsDateColumn(ByVal tables As IEnumerable(Of String), ByVal column As String) As Boolean
+        For Each t In tables
+            Using cmd = conn.CreateCommand
+                cmd.CommandText = "SELECT type FROM pragma_table_info(@t) WHERE name = @c COLLATE NOCASE"
+                cmd.Parameters.Add(New SqliteParameter("@t", t))
+                cmd.Parameters.Add(New SqliteParameter("@c", column))
+                Dim decl = cmd.ExecuteScalar
+                Dim p = 0, sc = 0
+                If decl IsNot Nothing AndAlso Not IsDBNull(decl) AndAlso SqlValues.FromDeclared(CStr(decl), p, sc) = "datetime" Then Return True
+            End Using
+        Next
+        Return False
+    End Function
+
     ' The stored routine of that name (kind P, FN or IF), or Nothing.
     Public Function FindRoutine(ByVal name As String) As Routine
         Dim key = Databases.FileOf(Database) & "|" & name.ToLowerInvariant

@@ -342,7 +342,7 @@ Public Module TSql
                                 ' "... ON [PRIMARY]" the word starts the next statement
                                 Dim nx = Peek(tokens, pos + 1)
                                 goOn = (prev IsNot Nothing AndAlso prev.IsWord("ON") AndAlso nx.IsWord("CASCADE", "NO", "SET")) OrElse
-                                       (prev IsNot Nothing AndAlso prev.IsWord("FOR", "AFTER", ",") AndAlso (first = "CREATE" OrElse first = "ALTER")) OrElse
+                                       (prev IsNot Nothing AndAlso (prev.IsWord("FOR", "AFTER") OrElse prev.IsSym(",")) AndAlso (first = "CREATE" OrElse first = "ALTER")) OrElse
                                        (first = "WITH" AndAlso Not sawMain)
                             Case "EXEC", "EXECUTE"
                                 goOn = first = "INSERT" AndAlso Not sawValues AndAlso Not sawSelect

@@ -26,10 +26,31 @@ Public Module TSqlRewrite
     End Function
 
     ' A SELECT/INSERT/UPDATE/DELETE (or an expression after SELECT) in SQLite's words.
+    ' Table functions called with values only (no column): each is worked out once for the statement, as a
+    ' MATERIALIZED common table expression in front of it (SQLite would otherwise run the function's query again for
+    ' every row it is joined to).
+    <ThreadStatic> Private tableCalls As List(Of String)
+    <ThreadStatic> Private dmlDepth As Integer
+
     Public Function Dml(ByVal input As List(Of Token), ByVal session As SqlSession, ByVal scope As SqlSession.Scope) As String
+        dmlDepth += 1
+        Try
+            If dmlDepth = 1 Then tableCalls = New List(Of String)
+            Dim sql = StatementDml(input, session, scope)
+            If dmlDepth > 1 OrElse tableCalls.Count = 0 Then Return sql
+            Dim m = Text.RegularExpressions.Regex.Match(sql, "^\s*WITH\s+(RECURSIVE\s+)?", Text.RegularExpressions.RegexOptions.IgnoreCase)
+            If m.Success Then Return sql.Substring(0, m.Length) & String.Join(", ", tableCalls) & ", " & sql.Substring(m.Length)
+            Return "WITH " & String.Join(", ", tableCalls) & " " & sql
+        Finally
+            dmlDepth -= 1
+        End Try
+    End Function
+
+    Private Function StatementDml(ByVal input As List(Of Token), ByVal session As SqlSession, ByVal scope As SqlSession.Scope) As String
         Dim toks = TSql.StripSchemas(input)
         If toks.Where(Function(x) x.IsWord("JOIN")).Count > 1 Then toks = NestJoins(toks)
         If scope IsNot Nothing AndAlso scope.Vars.Count > 0 Then toks = CompareAsNumbers(toks, scope)
+        If session IsNot Nothing Then toks = DateLiterals(toks, session)
         If toks.Count > 0 AndAlso toks(0).IsWord("UPDATE") Then toks = UnqualifySet(toks)
         Dim outp As New List(Of Token)
         ' for each open bracket: the depth's pending LIMIT and whether it belongs to a text function
@@ -181,6 +202,11 @@ Public Module TSqlRewrite
                         If r IsNot Nothing AndAlso r.Kind = "FN" Then
                             repl = "TSQL_UDF(" & SqlValues.Literal(r.Name) & If(inner.Count > 0, ", " & Dml(inner, session, scope), "") & ")"
                             If r.Returns IsNot Nothing AndAlso (r.Returns.SqlType = "nvarchar" OrElse r.Returns.SqlType = "ntext") Then closedText = True
+                        ElseIf r IsNot Nothing AndAlso r.Kind = "IF" AndAlso tableCalls IsNot Nothing AndAlso
+                               inner.All(Function(x) x.Kind = TokKind.Var OrElse x.Kind = TokKind.Str OrElse x.Kind = TokKind.Num OrElse x.Kind = TokKind.Sym OrElse x.IsWord("NULL")) Then
+                            Dim body = InlineFunction(r, args, session, scope)
+                            repl = "__tablecall" & (tableCalls.Count + 1)
+                            tableCalls.Add(repl & " AS MATERIALIZED (" & body & ")")
                         ElseIf r IsNot Nothing AndAlso r.Kind = "IF" Then
                             repl = "(" & InlineFunction(r, args, session, scope) & ")"
                         End If
@@ -529,6 +555,42 @@ Public Module TSqlRewrite
             r.InsertRange(at, wrapped)
             k = If(textSide Is left, k + wrapped.Count - textSide.Count + 1, k + 1)
         End While
+        Return r
+    End Function
+
+    ' T-SQL turns a text compared with a datetime column into a date: DatDok = '20240105' (or '2024-01-05', or BETWEEN
+    ' '2024-01-01' AND '2024-01-31') finds the dates kept as '2024-01-05 00:00:00.000'. Such a literal next to a datetime
+    ' column of the statement's tables is written in that form.
+    Private ReadOnly DateLiteral As New Text.RegularExpressions.Regex("^\s*(\d{8}|\d{4}-\d\d-\d\d)([ T]\d\d:\d\d(:\d\d(\.\d+)?)?)?\s*$")
+
+    Private Function DateLiterals(ByVal toks As List(Of Token), ByVal session As SqlSession) As List(Of Token)
+        If Not toks.Any(Function(x) x.Kind = TokKind.Str AndAlso DateLiteral.IsMatch(x.Text)) Then Return toks
+        Dim tables As New List(Of String)
+        For i = 1 To toks.Count - 1
+            If toks(i).IsName AndAlso toks(i - 1).IsWord("FROM", "JOIN", "UPDATE", "INTO") AndAlso Not (i + 1 < toks.Count AndAlso toks(i + 1).IsSym("(")) Then tables.Add(toks(i).Text)
+        Next
+        If tables.Count = 0 Then Return toks
+        Dim r As New List(Of Token)(toks)
+        For i = 0 To r.Count - 1
+            If r(i).Kind <> TokKind.Str OrElse Not DateLiteral.IsMatch(r(i).Text) Then Continue For
+            ' the column: before a comparison, or before BETWEEN (for both of its ends)
+            Dim j = i - 1
+            If j >= 0 AndAlso r(j).IsWord("AND") AndAlso j - 2 >= 0 AndAlso r(j - 2).IsWord("BETWEEN") Then j -= 2
+            Dim col As Token = Nothing
+            If j >= 1 AndAlso (r(j).IsWord("BETWEEN") OrElse (r(j).Kind = TokKind.Sym AndAlso "=,<>,!=,<,>,<=,>=".Split(","c).Contains(r(j).Text))) AndAlso r(j - 1).IsName Then
+                col = r(j - 1)
+            ElseIf i + 2 < r.Count AndAlso r(i + 1).Kind = TokKind.Sym AndAlso "=,<>,!=,<,>,<=,>=".Split(","c).Contains(r(i + 1).Text) AndAlso r(i + 2).IsName Then
+                col = If(i + 4 < r.Count AndAlso r(i + 3).IsSym("."), r(i + 4), r(i + 2))
+            End If
+            If col Is Nothing OrElse Not session.IsDateColumn(tables, col.Text) Then Continue For
+            Dim d As DateTime
+            Try
+                d = SqlValues.ToDate(r(i).Text)
+            Catch ex As Exception
+                Continue For
+            End Try
+            r(i) = New Token(TokKind.Str, d.ToString(SqlValues.DateFormat, CultureInfo.InvariantCulture), r(i).Space)
+        Next
         Return r
     End Function
 

@@ -20,18 +20,22 @@ Public Class StandIn
         Server = "127.0.0.1," & Port
         DataFolder = Path.Combine(Path.GetTempPath(), "calnovex-tests-" & Guid.NewGuid().ToString("N"))
         Proc = StartServer(Port, DataFolder)
-
-        gSQLServer = Server
-        gSQLLogIn = "sa"
-        gSQLPassword = "password"
-        gSQLConnType = 0
-        Assert.True(New clsKreiranjeBaze().TryCreateDatabase(Server, True, "sa", "password"), "the database was not created")
-        AppOpenNewDB(gSQLServer)
-        SinglesStuff.RefreshMojaFirma()
-        Using f As New LogInForm
-            Assert.True(f.ProvjeriKorisnika("admin", "admin"))
-        End Using
-        UserStuff.RefreshCurrentUser(gUserID)
+        Try
+            gSQLServer = Server
+            gSQLLogIn = "sa"
+            gSQLPassword = "password"
+            gSQLConnType = 0
+            Assert.True(New clsKreiranjeBaze().TryCreateDatabase(Server, True, "sa", "password"), "the database was not created")
+            AppOpenNewDB(gSQLServer)
+            SinglesStuff.RefreshMojaFirma()
+            Using f As New LogInForm
+                Assert.True(f.ProvjeriKorisnika("admin", "admin"))
+            End Using
+            UserStuff.RefreshCurrentUser(gUserID)
+        Catch
+            Proc.Kill()
+            Throw
+        End Try
     End Sub
 
     ' Starts the stand-in and waits until it listens.
@@ -68,4 +72,15 @@ End Class
 <CollectionDefinition("StandIn")>
 Public Class StandInCollection
     Implements ICollectionFixture(Of StandIn)
+End Class
+
+' A stand-in and database of their own, for the jobs whose screens list everything the database holds (the pivots
+' over all contracts and postings), so that other classes' data does not change what they show.
+Public Class StandInOfItsOwn
+    Inherits StandIn
+End Class
+
+<CollectionDefinition("StandInOfItsOwn")>
+Public Class StandInOfItsOwnCollection
+    Implements ICollectionFixture(Of StandInOfItsOwn)
 End Class

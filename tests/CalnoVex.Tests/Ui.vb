@@ -5,6 +5,7 @@ Public Class Ui
 
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly Answers As New Dictionary(Of String, Action(Of Form))
+    Private ReadOnly Seen As New Dictionary(Of Form, DateTime)
     Private WithEvents Watch As New Timer With {.Interval = 100}
 
     ' Each test starts with the program's connection opened anew, as at a start.
@@ -26,7 +27,15 @@ Public Class Ui
                 Answers.Remove(f.GetType().Name)
                 Answers.Remove(f.Text)
                 f.BeginInvoke(answer, f)
-            ElseIf f.GetType().Name = "MessageBoxForm" Then
+            ElseIf f.GetType().Name <> "MessageBoxForm" Then
+                ' A modal window no test answers is closed after a while, so that the test fails instead of hanging.
+                If Not Seen.ContainsKey(f) Then Seen(f) = DateTime.Now
+                If DateTime.Now - Seen(f) > TimeSpan.FromSeconds(20) Then
+                    Messages.Add("unanswered " & f.GetType().Name & ": " & f.Text)
+                    f.DialogResult = DialogResult.Cancel
+                    f.Close()
+                End If
+            Else
                 Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
                 Messages.Add(f.Text & ": " & If(field Is Nothing, "", CStr(field.GetValue(f))))
                 f.DialogResult = DialogResult.OK

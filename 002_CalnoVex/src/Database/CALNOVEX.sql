@@ -1400,7 +1400,7 @@ CREATE TABLE dbo.tblRevolving (
 	[BrojProtokola] nvarchar(40) NULL,
 	[IzvorID] int NULL,
 	[SVE] float NULL,
-	[Korisnik] decimal(18, 4) NULL,
+	[Korisnik] nvarchar(255) NULL,
 	[UGOVORENO] float NULL,
 	[FIN_TOTAL] float NULL
 )
@@ -1657,16 +1657,6 @@ CREATE TABLE dbo.tblTenderi (
 	[Completed] datetime NULL,
 	[tmpIzvor] int NULL,
 	[KR_Privremeni] smallint NULL,
-	[Datum] datetime NULL,
-	[Isplata] float NULL,
-	[Glavnica] float NULL,
-	[Kamata] float NULL,
-	[KNS] float NULL,
-	[Zatvoreno] float NULL,
-	[VN] nvarchar(255) NULL,
-	[NALOG] int NULL,
-	[BALANCE] float NULL,
-	[Rata] int NULL,
 	[Canceled] datetime NULL,
 	[PL_User] int NULL,
 	[Zabiljeske] nvarchar(4000) NULL,
@@ -2150,8 +2140,8 @@ CREATE TABLE dbo.tblTipPodaci (
 	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[TipID] int NULL,
 	[TenderID] int NULL,
-	[Broj] datetime NULL,
-	[Tekst] datetime NULL,
+	[Broj] float NULL,
+	[Tekst] nvarchar(255) NULL,
 	[Datum] datetime NULL,
 	[Napomena] nvarchar(128) NULL
 )

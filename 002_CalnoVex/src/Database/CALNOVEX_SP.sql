@@ -1133,9 +1133,8 @@ AS
 SET NOCOUNT ON
 SELECT dbo.tblProjects.ProjectShortName, dbo.tblPartners.PartnerName, dbo.tblTenderiKupci.*
 FROM dbo.tblTenderiKupci
-	INNER JOIN dbo.tblTenderi ON dbo.tblTenderiKupci.TenderID = dbo.tblTenderi.TenderID
-	LEFT OUTER JOIN dbo.tblProjects ON dbo.tblTenderi.ProjectID = dbo.tblProjects.ProjectID
-	LEFT OUTER JOIN dbo.tblPartners ON dbo.tblTenderi.PartnerID = dbo.tblPartners.PartnerID
+	LEFT OUTER JOIN dbo.tblProjects ON dbo.tblTenderiKupci.ProjectID = dbo.tblProjects.ProjectID
+	LEFT OUTER JOIN dbo.tblPartners ON dbo.tblTenderiKupci.PartnerID = dbo.tblPartners.PartnerID
 WHERE @Godina IS NULL OR YEAR(dbo.tblTenderiKupci.Z_DATUM) = @Godina
 ORDER BY dbo.tblProjects.ProjectShortName, dbo.tblPartners.PartnerName
 GO

@@ -1,0 +1,545 @@
+' The jobs of the General ledger menu, each opened from the main window as the user does, over a posted journal
+' (GL 901 on the first day of this month: a cost, a supplier invoice with VAT, a customer invoice and its income)
+' that the class seeds once.
+<Collection("StandIn")>
+Public Class MenuGLTests
+
+    Private ReadOnly db As StandIn
+    Private Shared Seeded As Boolean = False
+    Private Shared ProjectID, KupacID, DobavljacID, ObrJedID As Integer
+    Private Shared ReadOnly Dan As New Date(Year(Now), Month(Now), 1)
+
+    Public Sub New(db As StandIn)
+        Me.db = db
+        If Not Seeded Then Seed()
+        Seeded = True
+    End Sub
+
+    ' Runs one SQL text with its values as parameters @p0, @p1 ... and gives its first value.
+    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Object
+        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Sub Seed()
+        Exec("INSERT INTO dbo.tblVrsteNaloga (VNID, VNLoc, VNEng) VALUES (@p0, @p1, @p1)", "GL", "Temeljnica GL")
+        For Each k In {New Object() {"21190", 1, "GL kupci"}, New Object() {"43290", 2, "GL dobavljaci"}, New Object() {"65090", 0, "GL troskovi"},
+                       New Object() {"65091", 0, "GL unos"}, New Object() {"65092", 0, "GL povrat"}, New Object() {"76090", 0, "GL prihodi"}}
+            Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (@p0, @p1, @p2, @p2)", k(0), k(1), k(2))
+        Next
+        Exec("INSERT INTO dbo.tblDrzave (DrzavaNaziv) VALUES (@p0)", "GL drzava")
+        Dim drzava = Exec("SELECT MAX(DrzavaID) FROM dbo.tblDrzave")
+        Exec("INSERT INTO dbo.tblGradovi (GradNaziv, DrzavaID) VALUES (@p0, @p1)", "GL grad", drzava)
+        Dim grad = Exec("SELECT MAX(GradID) FROM dbo.tblGradovi")
+        Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerCityID, PartnerJIB, PIB) VALUES (@p0, @p1, @p2, @p3, @p4)", "GL Kupac d.o.o.", "Ulica 1", grad, "4200000000001", "200000000001")
+        KupacID = Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
+        Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerCityID, PartnerJIB, PIB) VALUES (@p0, @p1, @p2, @p3, @p4)", "GL Dobavljac d.o.o.", "Ulica 2", grad, "4200000000002", "200000000002")
+        DobavljacID = Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
+        Exec("INSERT INTO dbo.tblProjects (ProjectShortName, ProjectLongNameLoc) VALUES (@p0, @p0)", "GLPRJ")
+        ProjectID = Exec("SELECT MAX(ProjectID) FROM dbo.tblProjects")
+        Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", ProjectID, gUserID)
+        Exec("INSERT INTO dbo.tblObrJedinice (ObrJedLoc, ObrJedEng) VALUES (@p0, @p0)", "GL jedinica")
+        ObrJedID = Exec("SELECT MAX(ObrJedID) FROM dbo.tblObrJedinice")
+        Posted(901, "65090", 0, "TR-1", 100, 0, 0, 0)
+        Posted(901, "43290", DobavljacID, "UF-17", 0, 117, 17, 1)
+        Posted(901, "21190", KupacID, "IF-5", 234, 0, 0, 0)
+        Posted(901, "76090", 0, "IF-5", 0, 234, 0, 0)
+    End Sub
+
+    Private Shared Sub Posted(nalog As Integer, konto As String, partner As Integer, dok As String, duguje As Double, potrazuje As Double, pdv As Double, povrat As Integer)
+        Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, ObrJedID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno) " &
+             "VALUES (N'GL', @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p1, @p7, @p8, @p9, 0, @p6, @p6, 0, 0, @p10, 1)",
+             nalog, Dan, konto, ProjectID, ObrJedID, partner, dok, duguje, potrazuje, pdv, povrat)
+    End Sub
+
+    Private Shared Function D(value As Date) As String
+        Return FormatDateTime(value, DateFormat.ShortDate)
+    End Function
+
+    Private Shared Function Opened(typeName As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = typeName)
+    End Function
+
+    ' The text the Crystal stand-in's viewer shows in the ReportForm the program opened.
+    Private Shared Function ReportText() As String
+        Ui.Pump()
+        Return Opened("ReportForm").Controls.Find("cw", True)(0).Controls(0).Text
+    End Function
+
+    ' The text of the DevExpress stand-in's preview window.
+    Private Shared Function PreviewText() As String
+        Ui.Pump()
+        Return Opened("PreviewWindow").Controls(0).Text
+    End Function
+
+    Private Shared Function Descendants(c As Control) As List(Of Control)
+        Dim all As New List(Of Control)
+        For Each child As Control In c.Controls
+            all.Add(child)
+            all.AddRange(Descendants(child))
+        Next
+        Return all
+    End Function
+
+    Private Shared Function Cells(lv As ListView) As List(Of String)
+        Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
+    End Function
+
+    <Fact>
+    Public Sub DataEntryAddsTwoLinesRefusesOneWithoutDocumentAndPostsTheJournal()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().DataentryToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.GKDnevniForm
+            f.cmdNew.PerformClick()
+            Ui.Pump()
+            Dim s = CalnoVex.My.MyProject.Forms.GKSingleForm
+            For Each line In {New String() {"TR-77", "50", "0"}, New String() {"TR-77", "0", "50"}, New String() {"", "10", "0"}}
+                s.txtVN.Text = "GL" : s.txtNalog.Text = "77" : s.txtDatNalog.Text = D(Today)
+                s.txtKonto.Text = "65091" : s.txtProject.Text = CStr(ProjectID)
+                s.txtDok.Text = line(0) : s.txtDatDok.Text = D(Today)
+                s.txtDuguje.Text = line(1) : s.txtPotrazuje.Text = line(2) : s.txtOpisLoc.Text = "Unos " & line(1)
+                s.cmdSave.PerformClick()
+                Ui.Pump()
+            Next
+            Assert.Single(ui.Messages)
+            Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblGkMaster WHERE VNID='GL' AND Nalog=77 AND Knjizeno=0")))
+            Dim rows = Cells(f.LV)
+            Assert.Equal(4, rows.Count)
+            Assert.Contains(rows, Function(r) r.Contains("65091|GL unos|GLPRJ||TR-77"))
+            Assert.Contains("50.00|50.00|0.00", rows.Last())
+            f.cmdPost.PerformClick()
+            Ui.Pump()
+            Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblGkMaster WHERE VNID='GL' AND Nalog=77 AND Knjizeno=1")))
+            Assert.Single(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CustomerQuickAccountListsThePostedLinesOfTheCustomer()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().CustquickaccountToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.BrzaForm
+            f.txtSifra.Text = CStr(KupacID)
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Equal(3, rows.Count)
+            Assert.Contains("IF-5", rows(1))
+            Assert.EndsWith("234.00|0.00|234.00", rows(2))
+            Assert.Contains("IF-5", PreviewText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SupplierQuickAccountListsThePostedLinesOfTheSupplier()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().SupquickacountToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.BrzaForm
+            f.txtSifra.Text = CStr(DobavljacID)
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Equal(3, rows.Count)
+            Assert.Contains("UF-17", rows(1))
+            Assert.EndsWith("0.00|117.00|-117.00", rows(2))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountQuickAccountListsThePostedLinesOfTheAccount()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().QuickacountToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.BrzaForm
+            f.txtSifra.Text = "65090"
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Equal(3, rows.Count)
+            Assert.Contains("TR-1", rows(1))
+            Assert.EndsWith("100.00|0.00|100.00", rows(2))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CustomerTurnoverReportsTheCustomersOnly()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().CustturnoverToolStripMenuItem)
+            Dim text = ReportText()
+            Assert.Contains("GL Kupac d.o.o.", text)
+            Assert.Contains("234", text)
+            Assert.DoesNotContain("GL Dobavljac", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SupplierTurnoverReportsTheSuppliersOnly()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().SupturnoverToolStripMenuItem)
+            Dim text = ReportText()
+            Assert.Contains("GL Dobavljac d.o.o.", text)
+            Assert.Contains("-117", text)
+            Assert.DoesNotContain("GL Kupac", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    ' Checks the list row whose first column is the code, and unchecks the others.
+    Private Shared Sub CheckOnly(lv As ListView, code As String)
+        For Each i As ListViewItem In lv.Items
+            i.Checked = (i.Text = code)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub CustomerCardsPrintTheCheckedCustomer()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().CustsladokontiToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.KarticeForm
+            CheckOnly(f.LVKonta, CStr(KupacID))
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim text = ReportText()
+            Assert.Contains("GL Kupac d.o.o.", text)
+            Assert.Contains("IF-5", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SupplierCardsPrintTheCheckedSupplier()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().SupsaldokontiToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.KarticeForm
+            CheckOnly(f.LVKonta, CStr(DobavljacID))
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim text = ReportText()
+            Assert.Contains("GL Dobavljac d.o.o.", text)
+            Assert.Contains("UF-17", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountCardsPrintTheCheckedAccount()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().AccountstatamentToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.KarticeForm
+            CheckOnly(f.LVKonta, "65090")
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim text = ReportText()
+            Assert.Contains("GL troskovi", text)
+            Assert.Contains("TR-1", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SupplierPivotShowsTheSupplierBalance()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().PivotToolStripMenuItem1)
+            Dim f = CalnoVex.My.MyProject.Forms.PivotPartneri
+            f.txtDoDat.Text = D(Today)
+            f.cmdGenerate.PerformClick()
+            Dim dt = CType(f.PG.DataSource, DataTable)
+            Dim row = dt.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("Partner")) = "GL Dobavljac d.o.o.")
+            Assert.Equal(-117.0, CDbl(row("StanjeKM")))
+            f.cmdPrint.PerformClick()
+            Assert.Contains("GL Dobavljac d.o.o.", PreviewText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    ' Opens UpitnaDatumiFrom from the menu item with the period of this year.
+    Private Shared Function Upitna(menu As ToolStripMenuItem) As UpitnaDatumiFrom
+        Ui.Click(menu)
+        Dim f = CalnoVex.My.MyProject.Forms.UpitnaDatumiFrom
+        f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub PurchaseLedgerListsTheSupplierInvoiceWithItsVat()
+        Using ui As New Ui
+            Dim f = Upitna(Ui.MainWindow().KUFToolStripMenuItem)
+            f.cmdPrint.PerformClick()
+            Dim text = ReportText()
+            Assert.Contains("UF-17", text)
+            Assert.Contains("200000000002", text)
+            Assert.Contains("117", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DueObligationsListTheUnpaidSupplierInvoice()
+        Using ui As New Ui
+            Dim f = Upitna(Ui.MainWindow().DospjeleObavezeToolStripMenuItem)
+            f.cmdPrint.PerformClick()
+            Dim text = ReportText()
+            Assert.Contains("GL Dobavljac d.o.o.", text)
+            Assert.Contains("UF-17", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub JournalsListTheLinesOfThePeriod()
+        Using ui As New Ui
+            Dim f = Upitna(Ui.MainWindow().NaloziToolStripMenuItem)
+            f.cmdPrint.PerformClick()
+            Dim text = ReportText()
+            Assert.Contains("GL - 901", text)
+            Assert.Contains("GL troskovi", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElectronicPurchaseLedgerWritesTheSupplierInvoiceToTheFile()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().EKUFeKIFToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.eKUFKIFForm
+            f.rbEKUF.Checked = True
+            f.cboMjesec.SelectedIndex = Dan.Month - 1
+            Dim file = Path.Combine(Path.GetTempPath(), "gl-ekuf-" & Guid.NewGuid().ToString("N") & ".csv")
+            ui.OnDialog("DialogForm", Sub(d)
+                                          ' The user types the file name into the dialog's name box and presses Save.
+                                          Dim all = Descendants(d)
+                                          all.OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                          all.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                                      End Sub)
+            f.cmdPrint.PerformClick()
+            Dim text = IO.File.ReadAllText(file)
+            Assert.Contains("UF-17", text)
+            Assert.Contains("4200000000002", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountTurnoverSumsThePostedLinesByMonth()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().PrometkontaToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.PrometKontaForm
+            f.txtSifra.Text = "76090"
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Equal(3, rows.Count)
+            Assert.Equal(Format(Dan, "MM/yyyy") & "|0.00|234.00|-234.00", rows(1))
+            Assert.Contains("234.00", PreviewText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountTurnoverFromTheSecondMenuAsksForTheAccount()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().ToolStripMenuItemPrometKonta2)
+            Dim f = CalnoVex.My.MyProject.Forms.PrometKontaForm
+            f.txtSifra.Text = ""
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Assert.Single(ui.Messages)
+            Assert.Empty(f.LV.Items)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GrossBalanceListsTheAccountsWithTheirTurnover()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().BlaToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.BrutoForm
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Contains("65090|GL troskovi|0.00|0.00|100.00|0.00|100.00|0.00|100.00", rows)
+            Assert.Contains("GL prihodi", PreviewText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CustomerTurnoverListsTheCustomers()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().KupdobPrometToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.BrutoForm
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Contains(KupacID & "|GL Kupac d.o.o.|0.00|0.00|234.00|0.00|234.00|0.00|234.00", rows)
+            Assert.DoesNotContain(rows, Function(r) r.Contains("GL Dobavljac"))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SupplierTurnoverListsTheSuppliers()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().DobprometToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.BrutoForm
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Contains(DobavljacID & "|GL Dobavljac d.o.o.|0.00|0.00|0.00|117.00|0.00|117.00|-117.00", rows)
+            Assert.DoesNotContain(rows, Function(r) r.Contains("GL Kupac"))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountPartnerCardListsThePartnersLinesOnTheAccount()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().KontoPartnerToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.KarticaPartner
+            f.txtKonto.Text = "43290" : f.txtPartner.Text = CStr(DobavljacID)
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Equal(3, rows.Count)
+            Assert.Contains("UF-17", rows(1))
+            Assert.Contains("UF-17", PreviewText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountPartnerCardFromTheSecondMenuAsksForThePartner()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().KontoPartner2ToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.KarticaPartner
+            f.txtKonto.Text = "43290" : f.txtPartner.Text = ""
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Assert.Single(ui.Messages)
+            Assert.Empty(f.LV.Items)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountUnitCardListsTheUnitsLinesOnTheAccount()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().KontoObrJedToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.KarticaPartner
+            Assert.True(f.isObrJed)
+            f.txtKonto.Text = "65090" : f.txtPartner.Text = CStr(ObrJedID)
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Equal(3, rows.Count)
+            Assert.EndsWith("100.00|0.00|100.00", rows(2))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AccountPartnerTurnoverListsThePartnersOfTheAccount()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().KontoPartnerPrometToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.KontoPartnerPromet
+            f.txtKonto.Text = "21190"
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim rows = Cells(f.LV)
+            Assert.Contains(KupacID & "|GL Kupac d.o.o.|0.00|0.00|234.00|0.00|234.00|0.00|234.00", rows)
+            Assert.Contains("GL Kupac d.o.o.", PreviewText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub JournalTurnoverReportsTheAccountsOfTheCheckedJournalType()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().PrometNalogaToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.PrometNalogaUpitna
+            CheckOnly(f.LVVN, "GL")
+            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.cmdPrint.PerformClick()
+            Dim text = ReportText()
+            Assert.Contains("43290", text)
+            Assert.Contains("GL prihodi", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReturnSetsThePostedJournalBackToEntry()
+        Posted(903, "65092", 0, "TR-3", 5, 0, 0, 0)
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().PovratToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.PovratNalogaForm
+            f.cboValuta.SelectedIndex = 1
+            Ui.Pump()
+            Dim row = f.LV.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "GL" AndAlso i.SubItems(2).Text = "903")
+            f.LV.SelectedItems.Clear()
+            row.Selected = True
+            f.cmdPovrat.PerformClick()
+            Ui.Pump()
+            Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblGkMaster WHERE VNID='GL' AND Nalog=903 AND Knjizeno=0")))
+            Assert.Contains(CalnoVex.My.MyProject.Forms.GKDnevniForm.LB.Items.Cast(Of ListViewItem)(), Function(i) i.Text = "GL" AndAlso i.SubItems(1).Text = "903")
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QuickJournalPrintsTheSelectedPostedJournal()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().AccountturnoverToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.PovratNalogaForm
+            Dim row = f.LV.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "GL" AndAlso i.SubItems(2).Text = "901")
+            f.LV.SelectedItems.Clear()
+            row.Selected = True
+            f.cmdPovrat.PerformClick()
+            Dim text = ReportText()
+            Assert.Contains("UF-17", text)
+            Assert.Contains("Temeljnica GL", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReportCreatorSavesAReportAndPrintsItsAccounts()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().ReportcreatorToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.ReportCreatorForm
+            f.cmdNew.PerformClick()
+            f.txtReportName.Text = "GL izvjestaj"
+            f.NewrecapToolStripMenuItem.PerformClick()
+            f.TV.SelectedNode = f.TV.Nodes(0)
+            f.NewgroupToolStripMenuItem.PerformClick()
+            f.TV.SelectedNode = f.TV.Nodes(0).Nodes(0)
+            f.NewkontoToolStripMenuItem.PerformClick()
+            Ui.Pump()
+            Dim b = CalnoVex.My.MyProject.Forms.BrowseKonta
+            Dim konto = b.LV.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "65090")
+            b.LV.SelectedItems.Clear()
+            konto.Selected = True
+            b.cmdPrihvati.PerformClick()
+            Ui.Pump()
+            f.cmdPrint.PerformClick()
+            Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblReports WHERE ReportName='GL izvjestaj' AND Konto='65090'")))
+            Dim saved = f.LV.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "GL izvjestaj")
+            f.LV.SelectedItems.Clear()
+            saved.Selected = True
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Dim p = CalnoVex.My.MyProject.Forms.ReportCreatorPrint
+            p.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : p.txtDoDat.Text = D(Today)
+            p.cmdPrint.PerformClick()
+            Dim text = ReportText()
+            Assert.Contains("GL troskovi", text)
+            Assert.Contains("100", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+End Class

@@ -1,0 +1,498 @@
+' The jobs of the Technical menu's second half (packaging, revolving, loans, SME, pivots), each opened from the main
+' window as the user does, over a project with a loan contract (tender) and an SME contract that the first test seeds.
+<Collection("StandInOfItsOwn")>
+Public Class MenuTechBTests
+
+    Private ReadOnly db As StandIn
+    Private Shared Seeded As Boolean = False
+    Private Shared ProjectID, PartnerID, TenderID, SmeID, Kupac1 As Integer
+    Private Shared ReadOnly Dan As New Date(Year(Now), 2, 10)
+
+    Public Sub New(db As StandInOfItsOwn)
+        Me.db = db
+        If Not Seeded Then Seed()
+        Seeded = True
+    End Sub
+
+    ' Runs one SQL text with its values as parameters @p0, @p1 ... and gives its first value.
+    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Object
+        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    Private Shared Function NewID(table As String, key As String, columns As String, ParamArray values() As Object) As Integer
+        Exec("INSERT INTO dbo." & table & " (" & columns & ") VALUES (" & String.Join(", ", values.Select(Function(v, i) "@p" & i)) & ")", values)
+        Return CInt(Exec("SELECT MAX(" & key & ") FROM dbo." & table))
+    End Function
+
+    ' A loan project the administrator may see, with one signed loan contract (its cost, activity, source, town,
+    ' partner, unit, a repayment schedule due before today) and an SME contract of project 9 with typed data.
+    Private Shared Sub Seed()
+        Dim drzava = NewID("tblDrzave", "DrzavaID", "DrzavaNaziv", "TB drzava")
+        Dim grad = NewID("tblGradovi", "GradID", "GradNaziv, Regija, DrzavaID", "TB grad", "TB kanton", drzava)
+        PartnerID = NewID("tblPartners", "PartnerID", "PartnerName, PartnerCityID", "TB Zajmoprimac d.o.o.", grad)
+        ProjectID = NewID("tblProjects", "ProjectID", "ProjectShortName, ProjectLongNameLoc, ProjectLongNameEng, Krediti, Web", "TBPRJ", "TB projekat", "TB project", 1, 1)
+        Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", ProjectID, gUserID)
+        Dim obrjed = NewID("tblObrJedinice", "ObrJedID", "ObrJedLoc, ObrJedEng", "TB jedinica", "TB unit")
+        Dim grupa = NewID("tblTroskoviGrupe", "TrosakGrupaID", "TrosakGrupaLoc, TrosakGrupaEng, ProjectID", "TB grupa", "TB group", ProjectID)
+        Dim trosak = NewID("tblTroskovi", "TrosakID", "TrosakGrupaID, TrosakNazivLOC, TrosakNazivENG", grupa, "TB trosak", "TB cost")
+        Dim akt = NewID("tblAktivnosti", "AktivnostID", "AktivnostNazivLOC, AktivnostNazivEng, ProjectID", "TB komponenta", "TB component", ProjectID)
+        Dim subakt = NewID("tblAktivnostiSub", "SubActivnostID", "AktivnostID, SubAktivnostNazivLOC, SubAktivnostNazivENG, ProjectID", akt, "TB aktivnost", "TB activity", ProjectID)
+        Dim izvor = NewID("tblIzvori", "IzvorID", "ProjectID, IzvorNazivLoc, IzvorNazivEng", ProjectID, "TB izvor", "TB source")
+        TenderID = NewID("tblTenderi", "TenderID", "ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, GradID, TrosakID, AktivnostID, ObrJedID, SignedOn, Received, CompletedPlan, Ugovoreno, Aneks, PL_Fond, KR_Privremeni, KR_Metod, KR_VrstaObracuna, KR_Kamata, KR_EurBor, TMPCurrentStatus",
+                         ProjectID, "TB kredit", "TB loan", "TB-01", PartnerID, grad, trosak, subakt, obrjed, Dan, Dan, Dan.AddYears(1), 1000, 0, 1200, 0, 1, 1, 5, 0, 1)
+        Exec("INSERT INTO dbo.tblTenderiPosto (TenderID, IzvorID, [Plan], Posto) VALUES (@p0, @p1, 1200, 1000)", TenderID, izvor)
+        Exec("INSERT INTO dbo.tblTenderiOtplatni (TenderID, RBr, Datum, Isplata, Glavnica, Kamata, KNS, Zatvoreno, Balance) VALUES (@p0, 1, @p1, 1000, 0, 0, 0, 0, 1000)", TenderID, Dan)
+        Exec("INSERT INTO dbo.tblTenderiOtplatni (TenderID, RBr, Datum, Isplata, Glavnica, Kamata, KNS, Zatvoreno, Balance) VALUES (@p0, 2, @p1, 0, 250, 40, 0, 0, 750)", TenderID, Dan.AddMonths(3))
+
+        Exec("INSERT INTO dbo.tblTenderiDokumenti (TenderID, Datum1, Datum2, Opis, Zavreno) VALUES (@p0, @p1, @p2, N'TB garancija', 0)", TenderID, Dan, Dan.AddYears(1))
+        Exec("INSERT INTO dbo.tblTenderi (ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, SignedOn, Ugovoreno, Aneks, KR_Privremeni) VALUES (@p0, N'TB privremeni', N'TB provisional', N'TB-02', @p1, @p2, 300, 0, 1)", ProjectID, PartnerID, Dan)
+        Exec("INSERT INTO dbo.tblTenderi (ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, SignedOn, Ugovoreno, Aneks, KR_Privremeni) VALUES (7, N'TB fond lokalni', N'TB fund', N'TB-PLRZ', @p0, @p1, 100, 0, 0)", PartnerID, Dan)
+        Dim privremeni = CInt(Exec("SELECT MAX(TenderID) FROM dbo.tblTenderi WHERE WBCode = N'TB-02'"))
+        Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (N'43299', 4, N'TB obaveze', N'TB payables')")
+        Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno, UgovorID, TrosakID, IzvorID, AktivnostID) " &
+             "VALUES (N'TB', 7001, @p0, N'43299', @p1, @p2, N'TB-UF', @p0, 0, 300, 0, 0, N'TB isplata', N'TB payment', 5, 0, 0, 1, @p3, @p4, @p5, @p6)", Dan, ProjectID, PartnerID, privremeni, trosak, izvor, subakt)
+        ' A fee decision paid 30 days after its due date (no interest reckoned yet) and one that is not late.
+        Kupac1 = NewID("tblTenderiKupci", "TenderID", "ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, Z_NACIN, Z_DATUM, F05_DATUM_DOC, F12_DATUM_DOSTAVA, F16_KAMATA, E_POLUGOD", ProjectID, CStr(Year(Now)), "TB-R-1", "TB kamata jedan", "TB interest one", PartnerID, grad, 0, "TB nacin", Dan, Dan, Dan.AddDays(30), 0, 1)
+        NewID("tblTenderiKupci", "TenderID", "ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, Z_NACIN, Z_DATUM, F16_KAMATA, E_POLUGOD", ProjectID, CStr(Year(Now)), "TB-R-2", "TB kamata dva", "TB interest two", PartnerID, grad, 0, "TB nacin", Dan, 0, 1)
+        ' A packaging company reporting packaging (AA) and electrical waste (EE).
+        Dim ambalaza = NewID("tblPartners", "PartnerID", "PartnerName, PartnerCityID, PartnerJIB", "TB Ambalaza d.o.o.", grad, "4200000000077")
+        For Each otpad In {"AA", "EE"}
+            NewID("tblTenderiKupci", "TenderID", "ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, A_KAT_OTPAD, A_KATEGORIJA, Z_STATUS, Z_DATUM, E_POLUGOD", ProjectID, CStr(Year(Now)), "TB-A-" & otpad, "TB ambalaza " & otpad, "TB packaging " & otpad, ambalaza, grad, 1, otpad, "01000", "1. Izvještaj zaprimljen u Fond", Dan, 1)
+        Next
+        Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (N'21199', 1, N'TB kupci', N'TB customers')")
+        Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno, UgovorID) " &
+             "VALUES (N'TB', 7002, @p0, N'21199', @p1, @p2, N'TB-IF', @p0, 500, 120, 0, 0, N'TB rjesenje', N'TB decision', 0, 0, 0, 1, @p3)", Dan, ProjectID, PartnerID, Kupac1)
+        For Each r In {New Object() {"TB-RV-1", "TB stambena zgrada", "Stambeni objekti", 1500}, New Object() {"TB-RV-2", "TB pogon", "Industrijski procesi", 2500}}
+            Exec("INSERT INTO dbo.tblRevolving (ProjectID, RedniBroj, BrojProtokola, NazivProjekta, PartnerID, Korisnik, LokacijaID, VrstaKorisnika, VrstaProjekta, KvalifikacijaProjekta, KvalifikacijaPosto, IzvorID, SVE, UGOVORENO) " &
+                 "VALUES (@p0, @p1, N'P', @p2, @p3, N'TB Zajmoprimac d.o.o.', @p4, N'Privredne društva', @p5, N'Smanjenje GHG min 20%', 20, @p6, 80, @p7)", ProjectID, r(0), r(1), PartnerID, grad, r(2), izvor, r(3))
+        Next
+        SmeID = NewID("tblTenderi", "TenderID", "ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, GradID, SignedOn, Received, Ugovoreno, Aneks, KR_Kamata, KR_EurBor, KR_Privremeni",
+                      9, "TB SME ugovor", "TB SME contract", "SME-01", PartnerID, grad, Dan, Dan, 5000, 0, 3, 1, 0)
+        For Each t In {New Object() {"A1 TB iznos", 111}, New Object() {"B1 TB broj", 222}, New Object() {"C1 TB ocjena", 333}}
+            Dim tip = NewID("tblTipDefinicije", "TipID", "ProjectID, TipNazivLoc, TipNazivEng, TipType", 9, t(0), t(0), 0)
+            Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID, Broj, Tekst) VALUES (@p0, @p1, @p2, @p3)", tip, SmeID, t(1), t(0))
+        Next
+        Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID, Broj, Tekst) VALUES (17, @p0, 0, N'TB mala firma')", SmeID)
+    End Sub
+
+    Private Shared Function Opened(typeName As String) As Form
+        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = typeName)
+    End Function
+
+    ' The text the Crystal stand-in's viewer shows in the ReportForm the program opened.
+    Private Shared Function ReportText() As String
+        Ui.Pump()
+        Return Opened("ReportForm").Controls.Find("cw", True)(0).Controls(0).Text
+    End Function
+
+    ' The text of the DevExpress stand-in's preview window.
+    Private Shared Function PreviewText() As String
+        Ui.Pump()
+        Return Opened("PreviewWindow").Controls(0).Text
+    End Function
+
+    Private Shared Function D(value As Date) As String
+        Return FormatDateTime(value, DateFormat.ShortDate)
+    End Function
+
+    ' ---- pivots ----
+
+    <Fact>
+    Public Sub PivotPrintsTheContractsByProject()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().PivotToolStripMenuItem)
+            CalnoVex.My.MyProject.Forms.PivotForm.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Matches("TB komponenta \| " & TenderID & " - TB kredit +\| +1,200\.00 \| +1,000\.00", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PivotTotalPrintsPlannedAndContractedValues()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().PivotTotalToolStripMenuItem)
+            CalnoVex.My.MyProject.Forms.PivotTotal.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Matches("TB komponenta \| " & TenderID & " - TB kredit +\| +1,200\.00 \| +1,000\.00 \| +0\.00 \| +1,000\.00", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PivotIzvoriPrintsTheContractsBySource()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().PivotIzvoriToolStripMenuItem)
+            CalnoVex.My.MyProject.Forms.PivotIzvoriForm.cmdPrint.PerformClick()
+            Ui.Pump()
+            Dim text = PreviewText()
+            Assert.Contains("TB izvor / Ugovoreno", text)
+            Assert.Matches(TenderID & " +\| TB kredit \| +1,000\.00", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PivotIzvoriIIPrintsThePostingsByProject()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().PivotIzvoriIIToolStripMenuItem)
+            CalnoVex.My.MyProject.Forms.PivotIzvoriForm2.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Matches("TB group +\| TB cost +\| TB component +\| TB activity +\| +300\.00", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PivotSmeAShowsTheAValuesAndTheContractTotal()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().AToolStripMenuItem)
+            CalnoVex.My.MyProject.Forms.PivotSMEFrom.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Contains("A1 TB iznos", text)
+            Assert.Contains("111", text)
+            Assert.DoesNotContain("B1 TB broj", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PivotSmeBShowsTheBValues()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().BToolStripMenuItem)
+            CalnoVex.My.MyProject.Forms.PivotSMEFrom.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Contains("B1 TB broj", text)
+            Assert.DoesNotContain("A1 TB iznos", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PivotSmeCShowsTheCValues()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().CToolStripMenuItem)
+            CalnoVex.My.MyProject.Forms.PivotSMEFrom.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Contains("C1 TB ocjena", text)
+            Assert.DoesNotContain("B1 TB broj", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    ' ---- the shared date window (SME, loans, projection) ----
+
+    Private Shared Function PrintDates(item As ToolStripMenuItem, Optional odDat As String = Nothing) As String
+        Ui.Click(item)
+        Dim f = CalnoVex.My.MyProject.Forms.UpitnaDatumiFrom
+        f.cboProject.SelectedIndex = f.cboProject.Items.Cast(Of clsComboHolder)().ToList().FindIndex(Function(h) h.Naziv.StartsWith("TBPRJ"))
+        f.txtOdDat.Text = If(odDat, D(New Date(Year(Now), 1, 1)))
+        f.txtDoDat.Text = D(Now)
+        f.cmdPrint.PerformClick()
+        Return ReportText()
+    End Function
+
+    <Fact>
+    Public Sub OstaloSmeReportsTheSmeContractsSignedInThePeriod()
+        Using ui As New Ui
+            Dim text = PrintDates(Ui.MainWindow().OstaloSME1ToolStripMenuItem)
+            Assert.Contains(vbTab & "SME-01" & vbTab & "TB SME contract" & vbTab, text)
+            Assert.Contains(vbTab & "TB Zajmoprimac d.o.o." & vbTab & "<KM>" & vbTab & "5000" & vbTab, text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PregledKreditaReportsTheLoan()
+        Using ui As New Ui
+            Dim text = PrintDates(Ui.MainWindow().PregledkreditaToolStripMenuItem, D(Now))
+            Assert.Contains("TBPRJ" & vbTab & TenderID & vbTab & "TB kredit" & vbTab & "5" & vbTab & "1000" & vbTab & "0" & vbTab & "0" & vbTab & "250" & vbTab & "40" & vbTab & "0" & vbTab & "290", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StanjeNaDanReportsTheLoanBalance()
+        Using ui As New Ui
+            Dim text = PrintDates(Ui.MainWindow().StanjenaDanToolStripMenuItem, D(Now))
+            Assert.Contains(TenderID & vbTab & "TB kredit" & vbTab & "1000" & vbTab & "250" & vbTab & "40" & vbTab & "0" & vbTab & "750", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FmfReportsTheLoan()
+        Using ui As New Ui
+            Dim text = PrintDates(Ui.MainWindow().FMFToolStripMenuItem, D(Now))
+            Assert.Contains("TBPRJ" & vbTab & TenderID & vbTab & "TB kredit" & vbTab & "5" & vbTab & "0" & vbTab & "290", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProjekcijaReportsTheRepayments()
+        Using ui As New Ui
+            Dim text = PrintDates(Ui.MainWindow().ProjekcijaToolStripMenuItem)
+            Assert.Contains(vbTab & "250" & vbTab & "40" & vbTab, text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    ' ---- loan reports window ----
+
+    Private Shared Function PrintKrediti(item As ToolStripMenuItem) As String
+        Ui.Click(item)
+        Dim f = CalnoVex.My.MyProject.Forms.OptionsKrediti
+        f.cboProject.SelectedIndex = f.cboProject.Items.Cast(Of clsComboHolder)().ToList().FindIndex(Function(h) h.Naziv.StartsWith("TBPRJ"))
+        f.txtDoDat.Text = D(Now)
+        f.cmdPrint.PerformClick()
+        Return ReportText()
+    End Function
+
+    <Fact>
+    Public Sub KreditiIzvjestajReportsTheLoanSchedule()
+        Using ui As New Ui
+            Dim text = PrintKrediti(Ui.MainWindow().KreditiIzvjestajObavPotrToolStripMenuItem)
+            Assert.Contains("TB kredit" & vbTab & "TB loan", text)
+            Assert.Matches("\t2\.0\t[^\t]*\t0\t250\t40\t", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DocumentsReportsTheContractDocuments()
+        Using ui As New Ui
+            Dim text = PrintKrediti(Ui.MainWindow().DocumentsToolStripMenuItem)
+            Assert.Contains("TB Zajmoprimac d.o.o." & vbTab & TenderID & "-TB kredit" & vbTab & "TB garancija", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NelogicnostiReportsTheInconsistencies()
+        Using ui As New Ui
+            Dim text = PrintKrediti(Ui.MainWindow().NelogicnostiToolStripMenuItem)
+            Assert.Contains("TB privremeni", text)
+            Assert.DoesNotContain("TB kredit", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    ' ---- loan posting ----
+
+    <Fact>
+    Public Sub KreditiObracunPostsTheDueInstalment()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().KreditiobracunToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.KreditiObavezePotrazivanjaForm
+            f.txtDatum.Text = D(Now)
+            f.txtNalogPotrazivanja.Text = "7101"
+            f.txtNalogObaveza.Text = "7102"
+            ' The program names the posted journals and asks whether to print them: not now.
+            ui.OnDialog("YesNoForm", Sub(d) CType(d, YesNoForm).cmdNe.PerformClick())
+            f.cmdPost.PerformClick()
+            Assert.Equal(250.0 + 40.0, CDbl(db.Scalar("SELECT SUM(DUGUJE) FROM dbo.tblGkMaster WHERE NALOG = 7101 AND UgovorID = " & TenderID)))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    ' ---- other Technical jobs ----
+
+    <Fact>
+    Public Sub OstaloListeReportsTheReportGroups()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().OstaloListeToolStripMenuItem)
+            Dim text = ReportText()
+            Assert.Contains("TB-PLRZ - " & If(UserStuff.CurrentUser.Language = "English", "TB fund", "TB fond lokalni"), text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+
+    Private Shared Sub Pick(cbo As ComboBox, prefix As String)
+        cbo.SelectedIndex = cbo.Items.Cast(Of clsComboHolder)().ToList().FindIndex(Function(h) CStr(h.Naziv).StartsWith(prefix))
+    End Sub
+
+    Private Shared Function Rows(lv As ListView) As List(Of String)
+        Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text))).ToList()
+    End Function
+
+    <Fact>
+    Public Sub KamateManagerListsTheLateDecisionsAndAllWithoutTheFilter()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().ToolStripMenuItemKamateManager)
+            Dim f = CalnoVex.My.MyProject.Forms.KamataManager
+            Assert.Contains(Rows(f.LV), Function(r) r.Contains("TB kamata jedan") AndAlso r.Contains("|30|"))
+            Assert.DoesNotContain(Rows(f.LV), Function(r) r.Contains("TB kamata dva"))
+            f.chkFilter.Checked = False
+            Ui.Pump()
+            Assert.Contains(Rows(f.LV), Function(r) r.Contains("TB kamata dva"))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IosFzoPrintsThePartnersOpenBalance()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().IOSFZOToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.UpitnaIOSFZO
+            f.txtStanjeNaDan.Text = D(Now)
+            f.txtSifra.Text = CStr(PartnerID)
+            f.rbPrikaziSavPromet.Checked = True
+            f.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Matches("21199 +TB kamata jedan TB-R-1 +" & Kupac1 & " +380\.00", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    ' Answers an open-file dialog as the user does: types the file's name and presses Open.
+    Private Shared Sub OpenFile(d As Form, name As String)
+        d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = name
+        d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub CarinaImportsTheCsvRowsWithATaxNumberAndPrintsThem()
+        Dim csv = Path.Combine(Path.GetTempPath(), "tb-carina-" & Guid.NewGuid().ToString("N") & ".csv")
+        File.WriteAllLines(csv, {"JIB;Uvoznik;Mjesto;Tarifa;Kolicina", "4200000000091;TB Uvoz;Mostar;4819;1.250", "4200000000092;TB Trgovina;Tuzla;3923;300", ";TB Bez JIB;Zenica;3923;50"})
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().AmbalazaEECarinaToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.CarinaEEImportForm
+            f.cboJet.SelectedIndex = 3
+            ui.OnDialog("Open CSV file", Sub(d) OpenFile(d, csv))
+            f.cmdBrowse.PerformClick()
+            Assert.Equal(2, f.LV.Items.Count)
+            f.cmdImport.PerformClick()
+            Assert.Equal(1550, CInt(db.Scalar("SELECT SUM(Kolicina) FROM dbo.tblCarinaEEPodaci WHERE Godina = " & Year(Now))))
+            f.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Matches("4200000000091 +TBUvoz +Mostar +4819 +1,250\.00", text)
+            Assert.Matches("4200000000092 +TBTrgovina +Tuzla +3923 +300\.00", text)
+            Assert.DoesNotContain("TBBezJIB", text)
+            Assert.Empty(ui.Messages)
+        End Using
+        File.Delete(csv)
+    End Sub
+
+    <Fact>
+    Public Sub RevolvingEntersTwoLoansAndRefusesOneWithoutAName()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().RevolvingToolStripMenuItem1)
+            Dim f = CalnoVex.My.MyProject.Forms.RevolvingForm
+            For Each naziv In {"TB solarni krov", "TB toplotna pumpa", ""}
+                f.cmdNew.PerformClick()
+                Ui.Pump()
+                Dim s = CalnoVex.My.MyProject.Forms.RevolvingSingle
+                Pick(s.cboProject, "TBPRJ")
+                Pick(s.cboPartner, "TB Zajmoprimac")
+                Pick(s.cboLokacija, "TB grad")
+                Pick(s.cboIzvor, "TB")
+                s.txtNaziv.Text = naziv
+                s.txtUgovoreno.Text = "1000"
+                s.cmdSave.PerformClick()
+                Ui.Pump()
+            Next
+            Assert.Single(ui.Messages)
+            Assert.Contains(Rows(f.LV), Function(r) r.Contains("TB solarni krov"))
+            Assert.Contains(Rows(f.LV), Function(r) r.Contains("TB toplotna pumpa"))
+            Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblRevolving WHERE NazivProjekta IN (N'TB solarni krov', N'TB toplotna pumpa')")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RevolvingWizardPrintsTheLoansOfTheCheckedKinds()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().RevolvingWizardToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.RevolvingWizard
+            f.LVVrsteProjekta.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Industrijski procesi").Checked = False
+            f.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Contains("TB stambena zgrada", text)
+            Assert.DoesNotContain("TB pogon", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AmbalazaPregledPrintsTheRegisterWithBothWasteKindsOnOneLine()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().AmbalazaPregledToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.AmbazalaWizard
+            f.cmdPrint.PerformClick()
+            Dim line = ReportText().Split(CChar(vbLf)).Single(Function(l) l.Contains("TB Ambalaza d.o.o."))
+            Assert.Contains(vbTab & "Uvoznik " & vbTab & "4200000000077" & vbTab & "X" & vbTab & "X" & vbTab & ".", line)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AmbPravnaWizardPrintsTheDecisionsWithTheirBalance()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().AmbPravnaZizzardToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.PravnaWizardForm
+            f.txtStanjeNaDan.Text = D(Now)
+            f.cmdPrint.PerformClick()
+            Dim text = PreviewText()
+            Assert.Matches("TB Zajmoprimac d\.o\.o\. +TB +TB-R-1 +" & System.Text.RegularExpressions.Regex.Escape(D(Dan)) & " +500\.00 +120\.00 [^\n]* +380\.00", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ImportObmetroListsTheReportsOfAFolderAndImportsAPackagingReport()
+        Dim folder = Path.Combine(Path.GetTempPath(), "tb-obmetro-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "PAC_TB_0001.xml"),
+            "<report><reporter><full-name>TB Ambalaza d.o.o.</full-name><id-number>4200000000077</id-number>" &
+            "<business-activity-code>22.22</business-activity-code><business-activity-name>TB proizvodnja</business-activity-name>" &
+            "<authorized-person>TB Osoba</authorized-person><function>direktor</function><phone-number>033 000 000</phone-number></reporter>" &
+            "<operator><full-name>TB Operater</full-name><id-number>4200000000099</id-number><phone-number>033 111 111</phone-number></operator>" &
+            "<period-from>" & Year(Now) & "-01-01</period-from><period-to>" & Year(Now) & "-06-30</period-to><document-year>" & Year(Now) & "</document-year>" &
+            "<items><item><initial-amount>0</initial-amount><imported-amount>120</imported-amount><manufactured-amount>0</manufactured-amount>" &
+            "<exported-amount>0</exported-amount><fbih-non-reusable-amount>120</fbih-non-reusable-amount><rs-non-reusable-amount>0</rs-non-reusable-amount>" &
+            "<bd-non-reusable-amount>0</bd-non-reusable-amount><fbih-reusable-amount>0</fbih-reusable-amount><rs-reusable-amount>0</rs-reusable-amount>" &
+            "<final-amount>0</final-amount><packaged-waste-category><code>150101</code></packaged-waste-category></item></items></report>")
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().ImportObmetroToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.ObmetroImport2
+            f.txtPath.Text = folder
+            ui.OnDialog("Browse For Folder", Sub(d) d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
+            f.cmdBrowse.PerformClick()
+            Ui.Pump()
+            Assert.Equal("PAC_TB_0001.xml|TB Ambalaza d.o.o.|" & D(New Date(Year(Now), 1, 1)) & " - " & D(New Date(Year(Now), 6, 30)), String.Join("|", Rows(f.LV).Single().Split("|"c).Take(3)))
+            f.LV.Items(0).Checked = True
+            f.cmdImport.PerformClick()
+            Assert.Equal(120, CInt(db.Scalar("SELECT A_PAPIR_UU FROM dbo.tblTenderiKupci WHERE OBMETRO = N'PAC_TB_0001'")))
+            Assert.Equal("TB Ambalaza d.o.o.", db.Scalar("SELECT p.PartnerName FROM dbo.tblTenderiKupci k INNER JOIN dbo.tblPartners p ON p.PartnerID = k.PartnerID WHERE k.OBMETRO = N'PAC_TB_0001'"))
+        End Using
+        Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub WmsEntersTwoCasesAndListsThemWithTheirPartners()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().WMSToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.WMSPredmetiForm
+            For Each partner In {"TB Ambalaza d.o.o.", "TB Zajmoprimac d.o.o."}
+                f.cmdNew.PerformClick()
+                f.cboGodina.SelectedIndex = 0
+                Pick(f.cboPartner, partner)
+                f.txtPeriod.Text = "I-" & Year(Now)
+                f.txtOvlastenoLice.Text = "TB Osoba"
+                f.cmdDelete.PerformClick()
+            Next
+            Assert.False(f.PNL.Visible)
+            Assert.Contains(Rows(f.LV), Function(r) r.Contains("|" & f.cboGodina.Items(0).ToString() & "|TB Ambalaza d.o.o.|TB grad|TB kanton|"))
+            Assert.Contains(Rows(f.LV), Function(r) r.Contains("|TB Zajmoprimac d.o.o.|TB grad|"))
+            Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.wmsPredmeti WHERE OVLASTENOLICE = N'TB Osoba'")))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+End Class
