@@ -22,6 +22,7 @@ done
 run Switch.Tests/bin/Debug/net48/Switch.Tests.dll
 # The start tests drive whole CalnoVex processes with xdotool: on a display apart from the in-process tests.
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -noclass CalnoVex.Tests.StartTests
-run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -class CalnoVex.Tests.StartTests
+run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.FirstStartCreatesTheDatabaseAndAWrongPasswordIsRefused
+run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.SecondStartGoesToTheLoginAndSpeaksTheUsersLanguage
 echo "$passed passed, $failed failed"
 exit $rc

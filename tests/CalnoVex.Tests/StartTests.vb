@@ -95,6 +95,7 @@ Public Class StartTests
         Assert.NotEqual("", Window("^FMS.Sys - Log In$"))
         App.Kill()
         App.WaitForExit()
+        Threading.Thread.Sleep(1000)
 
         Using con As New SqlClient.SqlConnection("Data Source=127.0.0.1," & Port & ";Initial Catalog=CALNOVEX;User ID=sa;Password=password")
             con.Open()
