@@ -20,9 +20,10 @@ for proj in */*.Tests.vbproj; do
   dotnet build "$proj" -nologo -v q -clp:ErrorsOnly
 done
 run Switch.Tests/bin/Debug/net48/Switch.Tests.dll
-# The start tests drive whole CalnoVex processes with xdotool: on a display apart from the in-process tests.
-run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -noclass CalnoVex.Tests.StartTests
+# The start tests drive whole CalnoVex processes with xdotool: each on a display of its own, apart from the
+# in-process tests.
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.FirstStartCreatesTheDatabaseAndAWrongPasswordIsRefused
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.SecondStartGoesToTheLoginAndSpeaksTheUsersLanguage
+run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -noclass CalnoVex.Tests.StartTests
 echo "$passed passed, $failed failed"
 exit $rc
