@@ -93,9 +93,9 @@ Public Class StartTests
         Type(Window("^FMS.Sys - SQL Server$"), "127.0.0.1," & Port)
         Click(Window("^&OK$"))
         Assert.NotEqual("", Window("^FMS.Sys - Log In$"))
-        App.Kill()
-        App.WaitForExit()
-        Threading.Thread.Sleep(1000)
+        ' Cancel at the login ends the program.
+        Click(Window("^Cancel$"))
+        Assert.True(App.WaitForExit(30000))
 
         Using con As New SqlClient.SqlConnection("Data Source=127.0.0.1," & Port & ";Initial Catalog=CALNOVEX;User ID=sa;Password=password")
             con.Open()
