@@ -1,7 +1,9 @@
 #!/usr/bin/env bash
-# Builds the test projects and runs every test under Mono inside xvfb-run; ends with "N passed, N failed".
+# Builds the test projects and runs every test under Mono on one xvfb-run display; ends with "N passed, N failed".
 set -euo pipefail
 cd "$(dirname "$0")"
+# One virtual display for the whole run: display servers started one after another can race for the same number.
+if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a bash "$(pwd)/run.sh" "$@"; fi
 export MONO_IOMAP=all
 # Mono keeps the registry under HOME: every run starts with none. Sounds go to a null device.
 runner_home="${NUGET_PACKAGES:-$HOME/.nuget/packages}"
@@ -9,10 +11,10 @@ export HOME="$(mktemp -d)"
 export ALSA_CONFIG_PATH="/usr/share/alsa/alsa.conf:$(pwd)/asound-null.conf"
 runner="$runner_home/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 passed=0; failed=0; rc=0
-# Runs one test assembly (with xunit.console's filters) on a display of its own and adds up its results.
+# Runs one test assembly (with xunit.console's filters) in a process of its own and adds up its results.
 run() {
   local xml; xml="$(mktemp)"
-  xvfb-run -a mono "$runner" "$@" -noshadow -xml "$xml" || rc=1
+  mono "$runner" "$@" -noshadow -xml "$xml" || rc=1
   passed=$((passed + $(grep -o 'passed="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)))
   failed=$((failed + $(grep -o 'failed="[0-9]*"' "$xml" | head -1 | tr -dc 0-9)))
 }
@@ -20,8 +22,8 @@ for proj in */*.Tests.vbproj; do
   dotnet build "$proj" -nologo -v q -clp:ErrorsOnly
 done
 run Switch.Tests/bin/Debug/net48/Switch.Tests.dll
-# The start tests drive whole CalnoVex processes with xdotool: each on a display of its own, apart from the
-# in-process tests.
+# The start tests drive whole CalnoVex processes with xdotool: each in a run of its own, apart from the in-process
+# tests.
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.FirstStartCreatesTheDatabaseAndAWrongPasswordIsRefused
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.SecondStartGoesToTheLoginAndSpeaksTheUsersLanguage
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -noclass CalnoVex.Tests.StartTests
