@@ -23,7 +23,12 @@ Public Class StartTests
         psi.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory
         psi.UseShellExecute = False
         psi.EnvironmentVariables("HOME") = Home
-        App = Process.Start(psi)
+        ' Now and then the virtual display refuses a new client ("Could not open display") and the program ends at
+        ' once: it is then started again.
+        For i = 1 To 3
+            App = Process.Start(psi)
+            If Not App.WaitForExit(3000) Then Exit For
+        Next
     End Sub
 
     Private Shared Function XDoTool(args As String) As String
