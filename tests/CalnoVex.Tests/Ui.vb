@@ -74,5 +74,9 @@ Public Class Ui
             f.Dispose()
         Next
         Pump(100)
+        ' The closed windows' fonts and brushes are let go here, on this thread, not later on the finalizer's while
+        ' the next test draws (Mono's GDI+ can fail on that).
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 End Class
