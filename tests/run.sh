@@ -5,11 +5,12 @@ cd "$(dirname "$0")"
 # One virtual display for the whole run: display servers started one after another can race for the same number.
 if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a bash "$(pwd)/run.sh" "$@"; fi
 export MONO_IOMAP=all
-# Mono keeps the registry under HOME: every run starts with none. Sounds go to a null device.
-runner_home="${NUGET_PACKAGES:-$HOME/.nuget/packages}"
+# Mono keeps the registry under HOME: every run starts with none; the packages stay in the first HOME's folder, where
+# the test projects' restore puts the runner. Sounds go to a null device.
+export NUGET_PACKAGES="${NUGET_PACKAGES:-$HOME/.nuget/packages}"
 export HOME="$(mktemp -d)"
 export ALSA_CONFIG_PATH="/usr/share/alsa/alsa.conf:$(pwd)/asound-null.conf"
-runner="$runner_home/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
+runner="$NUGET_PACKAGES/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 passed=0; failed=0; rc=0
 # Runs one test assembly (with xunit.console's filters) in a process of its own and adds up its results.
 run() {
