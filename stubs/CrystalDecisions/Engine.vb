@@ -45,27 +45,9 @@ Namespace CrystalDecisions.CrystalReports.Engine
             Return sb.ToString
         End Function
 
-        ''' <summary>Prints the report's plain text on the default printer, page after page; start and end page 0 print all of it.</summary>
+        ''' <summary>Prints the report's plain text, all of it, on the default printer or, with none installed, to the printer stand-in.</summary>
         Public Overridable Sub PrintToPrinter(ByVal nCopies As Integer, ByVal collated As Boolean, ByVal startPageN As Integer, ByVal endPageN As Integer)
-            Dim lines() As String = PlainText.Split(New String() {Environment.NewLine}, StringSplitOptions.None)
-            Dim idx As Integer = 0
-            Using pd As New PrintDocument
-                pd.DocumentName = Title
-                pd.PrinterSettings.Copies = CShort(Math.Max(1, nCopies))
-                pd.PrinterSettings.Collate = collated
-                AddHandler pd.PrintPage, Sub(sender As Object, e As PrintPageEventArgs)
-                                             Using f As New Font("Courier New", 10)
-                                                 Dim y As Single = e.MarginBounds.Top
-                                                 Do While idx < lines.Length AndAlso y + f.GetHeight(e.Graphics) <= e.MarginBounds.Bottom
-                                                     e.Graphics.DrawString(lines(idx), f, Brushes.Black, e.MarginBounds.Left, y)
-                                                     y += f.GetHeight(e.Graphics)
-                                                     idx += 1
-                                                 Loop
-                                             End Using
-                                             e.HasMorePages = idx < lines.Length
-                                         End Sub
-                pd.Print()
-            End Using
+            PlainPrinter.Print(Title, PlainText, nCopies, collated)
         End Sub
     End Class
 
