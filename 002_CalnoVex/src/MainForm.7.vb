@@ -354,7 +354,7 @@ Partial Public Class MainForm
         myDA.Dispose()
         mcmd.Dispose()
 
-        tw = New XmlTextWriter("\\webserver.example\c$\inetpub\wwwDNN\oglasi.xml", System.Text.Encoding.UTF8)
+        tw = New XmlTextWriter(My.Settings.WebOglasiFeedPath, System.Text.Encoding.UTF8)
         tw.Formatting = Formatting.Indented
         tw.WriteStartDocument()
         ' The stylesheet instruction must come in the prolog, before the root element, to apply to

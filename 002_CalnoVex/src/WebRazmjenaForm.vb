@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 Imports System.Data.Sql
 Public Class WebRazmjenaForm
     Dim MyReadOnly As Boolean = False
-    Dim DestConnString As String = "server=203.0.113.10;database=eCALNOVEX;uid=sa;pwd=<password>;Connection timeout=60;"
+    Dim DestConnString As String = My.Settings.WebRazmjenaDestConnString
     Dim iRecords As Integer = 0
     Dim iSendType As Integer = 0
     Dim iProjects As Integer = 0

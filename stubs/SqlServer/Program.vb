@@ -1,5 +1,6 @@
 ' Stand-in for Microsoft SQL Server (the host): listens for TDS on 127.0.0.1 and keeps each database in a SQLite file.
-' Usage: mono SqlServer.exe [port] [datafolder] [login] [password]   (defaults: 1433, "data" beside the exe, sa, password)
+' Usage: mono SqlServer.exe [port] [datafolder] [login] [password] [script.sql ...]   (defaults: 1433, "data" beside the exe,
+' sa, password; each script is run once, in master, before the stand-in listens)
 Module Program
 
     Friend Port As Integer = 1433
@@ -21,6 +22,16 @@ Module Program
         Directory.CreateDirectory(DataFolder)
         Databases.Open("master").Close()
         TSqlFunctions.Register()
+        For Each script In args.Skip(4)
+            Dim session As New SqlSession("master", LoginName, Environment.MachineName, "script", 0)
+            Dim w As New TdsWriter
+            session.ExecuteBatch(File.ReadAllText(script), w)
+            session.Close()
+            If w.HasError Then
+                Console.Error.WriteLine("The script " & script & " stopped at an error.")
+                Return 1
+            End If
+        Next
 
         Dim listeners As New List(Of TcpListener)
         For Each address In LocalAddresses()

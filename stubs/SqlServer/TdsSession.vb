@@ -383,12 +383,8 @@ Public Class TdsReader
             Int32()
             UInt16()
             Dim t = TypeInfo()
-            If t.Type = &H63 OrElse t.Type = &H23 OrElse t.Type = &H22 Then
-                Dim parts = Byte1()
-                For k = 1 To parts
-                    Unicode(UInt16())
-                Next
-            End If
+            ' text, ntext and image: the table's name, one US_VARCHAR
+            If t.Type = &H63 OrElse t.Type = &H23 OrElse t.Type = &H22 Then Unicode(UInt16())
             t.Column.Name = Unicode(Byte1())
             list.Add(t)
         Next

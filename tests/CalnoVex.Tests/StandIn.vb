@@ -38,9 +38,9 @@ Public Class StandIn
         End Try
     End Sub
 
-    ' Starts the stand-in and waits until it listens.
-    Public Shared Function StartServer(port As Integer, folder As String) As Process
-        Dim psi As New ProcessStartInfo("mono", String.Format("SqlServer.exe {0} ""{1}""", port, folder))
+    ' Starts the stand-in (with a script to run first, if one is given) and waits until it listens.
+    Public Shared Function StartServer(port As Integer, folder As String, Optional script As String = Nothing) As Process
+        Dim psi As New ProcessStartInfo("mono", String.Format("SqlServer.exe {0} ""{1}""", port, folder) & If(script Is Nothing, "", " sa password """ & script & """"))
         psi.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory
         psi.UseShellExecute = False
         Dim p = Process.Start(psi)

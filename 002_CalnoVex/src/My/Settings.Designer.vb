@@ -53,6 +53,24 @@ Namespace My
                 Return CType(Me("CalnoVex_lorneTraOnLineLicence_lorneTraOnLineLicencing"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("server=203.0.113.10;database=eCALNOVEX;uid=sa;pwd=<password>;Connection timeout=60;")>  _
+        Public ReadOnly Property WebRazmjenaDestConnString() As String
+            Get
+                Return CType(Me("WebRazmjenaDestConnString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("\\webserver.example\c$\inetpub\wwwDNN\oglasi.xml")>  _
+        Public ReadOnly Property WebOglasiFeedPath() As String
+            Get
+                Return CType(Me("WebOglasiFeedPath"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
