@@ -5,6 +5,8 @@ cd "$(dirname "$0")"
 # One virtual display for the whole run: display servers started one after another can race for the same number.
 if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a bash "$(pwd)/run.sh" "$@"; fi
 export MONO_IOMAP=all
+# The program's users run it under Bosnian regional settings (day-first dates, decimal comma): so do the tests.
+export LANG=bs_BA.UTF-8
 # Mono keeps the registry under HOME: every run starts with none; the packages stay in the first HOME's folder, where
 # the test projects' restore puts the runner. Sounds go to a null device.
 export NUGET_PACKAGES="${NUGET_PACKAGES:-$HOME/.nuget/packages}"

@@ -66,10 +66,17 @@ Module SqlValues
         Return "nvarchar"
     End Function
 
+    ' Numeric dates as the login's language (Bosnian, dateformat dmy) reads them: day first, with dots, slashes or
+    ' dashes, such as "31.03.2025.", "31/03/2025" or "31-03-2025 14:30".
+    Private ReadOnly DayFirstFormats() As String = (From sep In {".", "/", "-"} From y In {"yyyy", "yy"} From dot In If(sep = ".", {"", "."}, {""})
+                                                    From t In {"", " H:mm", " H:mm:ss", " H:mm:ss.FFFFFFF"}
+                                                    Select "d" & sep & "M" & sep & y & dot & t).ToArray
+
     Public Function ParseDate(ByVal s As String) As DateTime
         Dim d As DateTime
         s = s.Trim
         If DateTime.TryParseExact(s, DateFormats, Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
+        If DateTime.TryParseExact(s, DayFirstFormats, Inv, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
         Return DateTime.Parse(s, Inv)
     End Function
 

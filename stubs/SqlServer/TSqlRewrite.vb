@@ -558,10 +558,10 @@ Public Module TSqlRewrite
         Return r
     End Function
 
-    ' T-SQL turns a text compared with a datetime column into a date: DatDok = '20240105' (or '2024-01-05', or BETWEEN
-    ' '2024-01-01' AND '2024-01-31') finds the dates kept as '2024-01-05 00:00:00.000'. Such a literal next to a datetime
-    ' column of the statement's tables is written in that form.
-    Private ReadOnly DateLiteral As New Text.RegularExpressions.Regex("^\s*(\d{8}|\d{4}-\d\d-\d\d)([ T]\d\d:\d\d(:\d\d(\.\d+)?)?)?\s*$")
+    ' T-SQL turns a text compared with a datetime column into a date: DatDok = '20240105' (or '2024-01-05', or the
+    ' login's day-first '05.01.2024.', or BETWEEN '2024-01-01' AND '2024-01-31') finds the dates kept as
+    ' '2024-01-05 00:00:00.000'. Such a literal next to a datetime column of the statement's tables is written in that form.
+    Private ReadOnly DateLiteral As New Text.RegularExpressions.Regex("^\s*(\d{8}|\d{4}-\d\d-\d\d|\d{1,2}([./-])\d{1,2}\2\d{2}(\d\d)?\.?)([ T]\d{1,2}:\d\d(:\d\d(\.\d+)?)?)?\s*$")
 
     Private Function DateLiterals(ByVal toks As List(Of Token), ByVal session As SqlSession) As List(Of Token)
         If Not toks.Any(Function(x) x.Kind = TokKind.Str AndAlso DateLiteral.IsMatch(x.Text)) Then Return toks

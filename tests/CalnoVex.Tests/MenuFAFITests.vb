@@ -128,7 +128,7 @@ Public Class MenuFAFITests
             Ui.Pump()
             Assert.Single(ui.Messages)
             Assert.Equal(3, f.LV.Items.Count)   ' two lines and the total
-            Assert.Contains("140.00", Cells(f.LV))
+            Assert.Contains("140,00", Cells(f.LV))
             f.cmdPost.PerformClick()
             Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblSSMaster WHERE Nalog = 7000 AND knjizeno = 1")))
         End Using
@@ -182,7 +182,7 @@ Public Class MenuFAFITests
             f.cmdPrint.PerformClick()
             Dim text = Shown("PreviewWindow")
             Assert.Contains("R-1", text)
-            Assert.Contains("1,500.00", text)
+            Assert.Contains("1.500,00", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -285,7 +285,7 @@ Public Class MenuFAFITests
             For Each naziv In {"Stolica", "Lampa", ""}
                 f.cmdNew.PerformClick()
                 f.txtNazivLoc.Text = "S " & naziv : f.txtNazivEng.Text = naziv
-                f.txtKol.Text = "3" : f.txtCijena.Text = "2.5"
+                f.txtKol.Text = "3" : f.txtCijena.Text = "2,5"
                 f.cmdPrint.PerformClick()
             Next
             Ui.Pump()
@@ -322,7 +322,7 @@ Public Class MenuFAFITests
             Dim text = Shown("PreviewWindow")
             Assert.Contains("Training", text)
             Assert.Contains("Travel", text)
-            Assert.Contains("300.00", text)
+            Assert.Contains("300,00", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -372,7 +372,7 @@ Public Class MenuFAFITests
             f.txfNalog.Text = "8001"
             f.cmdRefresh.PerformClick()
             Assert.Equal(1, f.LV.Items.Count)
-            Assert.Contains("300.00", Cells(f.LV))
+            Assert.Contains("300,00", Cells(f.LV))
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -495,29 +495,22 @@ Public Class MenuFAFITests
             Assert.Empty(ui.Messages)
         End Using
     End Sub
-    ' The annual reports write their quarter dates day first ("31-03-2026"), as the program's users' culture reads them.
     <Fact>
     Public Sub AnnualReportSetsTheYearsFinancingOfAProject()
-        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hr-HR")
-        Try
-            Using ui As New Ui
-                Ui.Click(Ui.MainWindow().FFAnualToolStripMenuItem)
-                Dim f = CalnoVex.My.MyProject.Forms.AnnualForm
-                f.cboProject.SelectedItem = f.cboProject.Items.Cast(Of Object)().First(Function(i) CStr(i.Naziv) = "FAFI")
-                f.cboValuta.SelectedIndex = 0 : f.rb1.Checked = True
-                f.txtDoDat.Text = FormatDateTime(New Date(Dan.Year, 12, 31), DateFormat.ShortDate)
-                f.cmdPrint.PerformClick()
-                Dim text = Shown("ReportForm")
-                Assert.Contains("(Annual1.rpt)", text)
-                Assert.Contains("FINANCING" & vbTab & "By Source" & vbTab & "Source FAFI", text)
-                Assert.Contains(vbTab & "2000" & vbTab & "2000", text)
-                Assert.Contains("Activity FAFI", text)
-                Assert.Empty(ui.Messages)
-            End Using
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = kultura
-        End Try
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().FFAnualToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.AnnualForm
+            f.cboProject.SelectedItem = f.cboProject.Items.Cast(Of Object)().First(Function(i) CStr(i.Naziv) = "FAFI")
+            f.cboValuta.SelectedIndex = 0 : f.rb1.Checked = True
+            f.txtDoDat.Text = FormatDateTime(New Date(Dan.Year, 12, 31), DateFormat.ShortDate)
+            f.cmdPrint.PerformClick()
+            Dim text = Shown("ReportForm")
+            Assert.Contains("(Annual1.rpt)", text)
+            Assert.Contains("FINANCING" & vbTab & "By Source" & vbTab & "Source FAFI", text)
+            Assert.Contains(vbTab & "2000" & vbTab & "2000", text)
+            Assert.Contains("Activity FAFI", text)
+            Assert.Empty(ui.Messages)
+        End Using
     End Sub
     <Fact>
     Public Sub CostsWizardReportsTheExpendituresOfTheCheckedItems()
@@ -550,11 +543,11 @@ Public Class MenuFAFITests
             f.LV.SelectedItems.Clear()
             f.LV.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text = "Source FAFI B").Selected = True
             f.cmdModify.PerformClick()
-            Assert.Equal("100.00", f.txtQ1.Text)
+            Assert.Equal("100,00", f.txtQ1.Text)
             f.txtQ2.Text = "500"
             f.cmdPrint.PerformClick()
             Assert.Equal(500, CDbl(db.Scalar("SELECT Q2 FROM dbo.tblBudget WHERE Opis = N'Plan B'")))
-            Assert.Equal("600.00", f.LV.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text = "Source FAFI B").SubItems(8).Text)
+            Assert.Equal("600,00", f.LV.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(3).Text = "Source FAFI B").SubItems(8).Text)
             f.cmdPrint.PerformClick()
             Ui.Pump()
             Dim u = CalnoVex.My.MyProject.Forms.UpitnaBudget
@@ -584,29 +577,22 @@ Public Class MenuFAFITests
             Assert.Empty(ui.Messages)
         End Using
     End Sub
-    ' The budget's quarters are read day first ("31/03/2026"), as the program's users' culture reads them.
     <Fact>
     Public Sub BudgetExecutionReportsTheExpendituresByCostGroup()
-        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("hr-HR")
-        Try
-            Using ui As New Ui
-                Ui.Click(Ui.MainWindow().BudgetIzvrsenjeToolStripMenuItem)
-                Dim f = CalnoVex.My.MyProject.Forms.UpitnaBudget
-                For Each i As ListViewItem In f.LVProjekti.Items
-                    i.Checked = (i.SubItems(1).Text = "FAFI")
-                Next
-                f.rbTroskovi.Checked = True : f.cboValuta.SelectedIndex = 0
-                f.txtOdDat.Text = FormatDateTime(Dan, DateFormat.ShortDate) : f.txtDoDat.Text = f.txtOdDat.Text
-                f.cmdPrint.PerformClick()
-                Dim text = Shown("ReportForm")
-                Assert.Contains("BudgetIzvrsenjeTroskovi", text)
-                Assert.Contains("Group FAFI", text)
-                Assert.Contains("Travel" & vbTab & "400" & vbTab & "400", text)
-                Assert.Empty(ui.Messages)
-            End Using
-        Finally
-            Threading.Thread.CurrentThread.CurrentCulture = kultura
-        End Try
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().BudgetIzvrsenjeToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.UpitnaBudget
+            For Each i As ListViewItem In f.LVProjekti.Items
+                i.Checked = (i.SubItems(1).Text = "FAFI")
+            Next
+            f.rbTroskovi.Checked = True : f.cboValuta.SelectedIndex = 0
+            f.txtOdDat.Text = FormatDateTime(Dan, DateFormat.ShortDate) : f.txtDoDat.Text = f.txtOdDat.Text
+            f.cmdPrint.PerformClick()
+            Dim text = Shown("ReportForm")
+            Assert.Contains("BudgetIzvrsenjeTroskovi", text)
+            Assert.Contains("Group FAFI", text)
+            Assert.Contains("Travel" & vbTab & "400" & vbTab & "400", text)
+            Assert.Empty(ui.Messages)
+        End Using
     End Sub
 End Class

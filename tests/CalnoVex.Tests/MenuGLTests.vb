@@ -110,7 +110,7 @@ Public Class MenuGLTests
             Dim rows = Cells(f.LV)
             Assert.Equal(4, rows.Count)
             Assert.Contains(rows, Function(r) r.Contains("65091|GL unos|GLPRJ||TR-77"))
-            Assert.Contains("50.00|50.00|0.00", rows.Last())
+            Assert.Contains("50,00|50,00|0,00", rows.Last())
             f.cmdPost.PerformClick()
             Ui.Pump()
             Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblGkMaster WHERE VNID='GL' AND Nalog=77 AND Knjizeno=1")))
@@ -129,7 +129,7 @@ Public Class MenuGLTests
             Dim rows = Cells(f.LV)
             Assert.Equal(3, rows.Count)
             Assert.Contains("IF-5", rows(1))
-            Assert.EndsWith("234.00|0.00|234.00", rows(2))
+            Assert.EndsWith("234,00|0,00|234,00", rows(2))
             Assert.Contains("IF-5", PreviewText())
             Assert.Empty(ui.Messages)
         End Using
@@ -146,7 +146,7 @@ Public Class MenuGLTests
             Dim rows = Cells(f.LV)
             Assert.Equal(3, rows.Count)
             Assert.Contains("UF-17", rows(1))
-            Assert.EndsWith("0.00|117.00|-117.00", rows(2))
+            Assert.EndsWith("0,00|117,00|-117,00", rows(2))
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -162,7 +162,7 @@ Public Class MenuGLTests
             Dim rows = Cells(f.LV)
             Assert.Equal(3, rows.Count)
             Assert.Contains("TR-1", rows(1))
-            Assert.EndsWith("100.00|0.00|100.00", rows(2))
+            Assert.EndsWith("100,00|0,00|100,00", rows(2))
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -304,26 +304,36 @@ Public Class MenuGLTests
         End Using
     End Sub
 
+    ' With two more bills of the supplier (800,00 and 1.170,50, journal 902, taken out again at the end), the file
+    ' writes the amounts with a decimal point and no grouping, as the format wants.
     <Fact>
     Public Sub ElectronicPurchaseLedgerWritesTheSupplierInvoiceToTheFile()
-        Using ui As New Ui
-            Ui.Click(Ui.MainWindow().EKUFeKIFToolStripMenuItem)
-            Dim f = CalnoVex.My.MyProject.Forms.eKUFKIFForm
-            f.rbEKUF.Checked = True
-            f.cboMjesec.SelectedIndex = Dan.Month - 1
-            Dim file = Path.Combine(Path.GetTempPath(), "gl-ekuf-" & Guid.NewGuid().ToString("N") & ".csv")
-            ui.OnDialog("DialogForm", Sub(d)
-                                          ' The user types the file name into the dialog's name box and presses Save.
-                                          Dim all = Descendants(d)
-                                          all.OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                                          all.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
-                                      End Sub)
-            f.cmdPrint.PerformClick()
-            Dim text = IO.File.ReadAllText(file)
-            Assert.Contains("UF-17", text)
-            Assert.Contains("4200000000002", text)
-            Assert.Empty(ui.Messages)
-        End Using
+        Posted(902, "43290", DobavljacID, "UF-800", 0, 800, 0, 0)
+        Posted(902, "43290", DobavljacID, "UF-1170", 0, 1170.5, 0, 0)
+        Try
+            Using ui As New Ui
+                Ui.Click(Ui.MainWindow().EKUFeKIFToolStripMenuItem)
+                Dim f = CalnoVex.My.MyProject.Forms.eKUFKIFForm
+                f.rbEKUF.Checked = True
+                f.cboMjesec.SelectedIndex = Dan.Month - 1
+                Dim file = Path.Combine(Path.GetTempPath(), "gl-ekuf-" & Guid.NewGuid().ToString("N") & ".csv")
+                ui.OnDialog("DialogForm", Sub(d)
+                                              ' The user types the file name into the dialog's name box and presses Save.
+                                              Dim all = Descendants(d)
+                                              all.OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                              all.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                                          End Sub)
+                f.cmdPrint.PerformClick()
+                Dim text = IO.File.ReadAllText(file)
+                Assert.Contains("UF-17", text)
+                Assert.Contains("4200000000002", text)
+                Assert.Contains(";800.00;800.00;0.00;", text)
+                Assert.Contains(";1170.50;1170.50;0.00;", text)
+                Assert.Empty(ui.Messages)
+            End Using
+        Finally
+            Exec("DELETE FROM dbo.tblGkMaster WHERE VNID = N'GL' AND Nalog = @p0", 902)
+        End Try
     End Sub
 
     <Fact>
@@ -336,8 +346,8 @@ Public Class MenuGLTests
             f.cmdPrint.PerformClick()
             Dim rows = Cells(f.LV)
             Assert.Equal(3, rows.Count)
-            Assert.Equal(Format(Dan, "MM/yyyy") & "|0.00|234.00|-234.00", rows(1))
-            Assert.Contains("234.00", PreviewText())
+            Assert.Equal(Format(Dan, "MM/yyyy") & "|0,00|234,00|-234,00", rows(1))
+            Assert.Contains("234,00", PreviewText())
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -363,7 +373,7 @@ Public Class MenuGLTests
             f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
             f.cmdPrint.PerformClick()
             Dim rows = Cells(f.LV)
-            Assert.Contains("65090|GL troskovi|0.00|0.00|100.00|0.00|100.00|0.00|100.00", rows)
+            Assert.Contains("65090|GL troskovi|0,00|0,00|100,00|0,00|100,00|0,00|100,00", rows)
             Assert.Contains("GL prihodi", PreviewText())
             Assert.Empty(ui.Messages)
         End Using
@@ -377,7 +387,7 @@ Public Class MenuGLTests
             f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
             f.cmdPrint.PerformClick()
             Dim rows = Cells(f.LV)
-            Assert.Contains(KupacID & "|GL Kupac d.o.o.|0.00|0.00|234.00|0.00|234.00|0.00|234.00", rows)
+            Assert.Contains(KupacID & "|GL Kupac d.o.o.|0,00|0,00|234,00|0,00|234,00|0,00|234,00", rows)
             Assert.DoesNotContain(rows, Function(r) r.Contains("GL Dobavljac"))
             Assert.Empty(ui.Messages)
         End Using
@@ -391,7 +401,7 @@ Public Class MenuGLTests
             f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
             f.cmdPrint.PerformClick()
             Dim rows = Cells(f.LV)
-            Assert.Contains(DobavljacID & "|GL Dobavljac d.o.o.|0.00|0.00|0.00|117.00|0.00|117.00|-117.00", rows)
+            Assert.Contains(DobavljacID & "|GL Dobavljac d.o.o.|0,00|0,00|0,00|117,00|0,00|117,00|-117,00", rows)
             Assert.DoesNotContain(rows, Function(r) r.Contains("GL Kupac"))
             Assert.Empty(ui.Messages)
         End Using
@@ -437,7 +447,7 @@ Public Class MenuGLTests
             f.cmdPrint.PerformClick()
             Dim rows = Cells(f.LV)
             Assert.Equal(3, rows.Count)
-            Assert.EndsWith("100.00|0.00|100.00", rows(2))
+            Assert.EndsWith("100,00|0,00|100,00", rows(2))
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -451,7 +461,7 @@ Public Class MenuGLTests
             f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
             f.cmdPrint.PerformClick()
             Dim rows = Cells(f.LV)
-            Assert.Contains(KupacID & "|GL Kupac d.o.o.|0.00|0.00|234.00|0.00|234.00|0.00|234.00", rows)
+            Assert.Contains(KupacID & "|GL Kupac d.o.o.|0,00|0,00|234,00|0,00|234,00|0,00|234,00", rows)
             Assert.Contains("GL Kupac d.o.o.", PreviewText())
             Assert.Empty(ui.Messages)
         End Using

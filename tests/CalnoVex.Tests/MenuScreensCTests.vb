@@ -64,7 +64,7 @@ Public Class MenuScreensCTests
             f.lbnPartner.Text = CheckPartner(f.txtPartner.Text)
             f.txtDetails.Text = "Ugovor C"
             f.txtMinistar.Text = "Ministar C"
-            f.txtIznos.Text = "150.50"
+            f.txtIznos.Text = "150,50"
             f.cmdPrint.PerformClick()
             Ui.Pump()
             Assert.Empty(ui.Messages)

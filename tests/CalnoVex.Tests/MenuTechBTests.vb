@@ -108,7 +108,7 @@ Public Class MenuTechBTests
             Ui.Click(Ui.MainWindow().PivotToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotForm.cmdPrint.PerformClick()
             Dim text = PreviewText()
-            Assert.Matches("TB komponenta \| " & TenderID & " - TB kredit +\| +1,200\.00 \| +1,000\.00", text)
+            Assert.Matches("TB komponenta \| " & TenderID & " - TB kredit +\| +1\.200,00 \| +1\.000,00", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -119,7 +119,7 @@ Public Class MenuTechBTests
             Ui.Click(Ui.MainWindow().PivotTotalToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotTotal.cmdPrint.PerformClick()
             Dim text = PreviewText()
-            Assert.Matches("TB komponenta \| " & TenderID & " - TB kredit +\| +1,200\.00 \| +1,000\.00 \| +0\.00 \| +1,000\.00", text)
+            Assert.Matches("TB komponenta \| " & TenderID & " - TB kredit +\| +1\.200,00 \| +1\.000,00 \| +0,00 \| +1\.000,00", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -132,7 +132,7 @@ Public Class MenuTechBTests
             Ui.Pump()
             Dim text = PreviewText()
             Assert.Contains("TB izvor / Ugovoreno", text)
-            Assert.Matches(TenderID & " +\| TB kredit \| +1,000\.00", text)
+            Assert.Matches(TenderID & " +\| TB kredit \| +1\.000,00", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -143,7 +143,7 @@ Public Class MenuTechBTests
             Ui.Click(Ui.MainWindow().PivotIzvoriIIToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotIzvoriForm2.cmdPrint.PerformClick()
             Dim text = PreviewText()
-            Assert.Matches("TB group +\| TB cost +\| TB component +\| TB activity +\| +300\.00", text)
+            Assert.Matches("TB group +\| TB cost +\| TB component +\| TB activity +\| +300,00", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -346,7 +346,7 @@ Public Class MenuTechBTests
             f.rbPrikaziSavPromet.Checked = True
             f.cmdPrint.PerformClick()
             Dim text = PreviewText()
-            Assert.Matches("21199 +TB kamata jedan TB-R-1 +" & Kupac1 & " +380\.00", text)
+            Assert.Matches("21199 +TB kamata jedan TB-R-1 +" & Kupac1 & " +380,00", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -372,8 +372,8 @@ Public Class MenuTechBTests
             Assert.Equal(1550, CInt(db.Scalar("SELECT SUM(Kolicina) FROM dbo.tblCarinaEEPodaci WHERE Godina = " & Year(Now))))
             f.cmdPrint.PerformClick()
             Dim text = PreviewText()
-            Assert.Matches("4200000000091 +TBUvoz +Mostar +4819 +1,250\.00", text)
-            Assert.Matches("4200000000092 +TBTrgovina +Tuzla +3923 +300\.00", text)
+            Assert.Matches("4200000000091 +TBUvoz +Mostar +4819 +1\.250,00", text)
+            Assert.Matches("4200000000092 +TBTrgovina +Tuzla +3923 +300,00", text)
             Assert.DoesNotContain("TBBezJIB", text)
             Assert.Empty(ui.Messages)
         End Using
@@ -439,7 +439,7 @@ Public Class MenuTechBTests
             f.txtStanjeNaDan.Text = D(Now)
             f.cmdPrint.PerformClick()
             Dim text = PreviewText()
-            Assert.Matches("TB Zajmoprimac d\.o\.o\. +TB +TB-R-1 +" & System.Text.RegularExpressions.Regex.Escape(D(Dan)) & " +500\.00 +120\.00 [^\n]* +380\.00", text)
+            Assert.Matches("TB Zajmoprimac d\.o\.o\. +TB +TB-R-1 +" & System.Text.RegularExpressions.Regex.Escape(D(Dan)) & " +500,00 +120,00 [^\n]* +380,00", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
