@@ -300,7 +300,7 @@ Partial Public Class OptionsForm
         Dim NewRow As DataRow
         Dim Prm As SqlParameter
         Dim Vr As Double
-        Dim RepID As Integer
+        Dim RepID As String
         Dim Tim1 As Integer
         Dim a As Integer = 0
         Dim SPNaziv As String

@@ -372,14 +372,14 @@ Partial Public Class PlaceFBIHServisi
 
         Dim MjesecID As Integer
         Dim Godina As Integer
-        MjesecID = CInt(LVPlace.SelectedItems(0).SubItems(1).Text)
-        Godina = CInt(LVPlace.SelectedItems(0).SubItems(2).Text)
+        MjesecID = CInt(LVPlace.SelectedItems(0).SubItems(2).Text)
+        Godina = CInt(LVPlace.SelectedItems(0).SubItems(1).Text)
         ' Fills in the first and last day of the selected month. DaysInMonth handles short months:
         ' month 2 of a leap year gives 29. A month outside 1 to 12 makes DaysInMonth throw.
-        txtOdDat.Text = "1/" & CStr(Godina) & "/" & CStr(MjesecID)
+        txtOdDat.Text = "1/" & CStr(MjesecID) & "/" & CStr(Godina)
         ' Rewrites the date in the short date format of the current culture.
         txtOdDat.Text = FormatDateTime(CDate(txtOdDat.Text), DateFormat.ShortDate)
-        txtDoDat.Text = CStr(DateTime.DaysInMonth(Godina, MjesecID)) & "/" & CStr(Godina) & "/" & CStr(MjesecID)
+        txtDoDat.Text = CStr(DateTime.DaysInMonth(Godina, MjesecID)) & "/" & CStr(MjesecID) & "/" & CStr(Godina)
         txtDoDat.Text = FormatDateTime(CDate(txtDoDat.Text), DateFormat.ShortDate)
 
     End Sub

@@ -2989,3 +2989,13 @@ IF NOT EXISTS (SELECT * FROM dbo.tblUsers)
 INSERT INTO dbo.tblUsers (UserName, LogIn, Password, Zvuk, Language, EMail, SY, GL, FA, FI, TE, TL, SA, PL, WEB, EV, DirectPrint)
 VALUES (N'FMS.Sys Administrator', N'admin', N'1276878728F94657', 0, N'English', N'', 2, 2, 2, 2, 2, 2, 2, 2, 2, 2, 0)
 GO
+
+-- The work types of the time sheets, those a payroll line counts hours of: regular work, overtime, sick leave, other.
+IF NOT EXISTS (SELECT * FROM dbo.tblEvidencijaVrstaRada)
+BEGIN
+	INSERT INTO dbo.tblEvidencijaVrstaRada (VrstaEng, VrstaLoc) VALUES (N'Regular work', N'Redovni rad')
+	INSERT INTO dbo.tblEvidencijaVrstaRada (VrstaEng, VrstaLoc) VALUES (N'Overtime', N'Prekovremeni rad')
+	INSERT INTO dbo.tblEvidencijaVrstaRada (VrstaEng, VrstaLoc) VALUES (N'Sick leave', N'Bolovanje')
+	INSERT INTO dbo.tblEvidencijaVrstaRada (VrstaEng, VrstaLoc) VALUES (N'Other', N'Ostalo')
+END
+GO
