@@ -35,7 +35,8 @@ Public Class MenuPayrollOldTests
 
     ' A run of the year and month with a line for each employee: net 1000 and 2000, tax 50 and 100, Ana's loan of 100.
     Private Shared Function SeedRun(godina As Integer, mjesec As Integer) As Integer
-        Exec("INSERT INTO dbo.tblPlaZag_FBIH (Godina, Mjesec, Dio, FOND, OSNOV) VALUES (@p0, @p1, 1, 160, 1000)", godina, mjesec)
+        Exec("INSERT INTO dbo.tblPlaZag_FBIH (Godina, Mjesec, Dio, FOND, OSNOV, PIOR_POSTO, ZDRR_POSTO, NEZR_POSTO, PIOF_POSTO, ZDRF_POSTO, NEZF_POSTO, POREZ_POSTO, POREZN_POSTO, POREZV_POSTO) " &
+             "VALUES (@p0, @p1, 1, 160, 1000, 25, 0, 0, 10, 0, 0, 5, 0, 0)", godina, mjesec)
         Dim plzid = CInt(Exec("SELECT MAX(PLZID) FROM dbo.tblPlaZag_FBIH"))
         For Each e In {New With {.ID = Ana, .Neto = 1000.0, .Ob = 100.0}, New With {.ID = Bruno, .Neto = 2000.0, .Ob = 0.0}}
             Exec("INSERT INTO dbo.tblPlaSta_FBIH (PLZID, ZaposleniID, SATI, NETO, PIOR_IZNOS, PIOF_IZNOS, POR_IZNOS, BRUTO, OB1_NAZIV, OB1_IZNOS, OB1_BANKA, OB1_RACUN, CASH) " &
@@ -75,9 +76,10 @@ Public Class MenuPayrollOldTests
         Return s
     End Function
 
-    Private Shared Sub WithFBiH(job As Action)
+    ' Runs a job in a localisation (1 FBiH, 3 RS), which My Company sets; the company's setting comes back afterwards.
+    Private Shared Sub InLocalisation(lokalizacija As Integer, job As Action)
         Dim before = SinglesStuff.MojaFirma.Lokalizacija
-        SinglesStuff.MojaFirma.Lokalizacija = 1
+        SinglesStuff.MojaFirma.Lokalizacija = lokalizacija
         Try
             job()
         Finally
@@ -87,7 +89,7 @@ Public Class MenuPayrollOldTests
 
     <Fact>
     Public Sub PayrollMakesARunForTheTwoEmployeesAndPrintsItsSummary()
-        WithFBiH(Sub()
+        InLocalisation(1, Sub()
                      Using ui As New Ui
                          Ui.Click(Ui.MainWindow().ObracunToolStripMenuItem)
                          Dim f = CalnoVex.My.MyProject.Forms.PlaceFBIH
@@ -120,7 +122,7 @@ Public Class MenuPayrollOldTests
     <Fact>
     Public Sub PayrollServicesPostTheRunToTheJournal()
         Exec("UPDATE dbo.tblSingles SET NetoOB = 230, NetoTR = 520, ObustaveOB = N'231', PioOB = N'232', PioTR = N'521', PorOB = N'233', PorTR = N'522'")
-        WithFBiH(Sub()
+        InLocalisation(1, Sub()
                      Using ui As New Ui
                          Service(OpenRun(SeedRun(2018, 3)), 3)
                          Assert.Single(ui.Messages)
@@ -139,7 +141,7 @@ Public Class MenuPayrollOldTests
 
     <Fact>
     Public Sub PayrollServicesMakeTheTransferOrdersOfTheRun()
-        WithFBiH(Sub()
+        InLocalisation(1, Sub()
                      Using ui As New Ui
                          ui.OnDialog("YesNoForm", Sub(d) CType(d, YesNoForm).cmdNe.PerformClick())
                          Service(OpenRun(SeedRun(2017, 4)), 4)
@@ -155,6 +157,23 @@ Public Class MenuPayrollOldTests
         Assert.Equal(100, CDbl(Exec("SELECT Iznos " & Orders & "Rac2 = N'1540000000000009'")))
         Assert.Equal("PO Kreditna banka", Exec("SELECT Primalac " & Orders & "Rac2 = N'1540000000000009'"))
         Assert.Equal(2900, CDbl(Exec("SELECT Iznos " & Orders & "Rac2 = N'1990000000000001'")))
+    End Sub
+
+    <Fact>
+    Public Sub PayrollRSListsTheLinesOfTheRunWithTheirGrossPay()
+        Dim plzid = SeedRun(2016, 5)
+        InLocalisation(3, Sub()
+                              Using ui As New Ui
+                                  Ui.Click(Ui.MainWindow().ObracunToolStripMenuItem)
+                                  Dim f = CalnoVex.My.MyProject.Forms.PlaceRS
+                                  For Each i As ListViewItem In f.LB.Items
+                                      i.Selected = (i.Text = CStr(plzid))
+                                  Next
+                                  Dim row = f.LV.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = "PO Bruno Bric")
+                                  Assert.Equal({FormatNumber(2600, 2), FormatNumber(2000, 2)}, {row.SubItems(3).Text, row.SubItems(4).Text})
+                                  Assert.Empty(ui.Messages)
+                              End Using
+                          End Sub)
     End Sub
 
     <Fact>

@@ -483,8 +483,8 @@ GO
 CREATE PROCEDURE dbo.PlaceFBIH_LV
 	@PLZID int
 AS
-SELECT dbo.tblPlaSta_FBIH.PLSID, dbo.tblUsers.UserName, dbo.tblPlaSta_FBIH.SATI AS Sati, dbo.tblPlaSta_FBIH.NETO AS Neto,
-	dbo.tblPlaSta_FBIH.CASH AS Cash
+SELECT dbo.tblPlaSta_FBIH.PLSID, dbo.tblUsers.UserName, dbo.tblPlaSta_FBIH.SATI AS Sati, dbo.tblPlaSta_FBIH.BRUTO AS Bruto,
+	dbo.tblPlaSta_FBIH.NETO AS Neto, dbo.tblPlaSta_FBIH.CASH AS Cash
 FROM dbo.tblPlaSta_FBIH LEFT OUTER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
 ORDER BY dbo.tblUsers.UserName

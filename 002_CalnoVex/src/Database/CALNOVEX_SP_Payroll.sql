@@ -329,15 +329,16 @@ CREATE PROCEDURE dbo.VirmaniPla_Porez
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_POREZ_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.POR_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_POREZ_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.POR_IZNOS, 0)), 2) <> 0
 GO
@@ -356,15 +357,16 @@ CREATE PROCEDURE dbo.VirmaniPla_Zdr92
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_ZDR92_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.92, 2),
 	N'', dbo.tblSingles.JIB, N'', N'712112', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_ZDR92_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.92, 2) <> 0
 GO
@@ -383,15 +385,16 @@ CREATE PROCEDURE dbo.VirmaniPla_Zdr8
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_ZDR8_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.08, 2),
 	N'', dbo.tblSingles.JIB, N'', N'712112', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_ZDR8_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.08, 2) <> 0
 GO
@@ -410,15 +413,16 @@ CREATE PROCEDURE dbo.VirmaniPla_PIO
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_PIO_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.PIOR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.PIOF_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'712111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PIO_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.PIOR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.PIOF_IZNOS, 0)), 2) <> 0
 GO
@@ -437,15 +441,16 @@ CREATE PROCEDURE dbo.VirmaniPla_Nez70
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_NEZ70_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.7, 2),
 	N'', dbo.tblSingles.JIB, N'', N'712113', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_NEZ70_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.7, 2) <> 0
 GO
@@ -464,15 +469,16 @@ CREATE PROCEDURE dbo.VirmaniPla_Nez30
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_NEZ30_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.3, 2),
 	N'', dbo.tblSingles.JIB, N'', N'712113', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_NEZ30_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.3, 2) <> 0
 GO
@@ -491,15 +497,16 @@ CREATE PROCEDURE dbo.VirmaniPla_PorN
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_PORN_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.PORN_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PORN_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.PORN_IZNOS, 0)), 2) <> 0
 GO
@@ -518,15 +525,16 @@ CREATE PROCEDURE dbo.VirmaniPla_PorV
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_PORV_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.POREZV_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PORV_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.POREZV_IZNOS, 0)), 2) <> 0
 GO
@@ -545,7 +553,7 @@ CREATE PROCEDURE dbo.VirmaniPla_Obustave1
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA,
 	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblPlaSta_FBIH.OB1_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblPlaSta_FBIH.OB1_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblPlaSta_FBIH.OB1_RACUN,
 	ROUND(dbo.tblPlaSta_FBIH.OB1_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblPlaSta_FBIH.OB1_PNB, @OdDat, @DoDat, @Vrsta
@@ -568,7 +576,7 @@ CREATE PROCEDURE dbo.VirmaniPla_Obustave2
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA,
 	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblPlaSta_FBIH.OB2_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblPlaSta_FBIH.OB2_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblPlaSta_FBIH.OB2_RACUN,
 	ROUND(dbo.tblPlaSta_FBIH.OB2_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblPlaSta_FBIH.OB2_PNB, @OdDat, @DoDat, @Vrsta
@@ -591,7 +599,7 @@ CREATE PROCEDURE dbo.VirmaniPla_Obustave3
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA,
 	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblPlaSta_FBIH.OB3_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblPlaSta_FBIH.OB3_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblPlaSta_FBIH.OB3_RACUN,
 	ROUND(dbo.tblPlaSta_FBIH.OB3_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblPlaSta_FBIH.OB3_PNB, @OdDat, @DoDat, @Vrsta
@@ -614,12 +622,13 @@ CREATE PROCEDURE dbo.VirmaniPla_Cek
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha,
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
+	ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2),
+	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
 	dbo.tblUsers.MJESTOISPLATERACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2) <> 0
 GO
@@ -638,12 +647,13 @@ CREATE PROCEDURE dbo.VirmaniPla_Dodatak1
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblPlaSta_FBIH.DOD1_NAZIV)),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblPlaSta_FBIH.DOD1_NAZIV)),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0)), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
+	ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0)), 2),
+	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
 	dbo.tblUsers.MJESTOISPLATERACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0)), 2) <> 0
 GO
@@ -662,12 +672,13 @@ CREATE PROCEDURE dbo.VirmaniPla_Dodatak2
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblPlaSta_FBIH.DOD2_NAZIV)),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblPlaSta_FBIH.DOD2_NAZIV)),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
+	ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2),
+	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
 FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
 	dbo.tblUsers.MJESTOISPLATERACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2) <> 0
 GO
@@ -688,15 +699,16 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Porez
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_POREZ_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.POR_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_POREZ_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.POR_IZNOS, 0)), 2) <> 0
 GO
@@ -715,15 +727,16 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Zdr92
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_ZDR92_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.92, 2),
 	N'', dbo.tblSingles.JIB, N'', N'712112', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_ZDR92_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.92, 2) <> 0
 GO
@@ -742,15 +755,16 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Zdr8
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_ZDR8_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.08, 2),
 	N'', dbo.tblSingles.JIB, N'', N'712112', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_ZDR8_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.08, 2) <> 0
 GO
@@ -769,15 +783,16 @@ CREATE PROCEDURE dbo.VirmaniPla_New_PIO
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_PIO_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.PIOR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.PIOF_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'712111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PIO_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.PIOR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.PIOF_IZNOS, 0)), 2) <> 0
 GO
@@ -796,15 +811,16 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Nez70
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_NEZ70_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.7, 2),
 	N'', dbo.tblSingles.JIB, N'', N'712113', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_NEZ70_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.7, 2) <> 0
 GO
@@ -823,15 +839,16 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Nez30
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_NEZ30_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.3, 2),
 	N'', dbo.tblSingles.JIB, N'', N'712113', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_NEZ30_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.3, 2) <> 0
 GO
@@ -850,15 +867,16 @@ CREATE PROCEDURE dbo.VirmaniPla_New_PorN
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_PORN_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.PORN_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PORN_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.PORN_IZNOS, 0)), 2) <> 0
 GO
@@ -877,15 +895,16 @@ CREATE PROCEDURE dbo.VirmaniPla_New_PorV
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_PORV_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.POREZV_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PORV_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.POREZV_IZNOS, 0)), 2) <> 0
 GO
@@ -904,7 +923,7 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Obustave1
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA,
 	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_FBIH.OB1_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_FBIH.OB1_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_FBIH.OB1_RACUN,
 	ROUND(dbo.tblNewPlaSta_FBIH.OB1_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_FBIH.OB1_PNB, @OdDat, @DoDat, @Vrsta
@@ -927,7 +946,7 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Obustave2
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA,
 	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_FBIH.OB2_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_FBIH.OB2_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_FBIH.OB2_RACUN,
 	ROUND(dbo.tblNewPlaSta_FBIH.OB2_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_FBIH.OB2_PNB, @OdDat, @DoDat, @Vrsta
@@ -950,7 +969,7 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Obustave3
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA,
 	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_FBIH.OB3_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_FBIH.OB3_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_FBIH.OB3_RACUN,
 	ROUND(dbo.tblNewPlaSta_FBIH.OB3_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_FBIH.OB3_PNB, @OdDat, @DoDat, @Vrsta
@@ -973,12 +992,13 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Cek
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha,
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
+	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2),
+	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
 	dbo.tblUsers.MJESTOISPLATERACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2) <> 0
 GO
@@ -997,12 +1017,13 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Dodatak1
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_FBIH.DOD1_NAZIV)),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_FBIH.DOD1_NAZIV)),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0)), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
+	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0)), 2),
+	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
 	dbo.tblUsers.MJESTOISPLATERACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0)), 2) <> 0
 GO
@@ -1021,12 +1042,13 @@ CREATE PROCEDURE dbo.VirmaniPla_New_Dodatak2
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_FBIH.DOD2_NAZIV)),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_FBIH.DOD2_NAZIV)),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
+	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2),
+	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
 	dbo.tblUsers.MJESTOISPLATERACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2) <> 0
 GO
@@ -1047,15 +1069,16 @@ CREATE PROCEDURE dbo.VirmaniPlaRS_Doprinosi
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_PIO_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.PIO_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.ZDR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.NEZ_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.DJE_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_RS.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_RS.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblNewPlaZag_RS ON dbo.tblNewPlaSta_RS.PLZID = dbo.tblNewPlaZag_RS.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_RS.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PIO_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.PIO_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.ZDR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.NEZ_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.DJE_IZNOS, 0)), 2) <> 0
 GO
@@ -1074,15 +1097,16 @@ CREATE PROCEDURE dbo.VirmaniPlaRS_Porez
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
 	dbo.tblGradovi.PLACE_POREZ_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.POR_IZNOS, 0)), 2),
 	N'', dbo.tblSingles.JIB, N'', N'', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_RS.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_RS.Mjesec AS nvarchar(2)), 2), 10),
+	@OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblNewPlaZag_RS ON dbo.tblNewPlaSta_RS.PLZID = dbo.tblNewPlaZag_RS.PLZID
 	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID
 	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
 	dbo.tblNewPlaZag_RS.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_POREZ_RACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.POR_IZNOS, 0)), 2) <> 0
 GO
@@ -1101,7 +1125,7 @@ CREATE PROCEDURE dbo.VirmaniPlaRS_Obustave1
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA,
 	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_RS.OB1_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_RS.OB1_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_RS.OB1_RACUN,
 	ROUND(dbo.tblNewPlaSta_RS.OB1_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_RS.OB1_PNB, @OdDat, @DoDat, @Vrsta
@@ -1124,7 +1148,7 @@ CREATE PROCEDURE dbo.VirmaniPlaRS_Obustave2
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA,
 	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_RS.OB2_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_RS.OB2_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_RS.OB2_RACUN,
 	ROUND(dbo.tblNewPlaSta_RS.OB2_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_RS.OB2_PNB, @OdDat, @DoDat, @Vrsta
@@ -1147,7 +1171,7 @@ CREATE PROCEDURE dbo.VirmaniPlaRS_Obustave3
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA,
 	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_RS.OB3_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_RS.OB3_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_RS.OB3_RACUN,
 	ROUND(dbo.tblNewPlaSta_RS.OB3_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_RS.OB3_PNB, @OdDat, @DoDat, @Vrsta
@@ -1170,12 +1194,13 @@ CREATE PROCEDURE dbo.VirmaniPlaRS_Cek
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), @Svrha,
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha,
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.CASH, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
+	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.CASH, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2),
+	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
 	dbo.tblUsers.MJESTOISPLATERACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.CASH, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2) <> 0
 GO
@@ -1194,12 +1219,13 @@ CREATE PROCEDURE dbo.VirmaniPlaRS_Dodatak1
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_RS.DOD1_NAZIV)),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_RS.DOD1_NAZIV)),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0)), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
+	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0)), 2),
+	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
 	dbo.tblUsers.MJESTOISPLATERACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0)), 2) <> 0
 GO
@@ -1218,12 +1244,13 @@ CREATE PROCEDURE dbo.VirmaniPlaRS_Dodatak2
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, ISNULL(dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name), ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_RS.DOD2_NAZIV)),
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_RS.DOD2_NAZIV)),
 	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
+	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2),
+	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
 FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
 WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Name, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
 	dbo.tblUsers.MJESTOISPLATERACUN
 HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2) <> 0
 GO
