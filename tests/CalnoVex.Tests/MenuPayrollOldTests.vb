@@ -1,5 +1,6 @@
-' The jobs of the first payroll calculation (Payroll, FBiH localisation), each opened from the main window as the user
-' does, over two employees of one municipality, whose tax and contribution accounts the first test seeds.
+' The jobs of the first payroll calculation (Payroll, FBiH localisation; the run list also in RS), each opened from the
+' main window as the user does, over two employees of one municipality, whose tax and contribution accounts the first
+' test seeds.
 <Collection("StandIn")>
 Public Class MenuPayrollOldTests
 
