@@ -14,8 +14,8 @@ Public Class LiveUpdateForm
     Dim InternetVerzija As String = "1.00.0000"
     Dim TrenutnaVerzija As String = ""
     Dim ApplicationPath As String = ""
-    Dim sWebCheck As String = "http://download.lornetra.example/FMS/"
-    Dim sWebCheckCommon As String = "http://download.lornetra.example/FMS/"
+    Dim sWebCheck As String = My.Settings.LiveUpdateServer
+    Dim sWebCheckCommon As String = My.Settings.LiveUpdateServer
     Dim MainRegistry As String = "Software\lorneTra\FMS.Sys"
     Dim DefaultApplicationPath As String = "c:\Program files\lorneTra\FMS.Sys"
     Dim NazivInfoFile As String = "fmssinfo.xml"

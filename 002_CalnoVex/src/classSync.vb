@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class classSync
 
-    Private sWebCheck As String = "http://download.updates.example/FMS/"
+    Private sWebCheck As String = My.Settings.VerzijaServer
     Private NazivInfoFile As String = "fmssinfo.xml"
     Private _clientApp As Form
 

@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class classSyncKurs
 
-    Private sWebCheck As String = "http://www.cbbh.ba/"
+    Private sWebCheck As String = My.Settings.KursnaListaServer
     Private NazivInfoFile As String = "kursna_bs.xml"
     Private _clientApp As Form
 

@@ -53,6 +53,33 @@ Namespace My
                 Return CType(Me("CalnoVex_lorneTraOnLineLicence_lorneTraOnLineLicencing"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://download.lornetra.example/FMS/")>  _
+        Public ReadOnly Property LiveUpdateServer() As String
+            Get
+                Return CType(Me("LiveUpdateServer"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://download.updates.example/FMS/")>  _
+        Public ReadOnly Property VerzijaServer() As String
+            Get
+                Return CType(Me("VerzijaServer"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.cbbh.ba/")>  _
+        Public ReadOnly Property KursnaListaServer() As String
+            Get
+                Return CType(Me("KursnaListaServer"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
