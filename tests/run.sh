@@ -23,10 +23,12 @@ for proj in */*.Tests.vbproj; do
   dotnet build "$proj" -nologo -v q -clp:ErrorsOnly
 done
 run Switch.Tests/bin/Debug/net48/Switch.Tests.dll
-# The start tests drive whole CalnoVex processes with xdotool: each in a run of its own, apart from the in-process
-# tests.
+# The start and live-update tests drive whole CalnoVex processes with xdotool: each in a run of its own, apart from the
+# in-process tests.
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.FirstStartCreatesTheDatabaseAndAWrongPasswordIsRefused
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.SecondStartGoesToTheLoginAndSpeaksTheUsersLanguage
-run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -noclass CalnoVex.Tests.StartTests
+run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.LiveUpdateTests.PokreniPutsTheNewVersionInPlaceThroughSwitch
+run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.LiveUpdateTests.TheSameVersionIsAlreadyTheNewest
+run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -noclass CalnoVex.Tests.StartTests -noclass CalnoVex.Tests.LiveUpdateTests
 echo "$passed passed, $failed failed"
 exit $rc

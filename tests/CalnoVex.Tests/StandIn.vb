@@ -25,6 +25,11 @@ Public Class StandIn
             gSQLLogIn = "sa"
             gSQLPassword = "password"
             gSQLConnType = 0
+            ' The servers the program reads files from by address are looked for on this machine, where nothing
+            ' answers unless a test serves them.
+            For Each setting In {"LiveUpdateServer", "VerzijaServer", "KursnaListaServer"}
+                CalnoVex.My.MySettings.Default(setting) = "http://127.0.0.1:9/"
+            Next
             Assert.True(New clsKreiranjeBaze().TryCreateDatabase(Server, True, "sa", "password"), "the database was not created")
             AppOpenNewDB(gSQLServer)
             SinglesStuff.RefreshMojaFirma()
