@@ -65,10 +65,37 @@ Namespace My
         
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://download.lornetra.example/FMS/")>  _
+        Public ReadOnly Property LiveUpdateServer() As String
+            Get
+                Return CType(Me("LiveUpdateServer"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("\\webserver.example\c$\inetpub\wwwDNN\oglasi.xml")>  _
         Public ReadOnly Property WebOglasiFeedPath() As String
             Get
                 Return CType(Me("WebOglasiFeedPath"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://download.updates.example/FMS/")>  _
+        Public ReadOnly Property VerzijaServer() As String
+            Get
+                Return CType(Me("VerzijaServer"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://www.cbbh.ba/")>  _
+        Public ReadOnly Property KursnaListaServer() As String
+            Get
+                Return CType(Me("KursnaListaServer"),String)
             End Get
         End Property
     End Class
