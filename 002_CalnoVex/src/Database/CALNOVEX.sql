@@ -1601,6 +1601,16 @@ CREATE TABLE dbo.tblStalnaSredstva (
 )
 GO
 
+IF OBJECT_ID(N'dbo.tblStatusi', N'U') IS NULL
+CREATE TABLE dbo.tblStatusi (
+	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	[TenderID] int NULL,
+	[StatusID] int NULL,
+	[Datum] datetime NULL,
+	[Zavrseno] bit NULL
+)
+GO
+
 IF OBJECT_ID(N'dbo.tblStatusTip', N'U') IS NULL
 CREATE TABLE dbo.tblStatusTip (
 	[StatusID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -1670,9 +1680,14 @@ GO
 
 IF OBJECT_ID(N'dbo.tblTenderiBudget', N'U') IS NULL
 CREATE TABLE dbo.tblTenderiBudget (
+	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[IznosKM] float NULL,
 	[TenderID] int NULL,
-	[IzvorID] int NULL
+	[IzvorID] int NULL,
+	[Godina] int NULL,
+	[Kvartal] int NULL,
+	[Valuta] nvarchar(4) NULL,
+	[IznosVAL] float NULL
 )
 GO
 

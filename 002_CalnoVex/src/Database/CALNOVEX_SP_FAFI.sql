@@ -778,3 +778,48 @@ FROM dbo.tblBudgetKategorije b INNER JOIN
 WHERE CAST(b.Godina AS nvarchar(16)) LIKE @Godina
 ORDER BY p.ProjectShortName, b.Godina, b.KategorijaID
 GO
+
+-- Financial: the execution of the budget by source (UpitnaBudget, sources): what each source of the listed projects
+-- paid (credits of cost accounts, transactions 5 and 55) in the period (IZV_CUR) and up to its end (IZV_CUM), in
+-- @VALUTA, by cost; the program adds the budget of each source (BUD_CUR, BUD_CUM) and the rows' count (BROJ).
+IF OBJECT_ID(N'dbo.BudgetIzvrsenjeIzvori', N'P') IS NOT NULL DROP PROCEDURE dbo.BudgetIzvrsenjeIzvori
+GO
+CREATE PROCEDURE dbo.BudgetIzvrsenjeIzvori
+	@OdDat smalldatetime,
+	@DoDat smalldatetime,
+	@NIZPROJEKATA nvarchar(4000),
+	@VALUTA nvarchar(4),
+	@JEZIK nvarchar(32)
+AS
+SELECT m.ProjectID AS GRUPA1ID, p.ProjectShortName AS GRUPA1,
+	ISNULL(m.IzvorID, 0) AS GRUPA2ID,
+	ISNULL(CASE WHEN @JEZIK = N'English' THEN i.IzvorNazivEng ELSE i.IzvorNazivLoc END, N'') AS GRUPA2,
+	ISNULL(m.TrosakID, 0) AS DETAILID,
+	ISNULL(CASE WHEN @JEZIK = N'English' THEN t.TrosakNazivENG ELSE t.TrosakNazivLOC END, N'') AS DETAIL,
+	SUM(CASE WHEN m.DatDok >= @OdDat THEN (m.POTRAZUJE - m.DUGUJE) / dbo.VratiKursStvarno_fn(@VALUTA, m.DatDok) ELSE 0 END) AS IZV_CUR,
+	SUM((m.POTRAZUJE - m.DUGUJE) / dbo.VratiKursStvarno_fn(@VALUTA, m.DatDok)) AS IZV_CUM,
+	CAST(0 AS float) AS BUD_CUR, CAST(0 AS float) AS BUD_CUM, 1 AS BROJ
+FROM dbo.tblGkMaster m INNER JOIN
+	dbo.tblKonta k ON m.Konto = k.Konto INNER JOIN
+	dbo.fn_SplitInputValues(@NIZPROJEKATA) fn_SplitInputValues ON m.ProjectID = fn_SplitInputValues.OrderID LEFT OUTER JOIN
+	dbo.tblProjects p ON m.ProjectID = p.ProjectID LEFT OUTER JOIN
+	dbo.tblIzvori i ON m.IzvorID = i.IzvorID LEFT OUTER JOIN
+	dbo.tblTroskovi t ON m.TrosakID = t.TrosakID
+WHERE m.Knjizeno = 1 AND k.KontoTypeID IN (3, 4) AND m.TRANS IN (5, 55) AND m.DatDok <= @DoDat
+GROUP BY m.ProjectID, p.ProjectShortName, m.IzvorID, i.IzvorNazivEng, i.IzvorNazivLoc, m.TrosakID, t.TrosakNazivENG, t.TrosakNazivLOC
+ORDER BY m.ProjectID, ISNULL(m.IzvorID, 0), ISNULL(m.TrosakID, 0)
+GO
+
+-- Financial: the one row of the yearly account statement (UpitnaAccountForm 1E, AnnualForm); the program fills each
+-- figure: F1 opening balance, F2A-F2C and F2 debits, F3, F4A-F4C and F4 credits, F5 closing balance, D the same in a
+-- second currency.
+IF OBJECT_ID(N'dbo.AccountStatement_1E_Dummy', N'P') IS NOT NULL DROP PROCEDURE dbo.AccountStatement_1E_Dummy
+GO
+CREATE PROCEDURE dbo.AccountStatement_1E_Dummy
+AS
+SELECT CAST(0 AS float) AS F1, CAST(0 AS float) AS F2A, CAST(0 AS float) AS F2B, CAST(0 AS float) AS F2C, CAST(0 AS float) AS F2,
+	CAST(0 AS float) AS F3, CAST(0 AS float) AS F4A, CAST(0 AS float) AS F4B, CAST(0 AS float) AS F4C, CAST(0 AS float) AS F4,
+	CAST(0 AS float) AS F5, CAST(0 AS float) AS D1, CAST(0 AS float) AS D2A, CAST(0 AS float) AS D2B, CAST(0 AS float) AS D2C,
+	CAST(0 AS float) AS D2, CAST(0 AS float) AS D3, CAST(0 AS float) AS D4A, CAST(0 AS float) AS D4B, CAST(0 AS float) AS D4C,
+	CAST(0 AS float) AS D4, CAST(0 AS float) AS D5
+GO

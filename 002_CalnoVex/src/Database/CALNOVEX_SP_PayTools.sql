@@ -834,3 +834,244 @@ FROM dbo.tblEvidencija
 WHERE dbo.tblEvidencija.ZaposleniID = @ZaposleniID AND YEAR(dbo.tblEvidencija.Datum) = @Godina AND MONTH(dbo.tblEvidencija.Datum) = @Mjesec
 ORDER BY dbo.tblEvidencija.Datum, dbo.tblEvidencija.ID
 GO
+
+-- Prints of the Payroll and Tools menus ----------------------------------------------------------------------------
+
+-- The work types (VrsteRadovaForm, print).
+IF OBJECT_ID(N'dbo.VrsteRadovaReport', N'P') IS NOT NULL DROP PROCEDURE dbo.VrsteRadovaReport
+GO
+CREATE PROCEDURE dbo.VrsteRadovaReport
+AS
+SELECT VrstaRadaID, VrstaEng, VrstaLoc
+FROM dbo.tblEvidencijaVrstaRada
+ORDER BY VrstaLoc, VrstaRadaID
+GO
+
+-- One travel order (PutniZaposleniForm, print).
+IF OBJECT_ID(N'dbo.PutniZaposleniReport', N'P') IS NOT NULL DROP PROCEDURE dbo.PutniZaposleniReport
+GO
+CREATE PROCEDURE dbo.PutniZaposleniReport
+	@ID int
+AS
+SELECT ID, Datum, Vozac, Zvanje, UMjesto, Radi, Trajanje, Akontacija, Troskovi, Pravac, U
+FROM dbo.tblPutniZaposleni
+WHERE ID = @ID
+GO
+
+-- One reconciliation statement with its project (ReconsiliationForm, print).
+IF OBJECT_ID(N'dbo.ReconsiliationPrint', N'P') IS NOT NULL DROP PROCEDURE dbo.ReconsiliationPrint
+GO
+CREATE PROCEDURE dbo.ReconsiliationPrint
+	@ID int
+AS
+SELECT dbo.tblProjects.ProjectShortName, dbo.tblProjects.ProjectLongNameEng, dbo.tblProjects.ProjectLongNameLoc, dbo.tblReconsiliation.*
+FROM dbo.tblReconsiliation LEFT OUTER JOIN dbo.tblProjects ON dbo.tblReconsiliation.ProjectID = dbo.tblProjects.ProjectID
+WHERE dbo.tblReconsiliation.ID = @ID
+GO
+
+-- The payment slips of one kind, the tab of VirmaniForm (print).
+IF OBJECT_ID(N'dbo.VirmaniReport', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniReport
+GO
+CREATE PROCEDURE dbo.VirmaniReport
+	@Vrsta int
+AS
+SELECT ID, Vrsta, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina, BudOrg, PNB,
+	OdDat, DoDat, Ide
+FROM dbo.tblVirmani
+WHERE ISNULL(Vrsta, 0) = @Vrsta
+ORDER BY Datum, ID
+GO
+
+-- An invoice of the ledger with its supplier, taken over into a payment slip (BrowseFakture).
+IF OBJECT_ID(N'dbo.Virmani_Faktura', N'P') IS NOT NULL DROP PROCEDURE dbo.Virmani_Faktura
+GO
+CREATE PROCEDURE dbo.Virmani_Faktura
+	@ID int
+AS
+SELECT dbo.tblGkMaster.ID, dbo.tblGkMaster.DOK, dbo.tblGkMaster.DatDok AS DATDOK, dbo.tblGkMaster.POTRAZUJE, dbo.tblPartners.PartnerName,
+	dbo.tblPartners.PartnerAddress, dbo.tblPartners.PartnerBankAccount1
+FROM dbo.tblGkMaster LEFT OUTER JOIN dbo.tblPartners ON dbo.tblGkMaster.PartnerID = dbo.tblPartners.PartnerID
+WHERE dbo.tblGkMaster.ID = @ID
+GO
+
+-- The journal types, one of which posts the work contracts (UgovoriODForm through PovratNalogaForm).
+IF OBJECT_ID(N'dbo.Nalozi', N'P') IS NOT NULL DROP PROCEDURE dbo.Nalozi
+GO
+CREATE PROCEDURE dbo.Nalozi
+AS
+SELECT VNID, VNEng, VNLoc, CAST(NULL AS int) AS NALOG, CAST(NULL AS datetime) AS DATNALOG
+FROM dbo.tblVrsteNaloga
+ORDER BY VNID
+GO
+
+-- One payment order of the MN localisation with its lines (PaymentOrders_MN, print); the program joins the bank
+-- fields and the contract's code, and sets the shares of IDA and the government (IDA, VLADA as text).
+IF OBJECT_ID(N'dbo.PaymentOrdersPrint_MN', N'P') IS NOT NULL DROP PROCEDURE dbo.PaymentOrdersPrint_MN
+GO
+CREATE PROCEDURE dbo.PaymentOrdersPrint_MN
+	@ZagID int
+AS
+SELECT z.ZagID, z.Datum, z.Details, z.DOK, z.DatDok AS DATDOK, z.TestKey, z.Issued, z.Signed, z.Paid, z.VNID, z.ProjectID,
+	pr.ProjectShortName, p.PartnerName, p.PartnerAddress, CAST(N'' AS nvarchar(255)) AS PartnerBankName1, p.PartnerBankAccount1,
+	CAST(N'' AS nvarchar(255)) AS PartnerBankCountry1, CAST(t.WBCode AS nvarchar(255)) AS WBCODE, u1.UserName AS Pripremio, u2.UserName AS Ovjerio,
+	s.StaID, s.Ukupno, s.Konto, s.Protukonto, s.KontoTroska, ISNULL(s.TrosakID, 0) AS TrosakID, s.AktivnostID, ISNULL(s.DC, 0) AS DC,
+	CAST(0 AS float) AS IDA_Posto, CAST(0 AS float) AS Vlada_Posto, CAST(N'' AS nvarchar(32)) AS IDA, CAST(N'' AS nvarchar(32)) AS VLADA
+FROM dbo.tblPaymentOrdersZag_MN z INNER JOIN
+	dbo.tblPaymentOrdersSta_MN s ON s.ZagID = z.ZagID LEFT OUTER JOIN
+	dbo.tblPartners p ON p.PartnerID = ISNULL(s.PartnerID, z.PartnerID) LEFT OUTER JOIN
+	dbo.tblTenderi t ON t.TenderID = z.UgovorID LEFT OUTER JOIN
+	dbo.tblProjects pr ON pr.ProjectID = z.ProjectID LEFT OUTER JOIN
+	dbo.tblUsers u1 ON u1.UserID = z.Pripremio LEFT OUTER JOIN
+	dbo.tblUsers u2 ON u2.UserID = z.Ovjerio
+WHERE z.ZagID = @ZagID
+ORDER BY s.StaID
+GO
+
+-- The calculation of one contract for work of the MN localisation (UgovoriODjelu_MN through OptionsForm, PLMN).
+IF OBJECT_ID(N'dbo.UgovoriODjeluReport_MN', N'P') IS NOT NULL DROP PROCEDURE dbo.UgovoriODjeluReport_MN
+GO
+CREATE PROCEDURE dbo.UgovoriODjeluReport_MN
+	@ID int
+AS
+SELECT c.ID, c.Godina, c.Mjesec, c.Datum, pr.ProjectShortName, u.UserName, u.JMB, t.WBCode, t.NazivLoc, t.NazivEng,
+	c.Bruto, c.StOdbitci_Posto, c.StOdbitci, c.Oporezivo_Posto, c.Oporezivo, c.PIO_Posto, c.PIO_Iznos, c.Porez_Posto, c.Porez_Iznos,
+	c.Prirez_Posto, c.Prirez_Iznos, c.Neto, c.KontoNaloga, p.UserName AS Pripremio, i1.IzvorNazivLoc AS Izvor, i2.IzvorNazivLoc AS Izvor2
+FROM dbo.tblUgovori_O_Djelu_MN c LEFT OUTER JOIN
+	dbo.tblUsers u ON u.UserID = c.UserID LEFT OUTER JOIN
+	dbo.tblUsers p ON p.UserID = c.PripremioID LEFT OUTER JOIN
+	dbo.tblProjects pr ON pr.ProjectID = c.ProjekatID LEFT OUTER JOIN
+	dbo.tblTenderi t ON t.TenderID = c.UgovorID LEFT OUTER JOIN
+	dbo.tblIzvori i1 ON i1.IzvorID = c.IzvorID LEFT OUTER JOIN
+	dbo.tblIzvori i2 ON i2.IzvorID = c.IzvorID2
+WHERE c.ID = @ID
+GO
+
+-- The four payment orders of one contract for work of the MN localisation (OptionsForm, PLMN): its net pay to the
+-- worker, then its pension contribution, income tax and surcharge, one row each with the same columns; the program
+-- names the payee of the last three and splits each amount between IDA and the government (IDA, VLADA as text).
+IF OBJECT_ID(N'dbo.UgovoriODjeluNalogNeto_MN', N'P') IS NOT NULL DROP PROCEDURE dbo.UgovoriODjeluNalogNeto_MN
+GO
+CREATE PROCEDURE dbo.UgovoriODjeluNalogNeto_MN
+	@ID int
+AS
+SELECT c.ID, u.UserName AS PartnerName, CAST(u.MJESTOISPLATE AS nvarchar(255)) AS PartnerBankName1, u.MJESTOISPLATERACUN, u.TEKRACUN,
+	CAST(t.WBCode AS nvarchar(255)) AS WBCODE, c.UgovorID AS TenderID, c.Mjesec, c.Godina AS GODINA, CAST(c.KontoNaloga AS nvarchar(255)) AS KontoTroska,
+	c.Neto AS Ukupno, c.ProjekatID, ISNULL(t.TrosakID, 0) AS TrosakID, c.Datum, CAST(0 AS float) AS IDA_Posto, CAST(0 AS float) AS Vlada_Posto,
+	CAST(N'' AS nvarchar(32)) AS IDA, CAST(N'' AS nvarchar(32)) AS VLADA
+FROM dbo.tblUgovori_O_Djelu_MN c LEFT OUTER JOIN
+	dbo.tblUsers u ON u.UserID = c.UserID LEFT OUTER JOIN
+	dbo.tblTenderi t ON t.TenderID = c.UgovorID
+WHERE c.ID = @ID
+GO
+
+IF OBJECT_ID(N'dbo.UgovoriODjeluNalogPIO_MN', N'P') IS NOT NULL DROP PROCEDURE dbo.UgovoriODjeluNalogPIO_MN
+GO
+CREATE PROCEDURE dbo.UgovoriODjeluNalogPIO_MN
+	@ID int
+AS
+SELECT c.ID, CAST(N'' AS nvarchar(255)) AS PartnerName, CAST(N'' AS nvarchar(255)) AS PartnerBankName1, CAST(NULL AS nvarchar(64)) AS MJESTOISPLATERACUN,
+	CAST(NULL AS nvarchar(64)) AS TEKRACUN, CAST(N'' AS nvarchar(255)) AS WBCODE, c.UgovorID AS TenderID, c.Mjesec, c.Godina AS GODINA,
+	CAST(c.KontoNaloga AS nvarchar(255)) AS KontoTroska, c.PIO_Iznos AS Ukupno, c.ProjekatID, ISNULL(t.TrosakID, 0) AS TrosakID, c.Datum,
+	CAST(0 AS float) AS IDA_Posto, CAST(0 AS float) AS Vlada_Posto, CAST(N'' AS nvarchar(32)) AS IDA, CAST(N'' AS nvarchar(32)) AS VLADA
+FROM dbo.tblUgovori_O_Djelu_MN c LEFT OUTER JOIN dbo.tblTenderi t ON t.TenderID = c.UgovorID
+WHERE c.ID = @ID
+GO
+
+IF OBJECT_ID(N'dbo.UgovoriODjeluNalogPorez_MN', N'P') IS NOT NULL DROP PROCEDURE dbo.UgovoriODjeluNalogPorez_MN
+GO
+CREATE PROCEDURE dbo.UgovoriODjeluNalogPorez_MN
+	@ID int
+AS
+SELECT c.ID, CAST(N'' AS nvarchar(255)) AS PartnerName, CAST(N'' AS nvarchar(255)) AS PartnerBankName1, CAST(NULL AS nvarchar(64)) AS MJESTOISPLATERACUN,
+	CAST(NULL AS nvarchar(64)) AS TEKRACUN, CAST(N'' AS nvarchar(255)) AS WBCODE, c.UgovorID AS TenderID, c.Mjesec, c.Godina AS GODINA,
+	CAST(c.KontoNaloga AS nvarchar(255)) AS KontoTroska, c.Porez_Iznos AS Ukupno, c.ProjekatID, ISNULL(t.TrosakID, 0) AS TrosakID, c.Datum,
+	CAST(0 AS float) AS IDA_Posto, CAST(0 AS float) AS Vlada_Posto, CAST(N'' AS nvarchar(32)) AS IDA, CAST(N'' AS nvarchar(32)) AS VLADA
+FROM dbo.tblUgovori_O_Djelu_MN c LEFT OUTER JOIN dbo.tblTenderi t ON t.TenderID = c.UgovorID
+WHERE c.ID = @ID
+GO
+
+IF OBJECT_ID(N'dbo.UgovoriODjeluNalogPrirez_MN', N'P') IS NOT NULL DROP PROCEDURE dbo.UgovoriODjeluNalogPrirez_MN
+GO
+CREATE PROCEDURE dbo.UgovoriODjeluNalogPrirez_MN
+	@ID int
+AS
+SELECT c.ID, CAST(N'' AS nvarchar(255)) AS PartnerName, CAST(N'' AS nvarchar(255)) AS PartnerBankName1, CAST(NULL AS nvarchar(64)) AS MJESTOISPLATERACUN,
+	CAST(NULL AS nvarchar(64)) AS TEKRACUN, CAST(N'' AS nvarchar(255)) AS WBCODE, c.UgovorID AS TenderID, c.Mjesec, c.Godina AS GODINA,
+	CAST(c.KontoNaloga AS nvarchar(255)) AS KontoTroska, c.Prirez_Iznos AS Ukupno, c.ProjekatID, ISNULL(t.TrosakID, 0) AS TrosakID, c.Datum,
+	CAST(0 AS float) AS IDA_Posto, CAST(0 AS float) AS Vlada_Posto, CAST(N'' AS nvarchar(32)) AS IDA, CAST(N'' AS nvarchar(32)) AS VLADA
+FROM dbo.tblUgovori_O_Djelu_MN c LEFT OUTER JOIN dbo.tblTenderi t ON t.TenderID = c.UgovorID
+WHERE c.ID = @ID
+GO
+
+-- DALDERIA statements of expenditure (IFADSOEForm): the paid expenses (credits of cost accounts, transactions 5 and
+-- 55) of the project from the sources in @NizIzvora (ids separated by commas), one row a posting, that the form
+-- groups by sub-activity, cost group and financing share (Posto). The opening rows (_pre) carry what was paid before
+-- @OdDat in F3A; the rows of the period carry the payment in F5 (the form grosses it up by Posto into F4).
+IF OBJECT_ID(N'dbo.DALDERIA_SS2_B_Sin_pre', N'P') IS NOT NULL DROP PROCEDURE dbo.DALDERIA_SS2_B_Sin_pre
+GO
+CREATE PROCEDURE dbo.DALDERIA_SS2_B_Sin_pre
+	@ProjectID nvarchar(16),
+	@OdDat smalldatetime,
+	@NizIzvora nvarchar(4000)
+AS
+SELECT 0 AS RecNo, g.TrosakGrupaEng AS GRUPA, a.SubAktivnostNazivENG AS OPIS, m.POTRAZUJE AS F3A, CAST(0 AS float) AS F3B,
+	CAST(0 AS float) AS F4, CAST(0 AS float) AS F5, CAST(N'' AS nvarchar(64)) AS F6, CAST(1.95583 AS float) AS F7, CAST(0 AS float) AS F8,
+	CAST(N'' AS nvarchar(64)) AS F9, CAST(N'' AS nvarchar(255)) AS MySort, a.SubActivnostID, t.TrosakGrupaID,
+	dbo.TroskoviProcenat_fn(m.ProjectID, m.TrosakID, m.DatDok) AS Posto
+FROM dbo.tblGkMaster m INNER JOIN
+	dbo.fn_SplitInputValues(@NizIzvora) fn_SplitInputValues ON m.IzvorID = fn_SplitInputValues.OrderID INNER JOIN
+	dbo.tblTroskovi t ON m.TrosakID = t.TrosakID INNER JOIN
+	dbo.tblTroskoviGrupe g ON t.TrosakGrupaID = g.TrosakGrupaID INNER JOIN
+	dbo.tblAktivnostiSub a ON m.AktivnostID = a.SubActivnostID INNER JOIN
+	dbo.tblKonta k ON m.Konto = k.Konto
+WHERE k.KontoTypeID IN (3, 4) AND m.TRANS IN (5, 55) AND m.POTRAZUJE <> 0 AND m.DatDok < @OdDat
+	AND CAST(m.ProjectID AS nvarchar(16)) LIKE @ProjectID
+GO
+
+IF OBJECT_ID(N'dbo.DALDERIA_SS2_B_Sin', N'P') IS NOT NULL DROP PROCEDURE dbo.DALDERIA_SS2_B_Sin
+GO
+CREATE PROCEDURE dbo.DALDERIA_SS2_B_Sin
+	@ProjectID nvarchar(16),
+	@OdDat smalldatetime,
+	@DoDat smalldatetime,
+	@NizIzvora nvarchar(4000)
+AS
+SELECT 1 AS RecNo, g.TrosakGrupaEng AS GRUPA, a.SubAktivnostNazivENG AS OPIS, CAST(0 AS float) AS F3A, CAST(0 AS float) AS F3B,
+	m.POTRAZUJE AS F4, m.POTRAZUJE AS F5, CAST(N'' AS nvarchar(64)) AS F6, CAST(1.95583 AS float) AS F7, m.POTRAZUJE AS F8,
+	CAST(N'' AS nvarchar(64)) AS F9, CAST(N'' AS nvarchar(255)) AS MySort, a.SubActivnostID, t.TrosakGrupaID,
+	dbo.TroskoviProcenat_fn(m.ProjectID, m.TrosakID, m.DatDok) AS Posto
+FROM dbo.tblGkMaster m INNER JOIN
+	dbo.fn_SplitInputValues(@NizIzvora) fn_SplitInputValues ON m.IzvorID = fn_SplitInputValues.OrderID INNER JOIN
+	dbo.tblTroskovi t ON m.TrosakID = t.TrosakID INNER JOIN
+	dbo.tblTroskoviGrupe g ON t.TrosakGrupaID = g.TrosakGrupaID INNER JOIN
+	dbo.tblAktivnostiSub a ON m.AktivnostID = a.SubActivnostID INNER JOIN
+	dbo.tblKonta k ON m.Konto = k.Konto
+WHERE k.KontoTypeID IN (3, 4) AND m.TRANS IN (5, 55) AND m.POTRAZUJE <> 0 AND m.DatDok BETWEEN @OdDat AND @DoDat
+	AND CAST(m.ProjectID AS nvarchar(16)) LIKE @ProjectID
+GO
+
+-- DALDERIA summary sheet 1 (IFADSOEForm): the payments of the period from the sources in @NizIzvora, one row a posting
+-- with its supplier and the supplier's country; the form joins F7 (country / REF) and F3 (contract / document (date)).
+IF OBJECT_ID(N'dbo.DALDERIA_SS1_B', N'P') IS NOT NULL DROP PROCEDURE dbo.DALDERIA_SS1_B
+GO
+CREATE PROCEDURE dbo.DALDERIA_SS1_B
+	@ProjectID nvarchar(16),
+	@OdDat smalldatetime,
+	@DoDat smalldatetime,
+	@NizIzvora nvarchar(4000)
+AS
+SELECT m.ID AS F1, p.PartnerName AS F2, CAST(ISNULL(c.WBCode, m.OpisEng) AS nvarchar(255)) AS F3, m.POTRAZUJE AS F4,
+	dbo.TroskoviProcenat_fn(m.ProjectID, m.TrosakID, m.DatDok) AS F5, i.IzvorNazivEng AS F6, CAST(N'' AS nvarchar(255)) AS F7,
+	m.OpisEng AS OPIS, d.DrzavaNaziv, m.VNID + N'-' + CAST(m.Nalog AS nvarchar(16)) AS REF, m.DOK, m.DatDok AS DATDOK
+FROM dbo.tblGkMaster m INNER JOIN
+	dbo.fn_SplitInputValues(@NizIzvora) fn_SplitInputValues ON m.IzvorID = fn_SplitInputValues.OrderID INNER JOIN
+	dbo.tblKonta k ON m.Konto = k.Konto LEFT OUTER JOIN
+	dbo.tblIzvori i ON m.IzvorID = i.IzvorID LEFT OUTER JOIN
+	dbo.tblTenderi c ON m.UgovorID = c.TenderID LEFT OUTER JOIN
+	dbo.tblPartners p ON m.PartnerID = p.PartnerID LEFT OUTER JOIN
+	dbo.tblGradovi gr ON p.PartnerCityID = gr.GradID LEFT OUTER JOIN
+	dbo.tblDrzave d ON gr.DrzavaID = d.DrzavaID
+WHERE k.KontoTypeID IN (3, 4) AND m.TRANS IN (5, 55) AND m.POTRAZUJE <> 0 AND m.DatDok BETWEEN @OdDat AND @DoDat
+	AND CAST(m.ProjectID AS nvarchar(16)) LIKE @ProjectID
+ORDER BY m.DatDok, m.ID
+GO

@@ -620,3 +620,181 @@ UPDATE dbo.tblTenderiKupci SET ProjectID = @ProjectID, WBCode = @WBCode, NazivEn
 	Ugovoreno = @Ugovoreno, Aneks = @Aneks, Napomena = @Napomena, UgovorDobaljacID = @UgovorDobaljacID
 WHERE TenderID = @TenderID
 GO
+
+-- The tender's own screen (TenderSingleForm) and its prints ----------------------------------------------------------
+
+-- The other data (tblTipPodaci) of a contract with the definition of each field (TenderSingleForm, its list of other data).
+IF OBJECT_ID(N'dbo.TenderOstaloLV', N'P') IS NOT NULL DROP PROCEDURE dbo.TenderOstaloLV
+GO
+CREATE PROCEDURE dbo.TenderOstaloLV
+	@TenderID int
+AS
+SELECT dbo.tblTipPodaci.ID, dbo.tblTipPodaci.TipID, dbo.tblTipDefinicije.TipNazivEng, dbo.tblTipDefinicije.TipNazivLoc,
+	ISNULL(dbo.tblTipDefinicije.TipType, 0) AS TipType, dbo.tblTipPodaci.Broj, dbo.tblTipPodaci.Tekst, dbo.tblTipPodaci.Datum,
+	dbo.tblTipPodaci.Napomena, ISNULL(dbo.tblTipDefinicije.Izbornik, 0) AS Izbornik
+FROM dbo.tblTipPodaci INNER JOIN dbo.tblTipDefinicije ON dbo.tblTipPodaci.TipID = dbo.tblTipDefinicije.TipID
+WHERE dbo.tblTipPodaci.TenderID = @TenderID
+ORDER BY dbo.tblTipDefinicije.TipNazivLoc, dbo.tblTipPodaci.ID
+GO
+
+-- The ledger rows that name a contract (TenderSingleForm, its finances): the supplier's invoices (credits of accounts
+-- of type 2) as Faktura and the payments (credits of accounts of type 3 or 4, transactions 5 and 55) as Placanje.
+IF OBJECT_ID(N'dbo.TenderFinansijeLV_fn', N'IF') IS NOT NULL DROP FUNCTION dbo.TenderFinansijeLV_fn
+GO
+CREATE FUNCTION dbo.TenderFinansijeLV_fn (@UgovorID int)
+RETURNS TABLE
+AS
+RETURN (SELECT m.ID, m.VNID, m.Nalog AS NALOG, m.DOK, m.DatDok AS DATDOK, m.DatNalog AS DATNALOG,
+	CASE WHEN k.KontoTypeID = 2 THEN m.POTRAZUJE ELSE 0 END AS Faktura,
+	CASE WHEN k.KontoTypeID IN (3, 4) AND m.TRANS IN (5, 55) THEN m.POTRAZUJE ELSE 0 END AS Placanje,
+	m.OpisEng AS OPISENG, m.OpisLoc AS OPISLOC, a.SubAktivnostNazivENG, a.SubAktivnostNazivLOC
+	FROM dbo.tblGkMaster m INNER JOIN
+		dbo.tblKonta k ON m.Konto = k.Konto LEFT OUTER JOIN
+		dbo.tblAktivnostiSub a ON m.AktivnostID = a.SubActivnostID
+	WHERE m.UgovorID = @UgovorID AND m.POTRAZUJE <> 0 AND (k.KontoTypeID = 2 OR (k.KontoTypeID IN (3, 4) AND m.TRANS IN (5, 55))))
+GO
+
+-- One contract with its partner, project, place, cost and activity (OptionsForm, TenderiSingle: overview).
+IF OBJECT_ID(N'dbo.TenderReport', N'P') IS NOT NULL DROP PROCEDURE dbo.TenderReport
+GO
+CREATE PROCEDURE dbo.TenderReport
+	@TenderID int
+AS
+SELECT t.TenderID, t.WBCode, t.NazivLoc, t.NazivEng, t.OpisLoc, t.OpisEng, pr.ProjectShortName, p.PartnerName, g.GradNaziv,
+	tr.TrosakNazivLOC, tr.TrosakNazivENG, a.SubAktivnostNazivLOC, a.SubAktivnostNazivENG, u.UserName, t.Received, t.NODate, t.SignedOn,
+	t.Completed, t.Archive, t.Canceled, ISNULL(t.Ugovoreno, 0) AS UGOVORENO, ISNULL(t.Aneks, 0) AS Aneks, t.JM, t.Kol, t.Zabiljeske
+FROM dbo.tblTenderi t LEFT OUTER JOIN
+	dbo.tblProjects pr ON t.ProjectID = pr.ProjectID LEFT OUTER JOIN
+	dbo.tblPartners p ON t.PartnerID = p.PartnerID LEFT OUTER JOIN
+	dbo.tblGradovi g ON t.GradID = g.GradID LEFT OUTER JOIN
+	dbo.tblTroskovi tr ON t.TrosakID = tr.TrosakID LEFT OUTER JOIN
+	dbo.tblAktivnostiSub a ON t.AktivnostID = a.SubActivnostID LEFT OUTER JOIN
+	dbo.tblUsers u ON t.PL_User = u.UserID
+WHERE t.TenderID = @TenderID
+GO
+
+-- The financial card of a contract (OptionsForm, TenderiSingle: card): the contracted amount at the signing date, one
+-- row; the program adds the shares of the sources, the invoices and the payments to rows of the same columns.
+IF OBJECT_ID(N'dbo.Tenderi_FinKarticaOsnovno', N'P') IS NOT NULL DROP PROCEDURE dbo.Tenderi_FinKarticaOsnovno
+GO
+CREATE PROCEDURE dbo.Tenderi_FinKarticaOsnovno
+	@TenderID int
+AS
+SELECT TenderID, CAST(NULL AS int) AS IzvorID, CAST(N'' AS nvarchar(255)) AS IzvorNaziv, SignedOn AS Datum,
+	CAST(ISNULL(Ugovoreno, 0) + ISNULL(Aneks, 0) AS float) AS Ugov, CAST(0 AS float) AS Fakt, CAST(0 AS float) AS Plac,
+	CAST(WBCode AS nvarchar(255)) AS Napomena
+FROM dbo.tblTenderi
+WHERE TenderID = @TenderID
+GO
+
+-- The same by source when the sources' shares are amounts (ABS): the amount of each source.
+IF OBJECT_ID(N'dbo.Tenderi_FinKarticaOsnovnoABS', N'P') IS NOT NULL DROP PROCEDURE dbo.Tenderi_FinKarticaOsnovnoABS
+GO
+CREATE PROCEDURE dbo.Tenderi_FinKarticaOsnovnoABS
+	@TenderID int
+AS
+SELECT t.TenderID, s.IzvorID, CAST(N'' AS nvarchar(255)) AS IzvorNaziv, t.SignedOn AS Datum, CAST(ISNULL(s.Posto, 0) AS float) AS Ugov,
+	CAST(0 AS float) AS Fakt, CAST(0 AS float) AS Plac, CAST(t.WBCode AS nvarchar(255)) AS Napomena
+FROM dbo.tblTenderi t LEFT OUTER JOIN dbo.tblTenderiPosto s ON s.TenderID = t.TenderID AND s.Posto <> 0
+WHERE t.TenderID = @TenderID
+ORDER BY s.IzvorID
+GO
+
+-- The procurement plan of the projects and users in @NIZPROJEKATA and @NIZKORISNIKA (ids separated by commas; none:
+-- all) (PlanPrintanjeForm, print): the contracts with their user and status.
+IF OBJECT_ID(N'dbo.PLAN_Korisnici', N'P') IS NOT NULL DROP PROCEDURE dbo.PLAN_Korisnici
+GO
+CREATE PROCEDURE dbo.PLAN_Korisnici
+	@NIZPROJEKATA nvarchar(4000) = NULL,
+	@NIZKORISNIKA nvarchar(4000) = NULL
+AS
+SELECT u.UserName, pr.ProjectShortName, t.TenderID, t.WBCode, t.NazivLoc, t.NazivEng, t.TMPCurrentStatus, t.PL_FOND,
+	ISNULL(t.Ugovoreno, 0) + ISNULL(t.Aneks, 0) AS UGOV, t.Received, t.NODate, t.SignedOn, t.Completed, t.Archive,
+	t.ReceivedPlan, t.NoDatePlan, t.SignedOnPlan, t.CompletedPlan, t.ArchivePlan, t.Zabiljeske
+FROM dbo.tblTenderi t INNER JOIN
+	dbo.tblUsers u ON t.PL_User = u.UserID LEFT OUTER JOIN
+	dbo.tblProjects pr ON t.ProjectID = pr.ProjectID
+WHERE (@NIZPROJEKATA IS NULL OR t.ProjectID IN (SELECT OrderID FROM dbo.fn_SplitInputValues(@NIZPROJEKATA)))
+	AND (@NIZKORISNIKA IS NULL OR t.PL_User IN (SELECT OrderID FROM dbo.fn_SplitInputValues(@NIZKORISNIKA)))
+ORDER BY u.UserName, pr.ProjectShortName, t.WBCode
+GO
+
+-- The same contracts (received ones) with the days of each stage, actual (DS_) and planned (DP_): from receipt to the
+-- no objection (Assigned), from it to the signing (NO) and from the signing to the archive (WIP); the program draws
+-- the bars (AC, PL).
+IF OBJECT_ID(N'dbo.PLAN_Dinamicki', N'P') IS NOT NULL DROP PROCEDURE dbo.PLAN_Dinamicki
+GO
+CREATE PROCEDURE dbo.PLAN_Dinamicki
+	@NIZPROJEKATA nvarchar(4000) = NULL,
+	@NIZKORISNIKA nvarchar(4000) = NULL
+AS
+SELECT u.UserName, pr.ProjectShortName, t.TenderID, t.WBCode, t.NazivLoc, t.NazivEng, t.Received, t.Archive, t.ReceivedPlan,
+	ISNULL(DATEDIFF(day, t.Received, t.NODate), 0) AS DS_Assigned, ISNULL(DATEDIFF(day, t.NODate, t.SignedOn), 0) AS DS_NO,
+	ISNULL(DATEDIFF(day, t.SignedOn, t.Archive), 0) AS DS_WIP, ISNULL(DATEDIFF(day, t.ReceivedPlan, t.NoDatePlan), 0) AS DP_Assigned,
+	ISNULL(DATEDIFF(day, t.NoDatePlan, t.SignedOnPlan), 0) AS DP_NO, ISNULL(DATEDIFF(day, t.SignedOnPlan, t.ArchivePlan), 0) AS DP_WIP,
+	CAST(N'' AS nvarchar(4000)) AS AC, CAST(N'' AS nvarchar(4000)) AS PL
+FROM dbo.tblTenderi t INNER JOIN
+	dbo.tblUsers u ON t.PL_User = u.UserID LEFT OUTER JOIN
+	dbo.tblProjects pr ON t.ProjectID = pr.ProjectID
+WHERE t.Received IS NOT NULL
+	AND (@NIZPROJEKATA IS NULL OR t.ProjectID IN (SELECT OrderID FROM dbo.fn_SplitInputValues(@NIZPROJEKATA)))
+	AND (@NIZKORISNIKA IS NULL OR t.PL_User IN (SELECT OrderID FROM dbo.fn_SplitInputValues(@NIZKORISNIKA)))
+ORDER BY u.UserName, pr.ProjectShortName, t.WBCode
+GO
+
+-- The rows of the simple schedule of a loan as clsScheduler works it out (MakeSimple): disbursements with their
+-- balance, and the interest and principal of each day, summed to the instalment on its date.
+IF OBJECT_ID(N'dbo.tblScheduleTemp', N'U') IS NULL
+CREATE TABLE dbo.tblScheduleTemp (
+	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	[KreditID] nvarchar(50) NULL,
+	[Rata] smallint NULL,
+	[Datum] datetime NULL,
+	[Kamata] float NULL,
+	[Glavnica] float NULL,
+	[Anuitet] float NULL,
+	[KamataRata] float NULL,
+	[GlavnicaRata] float NULL,
+	[AnuitetRata] float NULL,
+	[Stanje] float NULL,
+	[ObracunskiDatum] datetime NULL
+)
+GO
+
+IF OBJECT_ID(N'dbo.ScheduleTemp_Add', N'P') IS NOT NULL DROP PROCEDURE dbo.ScheduleTemp_Add
+GO
+CREATE PROCEDURE dbo.ScheduleTemp_Add
+	@KreditID nvarchar(50),
+	@Rata smallint = NULL,
+	@Datum smalldatetime = NULL,
+	@Kamata float = NULL,
+	@Glavnica float = NULL,
+	@Anuitet float = NULL,
+	@KamataRata float = NULL,
+	@GlavnicaRata float = NULL,
+	@AnuitetRata float = NULL,
+	@Stanje float = NULL,
+	@ObracunskiDatum smalldatetime = NULL
+AS
+INSERT INTO dbo.tblScheduleTemp (KreditID, Rata, Datum, Kamata, Glavnica, Anuitet, KamataRata, GlavnicaRata, AnuitetRata, Stanje, ObracunskiDatum)
+VALUES (@KreditID, @Rata, @Datum, @Kamata, @Glavnica, @Anuitet, @KamataRata, @GlavnicaRata, @AnuitetRata, @Stanje, @ObracunskiDatum)
+GO
+
+-- The other data of the chosen fields (@NIZTIPOVA, ids separated by commas) of the project's contracts (UpitnaOstaliForm,
+-- DALDERIA invoice); the program puts the value of each field's type into Tekst.
+IF OBJECT_ID(N'dbo.Faktura_DALDERIA', N'P') IS NOT NULL DROP PROCEDURE dbo.Faktura_DALDERIA
+GO
+CREATE PROCEDURE dbo.Faktura_DALDERIA
+	@ProjectID int,
+	@NIZTIPOVA nvarchar(4000)
+AS
+SELECT t.TenderID, t.WBCode, t.NazivLoc, t.NazivEng, p.PartnerName, ISNULL(t.Ugovoreno, 0) + ISNULL(t.Aneks, 0) AS UGOV, d.TipID,
+	d.TipNazivLoc, d.TipNazivEng, ISNULL(d.TipType, 0) AS TipType, ISNULL(v.Broj, 0) AS Broj, CAST(v.Tekst AS nvarchar(255)) AS Tekst, v.Datum, v.Napomena
+FROM dbo.tblTenderi t INNER JOIN
+	dbo.tblTipPodaci v ON v.TenderID = t.TenderID INNER JOIN
+	dbo.tblTipDefinicije d ON v.TipID = d.TipID INNER JOIN
+	dbo.fn_SplitInputValues(@NIZTIPOVA) fn_SplitInputValues ON d.TipID = fn_SplitInputValues.OrderID LEFT OUTER JOIN
+	dbo.tblPartners p ON t.PartnerID = p.PartnerID
+WHERE t.ProjectID = @ProjectID
+ORDER BY t.WBCode, t.TenderID, d.TipNazivLoc
+GO
