@@ -454,6 +454,27 @@ Public Class MenuPrintsTests
         End Using
     End Sub
 
+    ' Posting a work contract asks first for the journal type, from the list of journal types.
+    <Fact>
+    Public Sub WorkContractsPostingOffersTheJournalTypes()
+        Exec("INSERT INTO dbo.tblUgovoriOD (PartnerID, Datum, BrojUgovora, Bruto, ProjectID) SELECT PartnerID, @p0, N'UOD-PRN', 400, @p1 FROM dbo.tblPartners WHERE PartnerName = N'Partner Alfa'", Dan, ProjectID)
+        Dim offered As New List(Of String)
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().UgovoriODjeluToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.UgovoriODForm
+            SelectRow(f.LV, "UOD-PRN")
+            ui.OnDialog("YesNoForm", Sub(d) CType(d, YesNoForm).cmdDa.PerformClick())
+            ui.OnDialog("PovratNalogaForm", Sub(d)
+                                                 Dim p = CType(d, PovratNalogaForm)
+                                                 offered.AddRange(p.LV.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(1).Text))
+                                                 p.cmdExit.PerformClick()
+                                             End Sub)
+            f.cmdKnjizi.PerformClick()
+            Assert.Contains("PR Payments PRN", offered)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub DropDownChoicesEntersTwoChoicesOfAField()
         Exec("INSERT INTO dbo.tblTipDefinicije (ProjectID, TipNazivLoc, TipNazivEng, TipType, Izbornik) VALUES (@p0, N'PRN Vrsta', N'PRN Kind', 1, 1)", ProjectID)

@@ -309,3 +309,31 @@ GROUP BY dbo.tblReports.Rekapitulacija, dbo.tblReports.Grupa, dbo.tblReports.Kon
 	dbo.tblProjects.ProjectShortName, dbo.tblObrJedinice.ObrJedLoc, dbo.tblObrJedinice.ObrJedEng
 ORDER BY dbo.tblReports.Rekapitulacija, dbo.tblReports.Grupa, dbo.tblReports.Konto
 GO
+
+-- The lines of one account in a period (KarticeForm, account card) with the names of their transaction, source, cost
+-- and activity in the language @Jezik; the program puts its grouping key (date, transaction, source, cost or
+-- activity) into Jezik.
+IF OBJECT_ID(N'dbo.Account', N'P') IS NOT NULL DROP PROCEDURE dbo.Account
+GO
+CREATE PROCEDURE dbo.Account
+	@Jezik nvarchar(16),
+	@Konto nvarchar(16),
+	@OdDat smalldatetime,
+	@DoDat smalldatetime
+AS
+SELECT m.ID, m.VNID, m.Nalog AS NALOG, m.DatNalog AS DATNALOG, m.DOK, m.DatDok AS DatDok, m.Konto AS KONTO, p.ProjectShortName,
+	CASE WHEN @Jezik = N'English' THEN m.OpisEng ELSE m.OpisLoc END AS OPIS, ISNULL(m.DUGUJE, 0) AS Duguje, ISNULL(m.POTRAZUJE, 0) AS Potrazuje,
+	CAST(N'' AS nvarchar(255)) AS Jezik,
+	ISNULL(CASE WHEN @Jezik = N'English' THEN tr.TransakcijaNazivEng ELSE tr.TransakcijaNazivLoc END, N'') AS TransNaziv,
+	ISNULL(CASE WHEN @Jezik = N'English' THEN i.IzvorNazivEng ELSE i.IzvorNazivLoc END, N'') AS Izvor,
+	ISNULL(CASE WHEN @Jezik = N'English' THEN t.TrosakNazivENG ELSE t.TrosakNazivLOC END, N'') AS Trosak,
+	ISNULL(CASE WHEN @Jezik = N'English' THEN a.SubAktivnostNazivENG ELSE a.SubAktivnostNazivLOC END, N'') AS Aktivnost
+FROM dbo.tblGkMaster m LEFT OUTER JOIN
+	dbo.tblProjects p ON m.ProjectID = p.ProjectID LEFT OUTER JOIN
+	dbo.tblTransakcije tr ON m.TRANS = tr.TransakcijaID LEFT OUTER JOIN
+	dbo.tblIzvori i ON m.IzvorID = i.IzvorID LEFT OUTER JOIN
+	dbo.tblTroskovi t ON m.TrosakID = t.TrosakID LEFT OUTER JOIN
+	dbo.tblAktivnostiSub a ON m.AktivnostID = a.SubActivnostID
+WHERE m.Konto = @Konto AND m.DatDok BETWEEN @OdDat AND @DoDat
+ORDER BY m.DatDok, m.ID
+GO
