@@ -232,15 +232,45 @@ Public Class BudgetMasterForm
     End Sub
 
     Private Sub cmdModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdModify.Click
+        If MyReadOnly Or LV.SelectedItems.Count = 0 Then Exit Sub
+        ' The form has no edit panel: each quarter is asked in turn with its current amount, and the
+        ' total is their sum. Cancel (or text that is no number) leaves the line as it was.
+        Dim Q(3) As Double
+        For i As Integer = 0 To 3
+            Dim Unos As String = InputBox(LV.Columns(i + 5).Text.Trim() & ":", Me.Text, LV.SelectedItems(0).SubItems(i + 5).Text)
+            If Not IsNumeric(Unos) Then Exit Sub
+            Q(i) = CDbl(Unos)
+        Next
+        Dim cmd As New SqlCommand("UPDATE dbo.tblBudgetMaster SET Q1=@Q1, Q2=@Q2, Q3=@Q3, Q4=@Q4, Total=@Total WHERE ID=@ID", AppGetDB)
+        For i As Integer = 0 To 3
+            cmd.Parameters.Add("@Q" & (i + 1), SqlDbType.Float).Value = Q(i)
+        Next
+        cmd.Parameters.Add("@Total", SqlDbType.Float).Value = Q(0) + Q(1) + Q(2) + Q(3)
+        cmd.Parameters.Add("@ID", SqlDbType.Int).Value = CInt(LV.SelectedItems(0).Text)
+        cmd.ExecuteNonQuery()
+        cmd.Dispose()
+        Call PopulateLV()
     End Sub
 
     Private Sub cmdDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDelete.Click
+        If MyReadOnly Or LV.SelectedItems.Count = 0 Then Exit Sub
+        ShowYesNo(LoadRes(58, -1), LV.SelectedItems(0).SubItems(1).Text & " / " & LV.SelectedItems(0).SubItems(2).Text, LoadRes(17, -1))
+        If gYesNo = 0 Then Exit Sub
+        Dim cmd As New SqlCommand("DELETE FROM dbo.tblBudgetMaster WHERE ID=@ID", AppGetDB)
+        cmd.Parameters.Add("@ID", SqlDbType.Int).Value = CInt(LV.SelectedItems(0).Text)
+        cmd.ExecuteNonQuery()
+        cmd.Dispose()
+        Call PopulateLV()
     End Sub
 
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
+        Dim printTool As New DevExpress.XtraReports.UI.ReportPrintTool(New rptx_LVPrint(Me.Text, LV), False)
+        printTool.ShowRibbonPreview()
     End Sub
 
     Private Sub cmdExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdExit.Click
+        Sviraj("IZLAZ")
+        Me.Close()
     End Sub
 
     Private Sub NoviWizzard()

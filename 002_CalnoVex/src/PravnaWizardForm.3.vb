@@ -371,7 +371,27 @@ Partial Public Class PravnaWizardForm
         Cursor.Current = Cursors.Default
     End Sub
     Private Sub PopulateLVIshod()
+        Cursor.Current = Cursors.WaitCursor
 
+        ' The outcome is the column the report lists as ISHOD_IZVRSENOG_POSTUPKA (WBCode).
+        Dim cmd As New SqlCommand("SELECT DISTINCT ISNULL(WBCode,'') AS ISHOD FROM dbo.tblTenderiKupci ORDER BY ISNULL(WBCode,'') ", AppGetDB())
+        cmd.CommandType = CommandType.Text
+        Dim dr As SqlDataReader = cmd.ExecuteReader()
+        cmd.Dispose()
+
+        LVIshod.BeginUpdate()
+        LVIshod.Items.Clear()
+        Do While dr.Read()
+            Dim itm As ListViewItem = New ListViewItem
+            itm.Text = dr("ISHOD")
+            itm.Checked = True
+            LVIshod.Items.Add(itm)
+        Loop
+        LVIshod.EndUpdate()
+        dr.Close()
+
+        If LVIshod.Items.Count > 0 Then LVIshod.Items(0).Selected = True
+        Cursor.Current = Cursors.Default
     End Sub
     Private Sub PopulateLVNapomena()
         Cursor.Current = Cursors.WaitCursor

@@ -377,7 +377,7 @@ Public Class UsersForm
         cboWeb.SelectedIndex = 0
         cboEV.SelectedIndex = 0
         cboGrad.SelectedIndex = 0
-        cboProject.SelectedIndex = 0
+        If cboProject.Items.Count > 0 Then cboProject.SelectedIndex = 0
         txtJMB.Text = ""
         txtMjestoIsplate.Text = ""
         txtMjestoIsplateRacun.Text = ""
@@ -707,7 +707,7 @@ Public Class UsersForm
             Exit Sub
         End If
 
-        If LV.SelectedItems.Item(0).SubItems.Item(1).Text = "FMS.Sys Administrator" Then
+        If lblCode.Text <> "-1" AndAlso LV.SelectedItems.Item(0).SubItems.Item(1).Text = "FMS.Sys Administrator" Then
 
             cboSY.SelectedIndex = 2
             cboGL.SelectedIndex = 2

@@ -399,7 +399,12 @@ Public Class WebLinksForm
     End Sub
 
     Private Sub Print()
+        Dim MyReport As DevExpress.XtraReports.UI.XtraReport
+        Dim printTool As DevExpress.XtraReports.UI.ReportPrintTool
 
+        MyReport = New rptx_LVPrint(Me.Text, LV)
+        printTool = New DevExpress.XtraReports.UI.ReportPrintTool(MyReport, False)
+        printTool.ShowRibbonPreview()
     End Sub
 
 End Class

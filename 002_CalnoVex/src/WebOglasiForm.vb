@@ -321,7 +321,12 @@ Public Class WebOglasiForm
     txtDatum.Focus()
   End Sub
   Private Sub Print()
+    Dim MyReport As DevExpress.XtraReports.UI.XtraReport
+    Dim printTool As DevExpress.XtraReports.UI.ReportPrintTool
 
+    MyReport = New rptx_LVPrint(Me.Text, LV)
+    printTool = New DevExpress.XtraReports.UI.ReportPrintTool(MyReport, False)
+    printTool.ShowRibbonPreview()
   End Sub
   ''' <summary>
   ''' Publish date, closing date and both titles are required. Both texts and ObjavljenU may be

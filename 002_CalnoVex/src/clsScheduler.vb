@@ -832,8 +832,38 @@ Public Class clsScheduler
 		intGrace = DateDiff("m", dtDisb_date(1), m_dtPrvaGlavnica)
 		intGrace -= 1
 	End Sub
+	''' <summary>
+	''' Flat: LoanAmount is repaid in BrojRata equal principal instalments from DatumPrveGlavnice on,
+	''' and every instalment carries the same interest, one period's rate on the whole LoanAmount.
+	''' For example, 1200 at 12% in 12 monthly instalments gives 100.00 principal and 12.00 interest
+	''' each. The last instalment takes the rounding, so the principal adds up to LoanAmount.
+	''' </summary>
 	Private Sub MakeFlat()
+		Dim intGlavnicaPeriod As Integer = My.Forms.TenderSingleForm.cboGlavnica.SelectedIndex
+		Dim datRata As Date = m_dtPrvaGlavnica
+		Dim dblGlavnica As Decimal = Math.Round(m_dLoanAmount / m_iTerm, 2)
+		Dim dblKamata As Decimal = Math.Round(m_dLoanAmount * m_dIntRate / (m_iPerInt * 100), 2)
+		Dim dblOtplaceno As Decimal = 0
 
+		For intD As Integer = 1 To m_iTerm
+			If intD = m_iTerm Then dblGlavnica = m_dLoanAmount - dblOtplaceno
+			_DR = _DS.Tables(0).NewRow
+			_DR("ID") = 0
+			_DR("TenderID") = m_LoanID
+			_DR("RBR") = intD + m_BrojIspucanihRata
+			_DR("Datum") = datRata
+			_DR("Isplata") = 0
+			_DR("Glavnica") = dblGlavnica
+			_DR("Kamata") = dblKamata
+			' The Balance column receives the Aneks number, as in the other schedules.
+			_DR("Balance") = m_Aneks
+			_DS.Tables(0).Rows.Add(_DR)
+			dblOtplaceno += dblGlavnica
+			m_DatumDospijeca = datRata
+			AdvanceDate(datRata, intGlavnicaPeriod)
+			If intGlavnicaPeriod >= 3 Then DotjerajDatumNaDan(datRata, DateAndTime.Day(m_dtPrvaGlavnica))
+		Next
+		m_UkupnoObracunataKamata = dblKamata * m_iTerm
 	End Sub
 	''' <summary>
 	''' This is a bubble sort by date that moves each amount with its date. Only strictly later
