@@ -138,6 +138,36 @@ Partial Class rptx_EVN_01a
         Detail.HeightF = 725.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.GroupHeader1, Detail, Me.GroupFooter1, PageFooter})
         Me.DataSource = Me.DS_IZVJESTAJIX1
+        ' Each row shows the evaluation, its applicant and its preliminary check (PRE_).
+        Me.XrLabel52.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RedniBroj"))
+        Me.XrLabel53.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BrojProtokola"))
+        Me.XrLabel58.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Projekat"))
+        Me.XrLabel61.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Partner"))
+        Me.XrLabel62.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Lokacija"))
+        Me.XrLabel64.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ProjectShortName"))
+        Me.XrLabel67.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_01"))
+        Me.XrLabel68.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_02"))
+        Me.XrLabel69.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_03"))
+        Me.XrLabel70.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_04"))
+        Me.XrLabel71.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_05A"))
+        Me.XrLabel72.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_05B"))
+        Me.XrLabel73.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_06A"))
+        Me.XrLabel74.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_06B"))
+        Me.XrLabel75.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_07A"))
+        Me.XrLabel77.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_07B"))
+        Me.XrLabel78.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_08"))
+        Me.XrLabel80.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_09"))
+        Me.XrLabel81.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_10A"))
+        Me.XrLabel82.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_10B"))
+        Me.XrLabel83.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_11"))
+        Me.XrLabel84.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_12"))
+        Me.XrLabel85.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_12A"))
+        Me.XrLabel86.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_12B"))
+        Me.XrLabel87.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_13"))
+        Me.XrLabel88.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_14"))
+        Me.XrLabel89.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "VRIJEDNOST", "{0:n2}"))
+        Me.XrLabel90.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "TRAZENO", "{0:n2}"))
+        Me.XrLabel91.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRIJEDLOG", "{0:n2}"))
     End Sub
 
 End Class

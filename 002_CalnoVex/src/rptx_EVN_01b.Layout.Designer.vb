@@ -88,6 +88,24 @@ Partial Class rptx_EVN_01b
         PageFooter.HeightF = 50.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Detail, PageFooter})
         Me.DataSource = Me.DS_IZVJESTAJIX1
+        ' Each row shows the evaluation, its applicant and its preliminary check (PRE_).
+        Me.XrLabel56.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RedniBroj"))
+        Me.XrLabel57.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BrojProtokola"))
+        Me.XrLabel63.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Projekat"))
+        Me.XrLabel64.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Partner"))
+        Me.XrLabel65.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Lokacija"))
+        Me.XrLabel66.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_01"))
+        Me.XrLabel67.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_02"))
+        Me.XrLabel68.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_03"))
+        Me.XrLabel69.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_04"))
+        Me.XrLabel70.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_05A"))
+        Me.XrLabel71.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_06A"))
+        Me.XrLabel72.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_07A"))
+        Me.XrLabel73.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_08"))
+        Me.XrLabel74.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_09"))
+        Me.XrLabel75.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_10A"))
+        Me.XrLabel76.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_11"))
+        Me.XrLabel77.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PRE_12"))
     End Sub
 
 End Class

@@ -64,6 +64,18 @@ Partial Class rptx_EVN_04c
         PageFooter.HeightF = 50.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Detail, PageFooter})
         Me.DataSource = Me.DS_IZVJESTAJIX1
+        ' Each row shows the evaluation, its applicant, the evaluators' points the constructor sums and its note.
+        Me.XrLabel58.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RedniBroj"))
+        Me.XrLabel59.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BrojProtokola"))
+        Me.XrLabel60.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Projekat"))
+        Me.XrLabel61.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Partner"))
+        Me.XrLabel62.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Lokacija"))
+        Me.XrLabel63.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "N_EV1_01BODOVI", "{0:n2}"))
+        Me.XrLabel64.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "N_EV1_02BODOVI", "{0:n2}"))
+        Me.XrLabel65.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "N_EV1_03BODOVI", "{0:n2}"))
+        Me.XrLabel67.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "N_EV1_04BODOVI", "{0:n2}"))
+        Me.XrLabel68.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "N_EV1_05BODOVI", "{0:n2}"))
+        Me.XrLabel69.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "N_MIN_NAPOMENA"))
     End Sub
 
 End Class

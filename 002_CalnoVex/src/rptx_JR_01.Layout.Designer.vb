@@ -64,6 +64,18 @@ Partial Class rptx_JR_01
         Detail.HeightF = 275.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Detail, PageFooter})
         Me.DataSource = Me.IzvjestajiEvaluacija_DS1
+        ' Each row shows the request, its place and its points.
+        Me.XrLabel57.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Kanton"))
+        Me.XrLabel58.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Predmet"))
+        Me.XrLabel59.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Opcina"))
+        Me.XrLabel60.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Protokol"))
+        Me.XrLabel61.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "JP1_BB"))
+        Me.XrLabel65.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "JP2_BB"))
+        Me.XrLabel66.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "JP3_BB"))
+        Me.XrLabel69.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "JP4_BB"))
+        Me.XrLabel70.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "JP5_BB"))
+        Me.XrLabel71.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "JPU_BB"))
+        Me.XrLabel72.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Napomena"))
     End Sub
 
 End Class

@@ -375,6 +375,19 @@ Partial Class rptx_PlaceTabela
         Me.ReportHeader.HeightF = 450.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.TopMargin, Me.ReportHeader, Me.PageHeader, Me.Detail, Me.ReportFooter, Me.PageFooter, Me.BottomMargin})
         Me.DataSource = Me.DS_IZVJESTAJIX3
+        ' Each row shows the employee's pay line.
+        Me.XrLabel1.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RBR"))
+        Me.XrLabel2.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "UserName"))
+        Me.XrLabel3.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "SATI", "{0:n2}"))
+        Me.XrLabel4.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BRUTO", "{0:n2}"))
+        Me.XrLabel5.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "PIOR_IZNOS", "{0:n2}"))
+        Me.XrLabel6.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "ZDRR_IZNOS", "{0:n2}"))
+        Me.XrLabel7.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "NEZR_IZNOS", "{0:n2}"))
+        Me.XrLabel8.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "POR_IZNOS", "{0:n2}"))
+        Me.XrLabel9.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "NETO", "{0:n2}"))
+        Me.XrLabel10.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "OBUSTAVE", "{0:n2}"))
+        Me.XrLabel11.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "OSTALA", "{0:n2}"))
+        Me.XrLabel12.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "CASH", "{0:n2}"))
     End Sub
 
 End Class

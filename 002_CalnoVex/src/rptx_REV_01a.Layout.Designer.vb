@@ -163,6 +163,19 @@ Partial Class rptx_REV_01a
         Detail.HeightF = 825.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {ReportHeader, Detail, PageFooter})
         Me.DataSource = Me.DS_IZVJESTAJIX1
+        ' Each row shows the project, its user and its qualification.
+        Me.XrLabel55.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RedniBroj"))
+        Me.XrLabel56.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "BrojProtokola"))
+        Me.XrLabel58.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "NazivProjekta"))
+        Me.XrLabel59.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "Korisnik"))
+        Me.XrLabel60.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "GradNaziv"))
+        Me.XrLabel64.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "VrstaKorisnika"))
+        Me.XrLabel67.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "VrstaProjekta"))
+        Me.XrLabel68.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "KvalifikacijaProjekta"))
+        Me.XrLabel69.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "KvalifikacijaPosto"))
+        Me.XrLabel70.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "IzvorNazivLoc"))
+        Me.XrLabel71.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "SVE", "{0:n2}"))
+        Me.XrLabel72.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "UGOVORENO", "{0:n2}"))
     End Sub
 
 End Class

@@ -75,6 +75,17 @@ Partial Class rptx_REV_02b
         Detail.HeightF = 275.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {ReportHeader, Detail, PageFooter})
         Me.DataSource = Me.DS_IZVJESTAJIX1
+        ' Each row shows the project and each evaluator's total the constructor reckons.
+        Me.XrLabel123.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "RedniBroj"))
+        Me.XrLabel124.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "NazivProjekta"))
+        Me.XrLabel125.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "FIN_EV1_TOTAL_BODOVI", "{0:n2}"))
+        Me.XrLabel126.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "FIN_EV2_TOTAL_BODOVI", "{0:n2}"))
+        Me.XrLabel136.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "FIN_EV3_TOTAL_BODOVI", "{0:n2}"))
+        Me.XrLabel137.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "FIN_EV4_TOTAL_BODOVI", "{0:n2}"))
+        Me.XrLabel138.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "FIN_EV5_TOTAL_BODOVI", "{0:n2}"))
+        Me.XrLabel139.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "FIN_EV6_TOTAL_BODOVI", "{0:n2}"))
+        Me.XrLabel140.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "FIN_EV7_TOTAL_BODOVI", "{0:n2}"))
+        Me.XrLabel141.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "FIN_TOTAL", "{0:n2}"))
     End Sub
 
 End Class

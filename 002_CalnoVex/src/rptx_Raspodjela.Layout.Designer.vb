@@ -187,6 +187,28 @@ Partial Class rptx_Raspodjela
         Detail.HeightF = 775.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {ReportHeader, Detail, PageFooter})
         Me.DataSource = Me.DS_IZVJESTAJIX3
+        ' Each row shows the canton (F01, F02) and its amounts F03 to F21.
+        Me.XrLabel2.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F01"))
+        Me.XrLabel21.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F02"))
+        Me.XrLabel31.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F03", "{0:n2}"))
+        Me.XrLabel32.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F04", "{0:n2}"))
+        Me.XrLabel33.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F05", "{0:n2}"))
+        Me.XrLabel40.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F06", "{0:n2}"))
+        Me.XrLabel42.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F07", "{0:n2}"))
+        Me.XrLabel44.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F08", "{0:n2}"))
+        Me.XrLabel45.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F09", "{0:n2}"))
+        Me.XrLabel46.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F10", "{0:n2}"))
+        Me.XrLabel47.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F11", "{0:n2}"))
+        Me.XrLabel48.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F12", "{0:n2}"))
+        Me.XrLabel49.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F13", "{0:n2}"))
+        Me.XrLabel51.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F14", "{0:n2}"))
+        Me.XrLabel52.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F15", "{0:n2}"))
+        Me.XrLabel53.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F16", "{0:n2}"))
+        Me.XrLabel54.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F17", "{0:n2}"))
+        Me.XrLabel55.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F18", "{0:n2}"))
+        Me.XrLabel58.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F19", "{0:n2}"))
+        Me.XrLabel59.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F20", "{0:n2}"))
+        Me.XrLabel60.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F21", "{0:n2}"))
     End Sub
 
 End Class

@@ -350,6 +350,20 @@ Partial Class rptx_Realizacija
         Me.ReportHeader.HeightF = 250.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {Me.TopMargin, Me.ReportHeader, Me.PageHeader, Me.GroupHeader2, Me.Detail, Me.ReportFooter, Me.PageFooter, Me.BottomMargin, Me.GroupHeader1})
         Me.DataSource = Me.DS_IZVJESTAJIX3
+        ' Each row shows the row's name (F01), partner (F01A) and amounts F02 to F12.
+        Me.txtDetalji.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F01"))
+        Me.txtKorisnik.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F01A"))
+        Me.XrLabel3.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F02", "{0:n2}"))
+        Me.XrLabel4.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F03", "{0:n2}"))
+        Me.XrLabel5.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F04", "{0:n2}"))
+        Me.XrLabel6.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F05", "{0:n2}"))
+        Me.XrLabel7.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F06", "{0:n2}"))
+        Me.XrLabel8.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F07", "{0:n2}"))
+        Me.XrLabel9.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F08", "{0:n2}"))
+        Me.XrLabel10.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F09", "{0:n2}"))
+        Me.XrLabel11.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F10", "{0:n2}"))
+        Me.XrLabel12.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F11", "{0:n2}"))
+        Me.XrLabel13.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F12", "{0:n2}"))
     End Sub
 
 End Class

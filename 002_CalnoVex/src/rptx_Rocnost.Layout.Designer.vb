@@ -128,6 +128,28 @@ Partial Class rptx_Rocnost
         Detail.HeightF = 550.0!
         Me.Bands.AddRange(New DevExpress.XtraReports.UI.Band() {ReportHeader, Detail, Me.ReportFooter, PageFooter})
         Me.DataSource = Me.DS_IZVJESTAJIX3
+        ' Each row shows the obligor's document (F01 to F04), its amounts and days (F05 to F20) and F21.
+        Me.XrLabel48.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F01"))
+        Me.XrLabel49.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F02"))
+        Me.XrLabel50.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F03", "{0:d}"))
+        Me.XrLabel51.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F04", "{0:d}"))
+        Me.XrLabel52.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F05", "{0:n2}"))
+        Me.XrLabel53.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F06", "{0:n2}"))
+        Me.XrLabel54.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F07", "{0:d}"))
+        Me.XrLabel55.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F08", "{0:n2}"))
+        Me.XrLabel56.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F09", "{0:d}"))
+        Me.XrLabel57.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F10", "{0:d}"))
+        Me.XrLabel58.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F11"))
+        Me.XrLabel59.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F12", "{0:n2}"))
+        Me.XrLabel60.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F13", "{0:n2}"))
+        Me.XrLabel61.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F14", "{0:n2}"))
+        Me.XrLabel62.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F15", "{0:n2}"))
+        Me.XrLabel63.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F16", "{0:n2}"))
+        Me.XrLabel64.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F17", "{0:n2}"))
+        Me.XrLabel65.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F18", "{0:n2}"))
+        Me.XrLabel66.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F19", "{0:n2}"))
+        Me.XrLabel67.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F20", "{0:n2}"))
+        Me.XrLabel68.DataBindings.Add(New DevExpress.XtraReports.UI.XRBinding("Text", Nothing, "F21"))
     End Sub
 
 End Class
