@@ -1610,6 +1610,16 @@ CREATE TABLE dbo.tblStatusTip (
 )
 GO
 
+IF OBJECT_ID(N'dbo.tblStatusi', N'U') IS NULL
+CREATE TABLE dbo.tblStatusi (
+	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	[TenderID] int NULL,
+	[StatusID] int NULL,
+	[Datum] datetime NULL,
+	[Zavrseno] int NULL
+)
+GO
+
 IF OBJECT_ID(N'dbo.tblTelefoni', N'U') IS NULL
 CREATE TABLE dbo.tblTelefoni (
 	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
@@ -1670,7 +1680,12 @@ GO
 
 IF OBJECT_ID(N'dbo.tblTenderiBudget', N'U') IS NULL
 CREATE TABLE dbo.tblTenderiBudget (
+	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
+	[Godina] int NULL,
+	[Kvartal] int NULL,
 	[IznosKM] float NULL,
+	[Valuta] nvarchar(4) NULL,
+	[IznosVAL] float NULL,
 	[TenderID] int NULL,
 	[IzvorID] int NULL
 )
