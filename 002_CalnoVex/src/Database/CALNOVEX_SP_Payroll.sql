@@ -1,8 +1,37 @@
 -- CALNOVEX database: the procedures of the payroll runs of the first calculation (PlaceFBIH and PlaceRS, tables
 -- tblPlaZag_FBIH and tblPlaSta_FBIH): the run and its lines, the employees a run lacks, the totals a run posts, its
--- payment orders (also those of the new calculation's runs), its prints and the yearly reports. clsKreiranjeBaze runs
--- this script after CALNOVEX.sql and CALNOVEX_SP.sql; each object is dropped and created again, so the script may run
--- over an existing database.
+-- payment orders (also those of the new calculation's runs), its prints and the yearly reports; and the view of the
+-- lines of all the calculations' runs that the procedures doing the same for each calculation share. clsKreiranjeBaze
+-- runs this script after CALNOVEX.sql and CALNOVEX_SP.sql; each object is dropped and created again, so the script may
+-- run over an existing database.
+
+-- The lines of the runs of the three calculations (0 the first, tblPlaSta_FBIH; 1 the new FBiH, tblNewPlaSta_FBIH; 2 the
+-- new RS, tblNewPlaSta_RS) with their run's period, the amounts the payment orders pay and the deductions, which the
+-- procedures that do the same for each calculation read. -----------------------------------------------------------
+
+IF OBJECT_ID(N'dbo.PlaceStavke_vw', N'V') IS NOT NULL DROP VIEW dbo.PlaceStavke_vw
+GO
+CREATE VIEW dbo.PlaceStavke_vw
+AS
+SELECT 0 AS Obracun, z.PLZID, z.Godina, z.Mjesec, z.Dio, s.ZaposleniID, ISNULL(s.POR_IZNOS, 0) AS POR, ISNULL(s.PORN_IZNOS, 0) AS PORN,
+	ISNULL(s.POREZV_IZNOS, 0) AS PORV, ISNULL(s.PIOR_IZNOS, 0) + ISNULL(s.PIOF_IZNOS, 0) AS PIO, ISNULL(s.ZDRR_IZNOS, 0) + ISNULL(s.ZDRF_IZNOS, 0) AS ZDR,
+	ISNULL(s.NEZR_IZNOS, 0) + ISNULL(s.NEZF_IZNOS, 0) AS NEZ, CAST(0 AS float) AS DOPRINOSI, s.OB1_NAZIV, s.OB1_IZNOS, s.OB1_BANKA, s.OB1_RACUN,
+	s.OB1_PNB, s.OB2_NAZIV, s.OB2_IZNOS, s.OB2_BANKA, s.OB2_RACUN, s.OB2_PNB, s.OB3_NAZIV, s.OB3_IZNOS, s.OB3_BANKA, s.OB3_RACUN, s.OB3_PNB,
+	s.DOD1_NAZIV, s.DOD1_IZNOS, s.DOD2_NAZIV, s.DOD2_IZNOS, s.CASH
+FROM dbo.tblPlaSta_FBIH AS s INNER JOIN dbo.tblPlaZag_FBIH AS z ON s.PLZID = z.PLZID
+UNION ALL
+SELECT 1, z.PLZID, z.Godina, z.Mjesec, z.Dio, s.ZaposleniID, ISNULL(s.POR_IZNOS, 0), ISNULL(s.PORN_IZNOS, 0), ISNULL(s.POREZV_IZNOS, 0),
+	ISNULL(s.PIOR_IZNOS, 0) + ISNULL(s.PIOF_IZNOS, 0), ISNULL(s.ZDRR_IZNOS, 0) + ISNULL(s.ZDRF_IZNOS, 0), ISNULL(s.NEZR_IZNOS, 0) + ISNULL(s.NEZF_IZNOS, 0),
+	0, s.OB1_NAZIV, s.OB1_IZNOS, s.OB1_BANKA, s.OB1_RACUN, s.OB1_PNB, s.OB2_NAZIV, s.OB2_IZNOS, s.OB2_BANKA, s.OB2_RACUN, s.OB2_PNB, s.OB3_NAZIV,
+	s.OB3_IZNOS, s.OB3_BANKA, s.OB3_RACUN, s.OB3_PNB, s.DOD1_NAZIV, s.DOD1_IZNOS, s.DOD2_NAZIV, s.DOD2_IZNOS, s.CASH
+FROM dbo.tblNewPlaSta_FBIH AS s INNER JOIN dbo.tblNewPlaZag_FBIH AS z ON s.PLZID = z.PLZID
+UNION ALL
+SELECT 2, z.PLZID, z.Godina, z.Mjesec, z.Dio, s.ZaposleniID, ISNULL(s.POR_IZNOS, 0), 0, 0, 0, 0, 0,
+	ISNULL(s.PIO_IZNOS, 0) + ISNULL(s.ZDR_IZNOS, 0) + ISNULL(s.NEZ_IZNOS, 0) + ISNULL(s.DJE_IZNOS, 0), s.OB1_NAZIV, s.OB1_IZNOS, s.OB1_BANKA,
+	s.OB1_RACUN, s.OB1_PNB, s.OB2_NAZIV, s.OB2_IZNOS, s.OB2_BANKA, s.OB2_RACUN, s.OB2_PNB, s.OB3_NAZIV, s.OB3_IZNOS, s.OB3_BANKA, s.OB3_RACUN,
+	s.OB3_PNB, s.DOD1_NAZIV, s.DOD1_IZNOS, s.DOD2_NAZIV, s.DOD2_IZNOS, s.CASH
+FROM dbo.tblNewPlaSta_RS AS s INNER JOIN dbo.tblNewPlaZag_RS AS z ON s.PLZID = z.PLZID
+GO
 
 -- A run and its lines (PlaceFBIH, PlaceRS) -------------------------------------------------------------------------
 
@@ -188,22 +217,29 @@ UPDATE dbo.tblPlaSta_FBIH SET PLZID = @PLZID, ZaposleniID = @ZaposleniID, RED_SA
 WHERE PLSID = @PLSID
 GO
 -- The employees a run lacks (PlaceFBIHServisi): those on the payroll (NEPLATE 0) with no line in the run of that
--- year, month and part. -----------------------------------------------------------------------------------------------
+-- year, month and part; Place_Nedostajuci for each calculation (@Obracun as in PlaceStavke_vw). --------------------------
 
-IF OBJECT_ID(N'dbo.PlaceFBIH_Nedostajuci', N'P') IS NOT NULL DROP PROCEDURE dbo.PlaceFBIH_Nedostajuci
+IF OBJECT_ID(N'dbo.Place_Nedostajuci', N'P') IS NOT NULL DROP PROCEDURE dbo.Place_Nedostajuci
 GO
-CREATE PROCEDURE dbo.PlaceFBIH_Nedostajuci
+CREATE PROCEDURE dbo.Place_Nedostajuci
+	@Obracun int,
 	@Godina int,
 	@Mjesec int,
 	@Dio int
 AS
 SELECT UserID, UserName
 FROM dbo.tblUsers
-WHERE NEPLATE = 0 AND UserID NOT IN (SELECT dbo.tblPlaSta_FBIH.ZaposleniID
-	FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
-	WHERE dbo.tblPlaZag_FBIH.Godina = @Godina AND dbo.tblPlaZag_FBIH.Mjesec = @Mjesec AND dbo.tblPlaZag_FBIH.Dio = @Dio
-		AND dbo.tblPlaSta_FBIH.ZaposleniID IS NOT NULL)
+WHERE NEPLATE = 0 AND UserID NOT IN (SELECT ZaposleniID
+	FROM dbo.PlaceStavke_vw
+	WHERE Obracun = @Obracun AND Godina = @Godina AND Mjesec = @Mjesec AND Dio = @Dio AND ZaposleniID IS NOT NULL)
 ORDER BY UserName
+GO
+
+IF OBJECT_ID(N'dbo.PlaceFBIH_Nedostajuci', N'P') IS NOT NULL DROP PROCEDURE dbo.PlaceFBIH_Nedostajuci
+GO
+CREATE PROCEDURE dbo.PlaceFBIH_Nedostajuci @Godina int, @Mjesec int, @Dio int
+AS
+EXEC dbo.Place_Nedostajuci 0, @Godina, @Mjesec, @Dio
 GO
 
 -- The totals a run posts to the journal (PlaceFBIHServisi: FinNalogFBIH, FinNalogRS and FinNalogRSNew); one row. ------
@@ -313,11 +349,24 @@ WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID AND ISNULL(dbo.tblPlaSta_FBIH.OB3_IZNOS,
 ORDER BY IME, RBR
 GO
 
--- Payment orders of a run (PlaceFBIHServisi: Virmani) ----------------------------------------------------------------
+-- Payment orders of a run (PlaceFBIHServisi: Virmani, VirmaniNew and VirmaniNewRS). Each order the caller names
+-- (VirmaniPla_<x> for a run of the first calculation, VirmaniPla_New_<x> and VirmaniPlaRS_<x> for the new FBiH and RS
+-- runs) hands its run and texts to one of three procedures, with the calculation of the run (@Obracun: 0 the first,
+-- 1 the new FBiH, 2 the new RS) and what its order takes: VirmaniPla_Opcina, the contributions or the tax of the run's
+-- employees by municipality; VirmaniPla_Obustava, a deduction of each employee to its bank; VirmaniPla_Isplata, the
+-- net pay or an allowance by the employees' place of payment. The three read the run's lines in PlaceStavke_vw. ------
 
-IF OBJECT_ID(N'dbo.VirmaniPla_Porez', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Porez
+-- An order per municipality and its account: @Racun names the account of tblGradovi (POREZ, PORN, PORV, PIO, ZDR92,
+-- ZDR8, NEZ70, NEZ30), @Iznos the amount of the view (POR, PORN, PORV, PIO, ZDR, NEZ, DOPRINOSI), of which the order
+-- pays the share @Udio, with the kind of revenue @VrstaPrihoda.
+IF OBJECT_ID(N'dbo.VirmaniPla_Opcina', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Opcina
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Porez
+CREATE PROCEDURE dbo.VirmaniPla_Opcina
+	@Obracun int,
+	@Racun nvarchar(8),
+	@Iznos nvarchar(16),
+	@Udio float,
+	@VrstaPrihoda nvarchar(16),
 	@PLZID int,
 	@Svrha nvarchar(128),
 	@Primalac nvarchar(128),
@@ -329,930 +378,376 @@ CREATE PROCEDURE dbo.VirmaniPla_Porez
 AS
 INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
 	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_POREZ_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.POR_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_POREZ_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.POR_IZNOS, 0)), 2) <> 0
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account, o.Racun, ROUND(SUM(o.Iznos) * @Udio, 2),
+	N'', dbo.tblSingles.JIB, N'', @VrstaPrihoda, o.Opcina, N'',
+	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(o.Mjesec AS nvarchar(2)), 2), 10), @OdDat, @DoDat, @Vrsta
+FROM (SELECT v.Mjesec, g.PLACE_SIFOPCINE AS Opcina,
+		CASE @Racun WHEN N'POREZ' THEN g.PLACE_POREZ_RACUN WHEN N'PORN' THEN g.PLACE_PORN_RACUN WHEN N'PORV' THEN g.PLACE_PORV_RACUN
+			WHEN N'PIO' THEN g.PLACE_PIO_RACUN WHEN N'ZDR92' THEN g.PLACE_ZDR92_RACUN WHEN N'ZDR8' THEN g.PLACE_ZDR8_RACUN
+			WHEN N'NEZ70' THEN g.PLACE_NEZ70_RACUN WHEN N'NEZ30' THEN g.PLACE_NEZ30_RACUN END AS Racun,
+		CASE @Iznos WHEN N'POR' THEN v.POR WHEN N'PORN' THEN v.PORN WHEN N'PORV' THEN v.PORV WHEN N'PIO' THEN v.PIO WHEN N'ZDR' THEN v.ZDR
+			WHEN N'NEZ' THEN v.NEZ WHEN N'DOPRINOSI' THEN v.DOPRINOSI END AS Iznos
+	FROM dbo.PlaceStavke_vw AS v INNER JOIN dbo.tblUsers AS u ON v.ZaposleniID = u.UserID
+		LEFT OUTER JOIN dbo.tblGradovi AS g ON u.GradID = g.GradID
+	WHERE v.Obracun = @Obracun AND v.PLZID = @PLZID) AS o CROSS JOIN dbo.tblSingles
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ, o.Mjesec, o.Opcina, o.Racun
+HAVING ROUND(SUM(o.Iznos) * @Udio, 2) <> 0
+GO
+
+-- An order per employee for the deduction @Broj (1 to 3) to its bank and account; the purpose and the recipient,
+-- where not given, are the deduction's name with the employee's and its bank.
+IF OBJECT_ID(N'dbo.VirmaniPla_Obustava', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Obustava
+GO
+CREATE PROCEDURE dbo.VirmaniPla_Obustava
+	@Obracun int,
+	@Broj int,
+	@PLZID int,
+	@Svrha nvarchar(128),
+	@Primalac nvarchar(128),
+	@Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL,
+	@OdDat smalldatetime = NULL,
+	@DoDat smalldatetime = NULL,
+	@Vrsta int
+AS
+INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
+	BudOrg, PNB, OdDat, DoDat, Vrsta)
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), ISNULL(o.Naziv, N'') + N' - ' + ISNULL(u.UserName, N'')),
+	ISNULL(NULLIF(@Primalac, N''), o.Banka), @Mjesto, @Datum, dbo.tblSingles.Account, o.Racun, ROUND(o.Iznos, 2), N'', dbo.tblSingles.JIB,
+	N'', N'', N'', N'', o.PNB, @OdDat, @DoDat, @Vrsta
+FROM (SELECT v.ZaposleniID,
+		CASE @Broj WHEN 1 THEN v.OB1_NAZIV WHEN 2 THEN v.OB2_NAZIV ELSE v.OB3_NAZIV END AS Naziv,
+		CASE @Broj WHEN 1 THEN v.OB1_IZNOS WHEN 2 THEN v.OB2_IZNOS ELSE v.OB3_IZNOS END AS Iznos,
+		CASE @Broj WHEN 1 THEN v.OB1_BANKA WHEN 2 THEN v.OB2_BANKA ELSE v.OB3_BANKA END AS Banka,
+		CASE @Broj WHEN 1 THEN v.OB1_RACUN WHEN 2 THEN v.OB2_RACUN ELSE v.OB3_RACUN END AS Racun,
+		CASE @Broj WHEN 1 THEN v.OB1_PNB WHEN 2 THEN v.OB2_PNB ELSE v.OB3_PNB END AS PNB
+	FROM dbo.PlaceStavke_vw AS v
+	WHERE v.Obracun = @Obracun AND v.PLZID = @PLZID) AS o
+	INNER JOIN dbo.tblUsers AS u ON o.ZaposleniID = u.UserID CROSS JOIN dbo.tblSingles
+WHERE ISNULL(o.Iznos, 0) <> 0
+ORDER BY u.UserName
+GO
+
+-- An order per place of payment of the employees (its bank and account) for @Isplata: CEK the net pay less the
+-- allowances, DOD1 or DOD2 an allowance, whose name is the purpose where none is given.
+IF OBJECT_ID(N'dbo.VirmaniPla_Isplata', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Isplata
+GO
+CREATE PROCEDURE dbo.VirmaniPla_Isplata
+	@Obracun int,
+	@Isplata nvarchar(8),
+	@PLZID int,
+	@Svrha nvarchar(128),
+	@Primalac nvarchar(128),
+	@Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL,
+	@OdDat smalldatetime = NULL,
+	@DoDat smalldatetime = NULL,
+	@Vrsta int
+AS
+INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
+	BudOrg, PNB, OdDat, DoDat, Vrsta)
+SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(o.Naziv)), ISNULL(NULLIF(@Primalac, N''), u.MJESTOISPLATE), @Mjesto,
+	@Datum, dbo.tblSingles.Account, u.MJESTOISPLATERACUN, ROUND(SUM(o.Iznos), 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat,
+	@DoDat, @Vrsta
+FROM (SELECT v.ZaposleniID, CASE @Isplata WHEN N'DOD1' THEN v.DOD1_NAZIV WHEN N'DOD2' THEN v.DOD2_NAZIV ELSE @Svrha END AS Naziv,
+		CASE @Isplata WHEN N'DOD1' THEN ISNULL(v.DOD1_IZNOS, 0) WHEN N'DOD2' THEN ISNULL(v.DOD2_IZNOS, 0)
+			ELSE ISNULL(v.CASH, 0) - ISNULL(v.DOD1_IZNOS, 0) - ISNULL(v.DOD2_IZNOS, 0) END AS Iznos
+	FROM dbo.PlaceStavke_vw AS v
+	WHERE v.Obracun = @Obracun AND v.PLZID = @PLZID) AS o
+	INNER JOIN dbo.tblUsers AS u ON o.ZaposleniID = u.UserID CROSS JOIN dbo.tblSingles
+GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, u.MJESTOISPLATE, u.MJESTOISPLATERACUN
+HAVING ROUND(SUM(o.Iznos), 2) <> 0
+GO
+
+-- The orders of a run of the first calculation (Virmani).
+IF OBJECT_ID(N'dbo.VirmaniPla_Porez', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Porez
+GO
+CREATE PROCEDURE dbo.VirmaniPla_Porez @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
+AS
+EXEC dbo.VirmaniPla_Opcina 0, N'POREZ', N'POR', 1, N'716111', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Zdr92', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Zdr92
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Zdr92
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Zdr92 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_ZDR92_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.92, 2),
-	N'', dbo.tblSingles.JIB, N'', N'712112', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_ZDR92_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.92, 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 0, N'ZDR92', N'ZDR', 0.92, N'712112', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Zdr8', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Zdr8
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Zdr8
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Zdr8 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_ZDR8_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.08, 2),
-	N'', dbo.tblSingles.JIB, N'', N'712112', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_ZDR8_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.08, 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 0, N'ZDR8', N'ZDR', 0.08, N'712112', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_PIO', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_PIO
 GO
-CREATE PROCEDURE dbo.VirmaniPla_PIO
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_PIO @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_PIO_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.PIOR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.PIOF_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'712111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PIO_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.PIOR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.PIOF_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 0, N'PIO', N'PIO', 1, N'712111', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Nez70', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Nez70
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Nez70
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Nez70 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_NEZ70_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.7, 2),
-	N'', dbo.tblSingles.JIB, N'', N'712113', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_NEZ70_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.7, 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 0, N'NEZ70', N'NEZ', 0.7, N'712113', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Nez30', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Nez30
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Nez30
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Nez30 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_NEZ30_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.3, 2),
-	N'', dbo.tblSingles.JIB, N'', N'712113', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_NEZ30_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.3, 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 0, N'NEZ30', N'NEZ', 0.3, N'712113', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_PorN', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_PorN
 GO
-CREATE PROCEDURE dbo.VirmaniPla_PorN
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_PorN @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_PORN_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.PORN_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PORN_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.PORN_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 0, N'PORN', N'PORN', 1, N'716111', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_PorV', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_PorV
 GO
-CREATE PROCEDURE dbo.VirmaniPla_PorV
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_PorV @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_PORV_RACUN, ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.POREZV_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblPlaZag_FBIH ON dbo.tblPlaSta_FBIH.PLZID = dbo.tblPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PORV_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.POREZV_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 0, N'PORV', N'PORV', 1, N'716111', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Obustave1', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Obustave1
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Obustave1
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Obustave1 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA,
-	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblPlaSta_FBIH.OB1_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblPlaSta_FBIH.OB1_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblPlaSta_FBIH.OB1_RACUN,
-	ROUND(dbo.tblPlaSta_FBIH.OB1_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblPlaSta_FBIH.OB1_PNB, @OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID AND ISNULL(dbo.tblPlaSta_FBIH.OB1_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName
+EXEC dbo.VirmaniPla_Obustava 0, 1, @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Obustave2', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Obustave2
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Obustave2
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Obustave2 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA,
-	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblPlaSta_FBIH.OB2_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblPlaSta_FBIH.OB2_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblPlaSta_FBIH.OB2_RACUN,
-	ROUND(dbo.tblPlaSta_FBIH.OB2_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblPlaSta_FBIH.OB2_PNB, @OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID AND ISNULL(dbo.tblPlaSta_FBIH.OB2_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName
+EXEC dbo.VirmaniPla_Obustava 0, 2, @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Obustave3', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Obustave3
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Obustave3
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Obustave3 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA,
-	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblPlaSta_FBIH.OB3_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblPlaSta_FBIH.OB3_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblPlaSta_FBIH.OB3_RACUN,
-	ROUND(dbo.tblPlaSta_FBIH.OB3_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblPlaSta_FBIH.OB3_PNB, @OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID AND ISNULL(dbo.tblPlaSta_FBIH.OB3_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName
+EXEC dbo.VirmaniPla_Obustava 0, 3, @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Cek', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Cek
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Cek
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Cek @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha,
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
-	dbo.tblUsers.MJESTOISPLATERACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Isplata 0, N'CEK', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Dodatak1', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Dodatak1
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Dodatak1
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Dodatak1 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblPlaSta_FBIH.DOD1_NAZIV)),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
-	dbo.tblUsers.MJESTOISPLATERACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD1_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Isplata 0, N'DOD1', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_Dodatak2', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_Dodatak2
 GO
-CREATE PROCEDURE dbo.VirmaniPla_Dodatak2
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_Dodatak2 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblPlaSta_FBIH.DOD2_NAZIV)),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
-FROM dbo.tblPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
-	dbo.tblUsers.MJESTOISPLATERACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblPlaSta_FBIH.DOD2_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Isplata 0, N'DOD2', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
--- Payment orders of a run of the new calculation (PlaceFBIHServisi: VirmaniNew) --------------------------------------
-
+-- The orders of a run of the new calculation (VirmaniNew).
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Porez', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Porez
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Porez
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Porez @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_POREZ_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.POR_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_POREZ_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.POR_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 1, N'POREZ', N'POR', 1, N'716111', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Zdr92', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Zdr92
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Zdr92
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Zdr92 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_ZDR92_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.92, 2),
-	N'', dbo.tblSingles.JIB, N'', N'712112', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_ZDR92_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.92, 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 1, N'ZDR92', N'ZDR', 0.92, N'712112', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Zdr8', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Zdr8
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Zdr8
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Zdr8 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_ZDR8_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.08, 2),
-	N'', dbo.tblSingles.JIB, N'', N'712112', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_ZDR8_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.ZDRR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.ZDRF_IZNOS, 0)) * 0.08, 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 1, N'ZDR8', N'ZDR', 0.08, N'712112', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_PIO', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_PIO
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_PIO
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_PIO @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_PIO_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.PIOR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.PIOF_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'712111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PIO_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.PIOR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.PIOF_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 1, N'PIO', N'PIO', 1, N'712111', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Nez70', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Nez70
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Nez70
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Nez70 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_NEZ70_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.7, 2),
-	N'', dbo.tblSingles.JIB, N'', N'712113', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_NEZ70_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.7, 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 1, N'NEZ70', N'NEZ', 0.7, N'712113', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Nez30', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Nez30
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Nez30
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Nez30 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_NEZ30_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.3, 2),
-	N'', dbo.tblSingles.JIB, N'', N'712113', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_NEZ30_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.NEZR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_FBIH.NEZF_IZNOS, 0)) * 0.3, 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 1, N'NEZ30', N'NEZ', 0.3, N'712113', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_PorN', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_PorN
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_PorN
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_PorN @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_PORN_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.PORN_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PORN_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.PORN_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 1, N'PORN', N'PORN', 1, N'716111', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_PorV', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_PorV
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_PorV
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_PorV @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_PORV_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.POREZV_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'716111', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_FBIH.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_FBIH.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PORV_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.POREZV_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 1, N'PORV', N'PORV', 1, N'716111', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Obustave1', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Obustave1
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Obustave1
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Obustave1 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA,
-	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_FBIH.OB1_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_FBIH.OB1_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_FBIH.OB1_RACUN,
-	ROUND(dbo.tblNewPlaSta_FBIH.OB1_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_FBIH.OB1_PNB, @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID AND ISNULL(dbo.tblNewPlaSta_FBIH.OB1_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName
+EXEC dbo.VirmaniPla_Obustava 1, 1, @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Obustave2', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Obustave2
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Obustave2
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Obustave2 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA,
-	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_FBIH.OB2_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_FBIH.OB2_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_FBIH.OB2_RACUN,
-	ROUND(dbo.tblNewPlaSta_FBIH.OB2_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_FBIH.OB2_PNB, @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID AND ISNULL(dbo.tblNewPlaSta_FBIH.OB2_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName
+EXEC dbo.VirmaniPla_Obustava 1, 2, @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Obustave3', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Obustave3
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Obustave3
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Obustave3 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA,
-	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_FBIH.OB3_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_FBIH.OB3_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_FBIH.OB3_RACUN,
-	ROUND(dbo.tblNewPlaSta_FBIH.OB3_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_FBIH.OB3_PNB, @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID AND ISNULL(dbo.tblNewPlaSta_FBIH.OB3_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName
+EXEC dbo.VirmaniPla_Obustava 1, 3, @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Cek', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Cek
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Cek
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Cek @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha,
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
-	dbo.tblUsers.MJESTOISPLATERACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.CASH, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Isplata 1, N'CEK', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Dodatak1', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Dodatak1
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Dodatak1
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Dodatak1 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_FBIH.DOD1_NAZIV)),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
-	dbo.tblUsers.MJESTOISPLATERACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD1_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Isplata 1, N'DOD1', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPla_New_Dodatak2', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPla_New_Dodatak2
 GO
-CREATE PROCEDURE dbo.VirmaniPla_New_Dodatak2
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPla_New_Dodatak2 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_FBIH.DOD2_NAZIV)),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_FBIH.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
-	dbo.tblUsers.MJESTOISPLATERACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_FBIH.DOD2_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Isplata 1, N'DOD2', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
--- Payment orders of a run of the new RS calculation (PlaceFBIHServisi: VirmaniNewRS) ---------------------------------
-
+-- The orders of a run of the new RS calculation (VirmaniNewRS): the contributions all to the PIO account.
 IF OBJECT_ID(N'dbo.VirmaniPlaRS_Doprinosi', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPlaRS_Doprinosi
 GO
-CREATE PROCEDURE dbo.VirmaniPlaRS_Doprinosi
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPlaRS_Doprinosi @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_PIO_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.PIO_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.ZDR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.NEZ_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.DJE_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_RS.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblNewPlaZag_RS ON dbo.tblNewPlaSta_RS.PLZID = dbo.tblNewPlaZag_RS.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_RS.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_PIO_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.PIO_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.ZDR_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.NEZ_IZNOS, 0) + ISNULL(dbo.tblNewPlaSta_RS.DJE_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 2, N'PIO', N'DOPRINOSI', 1, N'', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPlaRS_Porez', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPlaRS_Porez
 GO
-CREATE PROCEDURE dbo.VirmaniPlaRS_Porez
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPlaRS_Porez @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha, @Primalac, @Mjesto, @Datum, dbo.tblSingles.Account,
-	dbo.tblGradovi.PLACE_POREZ_RACUN, ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.POR_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', dbo.tblGradovi.PLACE_SIFOPCINE, N'',
-	LEFT(ISNULL(dbo.tblSingles.PLACE_FIRMA_STARIBROJ, N'') + RIGHT(N'0' + CAST(dbo.tblNewPlaZag_RS.Mjesec AS nvarchar(2)), 2), 10),
-	@OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblNewPlaZag_RS ON dbo.tblNewPlaSta_RS.PLZID = dbo.tblNewPlaZag_RS.PLZID
-	INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID
-	LEFT OUTER JOIN dbo.tblGradovi ON dbo.tblUsers.GradID = dbo.tblGradovi.GradID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblSingles.PLACE_FIRMA_STARIBROJ,
-	dbo.tblNewPlaZag_RS.Mjesec, dbo.tblGradovi.PLACE_SIFOPCINE, dbo.tblGradovi.PLACE_POREZ_RACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.POR_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Opcina 2, N'POREZ', N'POR', 1, N'', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPlaRS_Obustave1', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPlaRS_Obustave1
 GO
-CREATE PROCEDURE dbo.VirmaniPlaRS_Obustave1
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPlaRS_Obustave1 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA,
-	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_RS.OB1_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_RS.OB1_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_RS.OB1_RACUN,
-	ROUND(dbo.tblNewPlaSta_RS.OB1_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_RS.OB1_PNB, @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID AND ISNULL(dbo.tblNewPlaSta_RS.OB1_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName
+EXEC dbo.VirmaniPla_Obustava 2, 1, @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPlaRS_Obustave2', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPlaRS_Obustave2
 GO
-CREATE PROCEDURE dbo.VirmaniPlaRS_Obustave2
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPlaRS_Obustave2 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA,
-	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_RS.OB2_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_RS.OB2_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_RS.OB2_RACUN,
-	ROUND(dbo.tblNewPlaSta_RS.OB2_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_RS.OB2_PNB, @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID AND ISNULL(dbo.tblNewPlaSta_RS.OB2_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName
+EXEC dbo.VirmaniPla_Obustava 2, 2, @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPlaRS_Obustave3', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPlaRS_Obustave3
 GO
-CREATE PROCEDURE dbo.VirmaniPlaRS_Obustave3
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPlaRS_Obustave3 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA,
-	ISNULL(NULLIF(@Svrha, N''), ISNULL(dbo.tblNewPlaSta_RS.OB3_NAZIV, N'') + N' - ' + ISNULL(dbo.tblUsers.UserName, N'')),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblNewPlaSta_RS.OB3_BANKA), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblNewPlaSta_RS.OB3_RACUN,
-	ROUND(dbo.tblNewPlaSta_RS.OB3_IZNOS, 2), N'', dbo.tblSingles.JIB, N'', N'', N'', N'', dbo.tblNewPlaSta_RS.OB3_PNB, @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID AND ISNULL(dbo.tblNewPlaSta_RS.OB3_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName
+EXEC dbo.VirmaniPla_Obustava 2, 3, @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPlaRS_Cek', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPlaRS_Cek
 GO
-CREATE PROCEDURE dbo.VirmaniPlaRS_Cek
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPlaRS_Cek @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, @Svrha,
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.CASH, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
-	dbo.tblUsers.MJESTOISPLATERACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.CASH, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0) - ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Isplata 2, N'CEK', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPlaRS_Dodatak1', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPlaRS_Dodatak1
 GO
-CREATE PROCEDURE dbo.VirmaniPlaRS_Dodatak1
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPlaRS_Dodatak1 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_RS.DOD1_NAZIV)),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
-	dbo.tblUsers.MJESTOISPLATERACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD1_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Isplata 2, N'DOD1', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 IF OBJECT_ID(N'dbo.VirmaniPlaRS_Dodatak2', N'P') IS NOT NULL DROP PROCEDURE dbo.VirmaniPlaRS_Dodatak2
 GO
-CREATE PROCEDURE dbo.VirmaniPlaRS_Dodatak2
-	@PLZID int,
-	@Svrha nvarchar(128),
-	@Primalac nvarchar(128),
-	@Mjesto nvarchar(64),
-	@Datum smalldatetime = NULL,
-	@OdDat smalldatetime = NULL,
-	@DoDat smalldatetime = NULL,
-	@Vrsta int
+CREATE PROCEDURE dbo.VirmaniPlaRS_Dodatak2 @PLZID int, @Svrha nvarchar(128), @Primalac nvarchar(128), @Mjesto nvarchar(64),
+	@Datum smalldatetime = NULL, @OdDat smalldatetime = NULL, @DoDat smalldatetime = NULL, @Vrsta int
 AS
-INSERT INTO dbo.tblVirmani (Ide, Uplatio, Svrha, Primalac, Mjesto, Datum, Rac1, Rac2, Iznos, Hitno, BPO, VrstaUplate, VrstaPrihoda, Opcina,
-	BudOrg, PNB, OdDat, DoDat, Vrsta)
-SELECT 1, dbo.tblSingles.PLACE_FIRMA, ISNULL(NULLIF(@Svrha, N''), MAX(dbo.tblNewPlaSta_RS.DOD2_NAZIV)),
-	ISNULL(NULLIF(@Primalac, N''), dbo.tblUsers.MJESTOISPLATE), @Mjesto, @Datum, dbo.tblSingles.Account, dbo.tblUsers.MJESTOISPLATERACUN,
-	ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2),
-	N'', dbo.tblSingles.JIB, N'', N'', N'', N'', N'', @OdDat, @DoDat, @Vrsta
-FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblUsers ON dbo.tblNewPlaSta_RS.ZaposleniID = dbo.tblUsers.UserID CROSS JOIN dbo.tblSingles
-WHERE dbo.tblNewPlaSta_RS.PLZID = @PLZID
-GROUP BY dbo.tblSingles.PLACE_FIRMA, dbo.tblSingles.Account, dbo.tblSingles.JIB, dbo.tblUsers.MJESTOISPLATE,
-	dbo.tblUsers.MJESTOISPLATERACUN
-HAVING ROUND(SUM(ISNULL(dbo.tblNewPlaSta_RS.DOD2_IZNOS, 0)), 2) <> 0
+EXEC dbo.VirmaniPla_Isplata 2, N'DOD2', @PLZID, @Svrha, @Primalac, @Mjesto, @Datum, @OdDat, @DoDat, @Vrsta
 GO
 
 -- Yearly payroll reports (PlaceFBIHGodisnji, sender "PlaceGodisnji"): the runs whose period (year * 100 + month) lies
@@ -1354,49 +849,40 @@ GROUP BY dbo.tblPlaSta_FBIH.ZaposleniID, dbo.tblUsers.UserName, dbo.tblUsers.JMB
 ORDER BY dbo.tblUsers.UserName
 GO
 
+-- The deduction @Broj (1 to 3) of each employee's runs; PlaceFBiH_God_Obustave2 and 3 give the second and the third.
 IF OBJECT_ID(N'dbo.PlaceFBiH_God_Obustave', N'P') IS NOT NULL DROP PROCEDURE dbo.PlaceFBiH_God_Obustave
 GO
 CREATE PROCEDURE dbo.PlaceFBiH_God_Obustave
 	@OdPeriod int,
-	@DoPeriod int
+	@DoPeriod int,
+	@Broj int = 1
 AS
 SELECT dbo.tblUsers.UserName AS IME, dbo.tblPlaZag_FBIH.Godina AS GODINA, dbo.tblPlaZag_FBIH.Mjesec AS MJESEC, dbo.tblPlaZag_FBIH.Dio AS DIO,
-	1 AS RBR, dbo.tblPlaSta_FBIH.OB1_NAZIV AS NAZIV, dbo.tblPlaSta_FBIH.OB1_IZNOS AS IZNOS, dbo.tblPlaSta_FBIH.OB1_BANKA AS BANKA,
-	dbo.tblPlaSta_FBIH.OB1_RACUN AS RACUN, dbo.tblPlaSta_FBIH.OB1_PNB AS PNB
-FROM dbo.tblPlaZag_FBIH INNER JOIN dbo.tblPlaSta_FBIH ON dbo.tblPlaZag_FBIH.PLZID = dbo.tblPlaSta_FBIH.PLZID
-	LEFT OUTER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-WHERE dbo.tblPlaZag_FBIH.Godina * 100 + dbo.tblPlaZag_FBIH.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(dbo.tblPlaSta_FBIH.OB1_IZNOS, 0) <> 0
+	@Broj AS RBR, o.NAZIV, o.IZNOS, o.BANKA, o.RACUN, o.PNB
+FROM dbo.tblPlaZag_FBIH INNER JOIN (SELECT PLZID, ZaposleniID,
+		CASE @Broj WHEN 1 THEN OB1_NAZIV WHEN 2 THEN OB2_NAZIV ELSE OB3_NAZIV END AS NAZIV,
+		CASE @Broj WHEN 1 THEN OB1_IZNOS WHEN 2 THEN OB2_IZNOS ELSE OB3_IZNOS END AS IZNOS,
+		CASE @Broj WHEN 1 THEN OB1_BANKA WHEN 2 THEN OB2_BANKA ELSE OB3_BANKA END AS BANKA,
+		CASE @Broj WHEN 1 THEN OB1_RACUN WHEN 2 THEN OB2_RACUN ELSE OB3_RACUN END AS RACUN,
+		CASE @Broj WHEN 1 THEN OB1_PNB WHEN 2 THEN OB2_PNB ELSE OB3_PNB END AS PNB
+	FROM dbo.tblPlaSta_FBIH) AS o ON dbo.tblPlaZag_FBIH.PLZID = o.PLZID
+	LEFT OUTER JOIN dbo.tblUsers ON o.ZaposleniID = dbo.tblUsers.UserID
+WHERE dbo.tblPlaZag_FBIH.Godina * 100 + dbo.tblPlaZag_FBIH.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(o.IZNOS, 0) <> 0
 ORDER BY dbo.tblUsers.UserName, dbo.tblPlaZag_FBIH.Godina, dbo.tblPlaZag_FBIH.Mjesec, dbo.tblPlaZag_FBIH.Dio
 GO
 
 IF OBJECT_ID(N'dbo.PlaceFBiH_God_Obustave2', N'P') IS NOT NULL DROP PROCEDURE dbo.PlaceFBiH_God_Obustave2
 GO
-CREATE PROCEDURE dbo.PlaceFBiH_God_Obustave2
-	@OdPeriod int,
-	@DoPeriod int
+CREATE PROCEDURE dbo.PlaceFBiH_God_Obustave2 @OdPeriod int, @DoPeriod int
 AS
-SELECT dbo.tblUsers.UserName AS IME, dbo.tblPlaZag_FBIH.Godina AS GODINA, dbo.tblPlaZag_FBIH.Mjesec AS MJESEC, dbo.tblPlaZag_FBIH.Dio AS DIO,
-	2 AS RBR, dbo.tblPlaSta_FBIH.OB2_NAZIV AS NAZIV, dbo.tblPlaSta_FBIH.OB2_IZNOS AS IZNOS, dbo.tblPlaSta_FBIH.OB2_BANKA AS BANKA,
-	dbo.tblPlaSta_FBIH.OB2_RACUN AS RACUN, dbo.tblPlaSta_FBIH.OB2_PNB AS PNB
-FROM dbo.tblPlaZag_FBIH INNER JOIN dbo.tblPlaSta_FBIH ON dbo.tblPlaZag_FBIH.PLZID = dbo.tblPlaSta_FBIH.PLZID
-	LEFT OUTER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-WHERE dbo.tblPlaZag_FBIH.Godina * 100 + dbo.tblPlaZag_FBIH.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(dbo.tblPlaSta_FBIH.OB2_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName, dbo.tblPlaZag_FBIH.Godina, dbo.tblPlaZag_FBIH.Mjesec, dbo.tblPlaZag_FBIH.Dio
+EXEC dbo.PlaceFBiH_God_Obustave @OdPeriod, @DoPeriod, 2
 GO
 
 IF OBJECT_ID(N'dbo.PlaceFBiH_God_Obustave3', N'P') IS NOT NULL DROP PROCEDURE dbo.PlaceFBiH_God_Obustave3
 GO
-CREATE PROCEDURE dbo.PlaceFBiH_God_Obustave3
-	@OdPeriod int,
-	@DoPeriod int
+CREATE PROCEDURE dbo.PlaceFBiH_God_Obustave3 @OdPeriod int, @DoPeriod int
 AS
-SELECT dbo.tblUsers.UserName AS IME, dbo.tblPlaZag_FBIH.Godina AS GODINA, dbo.tblPlaZag_FBIH.Mjesec AS MJESEC, dbo.tblPlaZag_FBIH.Dio AS DIO,
-	3 AS RBR, dbo.tblPlaSta_FBIH.OB3_NAZIV AS NAZIV, dbo.tblPlaSta_FBIH.OB3_IZNOS AS IZNOS, dbo.tblPlaSta_FBIH.OB3_BANKA AS BANKA,
-	dbo.tblPlaSta_FBIH.OB3_RACUN AS RACUN, dbo.tblPlaSta_FBIH.OB3_PNB AS PNB
-FROM dbo.tblPlaZag_FBIH INNER JOIN dbo.tblPlaSta_FBIH ON dbo.tblPlaZag_FBIH.PLZID = dbo.tblPlaSta_FBIH.PLZID
-	LEFT OUTER JOIN dbo.tblUsers ON dbo.tblPlaSta_FBIH.ZaposleniID = dbo.tblUsers.UserID
-WHERE dbo.tblPlaZag_FBIH.Godina * 100 + dbo.tblPlaZag_FBIH.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(dbo.tblPlaSta_FBIH.OB3_IZNOS, 0) <> 0
-ORDER BY dbo.tblUsers.UserName, dbo.tblPlaZag_FBIH.Godina, dbo.tblPlaZag_FBIH.Mjesec, dbo.tblPlaZag_FBIH.Dio
+EXEC dbo.PlaceFBiH_God_Obustave @OdPeriod, @DoPeriod, 3
 GO
 
 -- The contributions form's sheet (PlaceFBIHGodisnji: ExportToExcel), one row per employee, its columns named as the

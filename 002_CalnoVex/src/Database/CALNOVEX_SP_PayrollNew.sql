@@ -359,7 +359,8 @@ UPDATE dbo.tblNewPlaSta_RS SET PLZID = @PLZID, ZaposleniID = @ZaposleniID, RED_S
 WHERE PLSID = @PLSID
 GO
 
--- Payroll services (PlaceFBIHServisi): the runs, and the employees paid (NEPLATE 0) who have no line in a run. --------
+-- Payroll services (PlaceFBIHServisi): the runs, and the employees paid (NEPLATE 0) who have no line in a run (of
+-- Place_Nedostajuci, in CALNOVEX_SP_Payroll.sql). -----------------------------------------------------------------
 
 IF OBJECT_ID(N'dbo.NewPlaceFBIH_LB', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_LB
 GO
@@ -381,34 +382,16 @@ GO
 
 IF OBJECT_ID(N'dbo.NewPlaceFBIH_Nedostajuci', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_Nedostajuci
 GO
-CREATE PROCEDURE dbo.NewPlaceFBIH_Nedostajuci
-	@Godina int,
-	@Mjesec int,
-	@Dio int
+CREATE PROCEDURE dbo.NewPlaceFBIH_Nedostajuci @Godina int, @Mjesec int, @Dio int
 AS
-SELECT UserID, UserName
-FROM dbo.tblUsers
-WHERE NEPLATE = 0 AND UserID NOT IN (SELECT dbo.tblNewPlaSta_FBIH.ZaposleniID
-	FROM dbo.tblNewPlaSta_FBIH INNER JOIN dbo.tblNewPlaZag_FBIH ON dbo.tblNewPlaSta_FBIH.PLZID = dbo.tblNewPlaZag_FBIH.PLZID
-	WHERE dbo.tblNewPlaZag_FBIH.Godina = @Godina AND dbo.tblNewPlaZag_FBIH.Mjesec = @Mjesec AND dbo.tblNewPlaZag_FBIH.Dio = @Dio
-		AND dbo.tblNewPlaSta_FBIH.ZaposleniID IS NOT NULL)
-ORDER BY UserName
+EXEC dbo.Place_Nedostajuci 1, @Godina, @Mjesec, @Dio
 GO
 
 IF OBJECT_ID(N'dbo.NewPlaceRS_Nedostajuci', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceRS_Nedostajuci
 GO
-CREATE PROCEDURE dbo.NewPlaceRS_Nedostajuci
-	@Godina int,
-	@Mjesec int,
-	@Dio int
+CREATE PROCEDURE dbo.NewPlaceRS_Nedostajuci @Godina int, @Mjesec int, @Dio int
 AS
-SELECT UserID, UserName
-FROM dbo.tblUsers
-WHERE NEPLATE = 0 AND UserID NOT IN (SELECT dbo.tblNewPlaSta_RS.ZaposleniID
-	FROM dbo.tblNewPlaSta_RS INNER JOIN dbo.tblNewPlaZag_RS ON dbo.tblNewPlaSta_RS.PLZID = dbo.tblNewPlaZag_RS.PLZID
-	WHERE dbo.tblNewPlaZag_RS.Godina = @Godina AND dbo.tblNewPlaZag_RS.Mjesec = @Mjesec AND dbo.tblNewPlaZag_RS.Dio = @Dio
-		AND dbo.tblNewPlaSta_RS.ZaposleniID IS NOT NULL)
-ORDER BY UserName
+EXEC dbo.Place_Nedostajuci 2, @Godina, @Mjesec, @Dio
 GO
 
 -- Posting a FBiH run (FinNalogFBIHNew): one row of the run's totals, each posted against its accounts of tblSingles;
@@ -502,65 +485,43 @@ WHERE s.PLZID = @PLZID
 ORDER BY u.UserName
 GO
 
--- The deductions of a run: one row for each deduction (1 to 3) of an employee that has an amount.
-IF OBJECT_ID(N'dbo.NewPlaceFBIH_Obustave', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_Obustave
+-- The deductions of a run: one row for each deduction (1 to 3) of an employee that has an amount; NewPlace_Obustave for
+-- both calculations (@Obracun 1 FBiH, 2 RS, as in PlaceStavke_vw).
+IF OBJECT_ID(N'dbo.NewPlace_Obustave', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlace_Obustave
 GO
-CREATE PROCEDURE dbo.NewPlaceFBIH_Obustave
+CREATE PROCEDURE dbo.NewPlace_Obustave
+	@Obracun int,
 	@PLZID int
 AS
 SELECT u.UserName, 1 AS RBR, s.OB1_NAZIV AS NAZIV, s.OB1_IZNOS AS IZNOS, s.OB1_BANKA AS BANKA, s.OB1_RACUN AS RACUN, s.OB1_PNB AS PNB
-FROM dbo.tblNewPlaSta_FBIH AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-WHERE s.PLZID = @PLZID AND ISNULL(s.OB1_IZNOS, 0) <> 0
+FROM dbo.PlaceStavke_vw AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
+WHERE s.Obracun = @Obracun AND s.PLZID = @PLZID AND ISNULL(s.OB1_IZNOS, 0) <> 0
 UNION ALL
 SELECT u.UserName, 2, s.OB2_NAZIV, s.OB2_IZNOS, s.OB2_BANKA, s.OB2_RACUN, s.OB2_PNB
-FROM dbo.tblNewPlaSta_FBIH AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-WHERE s.PLZID = @PLZID AND ISNULL(s.OB2_IZNOS, 0) <> 0
+FROM dbo.PlaceStavke_vw AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
+WHERE s.Obracun = @Obracun AND s.PLZID = @PLZID AND ISNULL(s.OB2_IZNOS, 0) <> 0
 UNION ALL
 SELECT u.UserName, 3, s.OB3_NAZIV, s.OB3_IZNOS, s.OB3_BANKA, s.OB3_RACUN, s.OB3_PNB
-FROM dbo.tblNewPlaSta_FBIH AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-WHERE s.PLZID = @PLZID AND ISNULL(s.OB3_IZNOS, 0) <> 0
+FROM dbo.PlaceStavke_vw AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
+WHERE s.Obracun = @Obracun AND s.PLZID = @PLZID AND ISNULL(s.OB3_IZNOS, 0) <> 0
 ORDER BY 1, 2
+GO
+
+IF OBJECT_ID(N'dbo.NewPlaceFBIH_Obustave', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_Obustave
+GO
+CREATE PROCEDURE dbo.NewPlaceFBIH_Obustave @PLZID int
+AS
+EXEC dbo.NewPlace_Obustave 1, @PLZID
 GO
 
 IF OBJECT_ID(N'dbo.NewPlaceRS_Obustave', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceRS_Obustave
 GO
-CREATE PROCEDURE dbo.NewPlaceRS_Obustave
-	@PLZID int
+CREATE PROCEDURE dbo.NewPlaceRS_Obustave @PLZID int
 AS
-SELECT u.UserName, 1 AS RBR, s.OB1_NAZIV AS NAZIV, s.OB1_IZNOS AS IZNOS, s.OB1_BANKA AS BANKA, s.OB1_RACUN AS RACUN, s.OB1_PNB AS PNB
-FROM dbo.tblNewPlaSta_RS AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-WHERE s.PLZID = @PLZID AND ISNULL(s.OB1_IZNOS, 0) <> 0
-UNION ALL
-SELECT u.UserName, 2, s.OB2_NAZIV, s.OB2_IZNOS, s.OB2_BANKA, s.OB2_RACUN, s.OB2_PNB
-FROM dbo.tblNewPlaSta_RS AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-WHERE s.PLZID = @PLZID AND ISNULL(s.OB2_IZNOS, 0) <> 0
-UNION ALL
-SELECT u.UserName, 3, s.OB3_NAZIV, s.OB3_IZNOS, s.OB3_BANKA, s.OB3_RACUN, s.OB3_PNB
-FROM dbo.tblNewPlaSta_RS AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-WHERE s.PLZID = @PLZID AND ISNULL(s.OB3_IZNOS, 0) <> 0
-ORDER BY 1, 2
+EXEC dbo.NewPlace_Obustave 2, @PLZID
 GO
 
 -- The tax specification of a month (all its parts, or with @Dio the one part): each employee's totals.
-IF OBJECT_ID(N'dbo.NewPlaceFBIH_Specifikacija', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_Specifikacija
-GO
-CREATE PROCEDURE dbo.NewPlaceFBIH_Specifikacija
-	@Godina int,
-	@Mjesec int
-AS
-SELECT z.Godina AS GODINA, z.Mjesec AS MJESEC, u.UserName, u.JMB, SUM(s.SATI) AS SATI, SUM(s.BRUTO) AS BRUTO,
-	SUM(s.PIOR_IZNOS) AS PIOR_IZNOS, SUM(s.ZDRR_IZNOS) AS ZDRR_IZNOS, SUM(s.NEZR_IZNOS) AS NEZR_IZNOS,
-	SUM(s.PIOR_IZNOS + s.ZDRR_IZNOS + s.NEZR_IZNOS) AS DOPRINOSI, SUM(ISNULL(s.KoefPorez, 0) * ISNULL(z.LICNIODBITAK, 0)) AS LICNI_ODBITAK,
-	SUM(s.POR_IZNOS) AS POR_IZNOS, SUM(s.NETO) AS NETO, SUM(s.PIOF_IZNOS) AS PIOF_IZNOS, SUM(s.ZDRF_IZNOS) AS ZDRF_IZNOS,
-	SUM(s.NEZF_IZNOS) AS NEZF_IZNOS, SUM(s.PORN_IZNOS) AS PORN_IZNOS, SUM(s.POREZV_IZNOS) AS POREZV_IZNOS
-FROM dbo.tblNewPlaSta_FBIH AS s
-	INNER JOIN dbo.tblNewPlaZag_FBIH AS z ON s.PLZID = z.PLZID
-	LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-WHERE z.Godina = @Godina AND z.Mjesec = @Mjesec
-GROUP BY z.Godina, z.Mjesec, s.ZaposleniID, u.UserName, u.JMB
-ORDER BY u.UserName
-GO
-
 IF OBJECT_ID(N'dbo.NewPlaceFBIH_Specifikacija_Dio', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_Specifikacija_Dio
 GO
 CREATE PROCEDURE dbo.NewPlaceFBIH_Specifikacija_Dio
@@ -576,9 +537,16 @@ SELECT z.Godina AS GODINA, z.Mjesec AS MJESEC, u.UserName, u.JMB, SUM(s.SATI) AS
 FROM dbo.tblNewPlaSta_FBIH AS s
 	INNER JOIN dbo.tblNewPlaZag_FBIH AS z ON s.PLZID = z.PLZID
 	LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-WHERE z.Godina = @Godina AND z.Mjesec = @Mjesec AND z.Dio = @Dio
+WHERE z.Godina = @Godina AND z.Mjesec = @Mjesec AND (@Dio IS NULL OR z.Dio = @Dio)
 GROUP BY z.Godina, z.Mjesec, s.ZaposleniID, u.UserName, u.JMB
 ORDER BY u.UserName
+GO
+
+IF OBJECT_ID(N'dbo.NewPlaceFBIH_Specifikacija', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_Specifikacija
+GO
+CREATE PROCEDURE dbo.NewPlaceFBIH_Specifikacija @Godina int, @Mjesec int
+AS
+EXEC dbo.NewPlaceFBIH_Specifikacija_Dio @Godina, @Mjesec, NULL
 GO
 
 -- The RS specification of a run: each employee's amounts and the period's dates as the caller gives them; the form
@@ -610,7 +578,9 @@ GO
 IF OBJECT_ID(N'dbo.NewPlaceFBIH_1023', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_1023
 GO
 CREATE PROCEDURE dbo.NewPlaceFBIH_1023
-	@PLZID int
+	@PLZID int,
+	@MJESEC int = NULL,
+	@GODINA int = NULL
 AS
 SELECT s.ZaposleniID AS ID, 1 AS F02_VRSTAISPLATE, u.JMB AS F03_JMB, g.PLACE_SIFOPCINE AS F04_OPCINA,
 	MAX(z.DATUM_ISPLATE) AS F05_DATUM_ISPLATE, SUM(s.SATI) AS F06_SATI, SUM(s.BOL_SATI) AS F07_BOLOVANJE, SUM(s.BRUTO) AS F08_BRUTO,
@@ -625,33 +595,16 @@ FROM dbo.tblNewPlaSta_FBIH AS s
 	INNER JOIN dbo.tblNewPlaZag_FBIH AS z ON s.PLZID = z.PLZID
 	INNER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
 	LEFT OUTER JOIN dbo.tblGradovi AS g ON u.GradID = g.GradID
-WHERE s.PLZID = @PLZID
+WHERE s.PLZID = @PLZID OR (@PLZID IS NULL AND z.Mjesec = @MJESEC AND z.Godina = @GODINA)
 GROUP BY s.ZaposleniID, u.JMB, g.PLACE_SIFOPCINE, u.UserName, z.Mjesec, z.Godina
 ORDER BY u.UserName
 GO
 
 IF OBJECT_ID(N'dbo.NewPlaceFBIH_1023_Zbirno', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_1023_Zbirno
 GO
-CREATE PROCEDURE dbo.NewPlaceFBIH_1023_Zbirno
-	@MJESEC int,
-	@GODINA int
+CREATE PROCEDURE dbo.NewPlaceFBIH_1023_Zbirno @MJESEC int, @GODINA int
 AS
-SELECT s.ZaposleniID AS ID, 1 AS F02_VRSTAISPLATE, u.JMB AS F03_JMB, g.PLACE_SIFOPCINE AS F04_OPCINA,
-	MAX(z.DATUM_ISPLATE) AS F05_DATUM_ISPLATE, SUM(s.SATI) AS F06_SATI, SUM(s.BOL_SATI) AS F07_BOLOVANJE, SUM(s.BRUTO) AS F08_BRUTO,
-	0.00 AS F09_KORISTI, SUM(s.BRUTO) AS F10_UKUPAN_PRIHOD, SUM(s.PIOR_IZNOS) AS F11_PIO, u.UserName AS F12_IME_PREZIME,
-	SUM(s.ZDRR_IZNOS) AS F13_ZDR, SUM(s.NEZR_IZNOS) AS F14_NEZ, SUM(s.PIOR_IZNOS + s.ZDRR_IZNOS + s.NEZR_IZNOS) AS F15_DOPRINOSI,
-	SUM(s.BRUTO - s.PIOR_IZNOS - s.ZDRR_IZNOS - s.NEZR_IZNOS) AS F16_PRIHOD_UMANJEN, MAX(s.KoefPorez) AS F17_FAKTOR,
-	SUM(ISNULL(s.KoefPorez, 0) * ISNULL(z.LICNIODBITAK, 0)) AS F18_LICNI_ODBITAK, 0.00 AS F19_OSNOVICA, SUM(s.POR_IZNOS) AS F20_POREZ,
-	0.00 AS F21_SATI_UVECANI, 0.00 AS F22_STEPEN_UVECANJA, N'-' AS F23_SIFRA_RADNOG_MJESTA, 0.00 AS F24_PIO_UVECANI, 0.00 AS F25_PIO,
-	0.00 AS F26_ZDR, 0.00 AS F27_NEZ, 0.00 AS F28_DOD_ZDR, SUM(s.PIOF_IZNOS) AS T25, SUM(s.ZDRF_IZNOS) AS T26, SUM(s.NEZF_IZNOS) AS T27,
-	CAST(z.Mjesec AS nvarchar(2)) AS MJESEC, z.Godina AS GODINA
-FROM dbo.tblNewPlaSta_FBIH AS s
-	INNER JOIN dbo.tblNewPlaZag_FBIH AS z ON s.PLZID = z.PLZID
-	INNER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-	LEFT OUTER JOIN dbo.tblGradovi AS g ON u.GradID = g.GradID
-WHERE z.Mjesec = @MJESEC AND z.Godina = @GODINA
-GROUP BY s.ZaposleniID, u.JMB, g.PLACE_SIFOPCINE, u.UserName, z.Mjesec, z.Godina
-ORDER BY u.UserName
+EXEC dbo.NewPlaceFBIH_1023 NULL, @MJESEC, @GODINA
 GO
 
 -- Yearly reports (PlaceFBIHGodisnji, the new calculation): the runs whose period (year * 100 + month) lies between
@@ -744,49 +697,43 @@ FROM dbo.tblNewPlaZag_RS AS z INNER JOIN dbo.tblNewPlaSta_RS AS s ON z.PLZID = s
 WHERE z.Godina * 100 + z.Mjesec BETWEEN @OdPeriod AND @DoPeriod
 GO
 
--- Each deduction's total over the period, by employee, name, bank and account.
-IF OBJECT_ID(N'dbo.NewPlaceFBIH_God_Obustave', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_God_Obustave
+-- Each deduction's total over the period, by employee, name, bank and account; NewPlace_God_Obustave for both
+-- calculations (@Obracun 1 FBiH, 2 RS, as in PlaceStavke_vw).
+IF OBJECT_ID(N'dbo.NewPlace_God_Obustave', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlace_God_Obustave
 GO
-CREATE PROCEDURE dbo.NewPlaceFBIH_God_Obustave
+CREATE PROCEDURE dbo.NewPlace_God_Obustave
+	@Obracun int,
 	@OdPeriod int,
 	@DoPeriod int
 AS
 SELECT o.UserName, o.NAZIV, o.BANKA, o.RACUN, SUM(o.IZNOS) AS IZNOS
 FROM (SELECT u.UserName, s.OB1_NAZIV AS NAZIV, s.OB1_BANKA AS BANKA, s.OB1_RACUN AS RACUN, s.OB1_IZNOS AS IZNOS
-		FROM dbo.tblNewPlaZag_FBIH AS z INNER JOIN dbo.tblNewPlaSta_FBIH AS s ON z.PLZID = s.PLZID LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-		WHERE z.Godina * 100 + z.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(s.OB1_IZNOS, 0) <> 0
+		FROM dbo.PlaceStavke_vw AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
+		WHERE s.Obracun = @Obracun AND s.Godina * 100 + s.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(s.OB1_IZNOS, 0) <> 0
 	UNION ALL
 	SELECT u.UserName, s.OB2_NAZIV, s.OB2_BANKA, s.OB2_RACUN, s.OB2_IZNOS
-		FROM dbo.tblNewPlaZag_FBIH AS z INNER JOIN dbo.tblNewPlaSta_FBIH AS s ON z.PLZID = s.PLZID LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-		WHERE z.Godina * 100 + z.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(s.OB2_IZNOS, 0) <> 0
+		FROM dbo.PlaceStavke_vw AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
+		WHERE s.Obracun = @Obracun AND s.Godina * 100 + s.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(s.OB2_IZNOS, 0) <> 0
 	UNION ALL
 	SELECT u.UserName, s.OB3_NAZIV, s.OB3_BANKA, s.OB3_RACUN, s.OB3_IZNOS
-		FROM dbo.tblNewPlaZag_FBIH AS z INNER JOIN dbo.tblNewPlaSta_FBIH AS s ON z.PLZID = s.PLZID LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-		WHERE z.Godina * 100 + z.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(s.OB3_IZNOS, 0) <> 0) AS o
+		FROM dbo.PlaceStavke_vw AS s LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
+		WHERE s.Obracun = @Obracun AND s.Godina * 100 + s.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(s.OB3_IZNOS, 0) <> 0) AS o
 GROUP BY o.UserName, o.NAZIV, o.BANKA, o.RACUN
 ORDER BY o.UserName, o.NAZIV
 GO
 
+IF OBJECT_ID(N'dbo.NewPlaceFBIH_God_Obustave', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceFBIH_God_Obustave
+GO
+CREATE PROCEDURE dbo.NewPlaceFBIH_God_Obustave @OdPeriod int, @DoPeriod int
+AS
+EXEC dbo.NewPlace_God_Obustave 1, @OdPeriod, @DoPeriod
+GO
+
 IF OBJECT_ID(N'dbo.NewPlaceRS_God_Obustave', N'P') IS NOT NULL DROP PROCEDURE dbo.NewPlaceRS_God_Obustave
 GO
-CREATE PROCEDURE dbo.NewPlaceRS_God_Obustave
-	@OdPeriod int,
-	@DoPeriod int
+CREATE PROCEDURE dbo.NewPlaceRS_God_Obustave @OdPeriod int, @DoPeriod int
 AS
-SELECT o.UserName, o.NAZIV, o.BANKA, o.RACUN, SUM(o.IZNOS) AS IZNOS
-FROM (SELECT u.UserName, s.OB1_NAZIV AS NAZIV, s.OB1_BANKA AS BANKA, s.OB1_RACUN AS RACUN, s.OB1_IZNOS AS IZNOS
-		FROM dbo.tblNewPlaZag_RS AS z INNER JOIN dbo.tblNewPlaSta_RS AS s ON z.PLZID = s.PLZID LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-		WHERE z.Godina * 100 + z.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(s.OB1_IZNOS, 0) <> 0
-	UNION ALL
-	SELECT u.UserName, s.OB2_NAZIV, s.OB2_BANKA, s.OB2_RACUN, s.OB2_IZNOS
-		FROM dbo.tblNewPlaZag_RS AS z INNER JOIN dbo.tblNewPlaSta_RS AS s ON z.PLZID = s.PLZID LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-		WHERE z.Godina * 100 + z.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(s.OB2_IZNOS, 0) <> 0
-	UNION ALL
-	SELECT u.UserName, s.OB3_NAZIV, s.OB3_BANKA, s.OB3_RACUN, s.OB3_IZNOS
-		FROM dbo.tblNewPlaZag_RS AS z INNER JOIN dbo.tblNewPlaSta_RS AS s ON z.PLZID = s.PLZID LEFT OUTER JOIN dbo.tblUsers AS u ON s.ZaposleniID = u.UserID
-		WHERE z.Godina * 100 + z.Mjesec BETWEEN @OdPeriod AND @DoPeriod AND ISNULL(s.OB3_IZNOS, 0) <> 0) AS o
-GROUP BY o.UserName, o.NAZIV, o.BANKA, o.RACUN
-ORDER BY o.UserName, o.NAZIV
+EXEC dbo.NewPlace_God_Obustave 2, @OdPeriod, @DoPeriod
 GO
 
 -- One employee's runs of the period (UpitnaListaForm).
