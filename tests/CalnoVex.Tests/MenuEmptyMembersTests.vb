@@ -115,7 +115,7 @@ Public Class MenuEmptyMembersTests
     <Fact>
     Public Sub WebAdvertisementsPrintsItsList()
         Dim s = Seed("WEBOGL")
-        Exec("INSERT INTO dbo.tblOglasi (ProjectID, DatumObjave, DatumZatvaranja, NazivLoc, NazivEng) VALUES (@p0, @p1, @p2, N'Oglas za nabavku', N'Procurement notice')", s("Project"), Today, Today.AddDays(10))
+        Exec("INSERT INTO dbo.tblOglasi (ProjectID, DatumObjave, DatumZatvaranja, NazivLoc, NazivEng, TekstLocHTML) VALUES (@p0, @p1, @p2, N'Oglas za nabavku', N'Procurement notice', N'<p>Oglas za nabavku</p>')", s("Project"), Today, Today.AddDays(10))
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().WeboglasiToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.WebOglasiForm
