@@ -10,56 +10,21 @@ Public Class MenuEmptyMembersTests
         Me.db = db
     End Sub
 
-    ' Runs one SQL text with its values as parameters @p0, @p1 ... and gives its first value.
-    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Object
-        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    Private Shared Function NewID(table As String, key As String, columns As String, ParamArray values() As Object) As Integer
-        Exec("INSERT INTO dbo." & table & " (" & columns & ") VALUES (" & String.Join(", ", values.Select(Function(v, i) "@p" & i)) & ")", values)
-        Return CInt(Exec("SELECT MAX(" & key & ") FROM dbo." & table))
-    End Function
-
     ' A project the administrator may see (on the web too, with loans), with a source, cost group, component and
     ' activity, unit, town, contract type and partner; gives their IDs by name.
     Private Shared Function Seed(name As String) As Dictionary(Of String, Integer)
         Dim d As New Dictionary(Of String, Integer)
-        d("Project") = NewID("tblProjects", "ProjectID", "ProjectShortName, ProjectLongNameLoc, ProjectLongNameEng, Krediti, Web", name, name, name, 1, 1)
-        Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", d("Project"), gUserID)
-        d("Izvor") = NewID("tblIzvori", "IzvorID", "ProjectID, IzvorNazivLoc, IzvorNazivEng", d("Project"), name & " izvor", name & " source")
-        d("Grupa") = NewID("tblTroskoviGrupe", "TrosakGrupaID", "TrosakGrupaLoc, TrosakGrupaEng, ProjectID", name & " grupa", name & " group", d("Project"))
-        d("Aktivnost") = NewID("tblAktivnosti", "AktivnostID", "AktivnostNazivLOC, AktivnostNazivEng, ProjectID", name & " komponenta", name & " component", d("Project"))
-        d("Sub") = NewID("tblAktivnostiSub", "SubActivnostID", "AktivnostID, SubAktivnostNazivLOC, SubAktivnostNazivENG, ProjectID", d("Aktivnost"), name & " aktivnost", name & " activity", d("Project"))
-        d("ObrJed") = NewID("tblObrJedinice", "ObrJedID", "ObrJedLoc, ObrJedEng", name & " jedinica", name & " unit")
-        d("Grad") = NewID("tblGradovi", "GradID", "GradNaziv, Regija", name & " grad", name & " kanton")
-        d("Tip") = NewID("tblTipUgovora", "TipUgovoraID", "TipUgovoraNazivLoc, TipUgovoraNazivEng", name & " tip", name & " type")
-        d("Partner") = NewID("tblPartners", "PartnerID", "PartnerName, PartnerCityID", name & " partner", d("Grad"))
+        d("Project") = StandIn.NewID("tblProjects", "ProjectID", "ProjectShortName, ProjectLongNameLoc, ProjectLongNameEng, Krediti, Web", name, name, name, 1, 1)
+        StandIn.Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", d("Project"), gUserID)
+        d("Izvor") = StandIn.NewID("tblIzvori", "IzvorID", "ProjectID, IzvorNazivLoc, IzvorNazivEng", d("Project"), name & " izvor", name & " source")
+        d("Grupa") = StandIn.NewID("tblTroskoviGrupe", "TrosakGrupaID", "TrosakGrupaLoc, TrosakGrupaEng, ProjectID", name & " grupa", name & " group", d("Project"))
+        d("Aktivnost") = StandIn.NewID("tblAktivnosti", "AktivnostID", "AktivnostNazivLOC, AktivnostNazivEng, ProjectID", name & " komponenta", name & " component", d("Project"))
+        d("Sub") = StandIn.NewID("tblAktivnostiSub", "SubActivnostID", "AktivnostID, SubAktivnostNazivLOC, SubAktivnostNazivENG, ProjectID", d("Aktivnost"), name & " aktivnost", name & " activity", d("Project"))
+        d("ObrJed") = StandIn.NewID("tblObrJedinice", "ObrJedID", "ObrJedLoc, ObrJedEng", name & " jedinica", name & " unit")
+        d("Grad") = StandIn.NewID("tblGradovi", "GradID", "GradNaziv, Regija", name & " grad", name & " kanton")
+        d("Tip") = StandIn.NewID("tblTipUgovora", "TipUgovoraID", "TipUgovoraNazivLoc, TipUgovoraNazivEng", name & " tip", name & " type")
+        d("Partner") = StandIn.NewID("tblPartners", "PartnerID", "PartnerName, PartnerCityID", name & " partner", d("Grad"))
         Return d
-    End Function
-
-    Private Shared Function Opened(typeName As String) As Form
-        Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.GetType().Name = typeName)
-    End Function
-
-    ' The text of the DevExpress stand-in's preview window.
-    Private Shared Function PreviewText() As String
-        Ui.Pump()
-        Return Opened("PreviewWindow").Controls(0).Text
-    End Function
-
-    Private Shared Sub SelectRow(lv As ListView, text As String)
-        lv.SelectedItems.Clear()
-        lv.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = text)).Selected = True
-        Ui.Pump(50)
-    End Sub
-
-    Private Shared Function D(value As Date) As String
-        Return FormatDateTime(value, DateFormat.ShortDate)
     End Function
 
     ' Answers the next dialogs of this caption with these texts in turn (the program's InputBox).
@@ -76,13 +41,13 @@ Public Class MenuEmptyMembersTests
         Dim s = Seed("BMASTER")
         Dim godina = Math.Min(Year(Now), 2025)
         For Each q In {10, 20}
-            Exec("INSERT INTO dbo.tblBudgetMaster (ProjectID, Godina, IzvorID, TrosakID, AktivnostID, ObrJedID, Q1, Q2, Q3, Q4, Total) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 0, 0, 0, @p6)",
+            StandIn.Exec("INSERT INTO dbo.tblBudgetMaster (ProjectID, Godina, IzvorID, TrosakID, AktivnostID, ObrJedID, Q1, Q2, Q3, Q4, Total) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, 0, 0, 0, @p6)",
                  s("Project"), godina, s("Izvor"), s("Grupa"), s("Aktivnost"), s("ObrJed"), q)
         Next
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().BudgetmasterToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.BudgetMasterForm
-            SelectRow(f.LB, "BMASTER")
+            Ui.SelectRow(f.LB, "BMASTER")
             Assert.Equal(2, f.LV.Items.Count)
             Dim prvi = CInt(f.LV.Items(0).Text)
 
@@ -90,20 +55,20 @@ Public Class MenuEmptyMembersTests
             f.LV.Items(0).Selected = True
             f.cmdModify.PerformClick()
             Ui.Pump()
-            Assert.Equal(1000.5, CDbl(Exec("SELECT Total FROM dbo.tblBudgetMaster WHERE ID = @p0", prvi)))
-            Assert.Equal(300.0, CDbl(Exec("SELECT Q3 FROM dbo.tblBudgetMaster WHERE ID = @p0", prvi)))
+            Assert.Equal(1000.5, CDbl(StandIn.Exec("SELECT Total FROM dbo.tblBudgetMaster WHERE ID = @p0", prvi)))
+            Assert.Equal(300.0, CDbl(StandIn.Exec("SELECT Q3 FROM dbo.tblBudgetMaster WHERE ID = @p0", prvi)))
             Assert.Equal(FormatNumber(1000.5, 2), f.LV.Items(0).SubItems(9).Text)
 
             ui.OnDialog("YesNoForm", Sub(d) CType(d, YesNoForm).cmdDa.PerformClick())
             f.LV.Items(1).Selected = True
             f.cmdDelete.PerformClick()
             Ui.Pump()
-            Assert.Equal(1, CInt(Exec("SELECT COUNT(*) FROM dbo.tblBudgetMaster WHERE ProjectID = @p0", s("Project"))))
+            Assert.Equal(1, CInt(StandIn.Exec("SELECT COUNT(*) FROM dbo.tblBudgetMaster WHERE ProjectID = @p0", s("Project"))))
             Assert.Single(f.LV.Items)
 
             f.cmdPrint.PerformClick()
-            Assert.Contains("BMASTER source", PreviewText())
-            Assert.Contains(FormatNumber(1000.5, 2), PreviewText())
+            Assert.Contains("BMASTER source", Ui.PreviewText())
+            Assert.Contains(FormatNumber(1000.5, 2), Ui.PreviewText())
 
             f.cmdExit.PerformClick()
             Ui.Pump()
@@ -115,13 +80,13 @@ Public Class MenuEmptyMembersTests
     <Fact>
     Public Sub WebAdvertisementsPrintsItsList()
         Dim s = Seed("WEBOGL")
-        Exec("INSERT INTO dbo.tblOglasi (ProjectID, DatumObjave, DatumZatvaranja, NazivLoc, NazivEng) VALUES (@p0, @p1, @p2, N'Oglas za nabavku', N'Procurement notice')", s("Project"), Today, Today.AddDays(10))
+        StandIn.Exec("INSERT INTO dbo.tblOglasi (ProjectID, DatumObjave, DatumZatvaranja, NazivLoc, NazivEng) VALUES (@p0, @p1, @p2, N'Oglas za nabavku', N'Procurement notice')", s("Project"), Today, Today.AddDays(10))
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().WeboglasiToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.WebOglasiForm
-            SelectRow(f.LB, "WEBOGL")
+            Ui.SelectRow(f.LB, "WEBOGL")
             f.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Contains("Oglas za nabavku", text)
             Assert.Contains("Procurement notice", text)
             Assert.Empty(ui.Messages)
@@ -131,13 +96,13 @@ Public Class MenuEmptyMembersTests
     <Fact>
     Public Sub WebLinksPrintsItsList()
         Dim s = Seed("WEBLNK")
-        Exec("INSERT INTO dbo.tblLinks (ProjectID, LinkTitleLoc, LinkTitleEng, Link) VALUES (@p0, N'Fond okolis', N'Environment fund', N'http://fond.example')", s("Project"))
+        StandIn.Exec("INSERT INTO dbo.tblLinks (ProjectID, LinkTitleLoc, LinkTitleEng, Link) VALUES (@p0, N'Fond okolis', N'Environment fund', N'http://fond.example')", s("Project"))
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().WeblinksToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.WebLinksForm
-            SelectRow(f.LB, "WEBLNK")
+            Ui.SelectRow(f.LB, "WEBLNK")
             f.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Contains("Environment fund", text)
             Assert.Contains("http://fond.example", text)
             Assert.Empty(ui.Messages)
@@ -148,7 +113,7 @@ Public Class MenuEmptyMembersTests
     Public Sub LegalWizardListsTheOutcomesTicked()
         Dim s = Seed("PRAVNA")
         For Each w In {"ISHOD-B", "ISHOD-A", "ISHOD-B"}
-            Exec("INSERT INTO dbo.tblTenderiKupci (ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, Z_DATUM) VALUES (@p0, @p1, N'P-1', N'Pravna', N'Legal', @p2, @p3, 0, @p4)",
+            StandIn.Exec("INSERT INTO dbo.tblTenderiKupci (ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, Z_DATUM) VALUES (@p0, @p1, N'P-1', N'Pravna', N'Legal', @p2, @p3, 0, @p4)",
                  s("Project"), w, s("Partner"), s("Grad"), Today)
         Next
         Using ui As New Ui
@@ -167,24 +132,24 @@ Public Class MenuEmptyMembersTests
     Public Sub FlatScheduleRepaysEqualPrincipalWithInterestOnTheWholeLoan()
         Dim s = Seed("FLAT")
         Dim isplata = New Date(Year(Now) - 1, 1, 15)
-        Dim tender = NewID("tblTenderi", "TenderID", "ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, GradID, TrosakID, AktivnostID, ObrJedID, SignedOn, Received, CompletedPlan, Ugovoreno, Aneks, KR_Privremeni, KR_Metod, KR_VrstaObracuna, KR_Kamata, KR_EurBor, TMPCurrentStatus",
+        Dim tender = StandIn.NewID("tblTenderi", "TenderID", "ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, GradID, TrosakID, AktivnostID, ObrJedID, SignedOn, Received, CompletedPlan, Ugovoreno, Aneks, KR_Privremeni, KR_Metod, KR_VrstaObracuna, KR_Kamata, KR_EurBor, TMPCurrentStatus",
                            s("Project"), "FLAT kredit", "FLAT loan", "FLAT-01", s("Partner"), s("Grad"), s("Grupa"), s("Sub"), s("ObrJed"), isplata, isplata, isplata.AddYears(2), 1200, 0, 0, 2, 3, 12, 0, 1)
-        Exec("INSERT INTO dbo.tblTenderiOtplatni (TenderID, RBr, Datum, Isplata, Glavnica, Kamata, KNS, Zatvoreno, Balance) VALUES (@p0, 0, @p1, 1200, 0, 0, 0, 0, 0)", tender, isplata)
+        StandIn.Exec("INSERT INTO dbo.tblTenderiOtplatni (TenderID, RBr, Datum, Isplata, Glavnica, Kamata, KNS, Zatvoreno, Balance) VALUES (@p0, 0, @p1, 1200, 0, 0, 0, 0, 0)", tender, isplata)
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().TendersToolStripMenuItem)
             Dim l = CalnoVex.My.MyProject.Forms.TenderiForm
-            SelectRow(l.LV, CStr(tender))
+            Ui.SelectRow(l.LV, CStr(tender))
             l.cmdModify.PerformClick()
             Ui.Pump()
             Dim t = CalnoVex.My.MyProject.Forms.TenderSingleForm
             t.cboMetod.SelectedIndex = 2
             t.cboGlavnica.SelectedIndex = 3
-            t.txtPrvaGlavnica.Text = D(New Date(Year(Now) - 1, 3, 1))
-            t.txtPrvaKamata.Text = D(New Date(Year(Now) - 1, 3, 1))
+            t.txtPrvaGlavnica.Text = Ui.D(New Date(Year(Now) - 1, 3, 1))
+            t.txtPrvaKamata.Text = Ui.D(New Date(Year(Now) - 1, 3, 1))
             t.txtNoPayments.Text = "12"
             t.txtKamata.Text = FormatNumber(12, 3)
             t.txtEurBor.Text = FormatNumber(0, 3)
-            t.txtDatumEuriBor.Text = D(New Date(Year(Now) - 1, 3, 1))
+            t.txtDatumEuriBor.Text = Ui.D(New Date(Year(Now) - 1, 3, 1))
             ui.OnDialog("YesNoForm", Sub(d) CType(d, YesNoForm).cmdDa.PerformClick())
             ' The loan's page is brought to the front, as the user does before pressing its button.
             Dim page As Control = t.cmdRefreshKredit
@@ -195,7 +160,7 @@ Public Class MenuEmptyMembersTests
             Ui.Pump(100)
             t.cmdRefreshKredit.PerformClick()
             Ui.Pump()
-            Dim rate = Function(sql As String) Exec(sql & " FROM dbo.tblTenderiOtplatni WHERE TenderID = @p0 AND Isplata = 0", tender)
+            Dim rate = Function(sql As String) StandIn.Exec(sql & " FROM dbo.tblTenderiOtplatni WHERE TenderID = @p0 AND Isplata = 0", tender)
             Assert.Equal(12, CInt(rate("SELECT COUNT(*)")))
             Assert.Equal(1200.0, CDbl(rate("SELECT SUM(Glavnica)")))
             Assert.Equal(100.0, CDbl(rate("SELECT MIN(Glavnica)")))
@@ -212,7 +177,7 @@ Public Class MenuEmptyMembersTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().UsersToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.UsersForm
-            SelectRow(f.LV, "FMS.Sys Administrator")
+            Ui.SelectRow(f.LV, "FMS.Sys Administrator")
             f.cmdNew.PerformClick()
             Ui.Pump()
             f.txtUserName.Text = "Novi korisnik"
@@ -222,8 +187,8 @@ Public Class MenuEmptyMembersTests
             f.cboSY.SelectedIndex = 0
             f.cmdPrint.PerformClick()
             Ui.Pump()
-            Assert.Equal(1, CInt(Exec("SELECT GL FROM dbo.tblUsers WHERE LogIn = N'novi.prava'")))
-            Assert.Equal(0, CInt(Exec("SELECT SY FROM dbo.tblUsers WHERE LogIn = N'novi.prava'")))
+            Assert.Equal(1, CInt(StandIn.Exec("SELECT GL FROM dbo.tblUsers WHERE LogIn = N'novi.prava'")))
+            Assert.Equal(0, CInt(StandIn.Exec("SELECT SY FROM dbo.tblUsers WHERE LogIn = N'novi.prava'")))
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -231,7 +196,7 @@ Public Class MenuEmptyMembersTests
     <Fact>
     Public Sub RealizationReportShowsItsRowsByProject()
         Dim s = Seed("REALIZ")
-        Exec("INSERT INTO dbo.tblTenderi (ProjectID, PartnerID, ObrJedID, TrosakID, AktivnostID, GradID, TipUgovorID, tmpIzvor, WBCode, NazivLoc, NazivEng, Ugovoreno, Aneks, Received, SignedOn, TMPCurrentStatus, PL_Fond) " &
+        StandIn.Exec("INSERT INTO dbo.tblTenderi (ProjectID, PartnerID, ObrJedID, TrosakID, AktivnostID, GradID, TipUgovorID, tmpIzvor, WBCode, NazivLoc, NazivEng, Ugovoreno, Aneks, Received, SignedOn, TMPCurrentStatus, PL_Fond) " &
              "VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, N'RZ-1', N'REALIZ ugovor', N'REALIZ contract', 1500, 0, @p8, @p8, 164, 2500)",
              s("Project"), s("Partner"), s("ObrJed"), s("Grupa"), s("Sub"), s("Grad"), s("Tip"), s("Izvor"), Today.AddDays(-20))
         Using ui As New Ui
@@ -241,10 +206,10 @@ Public Class MenuEmptyMembersTests
                 i.Checked = i.SubItems(1).Text = "REALIZ"
             Next
             f.rbProjekti.Checked = True
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1))
-            f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1))
+            f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Contains("REALIZ", text.Substring(text.IndexOf(" po Projektima")))
             Assert.Contains(FormatNumber(2500, 2), text)
             Assert.Empty(ui.Messages)

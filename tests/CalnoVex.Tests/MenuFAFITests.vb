@@ -85,27 +85,6 @@ Public Class MenuFAFITests
                   "FROM dbo.tblProjects p, dbo.tblIzvori i, dbo.tblTroskovi t, dbo.tblAktivnostiSub a, dbo.tblObrJedinice o, dbo.tblTenderi c WHERE p.ProjectShortName = N'FAFI' AND i.IzvorNazivEng = N'Source FAFI' AND t.TrosakNazivENG = N'Travel' AND a.SubAktivnostNazivENG = N'Workshop' AND o.ObrJedEng = N'Unit FAFI' AND c.WBCode = N'C-FAFI'")
     End Sub
 
-    ' The texts of the text boxes of the open windows of one type (the report viewer's or the preview's text).
-    Private Shared Function Shown(typeName As String) As String
-        Ui.Pump()
-        Dim texts As New List(Of String)
-        Dim collect As Action(Of Control) = Sub(c)
-                                                If TypeOf c Is TextBox Then texts.Add(c.Text)
-                                                For Each k As Control In c.Controls
-                                                    collect(k)
-                                                Next
-                                            End Sub
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = typeName).ToList()
-            collect(f)
-        Next
-        Assert.True(texts.Count > 0, "no " & typeName & " is open")
-        Return String.Join(vbCrLf, texts)
-    End Function
-
-    Private Shared Function Cells(lv As ListView) As List(Of String)
-        Return lv.Items.Cast(Of ListViewItem)().SelectMany(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)()).Select(Function(s) s.Text).ToList()
-    End Function
-
     Private Shared ReadOnly DanText As String = FormatDateTime(Dan, DateFormat.ShortDate)
 
     <Fact>
@@ -128,7 +107,7 @@ Public Class MenuFAFITests
             Ui.Pump()
             Assert.Single(ui.Messages)
             Assert.Equal(3, f.LV.Items.Count)   ' two lines and the total
-            Assert.Contains("140,00", Cells(f.LV))
+            Assert.Contains("140,00", Ui.Cells(f.LV))
             f.cmdPost.PerformClick()
             Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblSSMaster WHERE Nalog = 7000 AND knjizeno = 1")))
         End Using
@@ -148,8 +127,8 @@ Public Class MenuFAFITests
             Ui.Pump()
             Assert.Single(ui.Messages)
             f.cmdExit.PerformClick()
-            Assert.Contains("Monitor", Cells(f.LV))
-            Assert.Contains("Printer", Cells(f.LV))
+            Assert.Contains("Monitor", Ui.Cells(f.LV))
+            Assert.Contains("Printer", Ui.Cells(f.LV))
             Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblStalnaSredstva WHERE NazivLoc IN (N'Monitor', N'Printer')")))
         End Using
     End Sub
@@ -167,8 +146,8 @@ Public Class MenuFAFITests
             Ui.Pump()
             Assert.Single(ui.Messages)
             f.cmdExit.PerformClick()
-            Assert.Contains("Grupa 0231", Cells(f.LV))
-            Assert.Contains("Grupa 0232", Cells(f.LV))
+            Assert.Contains("Grupa 0231", Ui.Cells(f.LV))
+            Assert.Contains("Grupa 0232", Ui.Cells(f.LV))
             Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblNomGrupe WHERE Konto IN (N'0231', N'0232')")))
         End Using
     End Sub
@@ -180,7 +159,7 @@ Public Class MenuFAFITests
             Dim f = CalnoVex.My.MyProject.Forms.BrzaForm
             f.txtSifra.Text = "901"
             f.cmdPrint.PerformClick()
-            Dim text = Shown("PreviewWindow")
+            Dim text = Ui.Shown("PreviewWindow")
             Assert.Contains("R-1", text)
             Assert.Contains("1.500,00", text)
             Assert.Empty(ui.Messages)
@@ -197,7 +176,7 @@ Public Class MenuFAFITests
                 i.Checked = True
             Next
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("StalnaKarticeReport", text)
             Assert.Contains("R-1", text)
             Assert.Contains("1500", text)
@@ -213,7 +192,7 @@ Public Class MenuFAFITests
             f.LV.SelectedItems.Clear()
             f.LV.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(2).Text = "7001").Selected = True
             f.cmdPovrat.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("SSDnevniReport", text)
             Assert.Contains("Computer", text)
             Assert.Empty(ui.Messages)
@@ -242,7 +221,7 @@ Public Class MenuFAFITests
             Dim f = CalnoVex.My.MyProject.Forms.OptionsForm
             f.rb1.Checked = True
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("Stalna_Liste", text)
             Assert.Contains("901 - Oprema", text)
             Assert.Contains("INV-901", text)
@@ -254,7 +233,7 @@ Public Class MenuFAFITests
     Public Sub CardsPrintTheInventoryTagsOfTheAssets()
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().FacardsToolStripMenuItem)
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("Stalna_Plocice", text)
             Assert.Contains("INV-901", text)
             Assert.Empty(ui.Messages)
@@ -269,7 +248,7 @@ Public Class MenuFAFITests
             f.txtOdDat.Text = DanText : f.txtDoDat.Text = FormatDateTime(Now, DateFormat.ShortDate)
             f.txtBroj.Text = "901"
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("StalnaRekapitulacija", text)
             Assert.Contains("Computer", text)
             Assert.Contains("1500", text)
@@ -291,8 +270,8 @@ Public Class MenuFAFITests
             Ui.Pump()
             Assert.Single(ui.Messages)
             f.cmdExit.PerformClick()
-            Assert.Contains("Stolica", Cells(f.LV))
-            Assert.Contains("Lampa", Cells(f.LV))
+            Assert.Contains("Stolica", Ui.Cells(f.LV))
+            Assert.Contains("Lampa", Ui.Cells(f.LV))
             Assert.Equal(7.5, CDbl(db.Scalar("SELECT IZNOS FROM dbo.tblSitni WHERE NazivEng = N'Lampa'")))
         End Using
     End Sub
@@ -304,7 +283,7 @@ Public Class MenuFAFITests
             f.LV.SelectedItems.Clear()
             f.LV.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems(2).Text = "8001").Selected = True
             f.cmdPovrat.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("GKDnevniJournalReport", text)
             Assert.Contains("G-1", text)
             Assert.Contains("300", text)
@@ -319,7 +298,7 @@ Public Class MenuFAFITests
             Dim f = CalnoVex.My.MyProject.Forms.UpitnaAktivnostForm
             f.txtOdDat.Text = DanText
             f.cmdPrint.PerformClick()
-            Dim text = Shown("PreviewWindow")
+            Dim text = Ui.Shown("PreviewWindow")
             Assert.Contains("Training", text)
             Assert.Contains("Travel", text)
             Assert.Contains("300,00", text)
@@ -348,7 +327,7 @@ Public Class MenuFAFITests
             f.txfNalog.Text = "8001"
             f.cmdRefresh.PerformClick()
             Assert.Equal(1, f.LV.Items.Count)
-            Assert.Contains("G-1", Cells(f.LV))
+            Assert.Contains("G-1", Ui.Cells(f.LV))
             f.LV.Items(0).Selected = True
             f.cmdModify.PerformClick()
             Dim izvor = CStr(db.Scalar("SELECT IzvorID FROM dbo.tblIzvori WHERE IzvorNazivEng = N'Source FAFI'"))
@@ -360,7 +339,7 @@ Public Class MenuFAFITests
             f.txtObrJed.Text = jedinica
             f.cmdModify.PerformClick()
             Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblGkMaster WHERE Nalog = 8001 AND TRANS = 1 AND IzvorID = " & izvor & " AND ObrJedID = " & jedinica)))
-            Assert.Contains(Cells(f.LV), Function(c) c.Contains("Source FAFI"))
+            Assert.Contains(Ui.Cells(f.LV), Function(c) c.Contains("Source FAFI"))
         End Using
     End Sub
 
@@ -372,7 +351,7 @@ Public Class MenuFAFITests
             f.txfNalog.Text = "8001"
             f.cmdRefresh.PerformClick()
             Assert.Equal(1, f.LV.Items.Count)
-            Assert.Contains("300,00", Cells(f.LV))
+            Assert.Contains("300,00", Ui.Cells(f.LV))
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -385,7 +364,7 @@ Public Class MenuFAFITests
             f.rbsin.Checked = True : f.re1.Checked = True
             f.txtOdDat.Text = DanText
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("(Account.rpt)", text)
             Assert.Contains("G-1", text)
             Assert.Contains("Unit FAFI", text)
@@ -404,8 +383,8 @@ Public Class MenuFAFITests
             ui.OnDialog("YesNoForm", Sub(d) d.DialogResult = DialogResult.OK)
             f.cmdNew.PerformClick()
             Ui.Pump()
-            Assert.Contains("Source FAFI", Cells(f.LV))
-            Assert.Contains("Activity FAFI", Cells(f.LV))
+            Assert.Contains("Source FAFI", Ui.Cells(f.LV))
+            Assert.Contains("Activity FAFI", Ui.Cells(f.LV))
             Assert.Equal(f.LV.Items.Count, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblBudgetMaster b INNER JOIN dbo.tblProjects p ON b.ProjectID = p.ProjectID WHERE p.ProjectShortName = N'FAFI'")))
             Assert.Empty(ui.Messages)
         End Using
@@ -419,7 +398,7 @@ Public Class MenuFAFITests
             f.cboIzvor.SelectedIndex = 0 : f.cboValuta.SelectedIndex = 0
             f.txtOdDat.Text = DanText : f.txtDoDat.Text = DanText
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("BalanceSheet", text)
             Assert.Contains("Travel" & vbTab & "400" & vbTab & "400", text)
             Assert.Contains("Source FAFI", text)
@@ -437,7 +416,7 @@ Public Class MenuFAFITests
             f.cboDirektni.SelectedIndex = 2
             f.txtOdDat.Text = DanText : f.txtDoDat.Text = DanText
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("FMR_SOE", text)
             Assert.Contains("C-FAFI", text)
             Assert.Contains(vbTab & "400" & vbTab & "320" & vbTab & "80", text)
@@ -454,7 +433,7 @@ Public Class MenuFAFITests
             f.cboValuta.SelectedIndex = 0 : f.rbAna.Checked = True
             f.txtOdDat.Text = DanText : f.txtDoDat.Text = DanText
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("FMR_SOE", text)
             Assert.Contains("G-3", text)
             Assert.DoesNotContain("G-2", text)
@@ -471,7 +450,7 @@ Public Class MenuFAFITests
             f.cboIzvor.SelectedIndex = 0 : f.cboValuta.SelectedIndex = 0 : f.rbAna.Checked = True
             f.txtOdDat.Text = DanText : f.txtDoDat.Text = DanText
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("C-FAFI", text)
             Assert.Contains("Partner FAFI", text)
             Assert.Contains("320", text)
@@ -487,7 +466,7 @@ Public Class MenuFAFITests
             f.cboValuta1.SelectedIndex = 0 : f.cboValuta2.SelectedIndex = 0
             f.txtDatum.Text = DanText
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("RSReport1", text)
             Assert.Contains("1. STRUKTURA FINANSIRANJA", text)
             Assert.Contains("Izvor FAFI", text)
@@ -504,7 +483,7 @@ Public Class MenuFAFITests
             f.cboValuta.SelectedIndex = 0 : f.rb1.Checked = True
             f.txtDoDat.Text = FormatDateTime(New Date(Dan.Year, 12, 31), DateFormat.ShortDate)
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("(Annual1.rpt)", text)
             Assert.Contains("FINANCING" & vbTab & "By Source" & vbTab & "Source FAFI", text)
             Assert.Contains(vbTab & "2000" & vbTab & "2000", text)
@@ -524,7 +503,7 @@ Public Class MenuFAFITests
             Next
             f.txtOdDat.Text = DanText : f.txtDoDat.Text = DanText
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("Workshop", text)
             Assert.Contains("Travel", text)
             Assert.Contains("400", text)
@@ -556,7 +535,7 @@ Public Class MenuFAFITests
             Next
             u.rbIzvori.Checked = True
             u.cmdPrint.PerformClick()
-            Assert.Contains("Source FAFI B" & vbTab & "100" & vbTab & "500" & vbTab & "0" & vbTab & "0" & vbTab & "600", Shown("ReportForm"))
+            Assert.Contains("Source FAFI B" & vbTab & "100" & vbTab & "500" & vbTab & "0" & vbTab & "0" & vbTab & "600", Ui.Shown("ReportForm"))
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -569,7 +548,7 @@ Public Class MenuFAFITests
             f.cboValuta.SelectedIndex = 0
             f.txtOdDat.Text = DanText : f.txtDoDat.Text = DanText
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("SourcesAndUsesOfFunds", text)
             Assert.Contains(vbTab & "Source FAFI" & vbTab, text)
             Assert.Contains(vbTab & "400" & vbTab & "400" & vbTab, text)
@@ -588,7 +567,7 @@ Public Class MenuFAFITests
             f.rbTroskovi.Checked = True : f.cboValuta.SelectedIndex = 0
             f.txtOdDat.Text = FormatDateTime(Dan, DateFormat.ShortDate) : f.txtDoDat.Text = f.txtOdDat.Text
             f.cmdPrint.PerformClick()
-            Dim text = Shown("ReportForm")
+            Dim text = Ui.Shown("ReportForm")
             Assert.Contains("BudgetIzvrsenjeTroskovi", text)
             Assert.Contains("Group FAFI", text)
             Assert.Contains("Travel" & vbTab & "400" & vbTab & "400", text)

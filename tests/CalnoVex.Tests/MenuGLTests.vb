@@ -15,35 +15,25 @@ Public Class MenuGLTests
         Seeded = True
     End Sub
 
-    ' Runs one SQL text with its values as parameters @p0, @p1 ... and gives its first value.
-    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Object
-        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Sub Seed()
-        Exec("INSERT INTO dbo.tblVrsteNaloga (VNID, VNLoc, VNEng) VALUES (@p0, @p1, @p1)", "GL", "Temeljnica GL")
+        StandIn.Exec("INSERT INTO dbo.tblVrsteNaloga (VNID, VNLoc, VNEng) VALUES (@p0, @p1, @p1)", "GL", "Temeljnica GL")
         For Each k In {New Object() {"21190", 1, "GL kupci"}, New Object() {"43290", 2, "GL dobavljaci"}, New Object() {"65090", 0, "GL troskovi"},
                        New Object() {"65091", 0, "GL unos"}, New Object() {"65092", 0, "GL povrat"}, New Object() {"76090", 0, "GL prihodi"}}
-            Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (@p0, @p1, @p2, @p2)", k(0), k(1), k(2))
+            StandIn.Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (@p0, @p1, @p2, @p2)", k(0), k(1), k(2))
         Next
-        Exec("INSERT INTO dbo.tblDrzave (DrzavaNaziv) VALUES (@p0)", "GL drzava")
-        Dim drzava = Exec("SELECT MAX(DrzavaID) FROM dbo.tblDrzave")
-        Exec("INSERT INTO dbo.tblGradovi (GradNaziv, DrzavaID) VALUES (@p0, @p1)", "GL grad", drzava)
-        Dim grad = Exec("SELECT MAX(GradID) FROM dbo.tblGradovi")
-        Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerCityID, PartnerJIB, PIB) VALUES (@p0, @p1, @p2, @p3, @p4)", "GL Kupac d.o.o.", "Ulica 1", grad, "4200000000001", "200000000001")
-        KupacID = Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
-        Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerCityID, PartnerJIB, PIB) VALUES (@p0, @p1, @p2, @p3, @p4)", "GL Dobavljac d.o.o.", "Ulica 2", grad, "4200000000002", "200000000002")
-        DobavljacID = Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
-        Exec("INSERT INTO dbo.tblProjects (ProjectShortName, ProjectLongNameLoc) VALUES (@p0, @p0)", "GLPRJ")
-        ProjectID = Exec("SELECT MAX(ProjectID) FROM dbo.tblProjects")
-        Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", ProjectID, gUserID)
-        Exec("INSERT INTO dbo.tblObrJedinice (ObrJedLoc, ObrJedEng) VALUES (@p0, @p0)", "GL jedinica")
-        ObrJedID = Exec("SELECT MAX(ObrJedID) FROM dbo.tblObrJedinice")
+        StandIn.Exec("INSERT INTO dbo.tblDrzave (DrzavaNaziv) VALUES (@p0)", "GL drzava")
+        Dim drzava = StandIn.Exec("SELECT MAX(DrzavaID) FROM dbo.tblDrzave")
+        StandIn.Exec("INSERT INTO dbo.tblGradovi (GradNaziv, DrzavaID) VALUES (@p0, @p1)", "GL grad", drzava)
+        Dim grad = StandIn.Exec("SELECT MAX(GradID) FROM dbo.tblGradovi")
+        StandIn.Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerCityID, PartnerJIB, PIB) VALUES (@p0, @p1, @p2, @p3, @p4)", "GL Kupac d.o.o.", "Ulica 1", grad, "4200000000001", "200000000001")
+        KupacID = StandIn.Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
+        StandIn.Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerCityID, PartnerJIB, PIB) VALUES (@p0, @p1, @p2, @p3, @p4)", "GL Dobavljac d.o.o.", "Ulica 2", grad, "4200000000002", "200000000002")
+        DobavljacID = StandIn.Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
+        StandIn.Exec("INSERT INTO dbo.tblProjects (ProjectShortName, ProjectLongNameLoc) VALUES (@p0, @p0)", "GLPRJ")
+        ProjectID = StandIn.Exec("SELECT MAX(ProjectID) FROM dbo.tblProjects")
+        StandIn.Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", ProjectID, gUserID)
+        StandIn.Exec("INSERT INTO dbo.tblObrJedinice (ObrJedLoc, ObrJedEng) VALUES (@p0, @p0)", "GL jedinica")
+        ObrJedID = StandIn.Exec("SELECT MAX(ObrJedID) FROM dbo.tblObrJedinice")
         Posted(901, "65090", 0, "TR-1", 100, 0, 0, 0)
         Posted(901, "43290", DobavljacID, "UF-17", 0, 117, 17, 1)
         Posted(901, "21190", KupacID, "IF-5", 234, 0, 0, 0)
@@ -51,30 +41,10 @@ Public Class MenuGLTests
     End Sub
 
     Private Shared Sub Posted(nalog As Integer, konto As String, partner As Integer, dok As String, duguje As Double, potrazuje As Double, pdv As Double, povrat As Integer)
-        Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, ObrJedID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno) " &
+        StandIn.Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, ObrJedID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno) " &
              "VALUES (N'GL', @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p1, @p7, @p8, @p9, 0, @p6, @p6, 0, 0, @p10, 1)",
              nalog, Dan, konto, ProjectID, ObrJedID, partner, dok, duguje, potrazuje, pdv, povrat)
     End Sub
-
-    Private Shared Function D(value As Date) As String
-        Return FormatDateTime(value, DateFormat.ShortDate)
-    End Function
-
-    Private Shared Function Opened(typeName As String) As Form
-        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = typeName)
-    End Function
-
-    ' The text the Crystal stand-in's viewer shows in the ReportForm the program opened.
-    Private Shared Function ReportText() As String
-        Ui.Pump()
-        Return Opened("ReportForm").Controls.Find("cw", True)(0).Controls(0).Text
-    End Function
-
-    ' The text of the DevExpress stand-in's preview window.
-    Private Shared Function PreviewText() As String
-        Ui.Pump()
-        Return Opened("PreviewWindow").Controls(0).Text
-    End Function
 
     Private Shared Function Descendants(c As Control) As List(Of Control)
         Dim all As New List(Of Control)
@@ -83,10 +53,6 @@ Public Class MenuGLTests
             all.AddRange(Descendants(child))
         Next
         Return all
-    End Function
-
-    Private Shared Function Cells(lv As ListView) As List(Of String)
-        Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
     End Function
 
     <Fact>
@@ -98,16 +64,16 @@ Public Class MenuGLTests
             Ui.Pump()
             Dim s = CalnoVex.My.MyProject.Forms.GKSingleForm
             For Each line In {New String() {"TR-77", "50", "0"}, New String() {"TR-77", "0", "50"}, New String() {"", "10", "0"}}
-                s.txtVN.Text = "GL" : s.txtNalog.Text = "77" : s.txtDatNalog.Text = D(Today)
+                s.txtVN.Text = "GL" : s.txtNalog.Text = "77" : s.txtDatNalog.Text = Ui.D(Today)
                 s.txtKonto.Text = "65091" : s.txtProject.Text = CStr(ProjectID)
-                s.txtDok.Text = line(0) : s.txtDatDok.Text = D(Today)
+                s.txtDok.Text = line(0) : s.txtDatDok.Text = Ui.D(Today)
                 s.txtDuguje.Text = line(1) : s.txtPotrazuje.Text = line(2) : s.txtOpisLoc.Text = "Unos " & line(1)
                 s.cmdSave.PerformClick()
                 Ui.Pump()
             Next
             Assert.Single(ui.Messages)
             Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblGkMaster WHERE VNID='GL' AND Nalog=77 AND Knjizeno=0")))
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Equal(4, rows.Count)
             Assert.Contains(rows, Function(r) r.Contains("65091|GL unos|GLPRJ||TR-77"))
             Assert.Contains("50,00|50,00|0,00", rows.Last())
@@ -124,13 +90,13 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().CustquickaccountToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.BrzaForm
             f.txtSifra.Text = CStr(KupacID)
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Equal(3, rows.Count)
             Assert.Contains("IF-5", rows(1))
             Assert.EndsWith("234,00|0,00|234,00", rows(2))
-            Assert.Contains("IF-5", PreviewText())
+            Assert.Contains("IF-5", Ui.PreviewText())
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -141,9 +107,9 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().SupquickacountToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.BrzaForm
             f.txtSifra.Text = CStr(DobavljacID)
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Equal(3, rows.Count)
             Assert.Contains("UF-17", rows(1))
             Assert.EndsWith("0,00|117,00|-117,00", rows(2))
@@ -157,9 +123,9 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().QuickacountToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.BrzaForm
             f.txtSifra.Text = "65090"
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Equal(3, rows.Count)
             Assert.Contains("TR-1", rows(1))
             Assert.EndsWith("100,00|0,00|100,00", rows(2))
@@ -171,7 +137,7 @@ Public Class MenuGLTests
     Public Sub CustomerTurnoverReportsTheCustomersOnly()
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().CustturnoverToolStripMenuItem)
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("GL Kupac d.o.o.", text)
             Assert.Contains("234", text)
             Assert.DoesNotContain("GL Dobavljac", text)
@@ -183,7 +149,7 @@ Public Class MenuGLTests
     Public Sub SupplierTurnoverReportsTheSuppliersOnly()
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().SupturnoverToolStripMenuItem)
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("GL Dobavljac d.o.o.", text)
             Assert.Contains("-117", text)
             Assert.DoesNotContain("GL Kupac", text)
@@ -204,9 +170,9 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().CustsladokontiToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.KarticeForm
             CheckOnly(f.LVKonta, CStr(KupacID))
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("GL Kupac d.o.o.", text)
             Assert.Contains("IF-5", text)
             Assert.Empty(ui.Messages)
@@ -219,9 +185,9 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().SupsaldokontiToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.KarticeForm
             CheckOnly(f.LVKonta, CStr(DobavljacID))
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("GL Dobavljac d.o.o.", text)
             Assert.Contains("UF-17", text)
             Assert.Empty(ui.Messages)
@@ -234,9 +200,9 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().AccountstatamentToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.KarticeForm
             CheckOnly(f.LVKonta, "65090")
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("GL troskovi", text)
             Assert.Contains("TR-1", text)
             Assert.Empty(ui.Messages)
@@ -248,13 +214,13 @@ Public Class MenuGLTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().PivotToolStripMenuItem1)
             Dim f = CalnoVex.My.MyProject.Forms.PivotPartneri
-            f.txtDoDat.Text = D(Today)
+            f.txtDoDat.Text = Ui.D(Today)
             f.cmdGenerate.PerformClick()
             Dim dt = CType(f.PG.DataSource, DataTable)
             Dim row = dt.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("Partner")) = "GL Dobavljac d.o.o.")
             Assert.Equal(-117.0, CDbl(row("StanjeKM")))
             f.cmdPrint.PerformClick()
-            Assert.Contains("GL Dobavljac d.o.o.", PreviewText())
+            Assert.Contains("GL Dobavljac d.o.o.", Ui.PreviewText())
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -263,7 +229,7 @@ Public Class MenuGLTests
     Private Shared Function Upitna(menu As ToolStripMenuItem) As UpitnaDatumiFrom
         Ui.Click(menu)
         Dim f = CalnoVex.My.MyProject.Forms.UpitnaDatumiFrom
-        f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+        f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
         Return f
     End Function
 
@@ -272,7 +238,7 @@ Public Class MenuGLTests
         Using ui As New Ui
             Dim f = Upitna(Ui.MainWindow().KUFToolStripMenuItem)
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("UF-17", text)
             Assert.Contains("200000000002", text)
             Assert.Contains("117", text)
@@ -285,7 +251,7 @@ Public Class MenuGLTests
         Using ui As New Ui
             Dim f = Upitna(Ui.MainWindow().DospjeleObavezeToolStripMenuItem)
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("GL Dobavljac d.o.o.", text)
             Assert.Contains("UF-17", text)
             Assert.Empty(ui.Messages)
@@ -297,7 +263,7 @@ Public Class MenuGLTests
         Using ui As New Ui
             Dim f = Upitna(Ui.MainWindow().NaloziToolStripMenuItem)
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("GL - 901", text)
             Assert.Contains("GL troskovi", text)
             Assert.Empty(ui.Messages)
@@ -332,7 +298,7 @@ Public Class MenuGLTests
                 Assert.Empty(ui.Messages)
             End Using
         Finally
-            Exec("DELETE FROM dbo.tblGkMaster WHERE VNID = N'GL' AND Nalog = @p0", 902)
+            StandIn.Exec("DELETE FROM dbo.tblGkMaster WHERE VNID = N'GL' AND Nalog = @p0", 902)
         End Try
     End Sub
 
@@ -342,12 +308,12 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().PrometkontaToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.PrometKontaForm
             f.txtSifra.Text = "76090"
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Equal(3, rows.Count)
             Assert.Equal(Format(Dan, "MM/yyyy") & "|0,00|234,00|-234,00", rows(1))
-            Assert.Contains("234,00", PreviewText())
+            Assert.Contains("234,00", Ui.PreviewText())
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -370,11 +336,11 @@ Public Class MenuGLTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().BlaToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.BrutoForm
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Contains("65090|GL troskovi|0,00|0,00|100,00|0,00|100,00|0,00|100,00", rows)
-            Assert.Contains("GL prihodi", PreviewText())
+            Assert.Contains("GL prihodi", Ui.PreviewText())
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -384,9 +350,9 @@ Public Class MenuGLTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().KupdobPrometToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.BrutoForm
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Contains(KupacID & "|GL Kupac d.o.o.|0,00|0,00|234,00|0,00|234,00|0,00|234,00", rows)
             Assert.DoesNotContain(rows, Function(r) r.Contains("GL Dobavljac"))
             Assert.Empty(ui.Messages)
@@ -398,9 +364,9 @@ Public Class MenuGLTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().DobprometToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.BrutoForm
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Contains(DobavljacID & "|GL Dobavljac d.o.o.|0,00|0,00|0,00|117,00|0,00|117,00|-117,00", rows)
             Assert.DoesNotContain(rows, Function(r) r.Contains("GL Kupac"))
             Assert.Empty(ui.Messages)
@@ -413,12 +379,12 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().KontoPartnerToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.KarticaPartner
             f.txtKonto.Text = "43290" : f.txtPartner.Text = CStr(DobavljacID)
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Equal(3, rows.Count)
             Assert.Contains("UF-17", rows(1))
-            Assert.Contains("UF-17", PreviewText())
+            Assert.Contains("UF-17", Ui.PreviewText())
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -443,9 +409,9 @@ Public Class MenuGLTests
             Dim f = CalnoVex.My.MyProject.Forms.KarticaPartner
             Assert.True(f.isObrJed)
             f.txtKonto.Text = "65090" : f.txtPartner.Text = CStr(ObrJedID)
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Equal(3, rows.Count)
             Assert.EndsWith("100,00|0,00|100,00", rows(2))
             Assert.Empty(ui.Messages)
@@ -458,11 +424,11 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().KontoPartnerPrometToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.KontoPartnerPromet
             f.txtKonto.Text = "21190"
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim rows = Cells(f.LV)
+            Dim rows = Ui.Rows(f.LV)
             Assert.Contains(KupacID & "|GL Kupac d.o.o.|0,00|0,00|234,00|0,00|234,00|0,00|234,00", rows)
-            Assert.Contains("GL Kupac d.o.o.", PreviewText())
+            Assert.Contains("GL Kupac d.o.o.", Ui.PreviewText())
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -473,9 +439,9 @@ Public Class MenuGLTests
             Ui.Click(Ui.MainWindow().PrometNalogaToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.PrometNalogaUpitna
             CheckOnly(f.LVVN, "GL")
-            f.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = D(Today)
+            f.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : f.txtDoDat.Text = Ui.D(Today)
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("43290", text)
             Assert.Contains("GL prihodi", text)
             Assert.Empty(ui.Messages)
@@ -510,7 +476,7 @@ Public Class MenuGLTests
             f.LV.SelectedItems.Clear()
             row.Selected = True
             f.cmdPovrat.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("UF-17", text)
             Assert.Contains("Temeljnica GL", text)
             Assert.Empty(ui.Messages)
@@ -544,9 +510,9 @@ Public Class MenuGLTests
             f.cmdPrint.PerformClick()
             Ui.Pump()
             Dim p = CalnoVex.My.MyProject.Forms.ReportCreatorPrint
-            p.txtOdDat.Text = D(New Date(Year(Now), 1, 1)) : p.txtDoDat.Text = D(Today)
+            p.txtOdDat.Text = Ui.D(New Date(Year(Now), 1, 1)) : p.txtDoDat.Text = Ui.D(Today)
             p.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("GL troskovi", text)
             Assert.Contains("100", text)
             Assert.Empty(ui.Messages)

@@ -14,69 +14,38 @@ Public Class MenuPayrollNewTests
         Seeded = True
     End Sub
 
-    ' Runs one SQL text with its values as parameters @p0, @p1 ... and gives its first value.
-    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Object
-        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     ' Two employees who are paid, with their coefficients (1.5 and 2 of the base) and a tax factor of 1.
     Private Shared Sub Seed()
         For Each e In {New With {.Name = "PN Ana Anic", .Koef = 1.5}, New With {.Name = "PN Bojan Bojic", .Koef = 2.0}}
-            Exec("INSERT INTO dbo.tblUsers (UserName, NEPLATE, KOEF, KoefPorez, GODINE, JMB) VALUES (@p0, 0, @p1, 1, 0, @p2)", e.Name, e.Koef, "0101990" & e.Name.Length)
-            Employees(CInt(Exec("SELECT MAX(UserID) FROM dbo.tblUsers"))) = e.Name
+            StandIn.Exec("INSERT INTO dbo.tblUsers (UserName, NEPLATE, KOEF, KoefPorez, GODINE, JMB) VALUES (@p0, 0, @p1, 1, 0, @p2)", e.Name, e.Koef, "0101990" & e.Name.Length)
+            Employees(CInt(StandIn.Exec("SELECT MAX(UserID) FROM dbo.tblUsers"))) = e.Name
         Next
     End Sub
-
-    Private Shared Function Opened(name As String) As Form
-        Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.GetType().Name = name)
-    End Function
 
     ' Chooses the item of a combo of the program whose ID is id.
     Private Shared Sub Choose(cbo As ComboBox, id As Integer)
         cbo.SelectedIndex = cbo.Items.Cast(Of clsComboHolder)().ToList().FindIndex(Function(o) CInt(o.ID) = id)
     End Sub
 
-    ' The text the Crystal stand-in's viewer shows in the ReportForm the program opened.
-    Private Shared Function ReportText() As String
-        Ui.Pump()
-        Return Opened("ReportForm").Controls.Find("cw", True)(0).Controls(0).Text
-    End Function
-
-    ' Runs a job under the localisation that My Company sets (1 FBiH, 3 RS); the company's setting comes back afterwards.
-    Private Shared Sub WithLocalisation(lokalizacija As Integer, job As Action)
-        Dim before = SinglesStuff.MojaFirma.Lokalizacija
-        SinglesStuff.MojaFirma.Lokalizacija = lokalizacija
-        Try
-            job()
-        Finally
-            SinglesStuff.MojaFirma.Lokalizacija = before
-        End Try
-    End Sub
-
     ' The summary of the selected run, printed as the user does: Print, the first report, Print.
     Private Shared Function PrintSummary(cmdPrint As Button) As String
         cmdPrint.PerformClick()
         Ui.Pump()
-        Dim o = CType(Opened("OptionsForm"), OptionsForm)
+        Dim o = CType(Ui.Opened("OptionsForm"), OptionsForm)
         o.rb1.Checked = True
         o.cmdPrint.PerformClick()
-        Return ReportText()
+        Return Ui.ReportText()
     End Function
 
     ' A run of the given table for the two employees, as a saved calculation leaves it.
     Private Shared Function SeedFBiHRun(godina As Integer, mjesec As Integer) As Integer
-        Exec("INSERT INTO dbo.tblNewPlaZag_FBIH (Godina, Mjesec, Dio, FOND, OSNOV, PIOR_POSTO, ZDRR_POSTO, NEZR_POSTO, PIOF_POSTO, ZDRF_POSTO, NEZF_POSTO, POREZ_POSTO, POREZN_POSTO, POREZV_POSTO, LICNIODBITAK, DATUM_ISPLATE) " &
+        StandIn.Exec("INSERT INTO dbo.tblNewPlaZag_FBIH (Godina, Mjesec, Dio, FOND, OSNOV, PIOR_POSTO, ZDRR_POSTO, NEZR_POSTO, PIOF_POSTO, ZDRF_POSTO, NEZF_POSTO, POREZ_POSTO, POREZN_POSTO, POREZV_POSTO, LICNIODBITAK, DATUM_ISPLATE) " &
              "VALUES (@p0, @p1, 1, 160, 1000, 17, 12.5, 1.5, 6, 4, 0.5, 10, 0.5, 0.5, 300, @p2)", godina, mjesec, New Date(godina, mjesec, 28))
-        Dim plzid = CInt(Exec("SELECT MAX(PLZID) FROM dbo.tblNewPlaZag_FBIH"))
+        Dim plzid = CInt(StandIn.Exec("SELECT MAX(PLZID) FROM dbo.tblNewPlaZag_FBIH"))
         Dim i = 0
         For Each id In Employees.Keys
             i += 1
-            Exec("INSERT INTO dbo.tblNewPlaSta_FBIH (PLZID, ZaposleniID, SATI, BRUTO, PIOR_IZNOS, ZDRR_IZNOS, NEZR_IZNOS, POR_IZNOS, NETO, PIOF_IZNOS, ZDRF_IZNOS, NEZF_IZNOS, PORN_IZNOS, POREZV_IZNOS, OB1_IZNOS, CASH, KoefPorez) " &
+            StandIn.Exec("INSERT INTO dbo.tblNewPlaSta_FBIH (PLZID, ZaposleniID, SATI, BRUTO, PIOR_IZNOS, ZDRR_IZNOS, NEZR_IZNOS, POR_IZNOS, NETO, PIOF_IZNOS, ZDRF_IZNOS, NEZF_IZNOS, PORN_IZNOS, POREZV_IZNOS, OB1_IZNOS, CASH, KoefPorez) " &
                  "VALUES (@p0, @p1, 160, @p2, 170, 125, 15, 39, 651, 60, 40, 5, 3, 3, @p3, 600, 1)", plzid, id, 1000 * i, 51 * i)
         Next
         Return plzid
@@ -84,77 +53,77 @@ Public Class MenuPayrollNewTests
 
     <Fact>
     Public Sub NewFBiHRunCalculatesTheTwoEmployeesAndPrintsTheirSummary()
-        WithLocalisation(1, Sub()
-                                Using ui As New Ui
-                                    Ui.Click(Ui.MainWindow().ObracunNoviToolStripMenuItem)
-                                    Dim f = CType(Opened("NewPlaceFBIH"), NewPlaceFBIH)
-                                    f.cmdNewZag.PerformClick()
-                                    Choose(f.cboGodina, 2024) : Choose(f.cboMjesec, 3) : Choose(f.cboDio, 1)
-                                    f.txtOsnovica.Text = FormatNumber(1000, 2)
-                                    f.cmdNewSta.PerformClick()
-                                    Dim plzid = CInt(db.Scalar("SELECT PLZID FROM dbo.tblNewPlaZag_FBIH WHERE Godina = 2024 AND Mjesec = 3 AND Dio = 1"))
-                                    Assert.Equal(1000.0, CDbl(db.Scalar("SELECT OSNOV FROM dbo.tblNewPlaZag_FBIH WHERE PLZID = " & plzid)))
-                                    Assert.Equal(CStr(plzid), f.LB.SelectedItems(0).Text)
-                                    Dim text = PrintSummary(f.cmdPrint)
-                                    For Each id In Employees.Keys
-                                        Dim where = " FROM dbo.tblNewPlaSta_FBIH WHERE PLZID = " & plzid & " AND ZaposleniID = " & id
-                                        Assert.Equal(1000 * CDbl(db.Scalar("SELECT KOEF FROM dbo.tblUsers WHERE UserID = " & id)), CDbl(db.Scalar("SELECT BRUTO" & where)))
-                                        Dim neto = CDbl(db.Scalar("SELECT NETO" & where))
-                                        Assert.True(neto > 0)
-                                        Assert.Equal(FormatNumber(neto, 2), f.LV.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = Employees(id)).SubItems(3).Text)
-                                        Assert.Contains(Employees(id), text)
-                                        Assert.Contains(Convert.ToString(neto), text)
-                                    Next
-                                    Assert.Empty(ui.Messages)
-                                End Using
-                            End Sub)
+        Ui.WithLocalisation(1, Sub()
+                                   Using ui As New Ui
+                                       Ui.Click(Ui.MainWindow().ObracunNoviToolStripMenuItem)
+                                       Dim f = CType(Ui.Opened("NewPlaceFBIH"), NewPlaceFBIH)
+                                       f.cmdNewZag.PerformClick()
+                                       Choose(f.cboGodina, 2024) : Choose(f.cboMjesec, 3) : Choose(f.cboDio, 1)
+                                       f.txtOsnovica.Text = FormatNumber(1000, 2)
+                                       f.cmdNewSta.PerformClick()
+                                       Dim plzid = CInt(db.Scalar("SELECT PLZID FROM dbo.tblNewPlaZag_FBIH WHERE Godina = 2024 AND Mjesec = 3 AND Dio = 1"))
+                                       Assert.Equal(1000.0, CDbl(db.Scalar("SELECT OSNOV FROM dbo.tblNewPlaZag_FBIH WHERE PLZID = " & plzid)))
+                                       Assert.Equal(CStr(plzid), f.LB.SelectedItems(0).Text)
+                                       Dim text = PrintSummary(f.cmdPrint)
+                                       For Each id In Employees.Keys
+                                           Dim where = " FROM dbo.tblNewPlaSta_FBIH WHERE PLZID = " & plzid & " AND ZaposleniID = " & id
+                                           Assert.Equal(1000 * CDbl(db.Scalar("SELECT KOEF FROM dbo.tblUsers WHERE UserID = " & id)), CDbl(db.Scalar("SELECT BRUTO" & where)))
+                                           Dim neto = CDbl(db.Scalar("SELECT NETO" & where))
+                                           Assert.True(neto > 0)
+                                           Assert.Equal(FormatNumber(neto, 2), f.LV.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = Employees(id)).SubItems(3).Text)
+                                           Assert.Contains(Employees(id), text)
+                                           Assert.Contains(Convert.ToString(neto), text)
+                                       Next
+                                       Assert.Empty(ui.Messages)
+                                   End Using
+                               End Sub)
     End Sub
 
     <Fact>
     Public Sub NewRSRunCalculatesTheTwoEmployeesAndPrintsTheirSummary()
-        WithLocalisation(3, Sub()
-                                Using ui As New Ui
-                                    Ui.Click(Ui.MainWindow().ObracunNoviToolStripMenuItem)
-                                    Dim f = CType(Opened("NewPlaceRS"), NewPlaceRS)
-                                    f.cmdNewZag.PerformClick()
-                                    Choose(f.cboGodina, 2024) : Choose(f.cboMjesec, 4) : Choose(f.cboDio, 1)
-                                    f.txtOsnovica.Text = FormatNumber(800, 2)
-                                    f.cmdNewSta.PerformClick()
-                                    Dim plzid = CInt(db.Scalar("SELECT PLZID FROM dbo.tblNewPlaZag_RS WHERE Godina = 2024 AND Mjesec = 4 AND Dio = 1"))
-                                    Assert.Equal(CStr(plzid), f.LB.SelectedItems(0).Text)
-                                    Dim text = PrintSummary(f.cmdPrint)
-                                    For Each id In Employees.Keys
-                                        Dim neto = CDbl(db.Scalar("SELECT NETO FROM dbo.tblNewPlaSta_RS WHERE PLZID = " & plzid & " AND ZaposleniID = " & id))
-                                        Assert.True(neto > 0)
-                                        Assert.Equal(FormatNumber(neto, 2), f.LV.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = Employees(id)).SubItems(3).Text)
-                                        Assert.Contains(Employees(id), text)
-                                        Assert.Contains(Convert.ToString(neto), text)
-                                    Next
-                                    Assert.Empty(ui.Messages)
-                                End Using
-                            End Sub)
+        Ui.WithLocalisation(3, Sub()
+                                   Using ui As New Ui
+                                       Ui.Click(Ui.MainWindow().ObracunNoviToolStripMenuItem)
+                                       Dim f = CType(Ui.Opened("NewPlaceRS"), NewPlaceRS)
+                                       f.cmdNewZag.PerformClick()
+                                       Choose(f.cboGodina, 2024) : Choose(f.cboMjesec, 4) : Choose(f.cboDio, 1)
+                                       f.txtOsnovica.Text = FormatNumber(800, 2)
+                                       f.cmdNewSta.PerformClick()
+                                       Dim plzid = CInt(db.Scalar("SELECT PLZID FROM dbo.tblNewPlaZag_RS WHERE Godina = 2024 AND Mjesec = 4 AND Dio = 1"))
+                                       Assert.Equal(CStr(plzid), f.LB.SelectedItems(0).Text)
+                                       Dim text = PrintSummary(f.cmdPrint)
+                                       For Each id In Employees.Keys
+                                           Dim neto = CDbl(db.Scalar("SELECT NETO FROM dbo.tblNewPlaSta_RS WHERE PLZID = " & plzid & " AND ZaposleniID = " & id))
+                                           Assert.True(neto > 0)
+                                           Assert.Equal(FormatNumber(neto, 2), f.LV.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = Employees(id)).SubItems(3).Text)
+                                           Assert.Contains(Employees(id), text)
+                                           Assert.Contains(Convert.ToString(neto), text)
+                                       Next
+                                       Assert.Empty(ui.Messages)
+                                   End Using
+                               End Sub)
     End Sub
 
     <Fact>
     Public Sub PostingANewFBiHRunWritesItsJournal()
         Dim plzid = SeedFBiHRun(2024, 5)
-        Exec("UPDATE dbo.tblSingles SET NetoOB = 4500, NetoTR = 5200, ObustaveOB = N'4510', PioOB = N'4520', PioTR = N'5210', Pio2OB = N'4530', Pio2TR = N'5220'")
-        Dim nalog = CInt(Exec("SELECT ISNULL(MAX(NALOG), 0) + 1 FROM dbo.tblGkMaster WHERE VNID = N'PLAC'"))
-        WithLocalisation(1, Sub()
-                                Using ui As New Ui
-                                    Ui.Click(Ui.MainWindow().ObracunNoviToolStripMenuItem)
-                                    Dim f = CType(Opened("NewPlaceFBIH"), NewPlaceFBIH)
-                                    f.LB.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = CStr(plzid)).Selected = True
-                                    f.cmdNewSta.PerformClick()
-                                    Ui.Pump()
-                                    Dim s = CType(Opened("PlaceFBIHServisi"), PlaceFBIHServisi)
-                                    s.cmdNext.PerformClick()
-                                    s.rb3.Checked = True
-                                    s.cmdNext.PerformClick()
-                                    Ui.Pump()
-                                    Assert.Single(ui.Messages)
-                                End Using
-                            End Sub)
+        StandIn.Exec("UPDATE dbo.tblSingles SET NetoOB = 4500, NetoTR = 5200, ObustaveOB = N'4510', PioOB = N'4520', PioTR = N'5210', Pio2OB = N'4530', Pio2TR = N'5220'")
+        Dim nalog = CInt(StandIn.Exec("SELECT ISNULL(MAX(NALOG), 0) + 1 FROM dbo.tblGkMaster WHERE VNID = N'PLAC'"))
+        Ui.WithLocalisation(1, Sub()
+                                   Using ui As New Ui
+                                       Ui.Click(Ui.MainWindow().ObracunNoviToolStripMenuItem)
+                                       Dim f = CType(Ui.Opened("NewPlaceFBIH"), NewPlaceFBIH)
+                                       f.LB.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = CStr(plzid)).Selected = True
+                                       f.cmdNewSta.PerformClick()
+                                       Ui.Pump()
+                                       Dim s = CType(Ui.Opened("PlaceFBIHServisi"), PlaceFBIHServisi)
+                                       s.cmdNext.PerformClick()
+                                       s.rb3.Checked = True
+                                       s.cmdNext.PerformClick()
+                                       Ui.Pump()
+                                       Assert.Single(ui.Messages)
+                                   End Using
+                               End Sub)
         Dim sum = Function(konto As String, side As String) CDbl(db.Scalar("SELECT SUM(" & side & ") FROM dbo.tblGkMaster WHERE VNID = N'PLAC' AND NALOG = " & nalog & " AND KONTO = N'" & konto & "'"))
         Assert.Equal(2 * 651.0, sum("4500", "POTRAZUJE"))
         Assert.Equal(153.0, sum("4510", "POTRAZUJE"))
@@ -166,43 +135,43 @@ Public Class MenuPayrollNewTests
     ' Opens the new yearly reports, chooses the whole year and the report of the option, and prints it.
     Private Shared Function PrintYear(godina As Integer, option_ As Func(Of PlaceFBIHGodisnji, RadioButton)) As String
         Ui.Click(Ui.MainWindow().PlacenewreportsToolStripMenuItem)
-        Dim f = CType(Opened("PlaceFBIHGodisnji"), PlaceFBIHGodisnji)
+        Dim f = CType(Ui.Opened("PlaceFBIHGodisnji"), PlaceFBIHGodisnji)
         Choose(f.cboOdGodina, godina) : Choose(f.cboDoGodina, godina)
         option_(f).Checked = True
         f.cmdPrint.PerformClick()
-        Return ReportText()
+        Return Ui.ReportText()
     End Function
 
     <Fact>
     Public Sub NewYearlyReportPrintsEachEmployeesTotals()
         SeedFBiHRun(2022, 6)
-        WithLocalisation(1, Sub()
-                                Using ui As New Ui
-                                    Dim text = PrintYear(2022, Function(f) f.rb2)
-                                    For Each name In Employees.Values
-                                        Assert.Contains(name, text)
-                                    Next
-                                    Assert.Contains(vbTab & "1000" & vbTab, text)
-                                    Assert.Contains(vbTab & "2000" & vbTab, text)
-                                    Assert.Empty(ui.Messages)
-                                End Using
-                            End Sub)
+        Ui.WithLocalisation(1, Sub()
+                                   Using ui As New Ui
+                                       Dim text = PrintYear(2022, Function(f) f.rb2)
+                                       For Each name In Employees.Values
+                                           Assert.Contains(name, text)
+                                       Next
+                                       Assert.Contains(vbTab & "1000" & vbTab, text)
+                                       Assert.Contains(vbTab & "2000" & vbTab, text)
+                                       Assert.Empty(ui.Messages)
+                                   End Using
+                               End Sub)
     End Sub
 
     <Fact>
     Public Sub Gip1022PrintsTheMonthsOfEachEmployee()
         SeedFBiHRun(2023, 3)
-        WithLocalisation(1, Sub()
-                                Using ui As New Ui
-                                    Dim text = PrintYear(2023, Function(f) f.rb5)
-                                    For Each name In Employees.Values
-                                        Assert.Contains(name, text)
-                                    Next
-                                    Assert.Contains(Mjesec(3), text)
-                                    Assert.Contains(vbTab & "2000" & vbTab, text)
-                                    Assert.Empty(ui.Messages)
-                                End Using
-                            End Sub)
+        Ui.WithLocalisation(1, Sub()
+                                   Using ui As New Ui
+                                       Dim text = PrintYear(2023, Function(f) f.rb5)
+                                       For Each name In Employees.Values
+                                           Assert.Contains(name, text)
+                                       Next
+                                       Assert.Contains(Mjesec(3), text)
+                                       Assert.Contains(vbTab & "2000" & vbTab, text)
+                                       Assert.Empty(ui.Messages)
+                                   End Using
+                               End Sub)
     End Sub
 
 End Class

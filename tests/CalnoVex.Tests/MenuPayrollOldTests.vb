@@ -14,46 +14,26 @@ Public Class MenuPayrollOldTests
         Seeded = True
     End Sub
 
-    ' Runs one SQL text with its values as parameters @p0, @p1 ... and gives its first value.
-    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Object
-        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Sub Seed()
-        Exec("INSERT INTO dbo.tblGradovi (GradNaziv, PLACE_SIFOPCINE, PLACE_POREZ_RACUN, PLACE_PIO_RACUN) VALUES (N'PO Grad', N'077', N'3380000000000077', N'1020000000000077')")
-        Dim grad = Exec("SELECT MAX(GradID) FROM dbo.tblGradovi")
+        StandIn.Exec("INSERT INTO dbo.tblGradovi (GradNaziv, PLACE_SIFOPCINE, PLACE_POREZ_RACUN, PLACE_PIO_RACUN) VALUES (N'PO Grad', N'077', N'3380000000000077', N'1020000000000077')")
+        Dim grad = StandIn.Exec("SELECT MAX(GradID) FROM dbo.tblGradovi")
         For Each e In {New With {.Name = "PO Ana Anic", .Koef = 1.5}, New With {.Name = "PO Bruno Bric", .Koef = 2.0}}
-            Exec("INSERT INTO dbo.tblUsers (UserName, LogIn, KOEF, NEPLATE, GradID, MJESTOISPLATE, MJESTOISPLATERACUN) VALUES (@p0, @p0, @p1, 0, @p2, N'PO Banka', N'1990000000000001')", e.Name, e.Koef, grad)
+            StandIn.Exec("INSERT INTO dbo.tblUsers (UserName, LogIn, KOEF, NEPLATE, GradID, MJESTOISPLATE, MJESTOISPLATERACUN) VALUES (@p0, @p0, @p1, 0, @p2, N'PO Banka', N'1990000000000001')", e.Name, e.Koef, grad)
         Next
-        Ana = Exec("SELECT UserID FROM dbo.tblUsers WHERE UserName = N'PO Ana Anic'")
-        Bruno = Exec("SELECT UserID FROM dbo.tblUsers WHERE UserName = N'PO Bruno Bric'")
+        Ana = StandIn.Exec("SELECT UserID FROM dbo.tblUsers WHERE UserName = N'PO Ana Anic'")
+        Bruno = StandIn.Exec("SELECT UserID FROM dbo.tblUsers WHERE UserName = N'PO Bruno Bric'")
     End Sub
 
     ' A run of the year and month with a line for each employee: net 1000 and 2000, tax 50 and 100, Ana's loan of 100.
     Private Shared Function SeedRun(godina As Integer, mjesec As Integer) As Integer
-        Exec("INSERT INTO dbo.tblPlaZag_FBIH (Godina, Mjesec, Dio, FOND, OSNOV, PIOR_POSTO, ZDRR_POSTO, NEZR_POSTO, PIOF_POSTO, ZDRF_POSTO, NEZF_POSTO, POREZ_POSTO, POREZN_POSTO, POREZV_POSTO) " &
+        StandIn.Exec("INSERT INTO dbo.tblPlaZag_FBIH (Godina, Mjesec, Dio, FOND, OSNOV, PIOR_POSTO, ZDRR_POSTO, NEZR_POSTO, PIOF_POSTO, ZDRF_POSTO, NEZF_POSTO, POREZ_POSTO, POREZN_POSTO, POREZV_POSTO) " &
              "VALUES (@p0, @p1, 1, 160, 1000, 25, 0, 0, 10, 0, 0, 5, 0, 0)", godina, mjesec)
-        Dim plzid = CInt(Exec("SELECT MAX(PLZID) FROM dbo.tblPlaZag_FBIH"))
+        Dim plzid = CInt(StandIn.Exec("SELECT MAX(PLZID) FROM dbo.tblPlaZag_FBIH"))
         For Each e In {New With {.ID = Ana, .Neto = 1000.0, .Ob = 100.0}, New With {.ID = Bruno, .Neto = 2000.0, .Ob = 0.0}}
-            Exec("INSERT INTO dbo.tblPlaSta_FBIH (PLZID, ZaposleniID, SATI, NETO, PIOR_IZNOS, PIOF_IZNOS, POR_IZNOS, BRUTO, OB1_NAZIV, OB1_IZNOS, OB1_BANKA, OB1_RACUN, CASH) " &
+            StandIn.Exec("INSERT INTO dbo.tblPlaSta_FBIH (PLZID, ZaposleniID, SATI, NETO, PIOR_IZNOS, PIOF_IZNOS, POR_IZNOS, BRUTO, OB1_NAZIV, OB1_IZNOS, OB1_BANKA, OB1_RACUN, CASH) " &
                  "VALUES (@p0, @p1, 160, @p2, @p2 * 0.25, @p2 * 0.1, @p2 * 0.05, @p2 * 1.3, N'PO Kredit', @p3, N'PO Kreditna banka', N'1540000000000009', @p2 - @p3)", plzid, e.ID, e.Neto, e.Ob)
         Next
         Return plzid
-    End Function
-
-    Private Shared Function Opened(name As String) As Form
-        Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.GetType().Name = name)
-    End Function
-
-    ' The text the Crystal stand-in's viewer shows in the ReportForm the program opened.
-    Private Shared Function ReportText() As String
-        Ui.Pump()
-        Return Opened("ReportForm").Controls.Find("cw", True)(0).Controls(0).Text
     End Function
 
     ' Opens the payroll runs from the main window, in the FBiH localisation, with the given run selected.
@@ -77,40 +57,29 @@ Public Class MenuPayrollOldTests
         Return s
     End Function
 
-    ' Runs a job in a localisation (1 FBiH, 3 RS), which My Company sets; the company's setting comes back afterwards.
-    Private Shared Sub InLocalisation(lokalizacija As Integer, job As Action)
-        Dim before = SinglesStuff.MojaFirma.Lokalizacija
-        SinglesStuff.MojaFirma.Lokalizacija = lokalizacija
-        Try
-            job()
-        Finally
-            SinglesStuff.MojaFirma.Lokalizacija = before
-        End Try
-    End Sub
-
     <Fact>
     Public Sub PayrollMakesARunForTheTwoEmployeesAndPrintsItsSummary()
-        InLocalisation(1, Sub()
+        Ui.WithLocalisation(1, Sub()
                      Using ui As New Ui
                          Ui.Click(Ui.MainWindow().ObracunToolStripMenuItem)
                          Dim f = CalnoVex.My.MyProject.Forms.PlaceFBIH
                          f.cmdNewZag.PerformClick()
-                         f.cboGodina.SelectedIndex = f.cboGodina.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = "2019")
+                         Ui.Choose(f.cboGodina, "2019")
                          f.cboMjesec.SelectedIndex = 4
                          f.txtOsnovica.Text = FormatNumber(1000, 2)
                          f.cmdNewSta.PerformClick()
-                         Dim plzid = CInt(Exec("SELECT PLZID FROM dbo.tblPlaZag_FBIH WHERE Godina = 2019 AND Mjesec = 5 AND Dio = 1"))
-                         Assert.Equal(1000, CDbl(Exec("SELECT OSNOV FROM dbo.tblPlaZag_FBIH WHERE PLZID = @p0", plzid)))
+                         Dim plzid = CInt(StandIn.Exec("SELECT PLZID FROM dbo.tblPlaZag_FBIH WHERE Godina = 2019 AND Mjesec = 5 AND Dio = 1"))
+                         Assert.Equal(1000, CDbl(StandIn.Exec("SELECT OSNOV FROM dbo.tblPlaZag_FBIH WHERE PLZID = @p0", plzid)))
                          ' The full fund of hours at the coefficient times the base, and the pay with the contributions on it.
-                         Assert.Equal(1500, CDbl(Exec("SELECT NETO FROM dbo.tblPlaSta_FBIH WHERE PLZID = @p0 AND ZaposleniID = @p1", plzid, Ana)))
-                         Assert.Equal(2000, CDbl(Exec("SELECT NETO FROM dbo.tblPlaSta_FBIH WHERE PLZID = @p0 AND ZaposleniID = @p1", plzid, Bruno)))
-                         Assert.Equal(500, CDbl(Exec("SELECT PIOR_IZNOS FROM dbo.tblPlaSta_FBIH WHERE PLZID = @p0 AND ZaposleniID = @p1", plzid, Bruno)))
+                         Assert.Equal(1500, CDbl(StandIn.Exec("SELECT NETO FROM dbo.tblPlaSta_FBIH WHERE PLZID = @p0 AND ZaposleniID = @p1", plzid, Ana)))
+                         Assert.Equal(2000, CDbl(StandIn.Exec("SELECT NETO FROM dbo.tblPlaSta_FBIH WHERE PLZID = @p0 AND ZaposleniID = @p1", plzid, Bruno)))
+                         Assert.Equal(500, CDbl(StandIn.Exec("SELECT PIOR_IZNOS FROM dbo.tblPlaSta_FBIH WHERE PLZID = @p0 AND ZaposleniID = @p1", plzid, Bruno)))
                          Assert.Contains("PO Bruno Bric", f.LV.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text))
                          f.cmdPrint.PerformClick()
                          Dim opt = CalnoVex.My.MyProject.Forms.OptionsForm
                          opt.rb1.Checked = True
                          opt.cmdPrint.PerformClick()
-                         Dim text = ReportText()
+                         Dim text = Ui.ReportText()
                          Assert.Contains("PO Ana Anic" & vbTab, text)
                          Assert.Contains(vbTab & CStr(1500.0) & vbTab, text)
                          Assert.Contains("PO Bruno Bric" & vbTab, text)
@@ -122,8 +91,8 @@ Public Class MenuPayrollOldTests
 
     <Fact>
     Public Sub PayrollServicesPostTheRunToTheJournal()
-        Exec("UPDATE dbo.tblSingles SET NetoOB = 230, NetoTR = 520, ObustaveOB = N'231', PioOB = N'232', PioTR = N'521', PorOB = N'233', PorTR = N'522'")
-        InLocalisation(1, Sub()
+        StandIn.Exec("UPDATE dbo.tblSingles SET NetoOB = 230, NetoTR = 520, ObustaveOB = N'231', PioOB = N'232', PioTR = N'521', PorOB = N'233', PorTR = N'522'")
+        Ui.WithLocalisation(1, Sub()
                      Using ui As New Ui
                          Service(OpenRun(SeedRun(2018, 3)), 3)
                          Assert.Single(ui.Messages)
@@ -131,18 +100,18 @@ Public Class MenuPayrollOldTests
                  End Sub)
         Const Nalog = "FROM dbo.tblGkMaster WHERE VNID = N'PLAC' AND OpisEng LIKE N'Salaries 2018 %'"
         ' Net pay, the deductions out of it, the pension contributions and the tax, each on its two accounts.
-        Assert.Equal(3000, CDbl(Exec("SELECT SUM(POTRAZUJE) " & Nalog & " AND Konto = N'230'")))
-        Assert.Equal(3000, CDbl(Exec("SELECT SUM(DUGUJE) " & Nalog & " AND Konto = N'520'")))
-        Assert.Equal(100, CDbl(Exec("SELECT SUM(POTRAZUJE) " & Nalog & " AND Konto = N'231'")))
-        Assert.Equal(1050, CDbl(Exec("SELECT SUM(DUGUJE) " & Nalog & " AND Konto = N'521'")))
-        Assert.Equal(150, CDbl(Exec("SELECT SUM(POTRAZUJE) " & Nalog & " AND Konto = N'233'")))
-        Assert.Equal(4300, CDbl(Exec("SELECT SUM(DUGUJE) " & Nalog)))
-        Assert.Equal(4300, CDbl(Exec("SELECT SUM(POTRAZUJE) " & Nalog)))
+        Assert.Equal(3000, CDbl(StandIn.Exec("SELECT SUM(POTRAZUJE) " & Nalog & " AND Konto = N'230'")))
+        Assert.Equal(3000, CDbl(StandIn.Exec("SELECT SUM(DUGUJE) " & Nalog & " AND Konto = N'520'")))
+        Assert.Equal(100, CDbl(StandIn.Exec("SELECT SUM(POTRAZUJE) " & Nalog & " AND Konto = N'231'")))
+        Assert.Equal(1050, CDbl(StandIn.Exec("SELECT SUM(DUGUJE) " & Nalog & " AND Konto = N'521'")))
+        Assert.Equal(150, CDbl(StandIn.Exec("SELECT SUM(POTRAZUJE) " & Nalog & " AND Konto = N'233'")))
+        Assert.Equal(4300, CDbl(StandIn.Exec("SELECT SUM(DUGUJE) " & Nalog)))
+        Assert.Equal(4300, CDbl(StandIn.Exec("SELECT SUM(POTRAZUJE) " & Nalog)))
     End Sub
 
     <Fact>
     Public Sub PayrollServicesMakeTheTransferOrdersOfTheRun()
-        InLocalisation(1, Sub()
+        Ui.WithLocalisation(1, Sub()
                      Using ui As New Ui
                          ui.OnDialog("YesNoForm", Sub(d) CType(d, YesNoForm).cmdNe.PerformClick())
                          Service(OpenRun(SeedRun(2017, 4)), 4)
@@ -152,18 +121,18 @@ Public Class MenuPayrollOldTests
         Const Orders = "FROM dbo.tblVirmani WHERE Vrsta = 1 AND "
         ' The tax and the pension contributions to the municipality's accounts, the loan to its bank, the net pay to
         ' the employees' bank.
-        Assert.Equal(150, CDbl(Exec("SELECT Iznos " & Orders & "Rac2 = N'3380000000000077'")))
-        Assert.Equal("077", Exec("SELECT Opcina " & Orders & "Rac2 = N'3380000000000077'"))
-        Assert.Equal(1050, CDbl(Exec("SELECT Iznos " & Orders & "Rac2 = N'1020000000000077'")))
-        Assert.Equal(100, CDbl(Exec("SELECT Iznos " & Orders & "Rac2 = N'1540000000000009'")))
-        Assert.Equal("PO Kreditna banka", Exec("SELECT Primalac " & Orders & "Rac2 = N'1540000000000009'"))
-        Assert.Equal(2900, CDbl(Exec("SELECT Iznos " & Orders & "Rac2 = N'1990000000000001'")))
+        Assert.Equal(150, CDbl(StandIn.Exec("SELECT Iznos " & Orders & "Rac2 = N'3380000000000077'")))
+        Assert.Equal("077", StandIn.Exec("SELECT Opcina " & Orders & "Rac2 = N'3380000000000077'"))
+        Assert.Equal(1050, CDbl(StandIn.Exec("SELECT Iznos " & Orders & "Rac2 = N'1020000000000077'")))
+        Assert.Equal(100, CDbl(StandIn.Exec("SELECT Iznos " & Orders & "Rac2 = N'1540000000000009'")))
+        Assert.Equal("PO Kreditna banka", StandIn.Exec("SELECT Primalac " & Orders & "Rac2 = N'1540000000000009'"))
+        Assert.Equal(2900, CDbl(StandIn.Exec("SELECT Iznos " & Orders & "Rac2 = N'1990000000000001'")))
     End Sub
 
     <Fact>
     Public Sub PayrollRSListsTheLinesOfTheRunWithTheirGrossPay()
         Dim plzid = SeedRun(2016, 5)
-        InLocalisation(3, Sub()
+        Ui.WithLocalisation(3, Sub()
                               Using ui As New Ui
                                   Ui.Click(Ui.MainWindow().ObracunToolStripMenuItem)
                                   Dim f = CalnoVex.My.MyProject.Forms.PlaceRS
@@ -182,12 +151,12 @@ Public Class MenuPayrollOldTests
         SeedRun(2025, 2)
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().PlacereportsToolStripMenuItem)
-            Dim f = CType(Opened("PlaceFBIHGodisnji"), PlaceFBIHGodisnji)
-            f.cboOdGodina.SelectedIndex = f.cboOdGodina.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = "2025")
+            Dim f = CType(Ui.Opened("PlaceFBIHGodisnji"), PlaceFBIHGodisnji)
+            Ui.Choose(f.cboOdGodina, "2025")
             f.cboDoGodina.SelectedIndex = f.cboOdGodina.SelectedIndex
             f.rb2.Checked = True
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("PO Ana Anic" & vbTab, text)
             Assert.Contains("PO Bruno Bric" & vbTab, text)
             Assert.Contains(vbTab & CStr(2000.0) & vbTab, text)

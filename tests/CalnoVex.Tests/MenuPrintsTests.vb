@@ -16,70 +16,35 @@ Public Class MenuPrintsTests
         Seeded = True
     End Sub
 
-    ' Runs one SQL text with its values as parameters @p0, @p1 ... and gives its first value.
-    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Object
-        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
     Private Shared Sub Seed()
-        Exec("INSERT INTO dbo.tblProjects (ProjectShortName, ProjectLongNameLoc, ProjectLongNameEng) VALUES (N'PRN', N'Projekat PRN', N'Project PRN')")
-        ProjectID = Exec("SELECT MAX(ProjectID) FROM dbo.tblProjects")
-        Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", ProjectID, gUserID)
-        Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, ProjectID, KontoLoc, KontoEng) VALUES (N'64091', 4, 0, N'PRN troskovi', N'PRN costs')")
-        Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (N'43291', 2, N'PRN dobavljaci', N'PRN suppliers')")
-        Exec("INSERT INTO dbo.tblVrsteNaloga (VNID, VNLoc, VNEng) VALUES (N'PR', N'Placanja PRN', N'Payments PRN')")
-        Exec("INSERT INTO dbo.tblDrzave (DrzavaNaziv) VALUES (N'Bosna i Hercegovina')")
-        Exec("INSERT INTO dbo.tblGradovi (GradNaziv, DrzavaID) VALUES (N'Tuzla', @p0)", Exec("SELECT MAX(DrzavaID) FROM dbo.tblDrzave"))
-        Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerBankAccount1, PartnerCityID) VALUES (N'Partner Alfa', N'Alfina 1', N'1610000011112222', @p0)", Exec("SELECT MAX(GradID) FROM dbo.tblGradovi"))
-        Dim partner = Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
-        Exec("INSERT INTO dbo.tblTenderi (WBCode, NazivLoc, NazivEng, ProjectID, PartnerID, SignedOn, Ugovoreno, Aneks) VALUES (N'WB-PRN', N'Ugovor PRN', N'Contract PRN', @p0, @p1, @p2, 1000, 0)", ProjectID, partner, Dan)
-        TenderID = Exec("SELECT MAX(TenderID) FROM dbo.tblTenderi")
+        StandIn.Exec("INSERT INTO dbo.tblProjects (ProjectShortName, ProjectLongNameLoc, ProjectLongNameEng) VALUES (N'PRN', N'Projekat PRN', N'Project PRN')")
+        ProjectID = StandIn.Exec("SELECT MAX(ProjectID) FROM dbo.tblProjects")
+        StandIn.Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", ProjectID, gUserID)
+        StandIn.Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, ProjectID, KontoLoc, KontoEng) VALUES (N'64091', 4, 0, N'PRN troskovi', N'PRN costs')")
+        StandIn.Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (N'43291', 2, N'PRN dobavljaci', N'PRN suppliers')")
+        StandIn.Exec("INSERT INTO dbo.tblVrsteNaloga (VNID, VNLoc, VNEng) VALUES (N'PR', N'Placanja PRN', N'Payments PRN')")
+        StandIn.Exec("INSERT INTO dbo.tblDrzave (DrzavaNaziv) VALUES (N'Bosna i Hercegovina')")
+        StandIn.Exec("INSERT INTO dbo.tblGradovi (GradNaziv, DrzavaID) VALUES (N'Tuzla', @p0)", StandIn.Exec("SELECT MAX(DrzavaID) FROM dbo.tblDrzave"))
+        StandIn.Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerBankAccount1, PartnerCityID) VALUES (N'Partner Alfa', N'Alfina 1', N'1610000011112222', @p0)", StandIn.Exec("SELECT MAX(GradID) FROM dbo.tblGradovi"))
+        Dim partner = StandIn.Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
+        StandIn.Exec("INSERT INTO dbo.tblTenderi (WBCode, NazivLoc, NazivEng, ProjectID, PartnerID, SignedOn, Ugovoreno, Aneks) VALUES (N'WB-PRN', N'Ugovor PRN', N'Contract PRN', @p0, @p1, @p2, 1000, 0)", ProjectID, partner, Dan)
+        TenderID = StandIn.Exec("SELECT MAX(TenderID) FROM dbo.tblTenderi")
         For Each x In {"A", "B"}
-            Exec("INSERT INTO dbo.tblIzvori (ProjectID, IzvorNazivEng, IzvorNazivLoc) VALUES (@p0, @p1, @p1)", ProjectID, "PRN Source " & x)
-            Exec("INSERT INTO dbo.tblTroskoviGrupe (ProjectID, TrosakGrupaEng, TrosakGrupaLoc) VALUES (@p0, @p1, @p1)", ProjectID, "PRN Group " & x)
-            Exec("INSERT INTO dbo.tblTroskovi (TrosakGrupaID, TrosakNazivLOC, TrosakNazivENG) VALUES (@p0, @p1, @p1)", Exec("SELECT MAX(TrosakGrupaID) FROM dbo.tblTroskoviGrupe"), "PRN Cost " & x)
-            Exec("INSERT INTO dbo.tblAktivnostiSub (AktivnostID, SubAktivnostNazivENG, SubAktivnostNazivLOC, Pasivan, ProjectID) VALUES (0, @p0, @p0, 0, @p1)", "PRN Activity " & x, ProjectID)
-            Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, UgovorID, DOK, DatDok, DUGUJE, POTRAZUJE, OpisLoc, OpisEng, TRANS, SOE, Knjizeno, IzvorID, TrosakID, AktivnostID) " &
+            StandIn.Exec("INSERT INTO dbo.tblIzvori (ProjectID, IzvorNazivEng, IzvorNazivLoc) VALUES (@p0, @p1, @p1)", ProjectID, "PRN Source " & x)
+            StandIn.Exec("INSERT INTO dbo.tblTroskoviGrupe (ProjectID, TrosakGrupaEng, TrosakGrupaLoc) VALUES (@p0, @p1, @p1)", ProjectID, "PRN Group " & x)
+            StandIn.Exec("INSERT INTO dbo.tblTroskovi (TrosakGrupaID, TrosakNazivLOC, TrosakNazivENG) VALUES (@p0, @p1, @p1)", StandIn.Exec("SELECT MAX(TrosakGrupaID) FROM dbo.tblTroskoviGrupe"), "PRN Cost " & x)
+            StandIn.Exec("INSERT INTO dbo.tblAktivnostiSub (AktivnostID, SubAktivnostNazivENG, SubAktivnostNazivLOC, Pasivan, ProjectID) VALUES (0, @p0, @p0, 0, @p1)", "PRN Activity " & x, ProjectID)
+            StandIn.Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, UgovorID, DOK, DatDok, DUGUJE, POTRAZUJE, OpisLoc, OpisEng, TRANS, SOE, Knjizeno, IzvorID, TrosakID, AktivnostID) " &
                  "VALUES (N'PR', 91, @p0, N'64091', @p1, @p2, @p3, @p4, @p0, 0, @p5, @p4, @p4, 5, 0, 1, @p6, @p7, @p8)",
-                 Dan, ProjectID, partner, TenderID, "PRN-" & x, If(x = "A", 700, 300), Exec("SELECT MAX(IzvorID) FROM dbo.tblIzvori"),
-                 Exec("SELECT MAX(TrosakID) FROM dbo.tblTroskovi"), Exec("SELECT MAX(SubActivnostID) FROM dbo.tblAktivnostiSub"))
+                 Dan, ProjectID, partner, TenderID, "PRN-" & x, If(x = "A", 700, 300), StandIn.Exec("SELECT MAX(IzvorID) FROM dbo.tblIzvori"),
+                 StandIn.Exec("SELECT MAX(TrosakID) FROM dbo.tblTroskovi"), StandIn.Exec("SELECT MAX(SubActivnostID) FROM dbo.tblAktivnostiSub"))
         Next
-        IzvorB = Exec("SELECT MAX(IzvorID) FROM dbo.tblIzvori")
+        IzvorB = StandIn.Exec("SELECT MAX(IzvorID) FROM dbo.tblIzvori")
         IzvorA = IzvorB - 1
         ' The supplier's invoice of the contract, 1000.00.
-        Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, UgovorID, DOK, DatDok, DUGUJE, POTRAZUJE, OpisLoc, OpisEng, Knjizeno) " &
+        StandIn.Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, UgovorID, DOK, DatDok, DUGUJE, POTRAZUJE, OpisLoc, OpisEng, Knjizeno) " &
              "VALUES (N'PR', 90, @p0, N'43291', @p1, @p2, @p3, N'INV-PRN', @p0, 0, 1000, N'Faktura PRN', N'Invoice PRN', 1)", Dan, ProjectID, partner, TenderID)
     End Sub
-
-    Private Shared Function D(value As Date) As String
-        Return FormatDateTime(value, DateFormat.ShortDate)
-    End Function
-
-    Private Shared Function Opened(name As String) As Form
-        Return Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.GetType().Name = name)
-    End Function
-
-    Private Shared Sub Choose(cbo As ComboBox, text As String)
-        cbo.SelectedIndex = cbo.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = text)
-    End Sub
-
-    ' Selects the first row of a list with a cell of this text, as a click on it does.
-    Private Shared Sub SelectRow(lv As ListView, text As String)
-        lv.SelectedItems.Clear()
-        lv.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = text)).Selected = True
-        Ui.Pump(50)
-    End Sub
-
-    ' The text the Crystal stand-in's viewer shows in the last ReportForm the program opened.
-    Private Shared Function ReportText() As String
-        Ui.Pump()
-        Return Opened("ReportForm").Controls.Find("cw", True)(0).Controls(0).Text
-    End Function
 
     <Fact>
     Public Sub PaymentSlipsPrintTheSlipsOfTheTab()
@@ -95,7 +60,7 @@ Public Class MenuPrintsTests
                 f.cmdPrint.PerformClick()
             Next
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("PRN rent", text)
             Assert.Contains("PRN water", text)
             Assert.Empty(ui.Messages)
@@ -111,7 +76,7 @@ Public Class MenuPrintsTests
             Raise(f.lblPrimalac, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(f.lblPrimalac.Links(0)))
             Ui.Pump()
             Dim b = CalnoVex.My.MyProject.Forms.BrowseFakture
-            SelectRow(b.LV, "INV-PRN")
+            Ui.SelectRow(b.LV, "INV-PRN")
             b.cmdPrihvati.PerformClick()
             Assert.Equal("Partner Alfa" & vbCrLf & "Alfina 1", f.txtPrimalac.Text)
             Assert.Equal("1610000011112222", f.txtRac2.Text)
@@ -128,15 +93,15 @@ Public Class MenuPrintsTests
             Dim f = CalnoVex.My.MyProject.Forms.PutniZaposleniForm
             For Each driver In {"PRN Edin", "PRN Lana"}
                 f.cmdNew.PerformClick()
-                f.txtDatum.Text = D(Dan)
+                f.txtDatum.Text = Ui.D(Dan)
                 f.txtVozac.Text = driver
                 f.txtUMjesto.Text = "Bihac"
                 f.cmdPrint.PerformClick()
             Next
             For Each driver In {"PRN Edin", "PRN Lana"}
-                SelectRow(f.LV, driver)
+                Ui.SelectRow(f.LV, driver)
                 f.cmdPrint.PerformClick()
-                Dim text = ReportText()
+                Dim text = Ui.ReportText()
                 Assert.Contains(driver & vbTab, text)
                 Assert.Contains("Bihac", text)
             Next
@@ -147,13 +112,13 @@ Public Class MenuPrintsTests
     <Fact>
     Public Sub WorkTypesPrintTheWorkTypes()
         For Each v In {"PRN Desk", "PRN Site"}
-            Exec("INSERT INTO dbo.tblEvidencijaVrstaRada (VrstaEng, VrstaLoc) VALUES (@p0, @p0)", v)
+            StandIn.Exec("INSERT INTO dbo.tblEvidencijaVrstaRada (VrstaEng, VrstaLoc) VALUES (@p0, @p0)", v)
         Next
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().VrsteradovaToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.VrsteRadovaForm
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("PRN Desk", text)
             Assert.Contains("PRN Site", text)
             Assert.Empty(ui.Messages)
@@ -163,16 +128,16 @@ Public Class MenuPrintsTests
     <Fact>
     Public Sub ReconciliationPrintsEachStatement()
         For Each bank In {"PRN Sparkasse", "PRN Addiko"}
-            Exec("INSERT INTO dbo.tblReconsiliation (ProjectID, Datum, GrantNo, Bank, F5) VALUES (@p0, @p1, N'G-PRN', @p2, 250)", ProjectID, Dan, bank)
+            StandIn.Exec("INSERT INTO dbo.tblReconsiliation (ProjectID, Datum, GrantNo, Bank, F5) VALUES (@p0, @p1, N'G-PRN', @p2, 250)", ProjectID, Dan, bank)
         Next
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().ReconsiliationToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.ReconsiliationForm
-            SelectRow(f.LV, "PRN")
+            Ui.SelectRow(f.LV, "PRN")
             For Each bank In {"PRN Sparkasse", "PRN Addiko"}
-                SelectRow(f.LVStavke, bank)
+                Ui.SelectRow(f.LVStavke, bank)
                 f.cmdPrint.PerformClick()
-                Dim text = ReportText()
+                Dim text = Ui.ReportText()
                 Assert.Contains(bank, text)
                 Assert.Contains("G-PRN", text)
             Next
@@ -182,11 +147,11 @@ Public Class MenuPrintsTests
 
     <Fact>
     Public Sub PaymentOrdersMNPrintTheLinesOfTheOrder()
-        Exec("INSERT INTO dbo.tblPaymentOrdersZag_MN (Datum, ProjectID, PartnerID, UgovorID, Details, DOK, DatDok) VALUES (@p0, @p1, @p2, @p3, N'PRN order', N'MN-PRN', @p0)",
-             Dan, ProjectID, Exec("SELECT PartnerID FROM dbo.tblPartners WHERE PartnerName = N'Partner Alfa'"), TenderID)
-        Dim zag = Exec("SELECT MAX(ZagID) FROM dbo.tblPaymentOrdersZag_MN")
+        StandIn.Exec("INSERT INTO dbo.tblPaymentOrdersZag_MN (Datum, ProjectID, PartnerID, UgovorID, Details, DOK, DatDok) VALUES (@p0, @p1, @p2, @p3, N'PRN order', N'MN-PRN', @p0)",
+             Dan, ProjectID, StandIn.Exec("SELECT PartnerID FROM dbo.tblPartners WHERE PartnerName = N'Partner Alfa'"), TenderID)
+        Dim zag = StandIn.Exec("SELECT MAX(ZagID) FROM dbo.tblPaymentOrdersZag_MN")
         For Each konto In {"64091", "43291"}
-            Exec("INSERT INTO dbo.tblPaymentOrdersSta_MN (ZagID, Ukupno, Konto, DC) VALUES (@p0, @p1, @p2, 0)", zag, If(konto = "64091", 120, 80), konto)
+            StandIn.Exec("INSERT INTO dbo.tblPaymentOrdersSta_MN (ZagID, Ukupno, Konto, DC) VALUES (@p0, @p1, @p2, 0)", zag, If(konto = "64091", 120, 80), konto)
         Next
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().PaymentOrdersMNToolStripMenuItem)
@@ -195,7 +160,7 @@ Public Class MenuPrintsTests
             Ui.Pump(50)
             f.LVZag.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = CStr(zag)).Selected = True
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains(vbTab & "64091" & vbTab, text)
             Assert.Contains(vbTab & "43291" & vbTab, text)
             Assert.Contains("WB-PRN MN-PRN", text)
@@ -205,9 +170,9 @@ Public Class MenuPrintsTests
 
     <Fact>
     Public Sub WorkContractsMNPrintTheCalculationAndTheFourOrders()
-        Exec("INSERT INTO dbo.tblUgovori_O_Djelu_MN (UserID, Godina, Mjesec, ProjekatID, UgovorID, Bruto, PIO_Iznos, Porez_Iznos, Prirez_Iznos, Neto, Datum, KontoNaloga) " &
+        StandIn.Exec("INSERT INTO dbo.tblUgovori_O_Djelu_MN (UserID, Godina, Mjesec, ProjekatID, UgovorID, Bruto, PIO_Iznos, Porez_Iznos, Prirez_Iznos, Neto, Datum, KontoNaloga) " &
              "VALUES (@p0, @p1, 2, @p2, @p3, 1000, 55, 91, 13, 841, @p4, N'64091')", gUserID, Dan.Year, ProjectID, TenderID, Dan)
-        Dim id = CStr(Exec("SELECT MAX(ID) FROM dbo.tblUgovori_O_Djelu_MN"))
+        Dim id = CStr(StandIn.Exec("SELECT MAX(ID) FROM dbo.tblUgovori_O_Djelu_MN"))
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().UgovoriODjeluMNToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.UgovoriODjelu_MN
@@ -219,12 +184,12 @@ Public Class MenuPrintsTests
             Dim o = CalnoVex.My.MyProject.Forms.OptionsForm
             o.rb1.Checked = True
             o.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("WB-PRN", text)
             Assert.Contains(vbTab & "841" & vbTab, text)
             o.rb2.Checked = True
             o.cmdPrint.PerformClick()
-            text = ReportText()
+            text = Ui.ReportText()
             Assert.Contains("WB-PRN [" & TenderID & "] (2/" & Dan.Year & ")", text)
             For Each amount In {841, 55, 91, 13}
                 Assert.Contains(vbTab & FormatNumber(0, 2) & vbTab & FormatNumber(amount, 2), text)
@@ -240,22 +205,22 @@ Public Class MenuPrintsTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().IFADSOEToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.IFADSOEForm
-            Choose(f.cboProject, "PRN")
-            f.txtOdDat.Text = D(New Date(Dan.Year, 1, 1))
-            f.txtDoDat.Text = D(New Date(Dan.Year, 12, 31))
+            Ui.Choose(f.cboProject, "PRN")
+            f.txtOdDat.Text = Ui.D(New Date(Dan.Year, 1, 1))
+            f.txtDoDat.Text = Ui.D(New Date(Dan.Year, 12, 31))
             For Each i As ListViewItem In f.LVIzvori.Items
                 i.Checked = i.SubItems(1).Text.StartsWith("PRN Source")
             Next
             f.rbSS2_B_Sin.Checked = True
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("PRN Group A" & vbTab & "PRN Activity A" & vbTab, text)
             Assert.Contains("PRN Group B" & vbTab & "PRN Activity B" & vbTab, text)
             f.rbSS1_B.Checked = True
             f.cmdPrint.PerformClick()
-            text = ReportText()
-            Assert.Contains("WB-PRN / PRN-A (" & D(Dan) & ")", text)
-            Assert.Contains("WB-PRN / PRN-B (" & D(Dan) & ")", text)
+            text = Ui.ReportText()
+            Assert.Contains("WB-PRN / PRN-A (" & Ui.D(Dan) & ")", text)
+            Assert.Contains("WB-PRN / PRN-B (" & Ui.D(Dan) & ")", text)
             Assert.Contains("Bosna i Hercegovina / PR-91", text)
             Assert.Empty(ui.Messages)
         End Using
@@ -270,9 +235,9 @@ Public Class MenuPrintsTests
                 i.Checked = (i.SubItems(1).Text = "PRN")
             Next
             f.rbIzvori.Checked = True : f.cboValuta.SelectedIndex = 0
-            f.txtOdDat.Text = D(New Date(Dan.Year, 1, 1)) : f.txtDoDat.Text = D(New Date(Dan.Year, 3, 31))
+            f.txtOdDat.Text = Ui.D(New Date(Dan.Year, 1, 1)) : f.txtDoDat.Text = Ui.D(New Date(Dan.Year, 3, 31))
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains(vbTab & IzvorA & vbTab & "PRN Source A" & vbTab, text)
             Assert.Contains(vbTab & IzvorB & vbTab & "PRN Source B" & vbTab, text)
             Assert.Contains("PRN Cost A" & vbTab & "700" & vbTab & "700", text)
@@ -286,12 +251,12 @@ Public Class MenuPrintsTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().FFAccountStatementToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.UpitnaAccountForm
-            SelectRow(f.LVKonta, "64091")
-            Choose(f.cboProject, "PRN")
+            Ui.SelectRow(f.LVKonta, "64091")
+            Ui.Choose(f.cboProject, "PRN")
             f.rb1e.Checked = True
-            f.txtOdDat.Text = D(New Date(Dan.Year, 1, 1)) : f.txtDoDat.Text = D(New Date(Dan.Year, 12, 31))
+            f.txtOdDat.Text = Ui.D(New Date(Dan.Year, 1, 1)) : f.txtDoDat.Text = Ui.D(New Date(Dan.Year, 12, 31))
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains(vbTab & "1000" & vbTab, text)
             Assert.Empty(ui.Messages)
         End Using
@@ -302,12 +267,12 @@ Public Class MenuPrintsTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().FFAnualToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.AnnualForm
-            Choose(f.cboProject, "PRN")
+            Ui.Choose(f.cboProject, "PRN")
             f.cboValuta.SelectedIndex = 0 : f.rb4.Checked = True
-            SelectRow(f.LVKonta, "64091")
-            f.txtDoDat.Text = D(New Date(Dan.Year, 12, 31))
+            Ui.SelectRow(f.LVKonta, "64091")
+            f.txtDoDat.Text = Ui.D(New Date(Dan.Year, 12, 31))
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains(vbTab & "1000" & vbTab, text)
             Assert.Empty(ui.Messages)
         End Using
@@ -316,7 +281,7 @@ Public Class MenuPrintsTests
     <Fact>
     Public Sub PlanPrintsTheContractsOfTheUserAndTheirStages()
         For Each wb In {"WB-PLAN-1", "WB-PLAN-2"}
-            Exec("INSERT INTO dbo.tblTenderi (WBCode, NazivLoc, NazivEng, ProjectID, PL_User, TMPCurrentStatus, Received, NODate, SignedOn) VALUES (@p0, @p0, @p0, @p1, @p2, 164, @p3, @p4, @p5)",
+            StandIn.Exec("INSERT INTO dbo.tblTenderi (WBCode, NazivLoc, NazivEng, ProjectID, PL_User, TMPCurrentStatus, Received, NODate, SignedOn) VALUES (@p0, @p0, @p0, @p1, @p2, 164, @p3, @p4, @p5)",
                  wb, ProjectID, gUserID, Dan, Dan.AddDays(20), Dan.AddDays(45))
         Next
         Using ui As New Ui
@@ -332,12 +297,12 @@ Public Class MenuPrintsTests
             Next
             f.rb1.Checked = True
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains(vbTab & "WB-PLAN-1" & vbTab, text)
             Assert.Contains(vbTab & "WB-PLAN-2" & vbTab, text)
             f.rb2.Checked = True
             f.cmdPrint.PerformClick()
-            text = ReportText()
+            text = Ui.ReportText()
             Assert.Contains(vbTab & "WB-PLAN-1" & vbTab, text)
             Assert.Contains(vbTab & "WB-PLAN-2" & vbTab, text)
             Assert.Contains(vbTab & "20" & vbTab & "25" & vbTab, text)
@@ -347,20 +312,20 @@ Public Class MenuPrintsTests
 
     <Fact>
     Public Sub OtherDataPrintsTheFieldOfTheProjectsContracts()
-        Exec("INSERT INTO dbo.tblTipDefinicije (ProjectID, TipNazivLoc, TipNazivEng, TipType, Izbornik) VALUES (@p0, N'PRN Lokacija', N'PRN Lokacija', 1, 0)", ProjectID)
-        Dim tip = Exec("SELECT MAX(TipID) FROM dbo.tblTipDefinicije")
-        Exec("INSERT INTO dbo.tblTenderi (WBCode, NazivLoc, NazivEng, ProjectID) VALUES (N'WB-PRN-2', N'Ugovor PRN 2', N'Contract PRN 2', @p0)", ProjectID)
+        StandIn.Exec("INSERT INTO dbo.tblTipDefinicije (ProjectID, TipNazivLoc, TipNazivEng, TipType, Izbornik) VALUES (@p0, N'PRN Lokacija', N'PRN Lokacija', 1, 0)", ProjectID)
+        Dim tip = StandIn.Exec("SELECT MAX(TipID) FROM dbo.tblTipDefinicije")
+        StandIn.Exec("INSERT INTO dbo.tblTenderi (WBCode, NazivLoc, NazivEng, ProjectID) VALUES (N'WB-PRN-2', N'Ugovor PRN 2', N'Contract PRN 2', @p0)", ProjectID)
         For Each wb In {"WB-PRN", "WB-PRN-2"}
-            Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID, Tekst) SELECT @p0, TenderID, @p1 FROM dbo.tblTenderi WHERE WBCode = @p2", tip, "Site of " & wb, wb)
+            StandIn.Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID, Tekst) SELECT @p0, TenderID, @p1 FROM dbo.tblTenderi WHERE WBCode = @p2", tip, "Site of " & wb, wb)
         Next
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().OstalipodaciToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.UpitnaOstaliForm
-            SelectRow(f.LB, "PRN")
-            SelectRow(f.LV1, "PRN Lokacija")
+            Ui.SelectRow(f.LB, "PRN")
+            Ui.SelectRow(f.LV1, "PRN Lokacija")
             f.cbZajedno.Checked = True
             f.cmdPrint.PerformClick()
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("Site of WB-PRN" & vbTab, text)
             Assert.Contains("Site of WB-PRN-2" & vbTab, text)
             Assert.Empty(ui.Messages)
@@ -385,41 +350,41 @@ Public Class MenuPrintsTests
     ' Contract WB-PRN opened from the list of contracts, and each tab of its screen filled once.
     <Fact>
     Public Sub TenderScreenOpensASavedContractAndFillsEachTab()
-        Exec("INSERT INTO dbo.tblTipDefinicije (ProjectID, TipNazivLoc, TipNazivEng, TipType, Izbornik) VALUES (@p0, N'PRN Napomena', N'PRN Napomena', 1, 0)", ProjectID)
-        Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID) VALUES (@p0, @p1)", Exec("SELECT MAX(TipID) FROM dbo.tblTipDefinicije"), TenderID)
-        Exec("INSERT INTO dbo.tblTenderiPosto (TenderID, IzvorID, Posto, [Plan]) VALUES (@p0, @p1, 0, 0)", TenderID, IzvorA)
-        Exec("INSERT INTO dbo.tblTenderiBudget (TenderID, IzvorID, Godina, Kvartal, IznosKM, Valuta, IznosVAL) VALUES (@p0, @p1, @p2, 1, 0, N'KM', 0)", TenderID, IzvorA, Dan.Year)
-        Exec("INSERT INTO dbo.tblStatusTip (StatusEng, StatusLoc) VALUES (N'PRN review', N'PRN review')")
+        StandIn.Exec("INSERT INTO dbo.tblTipDefinicije (ProjectID, TipNazivLoc, TipNazivEng, TipType, Izbornik) VALUES (@p0, N'PRN Napomena', N'PRN Napomena', 1, 0)", ProjectID)
+        StandIn.Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID) VALUES (@p0, @p1)", StandIn.Exec("SELECT MAX(TipID) FROM dbo.tblTipDefinicije"), TenderID)
+        StandIn.Exec("INSERT INTO dbo.tblTenderiPosto (TenderID, IzvorID, Posto, [Plan]) VALUES (@p0, @p1, 0, 0)", TenderID, IzvorA)
+        StandIn.Exec("INSERT INTO dbo.tblTenderiBudget (TenderID, IzvorID, Godina, Kvartal, IznosKM, Valuta, IznosVAL) VALUES (@p0, @p1, @p2, 1, 0, N'KM', 0)", TenderID, IzvorA, Dan.Year)
+        StandIn.Exec("INSERT INTO dbo.tblStatusTip (StatusEng, StatusLoc) VALUES (N'PRN review', N'PRN review')")
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().TendersToolStripMenuItem)
             Dim list = CalnoVex.My.MyProject.Forms.TenderiForm
-            SelectRow(list.LV, "WB-PRN")
+            Ui.SelectRow(list.LV, "WB-PRN")
             list.cmdModify.PerformClick()
             Ui.Pump()
             Dim f = CalnoVex.My.MyProject.Forms.TenderSingleForm
             Assert.True(f.Visible)
             ' Other data
             ShowTab(f.LVOstalo)
-            SelectRow(f.LVOstalo, "PRN Napomena")
+            Ui.SelectRow(f.LVOstalo, "PRN Napomena")
             f.cmdModify.PerformClick()
             f.txtOstalo.Text = "PRN remark"
             f.cmdModify.PerformClick()
             Assert.Equal("PRN remark", f.LVOstalo.SelectedItems(0).SubItems(2).Text)
             ' Percentages
             ShowTab(f.LVPosto)
-            SelectRow(f.LVPosto, "PRN Source A")
+            Ui.SelectRow(f.LVPosto, "PRN Source A")
             Raise(f.LVPosto, "OnDoubleClick", EventArgs.Empty)
             f.txtPosto.Text = "60"
             f.cmdPosto.PerformClick()
             ' Monitoring
             ShowTab(f.LVMonitoring)
-            Choose(f.cboStatusNew, "PRN review")
-            f.txtStatusNewDate.Text = D(Dan)
+            Ui.Choose(f.cboStatusNew, "PRN review")
+            f.txtStatusNewDate.Text = Ui.D(Dan)
             f.cmdStatusNew.PerformClick()
             ' Credits
             ShowTab(f.LVKrediti)
             f.cmdNewKredit.PerformClick()
-            f.txtKR_Datum.Text = D(Dan)
+            f.txtKR_Datum.Text = Ui.D(Dan)
             f.txtKR_Isplata.Text = "500"
             f.cmdModifyKredit.PerformClick()
             ' Co-financing
@@ -435,7 +400,7 @@ Public Class MenuPrintsTests
             f.cmdSaveDok.PerformClick()
             ' Budget
             ShowTab(f.LVBudget)
-            SelectRow(f.LVBudget, "PRN Source A")
+            Ui.SelectRow(f.LVBudget, "PRN Source A")
             f.cmdBudgetModify.PerformClick()
             f.txtBudgetIznosKM.Text = "900"
             f.cmdBudgetModify.PerformClick()
@@ -457,12 +422,12 @@ Public Class MenuPrintsTests
     ' Posting a work contract asks first for the journal type, from the list of journal types.
     <Fact>
     Public Sub WorkContractsPostingOffersTheJournalTypes()
-        Exec("INSERT INTO dbo.tblUgovoriOD (PartnerID, Datum, BrojUgovora, Bruto, ProjectID) SELECT PartnerID, @p0, N'UOD-PRN', 400, @p1 FROM dbo.tblPartners WHERE PartnerName = N'Partner Alfa'", Dan, ProjectID)
+        StandIn.Exec("INSERT INTO dbo.tblUgovoriOD (PartnerID, Datum, BrojUgovora, Bruto, ProjectID) SELECT PartnerID, @p0, N'UOD-PRN', 400, @p1 FROM dbo.tblPartners WHERE PartnerName = N'Partner Alfa'", Dan, ProjectID)
         Dim offered As New List(Of String)
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().UgovoriODjeluToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.UgovoriODForm
-            SelectRow(f.LV, "UOD-PRN")
+            Ui.SelectRow(f.LV, "UOD-PRN")
             ui.OnDialog("YesNoForm", Sub(d) CType(d, YesNoForm).cmdDa.PerformClick())
             ui.OnDialog("PovratNalogaForm", Sub(d)
                                                  Dim p = CType(d, PovratNalogaForm)
@@ -477,13 +442,13 @@ Public Class MenuPrintsTests
 
     <Fact>
     Public Sub DropDownChoicesEntersTwoChoicesOfAField()
-        Exec("INSERT INTO dbo.tblTipDefinicije (ProjectID, TipNazivLoc, TipNazivEng, TipType, Izbornik) VALUES (@p0, N'PRN Vrsta', N'PRN Kind', 1, 1)", ProjectID)
-        Dim tip = CInt(Exec("SELECT MAX(TipID) FROM dbo.tblTipDefinicije"))
+        StandIn.Exec("INSERT INTO dbo.tblTipDefinicije (ProjectID, TipNazivLoc, TipNazivEng, TipType, Izbornik) VALUES (@p0, N'PRN Vrsta', N'PRN Kind', 1, 1)", ProjectID)
+        Dim tip = CInt(StandIn.Exec("SELECT MAX(TipID) FROM dbo.tblTipDefinicije"))
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().CustomdataToolStripMenuItem)
             Dim c = CalnoVex.My.MyProject.Forms.CustomDataForm
-            SelectRow(c.LV, "PRN")
-            SelectRow(c.LVStavke, CStr(tip))
+            Ui.SelectRow(c.LV, "PRN")
+            Ui.SelectRow(c.LVStavke, CStr(tip))
             c.cmdModify.PerformClick()
             c.cmdIzbornik.PerformClick()
             Ui.Pump()

@@ -57,10 +57,6 @@ Public Class MenuTechATests
         Assert.True(ui.Messages.Count + err.List.Count = 0, String.Join(vbLf, ui.Messages.Concat(err.List)))
     End Sub
 
-    Private Shared Function Texts(lv As ListView) As List(Of String)
-        Return lv.Items.Cast(Of ListViewItem)().SelectMany(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text)).ToList()
-    End Function
-
     Private Shared Sub Check(lv As ListView, text As String)
         For Each i As ListViewItem In lv.Items
             i.Checked = i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = text)
@@ -68,7 +64,7 @@ Public Class MenuTechATests
     End Sub
 
     Private Shared Sub Pick(cbo As ComboBox, text As String)
-        cbo.SelectedIndex = cbo.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = text)
+        Ui.Choose(cbo, text)
         Ui.Pump(100)
     End Sub
 
@@ -78,8 +74,8 @@ Public Class MenuTechATests
         Using ui As New Ui, err As New Errors
             Ui.Click(Ui.MainWindow().PlanToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.PlanForm
-            Assert.Contains("PLAN ugovor 1", Texts(f.LV))
-            Assert.Contains("PLAN ugovor 2", Texts(f.LV))
+            Assert.Contains("PLAN ugovor 1", Ui.Cells(f.LV))
+            Assert.Contains("PLAN ugovor 2", Ui.Cells(f.LV))
             Quiet(ui, err)
         End Using
     End Sub

@@ -14,91 +14,56 @@ Public Class MenuTechBTests
         Seeded = True
     End Sub
 
-    ' Runs one SQL text with its values as parameters @p0, @p1 ... and gives its first value.
-    Private Shared Function Exec(sql As String, ParamArray values() As Object) As Object
-        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
-            For i = 0 To values.Length - 1
-                cmd.Parameters.AddWithValue("@p" & i, values(i))
-            Next
-            Return cmd.ExecuteScalar()
-        End Using
-    End Function
-
-    Private Shared Function NewID(table As String, key As String, columns As String, ParamArray values() As Object) As Integer
-        Exec("INSERT INTO dbo." & table & " (" & columns & ") VALUES (" & String.Join(", ", values.Select(Function(v, i) "@p" & i)) & ")", values)
-        Return CInt(Exec("SELECT MAX(" & key & ") FROM dbo." & table))
-    End Function
-
     ' A loan project the administrator may see, with one signed loan contract (its cost, activity, source, town,
     ' partner, unit, a repayment schedule due before today) and an SME contract of project 9 with typed data.
     Private Shared Sub Seed()
-        Dim drzava = NewID("tblDrzave", "DrzavaID", "DrzavaNaziv", "TB drzava")
-        Dim grad = NewID("tblGradovi", "GradID", "GradNaziv, Regija, DrzavaID", "TB grad", "TB kanton", drzava)
-        PartnerID = NewID("tblPartners", "PartnerID", "PartnerName, PartnerCityID", "TB Zajmoprimac d.o.o.", grad)
-        ProjectID = NewID("tblProjects", "ProjectID", "ProjectShortName, ProjectLongNameLoc, ProjectLongNameEng, Krediti, Web", "TBPRJ", "TB projekat", "TB project", 1, 1)
-        Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", ProjectID, gUserID)
-        Dim obrjed = NewID("tblObrJedinice", "ObrJedID", "ObrJedLoc, ObrJedEng", "TB jedinica", "TB unit")
-        Dim grupa = NewID("tblTroskoviGrupe", "TrosakGrupaID", "TrosakGrupaLoc, TrosakGrupaEng, ProjectID", "TB grupa", "TB group", ProjectID)
-        Dim trosak = NewID("tblTroskovi", "TrosakID", "TrosakGrupaID, TrosakNazivLOC, TrosakNazivENG", grupa, "TB trosak", "TB cost")
-        Dim akt = NewID("tblAktivnosti", "AktivnostID", "AktivnostNazivLOC, AktivnostNazivEng, ProjectID", "TB komponenta", "TB component", ProjectID)
-        Dim subakt = NewID("tblAktivnostiSub", "SubActivnostID", "AktivnostID, SubAktivnostNazivLOC, SubAktivnostNazivENG, ProjectID", akt, "TB aktivnost", "TB activity", ProjectID)
-        Dim izvor = NewID("tblIzvori", "IzvorID", "ProjectID, IzvorNazivLoc, IzvorNazivEng", ProjectID, "TB izvor", "TB source")
-        TenderID = NewID("tblTenderi", "TenderID", "ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, GradID, TrosakID, AktivnostID, ObrJedID, SignedOn, Received, CompletedPlan, Ugovoreno, Aneks, PL_Fond, KR_Privremeni, KR_Metod, KR_VrstaObracuna, KR_Kamata, KR_EurBor, TMPCurrentStatus",
+        Dim drzava = StandIn.NewID("tblDrzave", "DrzavaID", "DrzavaNaziv", "TB drzava")
+        Dim grad = StandIn.NewID("tblGradovi", "GradID", "GradNaziv, Regija, DrzavaID", "TB grad", "TB kanton", drzava)
+        PartnerID = StandIn.NewID("tblPartners", "PartnerID", "PartnerName, PartnerCityID", "TB Zajmoprimac d.o.o.", grad)
+        ProjectID = StandIn.NewID("tblProjects", "ProjectID", "ProjectShortName, ProjectLongNameLoc, ProjectLongNameEng, Krediti, Web", "TBPRJ", "TB projekat", "TB project", 1, 1)
+        StandIn.Exec("INSERT INTO dbo.tblUsersProjects (ProjectID, UserID, AccessLevel) VALUES (@p0, @p1, 2)", ProjectID, gUserID)
+        Dim obrjed = StandIn.NewID("tblObrJedinice", "ObrJedID", "ObrJedLoc, ObrJedEng", "TB jedinica", "TB unit")
+        Dim grupa = StandIn.NewID("tblTroskoviGrupe", "TrosakGrupaID", "TrosakGrupaLoc, TrosakGrupaEng, ProjectID", "TB grupa", "TB group", ProjectID)
+        Dim trosak = StandIn.NewID("tblTroskovi", "TrosakID", "TrosakGrupaID, TrosakNazivLOC, TrosakNazivENG", grupa, "TB trosak", "TB cost")
+        Dim akt = StandIn.NewID("tblAktivnosti", "AktivnostID", "AktivnostNazivLOC, AktivnostNazivEng, ProjectID", "TB komponenta", "TB component", ProjectID)
+        Dim subakt = StandIn.NewID("tblAktivnostiSub", "SubActivnostID", "AktivnostID, SubAktivnostNazivLOC, SubAktivnostNazivENG, ProjectID", akt, "TB aktivnost", "TB activity", ProjectID)
+        Dim izvor = StandIn.NewID("tblIzvori", "IzvorID", "ProjectID, IzvorNazivLoc, IzvorNazivEng", ProjectID, "TB izvor", "TB source")
+        TenderID = StandIn.NewID("tblTenderi", "TenderID", "ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, GradID, TrosakID, AktivnostID, ObrJedID, SignedOn, Received, CompletedPlan, Ugovoreno, Aneks, PL_Fond, KR_Privremeni, KR_Metod, KR_VrstaObracuna, KR_Kamata, KR_EurBor, TMPCurrentStatus",
                          ProjectID, "TB kredit", "TB loan", "TB-01", PartnerID, grad, trosak, subakt, obrjed, Dan, Dan, Dan.AddYears(1), 1000, 0, 1200, 0, 1, 1, 5, 0, 1)
-        Exec("INSERT INTO dbo.tblTenderiPosto (TenderID, IzvorID, [Plan], Posto) VALUES (@p0, @p1, 1200, 1000)", TenderID, izvor)
-        Exec("INSERT INTO dbo.tblTenderiOtplatni (TenderID, RBr, Datum, Isplata, Glavnica, Kamata, KNS, Zatvoreno, Balance) VALUES (@p0, 1, @p1, 1000, 0, 0, 0, 0, 1000)", TenderID, Dan)
-        Exec("INSERT INTO dbo.tblTenderiOtplatni (TenderID, RBr, Datum, Isplata, Glavnica, Kamata, KNS, Zatvoreno, Balance) VALUES (@p0, 2, @p1, 0, 250, 40, 0, 0, 750)", TenderID, Dan.AddMonths(3))
+        StandIn.Exec("INSERT INTO dbo.tblTenderiPosto (TenderID, IzvorID, [Plan], Posto) VALUES (@p0, @p1, 1200, 1000)", TenderID, izvor)
+        StandIn.Exec("INSERT INTO dbo.tblTenderiOtplatni (TenderID, RBr, Datum, Isplata, Glavnica, Kamata, KNS, Zatvoreno, Balance) VALUES (@p0, 1, @p1, 1000, 0, 0, 0, 0, 1000)", TenderID, Dan)
+        StandIn.Exec("INSERT INTO dbo.tblTenderiOtplatni (TenderID, RBr, Datum, Isplata, Glavnica, Kamata, KNS, Zatvoreno, Balance) VALUES (@p0, 2, @p1, 0, 250, 40, 0, 0, 750)", TenderID, Dan.AddMonths(3))
 
-        Exec("INSERT INTO dbo.tblTenderiDokumenti (TenderID, Datum1, Datum2, Opis, Zavreno) VALUES (@p0, @p1, @p2, N'TB garancija', 0)", TenderID, Dan, Dan.AddYears(1))
-        Exec("INSERT INTO dbo.tblTenderi (ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, SignedOn, Ugovoreno, Aneks, KR_Privremeni) VALUES (@p0, N'TB privremeni', N'TB provisional', N'TB-02', @p1, @p2, 300, 0, 1)", ProjectID, PartnerID, Dan)
-        Exec("INSERT INTO dbo.tblTenderi (ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, SignedOn, Ugovoreno, Aneks, KR_Privremeni) VALUES (7, N'TB fond lokalni', N'TB fund', N'TB-PLRZ', @p0, @p1, 100, 0, 0)", PartnerID, Dan)
-        Dim privremeni = CInt(Exec("SELECT MAX(TenderID) FROM dbo.tblTenderi WHERE WBCode = N'TB-02'"))
-        Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (N'43299', 4, N'TB obaveze', N'TB payables')")
-        Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno, UgovorID, TrosakID, IzvorID, AktivnostID) " &
+        StandIn.Exec("INSERT INTO dbo.tblTenderiDokumenti (TenderID, Datum1, Datum2, Opis, Zavreno) VALUES (@p0, @p1, @p2, N'TB garancija', 0)", TenderID, Dan, Dan.AddYears(1))
+        StandIn.Exec("INSERT INTO dbo.tblTenderi (ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, SignedOn, Ugovoreno, Aneks, KR_Privremeni) VALUES (@p0, N'TB privremeni', N'TB provisional', N'TB-02', @p1, @p2, 300, 0, 1)", ProjectID, PartnerID, Dan)
+        StandIn.Exec("INSERT INTO dbo.tblTenderi (ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, SignedOn, Ugovoreno, Aneks, KR_Privremeni) VALUES (7, N'TB fond lokalni', N'TB fund', N'TB-PLRZ', @p0, @p1, 100, 0, 0)", PartnerID, Dan)
+        Dim privremeni = CInt(StandIn.Exec("SELECT MAX(TenderID) FROM dbo.tblTenderi WHERE WBCode = N'TB-02'"))
+        StandIn.Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (N'43299', 4, N'TB obaveze', N'TB payables')")
+        StandIn.Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno, UgovorID, TrosakID, IzvorID, AktivnostID) " &
              "VALUES (N'TB', 7001, @p0, N'43299', @p1, @p2, N'TB-UF', @p0, 0, 300, 0, 0, N'TB isplata', N'TB payment', 5, 0, 0, 1, @p3, @p4, @p5, @p6)", Dan, ProjectID, PartnerID, privremeni, trosak, izvor, subakt)
         ' A fee decision paid 30 days after its due date (no interest reckoned yet) and one that is not late.
-        Kupac1 = NewID("tblTenderiKupci", "TenderID", "ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, Z_NACIN, Z_DATUM, F05_DATUM_DOC, F12_DATUM_DOSTAVA, F16_KAMATA, E_POLUGOD", ProjectID, CStr(Year(Now)), "TB-R-1", "TB kamata jedan", "TB interest one", PartnerID, grad, 0, "TB nacin", Dan, Dan, Dan.AddDays(30), 0, 1)
-        NewID("tblTenderiKupci", "TenderID", "ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, Z_NACIN, Z_DATUM, F16_KAMATA, E_POLUGOD", ProjectID, CStr(Year(Now)), "TB-R-2", "TB kamata dva", "TB interest two", PartnerID, grad, 0, "TB nacin", Dan, 0, 1)
+        Kupac1 = StandIn.NewID("tblTenderiKupci", "TenderID", "ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, Z_NACIN, Z_DATUM, F05_DATUM_DOC, F12_DATUM_DOSTAVA, F16_KAMATA, E_POLUGOD", ProjectID, CStr(Year(Now)), "TB-R-1", "TB kamata jedan", "TB interest one", PartnerID, grad, 0, "TB nacin", Dan, Dan, Dan.AddDays(30), 0, 1)
+        StandIn.NewID("tblTenderiKupci", "TenderID", "ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, Z_NACIN, Z_DATUM, F16_KAMATA, E_POLUGOD", ProjectID, CStr(Year(Now)), "TB-R-2", "TB kamata dva", "TB interest two", PartnerID, grad, 0, "TB nacin", Dan, 0, 1)
         ' A packaging company reporting packaging (AA) and electrical waste (EE).
-        Dim ambalaza = NewID("tblPartners", "PartnerID", "PartnerName, PartnerCityID, PartnerJIB", "TB Ambalaza d.o.o.", grad, "4200000000077")
+        Dim ambalaza = StandIn.NewID("tblPartners", "PartnerID", "PartnerName, PartnerCityID, PartnerJIB", "TB Ambalaza d.o.o.", grad, "4200000000077")
         For Each otpad In {"AA", "EE"}
-            NewID("tblTenderiKupci", "TenderID", "ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, A_KAT_OTPAD, A_KATEGORIJA, Z_STATUS, Z_DATUM, E_POLUGOD", ProjectID, CStr(Year(Now)), "TB-A-" & otpad, "TB ambalaza " & otpad, "TB packaging " & otpad, ambalaza, grad, 1, otpad, "01000", "1. Izvještaj zaprimljen u Fond", Dan, 1)
+            StandIn.NewID("tblTenderiKupci", "TenderID", "ProjectID, WBCode, Z_BROJ, NazivLoc, NazivEng, PartnerID, LocationID, Vrsta, A_KAT_OTPAD, A_KATEGORIJA, Z_STATUS, Z_DATUM, E_POLUGOD", ProjectID, CStr(Year(Now)), "TB-A-" & otpad, "TB ambalaza " & otpad, "TB packaging " & otpad, ambalaza, grad, 1, otpad, "01000", "1. Izvještaj zaprimljen u Fond", Dan, 1)
         Next
-        Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (N'21199', 1, N'TB kupci', N'TB customers')")
-        Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno, UgovorID) " &
+        StandIn.Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (N'21199', 1, N'TB kupci', N'TB customers')")
+        StandIn.Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno, UgovorID) " &
              "VALUES (N'TB', 7002, @p0, N'21199', @p1, @p2, N'TB-IF', @p0, 500, 120, 0, 0, N'TB rjesenje', N'TB decision', 0, 0, 0, 1, @p3)", Dan, ProjectID, PartnerID, Kupac1)
         For Each r In {New Object() {"TB-RV-1", "TB stambena zgrada", "Stambeni objekti", 1500}, New Object() {"TB-RV-2", "TB pogon", "Industrijski procesi", 2500}}
-            Exec("INSERT INTO dbo.tblRevolving (ProjectID, RedniBroj, BrojProtokola, NazivProjekta, PartnerID, Korisnik, LokacijaID, VrstaKorisnika, VrstaProjekta, KvalifikacijaProjekta, KvalifikacijaPosto, IzvorID, SVE, UGOVORENO) " &
+            StandIn.Exec("INSERT INTO dbo.tblRevolving (ProjectID, RedniBroj, BrojProtokola, NazivProjekta, PartnerID, Korisnik, LokacijaID, VrstaKorisnika, VrstaProjekta, KvalifikacijaProjekta, KvalifikacijaPosto, IzvorID, SVE, UGOVORENO) " &
                  "VALUES (@p0, @p1, N'P', @p2, @p3, N'TB Zajmoprimac d.o.o.', @p4, N'Privredne društva', @p5, N'Smanjenje GHG min 20%', 20, @p6, 80, @p7)", ProjectID, r(0), r(1), PartnerID, grad, r(2), izvor, r(3))
         Next
-        SmeID = NewID("tblTenderi", "TenderID", "ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, GradID, SignedOn, Received, Ugovoreno, Aneks, KR_Kamata, KR_EurBor, KR_Privremeni",
+        SmeID = StandIn.NewID("tblTenderi", "TenderID", "ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, GradID, SignedOn, Received, Ugovoreno, Aneks, KR_Kamata, KR_EurBor, KR_Privremeni",
                       9, "TB SME ugovor", "TB SME contract", "SME-01", PartnerID, grad, Dan, Dan, 5000, 0, 3, 1, 0)
         For Each t In {New Object() {"A1 TB iznos", 111}, New Object() {"B1 TB broj", 222}, New Object() {"C1 TB ocjena", 333}}
-            Dim tip = NewID("tblTipDefinicije", "TipID", "ProjectID, TipNazivLoc, TipNazivEng, TipType", 9, t(0), t(0), 0)
-            Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID, Broj, Tekst) VALUES (@p0, @p1, @p2, @p3)", tip, SmeID, t(1), t(0))
+            Dim tip = StandIn.NewID("tblTipDefinicije", "TipID", "ProjectID, TipNazivLoc, TipNazivEng, TipType", 9, t(0), t(0), 0)
+            StandIn.Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID, Broj, Tekst) VALUES (@p0, @p1, @p2, @p3)", tip, SmeID, t(1), t(0))
         Next
-        Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID, Broj, Tekst) VALUES (17, @p0, 0, N'TB mala firma')", SmeID)
+        StandIn.Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID, Broj, Tekst) VALUES (17, @p0, 0, N'TB mala firma')", SmeID)
     End Sub
-
-    Private Shared Function Opened(typeName As String) As Form
-        Return Application.OpenForms.Cast(Of Form)().Last(Function(f) f.GetType().Name = typeName)
-    End Function
-
-    ' The text the Crystal stand-in's viewer shows in the ReportForm the program opened.
-    Private Shared Function ReportText() As String
-        Ui.Pump()
-        Return Opened("ReportForm").Controls.Find("cw", True)(0).Controls(0).Text
-    End Function
-
-    ' The text of the DevExpress stand-in's preview window.
-    Private Shared Function PreviewText() As String
-        Ui.Pump()
-        Return Opened("PreviewWindow").Controls(0).Text
-    End Function
-
-    Private Shared Function D(value As Date) As String
-        Return FormatDateTime(value, DateFormat.ShortDate)
-    End Function
 
     ' ---- pivots ----
 
@@ -107,7 +72,7 @@ Public Class MenuTechBTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().PivotToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotForm.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Matches("TB komponenta \| " & TenderID & " - TB kredit +\| +1\.200,00 \| +1\.000,00", text)
             Assert.Empty(ui.Messages)
         End Using
@@ -118,7 +83,7 @@ Public Class MenuTechBTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().PivotTotalToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotTotal.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Matches("TB komponenta \| " & TenderID & " - TB kredit +\| +1\.200,00 \| +1\.000,00 \| +0,00 \| +1\.000,00", text)
             Assert.Empty(ui.Messages)
         End Using
@@ -130,7 +95,7 @@ Public Class MenuTechBTests
             Ui.Click(Ui.MainWindow().PivotIzvoriToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotIzvoriForm.cmdPrint.PerformClick()
             Ui.Pump()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Contains("TB izvor / Ugovoreno", text)
             Assert.Matches(TenderID & " +\| TB kredit \| +1\.000,00", text)
             Assert.Empty(ui.Messages)
@@ -142,7 +107,7 @@ Public Class MenuTechBTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().PivotIzvoriIIToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotIzvoriForm2.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Matches("TB group +\| TB cost +\| TB component +\| TB activity +\| +300,00", text)
             Assert.Empty(ui.Messages)
         End Using
@@ -153,7 +118,7 @@ Public Class MenuTechBTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().AToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotSMEFrom.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Contains("A1 TB iznos", text)
             Assert.Contains("111", text)
             Assert.DoesNotContain("B1 TB broj", text)
@@ -166,7 +131,7 @@ Public Class MenuTechBTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().BToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotSMEFrom.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Contains("B1 TB broj", text)
             Assert.DoesNotContain("A1 TB iznos", text)
             Assert.Empty(ui.Messages)
@@ -178,7 +143,7 @@ Public Class MenuTechBTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().CToolStripMenuItem)
             CalnoVex.My.MyProject.Forms.PivotSMEFrom.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Contains("C1 TB ocjena", text)
             Assert.DoesNotContain("B1 TB broj", text)
             Assert.Empty(ui.Messages)
@@ -191,10 +156,10 @@ Public Class MenuTechBTests
         Ui.Click(item)
         Dim f = CalnoVex.My.MyProject.Forms.UpitnaDatumiFrom
         f.cboProject.SelectedIndex = f.cboProject.Items.Cast(Of clsComboHolder)().ToList().FindIndex(Function(h) h.Naziv.StartsWith("TBPRJ"))
-        f.txtOdDat.Text = If(odDat, D(New Date(Year(Now), 1, 1)))
-        f.txtDoDat.Text = D(Now)
+        f.txtOdDat.Text = If(odDat, Ui.D(New Date(Year(Now), 1, 1)))
+        f.txtDoDat.Text = Ui.D(Now)
         f.cmdPrint.PerformClick()
-        Return ReportText()
+        Return Ui.ReportText()
     End Function
 
     <Fact>
@@ -210,7 +175,7 @@ Public Class MenuTechBTests
     <Fact>
     Public Sub PregledKreditaReportsTheLoan()
         Using ui As New Ui
-            Dim text = PrintDates(Ui.MainWindow().PregledkreditaToolStripMenuItem, D(Now))
+            Dim text = PrintDates(Ui.MainWindow().PregledkreditaToolStripMenuItem, Ui.D(Now))
             Assert.Contains("TBPRJ" & vbTab & TenderID & vbTab & "TB kredit" & vbTab & "5" & vbTab & "1000" & vbTab & "0" & vbTab & "0" & vbTab & "250" & vbTab & "40" & vbTab & "0" & vbTab & "290", text)
             Assert.Empty(ui.Messages)
         End Using
@@ -219,7 +184,7 @@ Public Class MenuTechBTests
     <Fact>
     Public Sub StanjeNaDanReportsTheLoanBalance()
         Using ui As New Ui
-            Dim text = PrintDates(Ui.MainWindow().StanjenaDanToolStripMenuItem, D(Now))
+            Dim text = PrintDates(Ui.MainWindow().StanjenaDanToolStripMenuItem, Ui.D(Now))
             Assert.Contains(TenderID & vbTab & "TB kredit" & vbTab & "1000" & vbTab & "250" & vbTab & "40" & vbTab & "0" & vbTab & "750", text)
             Assert.Empty(ui.Messages)
         End Using
@@ -228,7 +193,7 @@ Public Class MenuTechBTests
     <Fact>
     Public Sub FmfReportsTheLoan()
         Using ui As New Ui
-            Dim text = PrintDates(Ui.MainWindow().FMFToolStripMenuItem, D(Now))
+            Dim text = PrintDates(Ui.MainWindow().FMFToolStripMenuItem, Ui.D(Now))
             Assert.Contains("TBPRJ" & vbTab & TenderID & vbTab & "TB kredit" & vbTab & "5" & vbTab & "0" & vbTab & "290", text)
             Assert.Empty(ui.Messages)
         End Using
@@ -249,9 +214,9 @@ Public Class MenuTechBTests
         Ui.Click(item)
         Dim f = CalnoVex.My.MyProject.Forms.OptionsKrediti
         f.cboProject.SelectedIndex = f.cboProject.Items.Cast(Of clsComboHolder)().ToList().FindIndex(Function(h) h.Naziv.StartsWith("TBPRJ"))
-        f.txtDoDat.Text = D(Now)
+        f.txtDoDat.Text = Ui.D(Now)
         f.cmdPrint.PerformClick()
-        Return ReportText()
+        Return Ui.ReportText()
     End Function
 
     <Fact>
@@ -290,7 +255,7 @@ Public Class MenuTechBTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().KreditiobracunToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.KreditiObavezePotrazivanjaForm
-            f.txtDatum.Text = D(Now)
+            f.txtDatum.Text = Ui.D(Now)
             f.txtNalogPotrazivanja.Text = "7101"
             f.txtNalogObaveza.Text = "7102"
             ' The program names the posted journals and asks whether to print them: not now.
@@ -307,7 +272,7 @@ Public Class MenuTechBTests
     Public Sub OstaloListeReportsTheReportGroups()
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().OstaloListeToolStripMenuItem)
-            Dim text = ReportText()
+            Dim text = Ui.ReportText()
             Assert.Contains("TB-PLRZ - " & If(UserStuff.CurrentUser.Language = "English", "TB fund", "TB fond lokalni"), text)
             Assert.Empty(ui.Messages)
         End Using
@@ -318,20 +283,16 @@ Public Class MenuTechBTests
         cbo.SelectedIndex = cbo.Items.Cast(Of clsComboHolder)().ToList().FindIndex(Function(h) CStr(h.Naziv).StartsWith(prefix))
     End Sub
 
-    Private Shared Function Rows(lv As ListView) As List(Of String)
-        Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text))).ToList()
-    End Function
-
     <Fact>
     Public Sub KamateManagerListsTheLateDecisionsAndAllWithoutTheFilter()
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().ToolStripMenuItemKamateManager)
             Dim f = CalnoVex.My.MyProject.Forms.KamataManager
-            Assert.Contains(Rows(f.LV), Function(r) r.Contains("TB kamata jedan") AndAlso r.Contains("|30|"))
-            Assert.DoesNotContain(Rows(f.LV), Function(r) r.Contains("TB kamata dva"))
+            Assert.Contains(Ui.Rows(f.LV), Function(r) r.Contains("TB kamata jedan") AndAlso r.Contains("|30|"))
+            Assert.DoesNotContain(Ui.Rows(f.LV), Function(r) r.Contains("TB kamata dva"))
             f.chkFilter.Checked = False
             Ui.Pump()
-            Assert.Contains(Rows(f.LV), Function(r) r.Contains("TB kamata dva"))
+            Assert.Contains(Ui.Rows(f.LV), Function(r) r.Contains("TB kamata dva"))
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -341,11 +302,11 @@ Public Class MenuTechBTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().IOSFZOToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.UpitnaIOSFZO
-            f.txtStanjeNaDan.Text = D(Now)
+            f.txtStanjeNaDan.Text = Ui.D(Now)
             f.txtSifra.Text = CStr(PartnerID)
             f.rbPrikaziSavPromet.Checked = True
             f.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Matches("21199 +TB kamata jedan TB-R-1 +" & Kupac1 & " +380,00", text)
             Assert.Empty(ui.Messages)
         End Using
@@ -371,7 +332,7 @@ Public Class MenuTechBTests
             f.cmdImport.PerformClick()
             Assert.Equal(1550, CInt(db.Scalar("SELECT SUM(Kolicina) FROM dbo.tblCarinaEEPodaci WHERE Godina = " & Year(Now))))
             f.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Matches("4200000000091 +TBUvoz +Mostar +4819 +1\.250,00", text)
             Assert.Matches("4200000000092 +TBTrgovina +Tuzla +3923 +300,00", text)
             Assert.DoesNotContain("TBBezJIB", text)
@@ -399,8 +360,8 @@ Public Class MenuTechBTests
                 Ui.Pump()
             Next
             Assert.Single(ui.Messages)
-            Assert.Contains(Rows(f.LV), Function(r) r.Contains("TB solarni krov"))
-            Assert.Contains(Rows(f.LV), Function(r) r.Contains("TB toplotna pumpa"))
+            Assert.Contains(Ui.Rows(f.LV), Function(r) r.Contains("TB solarni krov"))
+            Assert.Contains(Ui.Rows(f.LV), Function(r) r.Contains("TB toplotna pumpa"))
             Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblRevolving WHERE NazivProjekta IN (N'TB solarni krov', N'TB toplotna pumpa')")))
         End Using
     End Sub
@@ -412,7 +373,7 @@ Public Class MenuTechBTests
             Dim f = CalnoVex.My.MyProject.Forms.RevolvingWizard
             f.LVVrsteProjekta.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = "Industrijski procesi").Checked = False
             f.cmdPrint.PerformClick()
-            Dim text = PreviewText()
+            Dim text = Ui.PreviewText()
             Assert.Contains("TB stambena zgrada", text)
             Assert.DoesNotContain("TB pogon", text)
             Assert.Empty(ui.Messages)
@@ -425,7 +386,7 @@ Public Class MenuTechBTests
             Ui.Click(Ui.MainWindow().AmbalazaPregledToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.AmbazalaWizard
             f.cmdPrint.PerformClick()
-            Dim line = ReportText().Split(CChar(vbLf)).Single(Function(l) l.Contains("TB Ambalaza d.o.o."))
+            Dim line = Ui.ReportText().Split(CChar(vbLf)).Single(Function(l) l.Contains("TB Ambalaza d.o.o."))
             Assert.Contains(vbTab & "Uvoznik " & vbTab & "4200000000077" & vbTab & "X" & vbTab & "X" & vbTab & ".", line)
             Assert.Empty(ui.Messages)
         End Using
@@ -436,10 +397,10 @@ Public Class MenuTechBTests
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().AmbPravnaZizzardToolStripMenuItem)
             Dim f = CalnoVex.My.MyProject.Forms.PravnaWizardForm
-            f.txtStanjeNaDan.Text = D(Now)
+            f.txtStanjeNaDan.Text = Ui.D(Now)
             f.cmdPrint.PerformClick()
-            Dim text = PreviewText()
-            Assert.Matches("TB Zajmoprimac d\.o\.o\. +TB +TB-R-1 +" & System.Text.RegularExpressions.Regex.Escape(D(Dan)) & " +500,00 +120,00 [^\n]* +380,00", text)
+            Dim text = Ui.PreviewText()
+            Assert.Matches("TB Zajmoprimac d\.o\.o\. +TB +TB-R-1 +" & System.Text.RegularExpressions.Regex.Escape(Ui.D(Dan)) & " +500,00 +120,00 [^\n]* +380,00", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
@@ -465,7 +426,7 @@ Public Class MenuTechBTests
             ui.OnDialog("Browse For Folder", Sub(d) d.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick())
             f.cmdBrowse.PerformClick()
             Ui.Pump()
-            Assert.Equal("PAC_TB_0001.xml|TB Ambalaza d.o.o.|" & D(New Date(Year(Now), 1, 1)) & " - " & D(New Date(Year(Now), 6, 30)), String.Join("|", Rows(f.LV).Single().Split("|"c).Take(3)))
+            Assert.Equal("PAC_TB_0001.xml|TB Ambalaza d.o.o.|" & Ui.D(New Date(Year(Now), 1, 1)) & " - " & Ui.D(New Date(Year(Now), 6, 30)), String.Join("|", Ui.Rows(f.LV).Single().Split("|"c).Take(3)))
             f.LV.Items(0).Checked = True
             f.cmdImport.PerformClick()
             Assert.Equal(120, CInt(db.Scalar("SELECT A_PAPIR_UU FROM dbo.tblTenderiKupci WHERE OBMETRO = N'PAC_TB_0001'")))
@@ -488,8 +449,8 @@ Public Class MenuTechBTests
                 f.cmdDelete.PerformClick()
             Next
             Assert.False(f.PNL.Visible)
-            Assert.Contains(Rows(f.LV), Function(r) r.Contains("|" & f.cboGodina.Items(0).ToString() & "|TB Ambalaza d.o.o.|TB grad|TB kanton|"))
-            Assert.Contains(Rows(f.LV), Function(r) r.Contains("|TB Zajmoprimac d.o.o.|TB grad|"))
+            Assert.Contains(Ui.Rows(f.LV), Function(r) r.Contains("|" & f.cboGodina.Items(0).ToString() & "|TB Ambalaza d.o.o.|TB grad|TB kanton|"))
+            Assert.Contains(Ui.Rows(f.LV), Function(r) r.Contains("|TB Zajmoprimac d.o.o.|TB grad|"))
             Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.wmsPredmeti WHERE OVLASTENOLICE = N'TB Osoba'")))
             Assert.Empty(ui.Messages)
         End Using

@@ -13,10 +13,7 @@ Public Class StandIn
     Private ReadOnly Proc As Process
 
     Public Sub New()
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        Port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
+        Port = FreePort()
         Server = "127.0.0.1," & Port
         DataFolder = Path.Combine(Path.GetTempPath(), "calnovex-tests-" & Guid.NewGuid().ToString("N"))
         Proc = StartServer(Port, DataFolder)
@@ -48,7 +45,19 @@ Public Class StandIn
         Dim psi As New ProcessStartInfo("mono", String.Format("SqlServer.exe {0} ""{1}""", port, folder) & If(script Is Nothing, "", " sa password """ & script & """"))
         psi.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory
         psi.UseShellExecute = False
-        Dim p = Process.Start(psi)
+        Return Listening(Process.Start(psi), port, "SQL Server")
+    End Function
+
+    ' A port of 127.0.0.1 that nothing listens on.
+    Public Shared Function FreePort() As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        FreePort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+    End Function
+
+    ' Waits until the stand-in started as p listens on the port, and gives p.
+    Public Shared Function Listening(p As Process, port As Integer, name As String) As Process
         Dim limit = DateTime.Now.AddSeconds(30)
         Do
             Try
@@ -59,7 +68,7 @@ Public Class StandIn
                 Threading.Thread.Sleep(200)
             End Try
         Loop Until DateTime.Now > limit
-        Throw New TimeoutException("the SQL Server stand-in did not start")
+        Throw New TimeoutException("the " & name & " stand-in did not start")
     End Function
 
     ' Runs one SQL text against CALNOVEX with the program's own connection and gives its first value.
@@ -67,6 +76,22 @@ Public Class StandIn
         Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
             Return cmd.ExecuteScalar()
         End Using
+    End Function
+
+    ' Runs one SQL text with its values as parameters @p0, @p1 ... and gives its first value.
+    Public Shared Function Exec(sql As String, ParamArray values() As Object) As Object
+        Using cmd As New SqlClient.SqlCommand(sql, AppGetDB())
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ' Inserts a row of these columns and values into the table and gives its key (the highest).
+    Public Shared Function NewID(table As String, key As String, columns As String, ParamArray values() As Object) As Integer
+        Exec("INSERT INTO dbo." & table & " (" & columns & ") VALUES (" & String.Join(", ", values.Select(Function(v, i) "@p" & i)) & ")", values)
+        Return CInt(Exec("SELECT MAX(" & key & ") FROM dbo." & table))
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -11,10 +11,7 @@ Public Class StartTests
     Private App As Process
 
     Public Sub New()
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        Port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
+        Port = StandIn.FreePort()
         Server = StandIn.StartServer(Port, Path.Combine(Home, "sql"))
     End Sub
 
@@ -23,83 +20,38 @@ Public Class StartTests
         psi.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory
         psi.UseShellExecute = False
         psi.EnvironmentVariables("HOME") = Home
-        ' Now and then the virtual display refuses a new client ("Could not open display") and the program ends at
-        ' once: it is then started again.
-        For i = 1 To 3
-            App = Process.Start(psi)
-            If Not App.WaitForExit(3000) Then Exit For
-        Next
-    End Sub
-
-    Private Shared Function XDoTool(args As String) As String
-        Dim psi As New ProcessStartInfo("xdotool", args)
-        psi.UseShellExecute = False
-        psi.RedirectStandardOutput = True
-        Using x = Process.Start(psi)
-            Dim output = x.StandardOutput.ReadToEnd()
-            x.WaitForExit()
-            Return output.Trim()
-        End Using
-    End Function
-
-    ' The first window of the program whose name matches, waiting for it.
-    Private Function Window(name As String, Optional seconds As Integer = 60) As String
-        Dim limit = DateTime.Now.AddSeconds(seconds)
-        Do
-            Dim found = XDoTool("search --onlyvisible --pid " & App.Id & " --name """ & name & """")
-            If found <> "" Then Return found.Split(ControlChars.Lf)(0)
-            Threading.Thread.Sleep(300)
-        Loop Until DateTime.Now > limit OrElse App.HasExited
-        Return ""
-    End Function
-
-    Private Sub Type(win As String, text As String)
-        XDoTool("windowfocus --sync " & win)
-        XDoTool("type --delay 20 """ & text & """")
-    End Sub
-
-    Private Sub Click(win As String)
-        XDoTool("mousemove --window " & win & " 4 4 click 1")
-    End Sub
-
-    Private Sub LogIn(password As String)
-        Dim login = Window("^FMS.Sys - Log In$")
-        Assert.NotEqual("", login)
-        Type(login, "admin")
-        XDoTool("key Tab")
-        Type(login, password)
-        XDoTool("key Return")
+        App = Ui.Start(psi)
     End Sub
 
     <Fact>
     Public Sub FirstStartCreatesTheDatabaseAndAWrongPasswordIsRefused()
         StartApp()
-        Dim odbc = Window("^FMS.Sys - SQL Server$")
+        Dim odbc = Ui.Window(App, "^FMS.Sys - SQL Server$")
         Assert.NotEqual("", odbc)
-        Type(odbc, "127.0.0.1," & Port)
-        Click(Window("^&OK$"))
+        Ui.Type(odbc, "127.0.0.1," & Port)
+        Ui.Click(Ui.Window(App, "^&OK$"))
 
-        LogIn("wrong")
-        Dim warning = Window("^FMS.Sys - Warning$")
+        Ui.LogIn(App, "wrong")
+        Dim warning = Ui.Window(App, "^FMS.Sys - Warning$")
         Assert.NotEqual("", warning)
-        XDoTool("windowfocus --sync " & warning & " key Return")
+        Ui.XDoTool("windowfocus --sync " & warning & " key Return")
         Threading.Thread.Sleep(500)
-        XDoTool("key ctrl+a")
-        Type(Window("^FMS.Sys - Log In$"), "admin")
-        XDoTool("key Return")
+        Ui.XDoTool("key ctrl+a")
+        Ui.Type(Ui.Window(App, "^FMS.Sys - Log In$"), "admin")
+        Ui.XDoTool("key Return")
 
         ' English is the seeded user's language: key 274 of English.txt marks the unregistered program.
-        Assert.NotEqual("", Window("^FMS.Sys Ver .* - My Company - FMS.Sys Administrator \(unregistered\)$"))
+        Assert.NotEqual("", Ui.Window(App, "^FMS.Sys Ver .* - My Company - FMS.Sys Administrator \(unregistered\)$"))
     End Sub
 
     <Fact>
     Public Sub SecondStartGoesToTheLoginAndSpeaksTheUsersLanguage()
         StartApp()
-        Type(Window("^FMS.Sys - SQL Server$"), "127.0.0.1," & Port)
-        Click(Window("^&OK$"))
-        Assert.NotEqual("", Window("^FMS.Sys - Log In$"))
+        Ui.Type(Ui.Window(App, "^FMS.Sys - SQL Server$"), "127.0.0.1," & Port)
+        Ui.Click(Ui.Window(App, "^&OK$"))
+        Assert.NotEqual("", Ui.Window(App, "^FMS.Sys - Log In$"))
         ' Cancel at the login ends the program.
-        Click(Window("^Cancel$"))
+        Ui.Click(Ui.Window(App, "^Cancel$"))
         Assert.True(App.WaitForExit(30000))
 
         Using con As New SqlClient.SqlConnection("Data Source=127.0.0.1," & Port & ";Initial Catalog=CALNOVEX;User ID=sa;Password=password")
@@ -110,9 +62,9 @@ Public Class StartTests
         End Using
 
         StartApp()
-        LogIn("admin")
-        Assert.NotEqual("", Window("^FMS.Sys Ver .* \(neregistrovana\)$"))
-        Assert.Equal("", XDoTool("search --onlyvisible --pid " & App.Id & " --name ""^FMS.Sys - SQL Server$"""))
+        Ui.LogIn(App, "admin")
+        Assert.NotEqual("", Ui.Window(App, "^FMS.Sys Ver .* \(neregistrovana\)$"))
+        Assert.Equal("", Ui.XDoTool("search --onlyvisible --pid " & App.Id & " --name ""^FMS.Sys - SQL Server$"""))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -12,10 +12,7 @@ Public Class UpdateTests
 
     ' Starts the stand-in on a free port over the folder and waits until it listens; what it serves is logged.
     Public Shared Function StartServer(folder As String, log As List(Of String), ByRef url As String) As Process
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        Dim port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
+        Dim port = StandIn.FreePort()
         url = "http://127.0.0.1:" & port & "/"
         Dim psi As New ProcessStartInfo("mono", String.Format("UpdateServer.exe {0} ""{1}""", port, folder))
         psi.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory
@@ -26,17 +23,7 @@ Public Class UpdateTests
                                              If e.Data IsNot Nothing Then SyncLock log : log.Add(e.Data) : End SyncLock
                                          End Sub
         p.BeginOutputReadLine()
-        Dim limit = DateTime.Now.AddSeconds(30)
-        Do
-            Try
-                Using c As New Net.Sockets.TcpClient("127.0.0.1", port)
-                    Return p
-                End Using
-            Catch ex As Net.Sockets.SocketException
-                Threading.Thread.Sleep(200)
-            End Try
-        Loop Until DateTime.Now > limit
-        Throw New TimeoutException("the update server stand-in did not start")
+        Return StandIn.Listening(p, port, "update server")
     End Function
 
     Public Shared Function Served(log As List(Of String), line As String) As Boolean
@@ -147,10 +134,7 @@ Public Class LiveUpdateTests
         Next
         File.WriteAllText(config, configText)
 
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        SqlPort = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
+        SqlPort = StandIn.FreePort()
         Sql = StandIn.StartServer(SqlPort, Path.Combine(Home, "sql"))
     End Sub
 
@@ -161,37 +145,6 @@ Public Class LiveUpdateTests
             "<Verzija>" & v.Major & "." & v.Minor & "." & (v.Build + builds) & "</Verzija><Novosti>Ispravke.</Novosti></Info></FMS>")
     End Sub
 
-    Private Shared Function XDoTool(args As String) As String
-        Dim psi As New ProcessStartInfo("xdotool", args)
-        psi.UseShellExecute = False
-        psi.RedirectStandardOutput = True
-        Using x = Process.Start(psi)
-            Dim output = x.StandardOutput.ReadToEnd()
-            x.WaitForExit()
-            Return output.Trim()
-        End Using
-    End Function
-
-    ' The first window (or control) of the program whose name matches, waiting for it.
-    Private Function Window(name As String, Optional seconds As Integer = 60) As String
-        Dim limit = DateTime.Now.AddSeconds(seconds)
-        Do
-            Dim found = XDoTool("search --onlyvisible --pid " & App.Id & " --name """ & name & """")
-            If found <> "" Then Return found.Split(ControlChars.Lf)(0)
-            Threading.Thread.Sleep(300)
-        Loop Until DateTime.Now > limit OrElse App.HasExited
-        Return ""
-    End Function
-
-    Private Sub Type(win As String, text As String)
-        XDoTool("windowfocus --sync " & win)
-        XDoTool("type --delay 20 """ & text & """")
-    End Sub
-
-    Private Sub Click(win As String)
-        XDoTool("mousemove --window " & win & " 4 4 click 1")
-    End Sub
-
     ' Starts the program, connects it on its first start, logs in and opens Help > Live Update... (the last item).
     Private Sub OpenLiveUpdate()
         Dim psi As New ProcessStartInfo("mono", "CalnoVex.exe")
@@ -200,31 +153,23 @@ Public Class LiveUpdateTests
         psi.EnvironmentVariables("HOME") = Home
         psi.EnvironmentVariables("TMPDIR") = Path.Combine(Home, "tmp")
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
-        For i = 1 To 3
-            App = Process.Start(psi)
-            If Not App.WaitForExit(3000) Then Exit For
-        Next
-        Type(Window("^FMS.Sys - SQL Server$"), "127.0.0.1," & SqlPort)
-        Click(Window("^&OK$"))
-        Dim login = Window("^FMS.Sys - Log In$")
-        Assert.NotEqual("", login)
-        Type(login, "admin")
-        XDoTool("key Tab")
-        Type(login, "admin")
-        XDoTool("key Return")
-        Dim main = Window("^FMS.Sys Ver ")
+        App = Ui.Start(psi)
+        Ui.Type(Ui.Window(App, "^FMS.Sys - SQL Server$"), "127.0.0.1," & SqlPort)
+        Ui.Click(Ui.Window(App, "^&OK$"))
+        Ui.LogIn(App, "admin")
+        Dim main = Ui.Window(App, "^FMS.Sys Ver ")
         Assert.NotEqual("", main)
-        XDoTool("windowfocus --sync " & main & " key alt+h")
+        Ui.XDoTool("windowfocus --sync " & main & " key alt+h")
         Threading.Thread.Sleep(500)
-        XDoTool("key --delay 300 Up Return")
+        Ui.XDoTool("key --delay 300 Up Return")
     End Sub
 
     <Fact>
     Public Sub PokreniPutsTheNewVersionInPlaceThroughSwitch()
         Publish(1)
         OpenLiveUpdate()
-        Assert.NotEqual("", Window("^Postoji nova verzija programa na Internetu"))
-        Click(Window("^Pokreni$"))
+        Assert.NotEqual("", Ui.Window(App, "^Postoji nova verzija programa na Internetu"))
+        Ui.Click(Ui.Window(App, "^Pokreni$"))
 
         ' The program ends, switch copies the new CalnoVex.exe over it and starts it.
         Assert.True(App.WaitForExit(60000), "the program did not end for the update")
@@ -242,9 +187,9 @@ Public Class LiveUpdateTests
     Public Sub TheSameVersionIsAlreadyTheNewest()
         Publish(0)
         OpenLiveUpdate()
-        Assert.NotEqual("", Window("najnovija verzija\.$"))
+        Assert.NotEqual("", Ui.Window(App, "najnovija verzija\.$"))
         ' Pokreni stays disabled: a click starts nothing.
-        Click(Window("^Pokreni$"))
+        Ui.Click(Ui.Window(App, "^Pokreni$"))
         Threading.Thread.Sleep(3000)
         Assert.False(App.HasExited)
         Assert.True(UpdateTests.Served(Log, "GET /fmssinfo.xml 200"))

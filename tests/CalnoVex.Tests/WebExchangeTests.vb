@@ -10,10 +10,7 @@ Public Class WebPortal
     Private ReadOnly Proc As Process
 
     Public Sub New()
-        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        l.Start()
-        Dim port = CType(l.LocalEndpoint, Net.IPEndPoint).Port
-        l.Stop()
+        Dim port = StandIn.FreePort()
         Dim folder = Path.Combine(Path.GetTempPath(), "calnovex-portal-" & Guid.NewGuid().ToString("N"))
         Proc = StandIn.StartServer(port, folder, Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "eCALNOVEX.sql"))
         ConnString = "server=127.0.0.1," & port & ";database=eCALNOVEX;uid=sa;pwd=password;Connection timeout=60;"
