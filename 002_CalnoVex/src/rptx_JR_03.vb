@@ -4,7 +4,7 @@ Public Class rptx_JR_03
     ''' List of the public-lighting projects in IDs proposed for carrying out energy-efficiency
     ''' measures: project value, expected saving and payback period, ranked by total points.
     ''' </summary>
-    Public Sub New(ByVal IDs() As String, ByVal ProjectID As Integer)
+    Public Sub New(ByVal IDs() As String, ByVal ProjectID As String)
         MyBase.New()
         InitializeComponent()
 
@@ -16,7 +16,7 @@ Public Class rptx_JR_03
 
         Windows.Forms.Cursor.Current = Windows.Forms.Cursors.WaitCursor
 
-        lblSubTitle.Text = GetNazivProjekta(ProjectID)
+        lblSubTitle.Text = If(ProjectID = "%", "", GetNazivProjekta(ProjectID))
 
         For i = 0 To IDs.Length - 1
             paramNames.Add("@ID" & i)

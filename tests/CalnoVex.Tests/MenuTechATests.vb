@@ -425,6 +425,30 @@ Public Class MenuTechATests
     End Sub
 
     <Fact>
+    Public Sub PublicLightingJR02ListsTheCheckedApplicationsOfAllProjects()
+        SeedEnergy("JR-02 rasvjeta jedan", "Javna Rasvjeta")
+        SeedEnergy("JR-02 rasvjeta dva", "Javna Rasvjeta")
+        Using ui As New Ui, err As New Errors
+            Ui.Click(Ui.MainWindow().EnergetskaunosToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.EvaluacijaEnergetska
+            f.txtNaziv.Text = "JR-02 rasvjeta"
+            Ui.Pump(100)
+            f.cbSelect.Checked = True
+            Ui.SelectRow(f.LV, "JR-02 rasvjeta jedan")
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Dim o = CalnoVex.My.MyProject.Forms.OptionsForm
+            Pick(o.cboProject, JeziciStuff.LoadRes(183))
+            o.rb2.Checked = True
+            o.cmdPrint.PerformClick()
+            Ui.Pump()
+            Quiet(ui, err)
+            Dim t = ReportText()
+            Assert.True(t.Contains("JR-02 rasvjeta jedan") AndAlso t.Contains("JR-02 rasvjeta dva"), t)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub CustomerTendersOnlyOpensItsSubmenu()
         Using ui As New Ui, err As New Errors
             Dim m = Ui.MainWindow()
@@ -516,6 +540,29 @@ Public Class MenuTechATests
             Quiet(ui, err)
             Dim t = ReportText()
             Assert.True(t.Contains("PRAVNA partner") AndAlso t.Contains("RJ-17"), t)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RevolvingERFEE02bPrintsTheFundsEvaluationOfTheLoan()
+        Dim p = Seed("REVOLV")
+        Dim partner = db.Scalar("SELECT MAX(PartnerID) FROM dbo.tblTenderi WHERE ProjectID = " & p)
+        Dim grad = db.Scalar("SELECT MAX(GradID) FROM dbo.tblTenderi WHERE ProjectID = " & p)
+        Dim izvor = db.Scalar("SELECT MAX(IzvorID) FROM dbo.tblIzvori WHERE ProjectID = " & p)
+        db.Scalar("INSERT INTO dbo.tblRevolving (ProjectID, RedniBroj, BrojProtokola, NazivProjekta, PartnerID, LokacijaID, IzvorID, FIN_EVALUATOR1, FIN_TOTAL) VALUES (" & p & ", 'RV-7', 'P-7', 'Revolving kotlovnica', " & partner & ", " & grad & ", " & izvor & ", 'Evaluator A', 85)")
+        Using ui As New Ui, err As New Errors
+            Ui.Click(Ui.MainWindow().RevolvingToolStripMenuItem1)
+            Dim f = CalnoVex.My.MyProject.Forms.RevolvingForm
+            Ui.SelectRow(f.LV, "Revolving kotlovnica")
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Dim o = CalnoVex.My.MyProject.Forms.RevolvingOptions
+            o.rb02b.Checked = True
+            o.cmdPrint.PerformClick()
+            Ui.Pump()
+            Quiet(ui, err)
+            Dim t = ReportText()
+            Assert.True(t.Contains("Revolving kotlovnica") AndAlso t.Contains("85,00"), t)
         End Using
     End Sub
 End Class
