@@ -544,7 +544,7 @@ Public Class MenuTechATests
     End Sub
 
     <Fact>
-    Public Sub RevolvingERFEE02bPrintsTheFundsEvaluationOfTheLoan()
+    Public Sub RevolvingERFEE02bAnd02aPrintTheFundsEvaluationOfTheLoan()
         Dim p = Seed("REVOLV")
         Dim partner = db.Scalar("SELECT MAX(PartnerID) FROM dbo.tblTenderi WHERE ProjectID = " & p)
         Dim grad = db.Scalar("SELECT MAX(GradID) FROM dbo.tblTenderi WHERE ProjectID = " & p)
@@ -563,6 +563,17 @@ Public Class MenuTechATests
             Quiet(ui, err)
             Dim t = ReportText()
             Assert.True(t.Contains("Revolving kotlovnica") AndAlso t.Contains("85,00"), t)
+            ' E-RFEE-02a, the evaluation sheet, for the second evaluator.
+            ui.OnDialog("Evaluator", Sub(d)
+                                         d.Controls.OfType(Of TextBox)().First().Text = "2"
+                                         d.DialogResult = DialogResult.OK
+                                     End Sub)
+            o.rb02a.Checked = True
+            o.cmdPrint.PerformClick()
+            Ui.Pump()
+            Quiet(ui, err)
+            t = ReportText()
+            Assert.True(t.Contains("Evaluator 2:") AndAlso t.Contains("P-7"), t)
         End Using
     End Sub
 End Class
