@@ -122,14 +122,15 @@ Partial Public Class NewPlaceRS
         dNEZSta = FormatNumber((dBrutoIIKS * dNEZ) / 100, 2)
         dDJESta = FormatNumber((dBrutoIIKS * dDJE) / 100, 2)
 
-        ' The tax base is gross minus contributions, less the amount in lblKoefPorez. For example,
-        ' 1000 - 310 - 300 gives 390, and at 10 percent the tax is 39.00.
+        ' The tax base is gross minus contributions, less the personal deduction scaled by
+        ' lblKoefPorez. For example, 1000 - 310 - 300 × 1.0 gives 390, and at 10 percent the tax is
+        ' 39.00. A deduction larger than the base gives no tax rather than a negative one.
         Dim dOsnPorez As Double = dBrutoIIKS - dSIOSta - dZDRSta - dNEZSta - dDJESta
-        dOsnPorez = FormatNumber(dOsnPorez, 2) - Convert.ToDouble(CDec(dKoefPorez))
+        dOsnPorez = FormatNumber(dOsnPorez, 2) - dLicOdb * dKoefPorez
         Dim dPorezKS As Decimal = 0
         dPorezKS = FormatNumber(dOsnPorez * dPOR / 100, 2)
 
-        If dPORSta < 0 Then dPORSta = 0
+        If dPorezKS < 0 Then dPorezKS = 0
 
         dNeto = dBrutoIIKS - dSIOSta - dZDRSta - dNEZSta - dDJESta - dPorezKS
 

@@ -1,6 +1,6 @@
 ' The jobs of the new payroll calculation, each opened from the main window as the user does, for two paid employees
 ' that the first test seeds: a new run of the FBiH and of the RS localisation with its printed summary, the posting of
-' a FBiH run, and the yearly report and GIP 1022 of a year.
+' a FBiH run with its GIP 1023 specification, and the yearly report and GIP 1022 of a year.
 <Collection("StandIn")>
 Public Class MenuPayrollNewTests
 
@@ -27,12 +27,12 @@ Public Class MenuPayrollNewTests
         cbo.SelectedIndex = cbo.Items.Cast(Of clsComboHolder)().ToList().FindIndex(Function(o) CInt(o.ID) = id)
     End Sub
 
-    ' The summary of the selected run, printed as the user does: Print, the first report, Print.
-    Private Shared Function PrintSummary(cmdPrint As Button) As String
+    ' The summary of the selected run (or the report of the option), printed as the user does: Print, the report, Print.
+    Private Shared Function PrintSummary(cmdPrint As Button, Optional option_ As Func(Of OptionsForm, RadioButton) = Nothing) As String
         cmdPrint.PerformClick()
         Ui.Pump()
         Dim o = CType(Ui.Opened("OptionsForm"), OptionsForm)
-        o.rb1.Checked = True
+        If option_ Is Nothing Then o.rb1.Checked = True Else option_(o).Checked = True
         o.cmdPrint.PerformClick()
         Return Ui.ReportText()
     End Function
@@ -88,6 +88,7 @@ Public Class MenuPayrollNewTests
                                        f.cmdNewZag.PerformClick()
                                        Choose(f.cboGodina, 2024) : Choose(f.cboMjesec, 4) : Choose(f.cboDio, 1)
                                        f.txtOsnovica.Text = FormatNumber(800, 2)
+                                       f.txtLicniOdbitak.Text = FormatNumber(1000, 2)
                                        f.cmdNewSta.PerformClick()
                                        Dim plzid = CInt(db.Scalar("SELECT PLZID FROM dbo.tblNewPlaZag_RS WHERE Godina = 2024 AND Mjesec = 4 AND Dio = 1"))
                                        Assert.Equal(CStr(plzid), f.LB.SelectedItems(0).Text)
@@ -99,6 +100,8 @@ Public Class MenuPayrollNewTests
                                            Assert.Contains(Employees(id), text)
                                            Assert.Contains(Convert.ToString(neto), text)
                                        Next
+                                       ' Gross 1200 and 1600 less 32.8% contributions, less the deduction 1000 × 1, at 10%.
+                                       Assert.Equal({0.0, 7.52}, Employees.Keys.Select(Function(id) CDbl(db.Scalar("SELECT POR_IZNOS FROM dbo.tblNewPlaSta_RS WHERE PLZID = " & plzid & " AND ZaposleniID = " & id))))
                                        Assert.Empty(ui.Messages)
                                    End Using
                                End Sub)
@@ -130,6 +133,23 @@ Public Class MenuPayrollNewTests
         Assert.Equal(2 * 170.0, sum("5210", "DUGUJE"))
         Assert.Equal(2 * 60.0, sum("4530", "POTRAZUJE"))
         Assert.Equal(CDbl(db.Scalar("SELECT SUM(DUGUJE) FROM dbo.tblGkMaster WHERE VNID = N'PLAC' AND NALOG = " & nalog)), CDbl(db.Scalar("SELECT SUM(POTRAZUJE) FROM dbo.tblGkMaster WHERE VNID = N'PLAC' AND NALOG = " & nalog)))
+    End Sub
+
+    <Fact>
+    Public Sub Gip1023SpecificationPrintsEachEmployeesTaxBase()
+        Dim plzid = SeedFBiHRun(2024, 7)
+        Ui.WithLocalisation(1, Sub()
+                                   Using ui As New Ui
+                                       Ui.Click(Ui.MainWindow().ObracunNoviToolStripMenuItem)
+                                       Dim f = CType(Ui.Opened("NewPlaceFBIH"), NewPlaceFBIH)
+                                       f.LB.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = CStr(plzid)).Selected = True
+                                       Dim text = PrintSummary(f.cmdPrint, Function(o) o.rb8)
+                                       ' Gross 1000 and 2000 less 310 of contributions less the deduction 300 × 1.
+                                       Assert.Contains(vbTab & "390" & vbTab, text)
+                                       Assert.Contains(vbTab & "1390" & vbTab, text)
+                                       Assert.Empty(ui.Messages)
+                                   End Using
+                               End Sub)
     End Sub
 
     ' Opens the new yearly reports, chooses the whole year and the report of the option, and prints it.

@@ -1163,7 +1163,7 @@ IF OBJECT_ID(N'dbo.tblPaymentOrdersZag_MN', N'U') IS NULL
 CREATE TABLE dbo.tblPaymentOrdersZag_MN (
 	[ZagID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[Datum] datetime NULL,
-	[TestKey] int NULL,
+	[TestKey] nvarchar(64) NULL,
 	[UgovorID] int NULL,
 	[Issued] datetime NULL,
 	[Signed] datetime NULL,
