@@ -84,6 +84,48 @@ Public Class MenuGLTests
         End Using
     End Sub
 
+    ' A cost paid from a source of the project: the line on the cost account (type 3) finds transaction 5 (expenditure) by its code.
+    <Fact>
+    Public Sub DataEntryPostsACostLineOnTransaction5AndEUReportsListIt()
+        StandIn.Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, KontoLoc, KontoEng) VALUES (@p0, 3, @p1, @p1)", "60990", "GL materijal")
+        StandIn.Exec("INSERT INTO dbo.tblIzvori (ProjectID, IzvorNazivEng, IzvorNazivLoc) VALUES (@p0, @p1, @p1)", ProjectID, "GL izvor")
+        StandIn.Exec("INSERT INTO dbo.tblTroskovi (TrosakNazivLOC, TrosakNazivENG) VALUES (@p0, @p0)", "GL gorivo")
+        StandIn.Exec("INSERT INTO dbo.tblTroskoviProcenti (TrosakID, ProjectID, Datum, POSTO) VALUES ((SELECT MAX(TrosakID) FROM dbo.tblTroskovi), @p0, @p1, 100)", ProjectID, Dan)
+        StandIn.Exec("INSERT INTO dbo.tblAktivnosti (AktivnostNazivEng, AktivnostNazivLOC, ProjectID) VALUES (@p0, @p0, @p1)", "GL komponenta", ProjectID)
+        StandIn.Exec("INSERT INTO dbo.tblAktivnostiSub (AktivnostID, SubAktivnostNazivENG, SubAktivnostNazivLOC, Pasivan, ProjectID) VALUES ((SELECT MAX(AktivnostID) FROM dbo.tblAktivnosti), @p0, @p0, 0, @p1)", "GL aktivnost", ProjectID)
+        Dim fms = {StandIn.Exec("SELECT MAX(IzvorID) FROM dbo.tblIzvori"), StandIn.Exec("SELECT MAX(TrosakID) FROM dbo.tblTroskovi"), StandIn.Exec("SELECT MAX(SubActivnostID) FROM dbo.tblAktivnostiSub")}
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().DataentryToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.GKDnevniForm
+            f.cmdNew.PerformClick()
+            Ui.Pump()
+            Dim s = CalnoVex.My.MyProject.Forms.GKSingleForm
+            For Each line In {New String() {"65091", "60", "0", ""}, New String() {"60990", "0", "60", "5"}}
+                s.txtVN.Text = "GL" : s.txtNalog.Text = "78" : s.txtDatNalog.Text = Ui.D(Today)
+                s.txtKonto.Text = line(0) : s.txtProject.Text = CStr(ProjectID)
+                s.txtDok.Text = "TR-78" : s.txtDatDok.Text = Ui.D(Today)
+                s.txtDuguje.Text = line(1) : s.txtPotrazuje.Text = line(2) : s.txtOpisLoc.Text = "Gorivo" : s.txtOpisEng.Text = "Fuel for the field trip"
+                s.txtTransakcija.Text = line(3)
+                s.GetType().GetMethod("txtTransakcija_Leave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(s, {s, EventArgs.Empty})
+                If line(3) <> "" Then s.txtIzvor.Text = CStr(fms(0)) : s.txtTrosak.Text = CStr(fms(1)) : s.txtAktivnost.Text = CStr(fms(2))
+                s.cmdSave.PerformClick()
+                Ui.Pump()
+            Next
+            Assert.Contains(Ui.Rows(f.LV), Function(r) r.Contains("60990|GL materijal|GLPRJ||TR-78") AndAlso r.Contains("|5 Expenditure|GL izvor"))
+            f.cmdPost.PerformClick()
+            Ui.Pump()
+            Assert.Equal(2, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblGkMaster WHERE VNID='GL' AND Nalog=78 AND Knjizeno=1")))
+            Ui.Click(Ui.MainWindow().EUReportsToolStripMenuItem1)
+            Dim eu = CalnoVex.My.MyProject.Forms.EUForms
+            Ui.Choose(eu.cboProject, "GLPRJ")
+            eu.rb1.Checked = True
+            eu.cmdPrint.PerformClick()
+            Assert.Contains("Fuel for the field trip", Ui.ReportText())
+            Assert.Contains("GL komponenta", Ui.ReportText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CustomerQuickAccountListsThePostedLinesOfTheCustomer()
         Using ui As New Ui

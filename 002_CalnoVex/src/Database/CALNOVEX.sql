@@ -2178,6 +2178,22 @@ CREATE TABLE dbo.tblTransakcije (
 )
 GO
 
+-- The transactions a line on an account of type 3 or 4 carries, by the ids the checks and reports name: debits
+-- 1, 3, 11 (and 111 in the loans), credits 5, 55, 7.
+IF NOT EXISTS (SELECT * FROM dbo.tblTransakcije)
+BEGIN
+	SET IDENTITY_INSERT dbo.tblTransakcije ON
+	INSERT INTO dbo.tblTransakcije (TransakcijaID, TransakcijaNazivLoc, TransakcijaNazivEng) VALUES (1, N'Primljena sredstva', N'Funds received')
+	INSERT INTO dbo.tblTransakcije (TransakcijaID, TransakcijaNazivLoc, TransakcijaNazivEng) VALUES (3, N'Prijenos - priliv', N'Transfer in')
+	INSERT INTO dbo.tblTransakcije (TransakcijaID, TransakcijaNazivLoc, TransakcijaNazivEng) VALUES (5, N'Utrošak', N'Expenditure')
+	INSERT INTO dbo.tblTransakcije (TransakcijaID, TransakcijaNazivLoc, TransakcijaNazivEng) VALUES (7, N'Prijenos - odliv', N'Transfer out')
+	INSERT INTO dbo.tblTransakcije (TransakcijaID, TransakcijaNazivLoc, TransakcijaNazivEng) VALUES (11, N'Primljena kamata', N'Interest received')
+	INSERT INTO dbo.tblTransakcije (TransakcijaID, TransakcijaNazivLoc, TransakcijaNazivEng) VALUES (55, N'Negativne kursne razlike', N'Exchange rate losses')
+	INSERT INTO dbo.tblTransakcije (TransakcijaID, TransakcijaNazivLoc, TransakcijaNazivEng) VALUES (111, N'Povrat kredita', N'Loan repayment')
+	SET IDENTITY_INSERT dbo.tblTransakcije OFF
+END
+GO
+
 IF OBJECT_ID(N'dbo.tblTroskovi', N'U') IS NULL
 CREATE TABLE dbo.tblTroskovi (
 	[TrosakID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
