@@ -300,7 +300,7 @@ Partial Public Class TenderSingleForm
         Dim intBrIspucanihRata As Integer = 0
         ' In January or July rate months with amendments, a first pass at margin plus old rate is
         ' built only for its first row, which keeps the old rate; the rest is rebuilt below.
-        If blnImaAneksa And (Month(CDate(txtDatumEuriBor.Text)) = 1 Or Month(CDate(txtDatumEuriBor.Text)) = 7) Then
+        If blnImaAneksa AndAlso (Month(CDate(txtDatumEuriBor.Text)) = 1 Or Month(CDate(txtDatumEuriBor.Text)) = 7) Then
             clsS.IntRate = CDec(txtKamata.Text) + CDec(txtEurBorOld.Text)
 
             clsS.LoanAmount = dblIznosZajma
@@ -372,7 +372,7 @@ Partial Public Class TenderSingleForm
 
         ' The first-pass row goes to position 0 so the written schedule starts with the old-rate
         ' instalment. The copy goes by column index, so both tables need the same column order.
-        If blnImaAneksa And (Month(CDate(txtDatumEuriBor.Text)) = 1 Or Month(CDate(txtDatumEuriBor.Text)) = 7) Then
+        If blnImaAneksa AndAlso (Month(CDate(txtDatumEuriBor.Text)) = 1 Or Month(CDate(txtDatumEuriBor.Text)) = 7) Then
             Dim i2 As Integer
             Dim drNR As DataRow
 
@@ -472,7 +472,7 @@ Partial Public Class TenderSingleForm
                     intDana = DateAndTime.DateDiff(DateInterval.Day, dtDatumObracuna, CDate(LVKrediti.Items(i).SubItems(2).Text))
                     If intDana < 0 Then intDana = 0
                     ' In January or July rate months this period uses margin plus old rate.
-                    If Month(CDate(txtDatumEuriBor.Text)) = 1 Or Month(CDate(txtDatumEuriBor.Text)) = 7 Then
+                    If txtDatumEuriBor.Text <> "" AndAlso (Month(CDate(txtDatumEuriBor.Text)) = 1 Or Month(CDate(txtDatumEuriBor.Text)) = 7) Then
                         Dim Kamata As Decimal = CDec(txtKamata.Text) + CDec(txtEurBorOld.Text)
                         dblKamat = dblKamat + dblGlavnica * ((Kamata / 100) / 360) * intDana
                     Else

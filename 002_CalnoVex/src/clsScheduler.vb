@@ -27,8 +27,8 @@ Public Class clsScheduler
 
 	Private _DR As DataRow
 	Friend Sub MakeSchedule(ByVal SchType As Short, ByVal dtDisbDateA() As Date, ByVal dblDisbAmtA() As Decimal)
-		' 'A'='B' is never true, so Fill brings only the table's columns. Rows are then added in
-		' MakeDeclining.
+		' 'A'='B' is never true, so Fill brings only the table's columns. Rows are then added by
+		' the method below.
 		Dim strSQL As String = "SELECT * FROM dbo.tblTenderiOtplatni WHERE 'A'='B'"
 		Dim da As New SqlDataAdapter(strSQL, AppGetDB)
 		da.Fill(_DS)
@@ -811,6 +811,8 @@ Public Class clsScheduler
 				cmpParameter.Value = FormatDateTime(datFirstDate, DateFormat.ShortDate)
 				cmdTemp.Parameters.Add(cmpParameter)
 
+				' The instalment also goes into DS, in tblTenderiOtplatni's column order, as the other schedules' rows do.
+				_DS.Tables(0).Rows.Add(0, cmdTemp.Parameters("@Rata").Value, cmdTemp.Parameters("@Datum").Value, 0, cmdTemp.Parameters("@Glavnica").Value, cmdTemp.Parameters("@Kamata").Value, Nothing, Nothing, Nothing, m_Aneks, m_LoanID)
 				cmdTemp.ExecuteNonQuery()
 				cmdTemp.Dispose()
 			End If

@@ -483,6 +483,7 @@ Public Class SqlSession
                     Dim st = p
                     BareName(toks, p)
                     bulkTable = toks(p - 1).Text
+                    bulkKeepNulls = toks.Any(Function(t) t.IsWord("KEEP_NULLS"))
                     Return
                 End If
         End Select
@@ -933,6 +934,7 @@ Public Class SqlSession
 #Region "Bulk load"
 
     Private bulkTable As String
+    Private bulkKeepNulls As Boolean
 
     ' The rows of a bulk load (after INSERT BULK): COLMETADATA, ROW tokens, DONE.
     Public Sub BulkLoad(ByVal body() As Byte, ByVal w As TdsWriter)
@@ -942,7 +944,6 @@ Public Class SqlSession
             If bulkTable Is Nothing Then Throw New TSqlError(4804, "The bulk load has no INSERT BULK before it.")
             Dim r As New TdsReader(body)
             Dim cols As List(Of TdsType) = Nothing
-            Dim insert As String = Nothing
             Dim own = TranCount = 0
             If own Then Exec("BEGIN IMMEDIATE")
             Try
@@ -950,13 +951,15 @@ Public Class SqlSession
                     Dim token = r.Byte1
                     If token = &H81 Then
                         cols = r.ColumnMetadata
-                        insert = "INSERT INTO """ & bulkTable & """ (" & String.Join(", ", cols.Select(Function(c) """" & c.Column.Name & """")) & ") VALUES (" &
-                                 String.Join(", ", cols.Select(Function(c, i) "@p" & i)) & ")"
                     ElseIf token = &HD1 Then
+                        ' Without KEEP_NULLS a null takes the column's default: the column is left out of the row's INSERT
+                        Dim vals = cols.Select(Function(c) SqlValues.ToSqlite(r.Value(c, True))).ToList
+                        Dim given = Enumerable.Range(0, cols.Count).Where(Function(i) bulkKeepNulls OrElse Not IsDBNull(vals(i))).ToList
                         Using cmd = conn.CreateCommand
-                            cmd.CommandText = insert
-                            For i = 0 To cols.Count - 1
-                                cmd.Parameters.Add(New SqliteParameter("@p" & i, SqlValues.ToSqlite(r.Value(cols(i), True))))
+                            cmd.CommandText = "INSERT INTO """ & bulkTable & """ (" & String.Join(", ", given.Select(Function(i) """" & cols(i).Column.Name & """")) & ") VALUES (" &
+                                              String.Join(", ", given.Select(Function(i) "@p" & i)) & ")"
+                            For Each i In given
+                                cmd.Parameters.Add(New SqliteParameter("@p" & i, vals(i)))
                             Next
                             cmd.ExecuteNonQuery()
                         End Using

@@ -266,6 +266,72 @@ Public Class MenuTechBTests
         End Using
     End Sub
 
+    ' ---- repayment plans made on the tender screen ----
+
+    ' A loan of the project with no annex and no Libor date, opened from Technical > Tenders: 6.000 paid out on
+    ' 15 December, its plan made on the loan's page by the method, in 4 monthly payments at 6 % from 1 January.
+    Private Shared Function Plan(ui As Ui, code As String, metod As String, godina As Integer) As TenderSingleForm
+        StandIn.Exec("INSERT INTO dbo.tblTenderi (ProjectID, NazivLoc, NazivEng, WBCode, SignedOn, Aneks) VALUES (@p0, @p1, @p1, @p1, @p2, 0)", ProjectID, code, Dan)
+        Ui.Click(Ui.MainWindow().TendersToolStripMenuItem)
+        Dim list = CalnoVex.My.MyProject.Forms.TenderiForm
+        Ui.SelectRow(list.LV, code)
+        list.cmdModify.PerformClick()
+        Ui.Pump()
+        Dim f = CalnoVex.My.MyProject.Forms.TenderSingleForm
+        f.TabControl1.SelectedTab = f.TabPage5
+        Ui.Pump(50)
+        f.cmdNewKredit.PerformClick()
+        f.txtKR_Datum.Text = Ui.D(New Date(godina, 12, 15))
+        f.txtKR_Isplata.Text = "6000"
+        f.cmdModifyKredit.PerformClick()
+        Ui.Choose(f.cboMetod, metod)
+        f.cboGlavnica.SelectedIndex = 3
+        f.txtNoPayments.Text = "4"
+        f.txtKamata.Text = "6"
+        f.txtPrvaGlavnica.Text = Ui.D(New Date(godina + 1, 1, 1))
+        f.txtPrvaKamata.Text = f.txtPrvaGlavnica.Text
+        ui.OnDialog("YesNoForm", Sub(d) CType(d, YesNoForm).cmdDa.PerformClick())
+        f.cmdRefreshKredit.PerformClick()
+        Ui.Pump()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub PlanOfALoanWithoutAnnexOrLiborDateIsMade()
+        Using ui As New Ui
+            Dim f = Plan(ui, "TB-PLAN-D", "Declining Balance", Year(Now) + 1)
+            ' The pay-out, the 4 instalments and the totals' two rows; all 6.000 repaid.
+            Assert.Equal({"0", "1", "2", "3", "4", " ", " "}, Ui.Texts(f.LVKrediti, 1))
+            Assert.Equal(FormatNumber(6000, 2), Ui.Texts(f.LVKrediti, 4).Last())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SimplePlanHasItsInstalments()
+        Using ui As New Ui
+            Dim f = Plan(ui, "TB-PLAN-S", "Simple", Year(Now) + 2)
+            ' The annuity's principal parts at 0,5 % a month; the first interest the screen reckons for the 17 days since
+            ' the pay-out.
+            Assert.Equal(7, f.LVKrediti.Items.Count)
+            Assert.Equal({0, 1488.8, 1496.24, 1503.72, 1511.24}, Ui.Texts(f.LVKrediti, 4).Take(5).Select(Function(t) CDbl(t)))
+            Assert.Equal({0, 17, 22.56, 15.07, 7.56}, Ui.Texts(f.LVKrediti, 5).Take(5).Select(Function(t) CDbl(t)))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ProjekcijaReportsAPlanMadeOnTheScreen()
+        Using ui As New Ui
+            Dim godina = Year(Now) + 3
+            Plan(ui, "TB-PLAN-P", "Flat", godina)
+            Dim text = PrintDates(Ui.MainWindow().ProjekcijaToolStripMenuItem)
+            ' Its half year: 4 x 1.500 of principal and 4 x 30 of interest, the first reckoned anew for 17 days; no fee.
+            Assert.Contains(godina + 1 & "-I" & vbTab & "6000" & vbTab & "107" & vbTab & "0" & vbTab & "6107" & vbTab, text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     ' ---- other Technical jobs ----
 
     <Fact>

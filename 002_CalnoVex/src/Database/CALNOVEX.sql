@@ -2108,15 +2108,15 @@ CREATE TABLE dbo.tblTenderiOtplatni (
 	[ID] int IDENTITY(1,1) NOT NULL PRIMARY KEY,
 	[RBr] float NULL,
 	[Datum] datetime NULL,
-	[Isplata] float NULL,
-	[Glavnica] float NULL,
-	[Kamata] float NULL,
-	[KNS] float NULL,
+	[Isplata] float NULL DEFAULT 0,
+	[Glavnica] float NULL DEFAULT 0,
+	[Kamata] float NULL DEFAULT 0,
+	[KNS] float NULL DEFAULT 0,
 	[VN] nvarchar(4) NULL,
 	[Nalog] int NULL,
 	[Balance] float NULL,
 	[TenderID] int NULL,
-	[Zatvoreno] float NULL,
+	[Zatvoreno] float NULL DEFAULT 0,
 	[Napomena] nvarchar(200) NULL
 )
 GO
