@@ -2,8 +2,9 @@
 # Builds the test projects and runs every test under Mono on one xvfb-run display; ends with "N passed, N failed".
 set -euo pipefail
 cd "$(dirname "$0")"
-# One virtual display for the whole run: display servers started one after another can race for the same number.
-if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a bash "$(pwd)/run.sh" "$@"; fi
+# One virtual display for the whole run: display servers started one after another can race for the same number. It
+# does not reset when its last client leaves: during a reset it refuses the next program's connection.
+if [ -z "${DISPLAY:-}" ]; then exec xvfb-run -a -s "-screen 0 1280x1024x24 -noreset" bash "$(pwd)/run.sh" "$@"; fi
 export MONO_IOMAP=all
 # The program's users run it under Bosnian regional settings (day-first dates, decimal comma): so do the tests.
 export LANG=bs_BA.UTF-8
