@@ -34,7 +34,7 @@ Partial Public Class rptx_REV_02a
         ' Add any initialization after the InitializeComponents() call.
         Dim Query As String
         Dim cmdDatabase As SqlCommand
-        Dim dt As New DataTable
+        Dim dt As New DataTable("DTX_Revolving")
         Dim rcount As Integer
 
         Cursor.Current = Cursors.WaitCursor

@@ -549,7 +549,7 @@ Public Class MenuTechATests
         Dim partner = db.Scalar("SELECT MAX(PartnerID) FROM dbo.tblTenderi WHERE ProjectID = " & p)
         Dim grad = db.Scalar("SELECT MAX(GradID) FROM dbo.tblTenderi WHERE ProjectID = " & p)
         Dim izvor = db.Scalar("SELECT MAX(IzvorID) FROM dbo.tblIzvori WHERE ProjectID = " & p)
-        db.Scalar("INSERT INTO dbo.tblRevolving (ProjectID, RedniBroj, BrojProtokola, NazivProjekta, PartnerID, LokacijaID, IzvorID, FIN_EVALUATOR1, FIN_TOTAL) VALUES (" & p & ", 'RV-7', 'P-7', 'Revolving kotlovnica', " & partner & ", " & grad & ", " & izvor & ", 'Evaluator A', 85)")
+        db.Scalar("INSERT INTO dbo.tblRevolving (ProjectID, RedniBroj, BrojProtokola, NazivProjekta, PartnerID, LokacijaID, IzvorID, FIN_EVALUATOR1, FIN_EVALUATOR2, FIN_TOTAL) VALUES (" & p & ", 'RV-7', 'P-7', 'Revolving kotlovnica', " & partner & ", " & grad & ", " & izvor & ", 'Evaluator A', 'Evaluator B', 85)")
         Using ui As New Ui, err As New Errors
             Ui.Click(Ui.MainWindow().RevolvingToolStripMenuItem1)
             Dim f = CalnoVex.My.MyProject.Forms.RevolvingForm
@@ -573,7 +573,7 @@ Public Class MenuTechATests
             Ui.Pump()
             Quiet(ui, err)
             t = ReportText()
-            Assert.True(t.Contains("Evaluator 2:") AndAlso t.Contains("P-7"), t)
+            Assert.True(t.Contains("Evaluator 2:") AndAlso t.Contains("P-7") AndAlso t.Contains("Revolving kotlovnica") AndAlso t.Contains("Evaluator B"), t)
         End Using
     End Sub
 End Class
