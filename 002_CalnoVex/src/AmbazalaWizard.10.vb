@@ -92,7 +92,9 @@ Partial Public Class AmbazalaWizard
         ' user's name.
         If rbKorisnik.Checked = True Then
             For i = 0 To Ds.Tables(0).Rows.Count - 1
-                Ds.Tables(0).Rows(i).Item("ProjectShortName") = GetUserIme(CInt(Ds.Tables(0).Rows(i).Item("ProjectShortName")))
+                If CStr(Ds.Tables(0).Rows(i).Item("ProjectShortName")) <> "*n/a" Then
+                    Ds.Tables(0).Rows(i).Item("ProjectShortName") = GetUserIme(CInt(Ds.Tables(0).Rows(i).Item("ProjectShortName")))
+                End If
             Next
         End If
 
