@@ -247,7 +247,7 @@ Partial Public Class AmbazalaWizard
             ' K1 holds the waste type from the query, so it must be read before it is overwritten
             ' with ".". AA marks K1, EE marks K2 and Kese marks K8. Any other value leaves all
             ' eight columns as ".".
-            Dim strOtpad As String = DS.Tables(0).Rows(PP)("K1")
+            Dim strOtpad As String = modPomocneFunkcije.NullToPrazno(DS.Tables(0).Rows(PP)("K1"))
             DS.Tables(0).Rows(PP)("K1") = "."
             DS.Tables(0).Rows(PP)("K2") = "."
             DS.Tables(0).Rows(PP)("K3") = "."
