@@ -101,12 +101,13 @@ Partial Public Class AmbazalaWizard
 
         DatumUplate = ""
 
-        ' TOP 1 has no ORDER BY, so the date comes from one matching credit entry on a type-1
+        ' TOP 1 is ordered by DATDOK, so the date comes from the earliest matching credit entry on a type-1
         ' account for this tender.
         sSql = "SELECT TOP 1 dbo.tblGkMaster.DATDOK " & vbCrLf
         sSql &= " FROM dbo.tblGkMaster INNER JOIN " & vbCrLf
         sSql &= " dbo.tblKonta ON dbo.tblGkMaster.KONTO = dbo.tblKonta.Konto " & vbCrLf
         sSql &= " WHERE (dbo.tblKonta.KontoTypeID = 1) AND (dbo.tblGkMaster.POTRAZUJE <> 0) AND (dbo.tblGkMaster.UgovorID = @TenderID) " & vbCrLf
+        sSql &= " ORDER BY dbo.tblGkMaster.DATDOK " & vbCrLf
 
         sqlCom = New SqlCommand(sSql, AppGetDB)
         sqlCom.CommandType = CommandType.Text
