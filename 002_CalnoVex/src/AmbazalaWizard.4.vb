@@ -37,6 +37,7 @@ Partial Public Class AmbazalaWizard
         SQLString = SQLString & " 0.000 AS F6_RS, 0.000 AS F7_RS, 0.000 AS F8_RS, 0.000 AS F9_RS, 0.000 AS F10_RS, "
         SQLString = SQLString & " 0.000 AS F1_BD, 0.000 AS F1A_BD, 0.000 AS F2_BD, 0.000 AS F3_BD, 0.000 AS F3A_BD, 0.000 AS F4_BD, 0.000 AS F4A_BD, 0.000 AS F5_BD, 0.000 AS F5A_BD, "
         SQLString = SQLString & " 0.000 AS F6_BD, 0.000 AS F7_BD, 0.000 AS F8_BD, 0.000 AS F9_BD, 0.000 AS F10_BD, "
+        SQLString = SQLString & " 0.000 AS F2A, 0.000 AS F2A_RS, 0.000 AS F2A_BD, "
         SQLString = SQLString & " dbo.tblTenderiKupci.E_KMO AS OPCA, dbo.tblTenderiKupci.E_KMP AS POSEBNA,  " & vbCrLf
         SQLString = SQLString & " dbo.tblTenderiKupci.Z_DATUM, N'-' AS RJESENJE, N'-' AS UPLATA, N'-' AS OPOMENA, dbo.tblTenderiKupci.Napomena AS NAPOMENA, " & vbCrLf
         SQLString = SQLString & " dbo.tblTenderiKupci.ID_DATUM, dbo.tblTenderiKupci.Z_BROJ, dbo.tblTenderiKupci.ID_BROJ "
@@ -120,7 +121,7 @@ Partial Public Class AmbazalaWizard
                 ds.Tables(0).Rows(RW)("OPOMENA") = modPomocneFunkcije.NullToPrazno(ds.Tables(0).Rows(RW)("ID_BROJ"))
             End If
 
-            If ds.Tables(0).Rows(RW)("NAPOMENA") = "" Then
+            If modPomocneFunkcije.NullToPrazno(ds.Tables(0).Rows(RW)("NAPOMENA")) = "" Then
                 ds.Tables(0).Rows(RW)("NAPOMENA") = "-"
             End If
             If ds.Tables(0).Rows(RW)("OPOMENA") = "" Then
@@ -137,6 +138,7 @@ Partial Public Class AmbazalaWizard
             SQLComm = New SqlClient.SqlCommand(SQLString, AppGetDB())
             SQLComm.CommandType = CommandType.Text
             rsData = SQLComm.ExecuteReader
+            Try
             Do While rsData.Read
                 ' ToUpper lets a stored "1a" match "1A". Classes not listed fall into Case Else
                 ' and are left out of the report.
@@ -225,8 +227,10 @@ Partial Public Class AmbazalaWizard
                 End Select
 
             Loop
+            Finally
             rsData.Close()
             SQLComm.Dispose()
+            End Try
 
         Next
         ' AcceptChanges makes the filled-in values the rows' unchanged state before the data set
