@@ -199,7 +199,7 @@ Partial Public Class AnnualForm
         sqlKom = "SELECT SUM(dbo.tblGkMaster.POTRAZUJE / dbo.VratiKursStvarno_fn(@ValutaID, dbo.tblGkMaster.DATDOK)) AS IZNOS "
         sqlKom = sqlKom & " FROM dbo.tblGkMaster INNER JOIN "
         sqlKom = sqlKom & " dbo.tblKonta ON dbo.tblGkMaster.KONTO = dbo.tblKonta.Konto  "
-        sqlKom = sqlKom & " WHERE (dbo.tblKonta.KontoTypeID = 3) AND (dbo.tblGkMaster.TRANS = 5 or dbo.tblGkMaster.TRANS = 55) AND (dbo.tblGkMaster.IzvorID = " & IzvorID & ") AND "
+        sqlKom = sqlKom & " WHERE (dbo.tblKonta.KontoTypeID = 3) AND (dbo.tblGkMaster.TRANS = 5 or dbo.tblGkMaster.TRANS = 55) AND (dbo.tblGkMaster.ProjectID = @ProjectID) AND (dbo.tblGkMaster.IzvorID = " & IzvorID & ") AND "
 
         If Vrsta = 2 Then 'vrsta 2 - pregled za tekuci mjesec
             sqlKom = sqlKom & " (dbo.tblGkMaster.DATDOK BETWEEN @OdDat AND @DoDat) "
@@ -222,6 +222,8 @@ Partial Public Class AnnualForm
 
         'ako je sa mjesecom kasni Vrsta = 4 prebaciti datum roka za jednu godinu unazad
         If Vrsta = 4 Then DatDo = DateAdd(DateInterval.Year, -1, DatDo)
+
+        cmdKom.Parameters.AddWithValue("@ProjectID", cboProject.SelectedItem.ID)
 
         parKom = New SqlParameter("@DoDat", SqlDbType.SmallDateTime)
         parKom.Value = DatDo
