@@ -566,11 +566,11 @@ Public Class BGForm
         GetRowA(13, "0119", "Ispravka vrijednosti", "195", "S", False, True)
         '=AOP194+AOP195
         GetRowA_Niz(14, "011-0119", "Neotpisana vrijednost stalnih sredstava (12-13)", "196", "12,-13", False, False)
-        GetRowA(15, "02", "Dugoročni plasmani", "197", "S", False, True)
+        GetRowA(15, "02", "Dugoročni plasmani", "197", "S", False, True, False, "029")
         GetRowA(16, "029", "Ispravka vrijednosti dugoročnih plasmana", "198", "S", False, True)
         '=AOP197+AOP198
         GetRowA_Niz(17, "020-029", "Neotpisana vrijednost dugoročnih plasmana (15-16)", "199", "15,-16", False, False)
-        GetRowA(18, "031", "Vrijednosni papiri", "200", "S", False, True)
+        GetRowA(18, "031", "Vrijednosni papiri", "200", "S", False, True, False, "0319")
         GetRowA(19, "0319", "Ispravka vrijednosti vrijednosnih papira", "201", "S", False, True)
         '=AOP200+AOP201
         GetRowA_Niz(20, "031-0319", "Neotpisana vrijednost vrijednosnih papira (18-19)", "202", "18,-19", False, False)
@@ -662,7 +662,7 @@ Public Class BGForm
         If chkPoFormulama.Checked Then
             GetRowA_Niz(1, 700000, "A. Prihodi (2+3+4)", "", "2,3,4", True, False)
         Else
-            GetRowA(1, 7, "A. Prihodi (2+3+4)", "", "S", True)
+            GetRowA(1, 7, "A. Prihodi (2+3+4)", "", "S", True, False, False, "78")
         End If
 
         GetRowA(6, 811, "Kapitalni primici", "", "S", False)
@@ -1499,9 +1499,9 @@ Public Class BGForm
         GetRowB(6, 813, "  5. Primljene otplate danih zajmova i povrata učešća u kapitalu", "S", 0)
         GetRowB(7, 722792, "  6. Prihodi iz ranijih perioda", "S", 0)
         If chkPoFormulama.Checked Then
-            GetRowB_Niz(1, 700000, "I PRIHODI I PRIMICI (1+2+3+4+5+6)", "2,3,4,5,6,7", 1, False)
+            GetRowB_Niz(1, 700000, "I PRIHODI I PRIMICI (1+2+3+4+5+6)", "2,3,4,5,6", 1, False)
         Else
-            GetRowB(1, 7, "I PRIHODI I PRIMICI (1+2+3+4+5+6)", "S", 1, False)
+            GetRowB_Niz(1, 700000, "I PRIHODI I PRIMICI (1+2+3+4+5+6)", "2,3,4,5,6", 1, False)
         End If
 
         GetRowB(9, 61, "  1. Tekući rashodi", "S", 0)
