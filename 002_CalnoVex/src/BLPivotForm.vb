@@ -300,10 +300,10 @@ Public Class BLPivotForm
         sqlTekst = sqlTekst & " AND (dbo.tblGkMaster.ObrJedID = @ObrJedID) "
         sqlTekst = sqlTekst & " AND (dbo.tblGkMaster.IzvorID = @IzvorID) " & vbCrLf
         sqlTekst = sqlTekst & " AND (dbo.tblGkMaster.TRANS=5 OR dbo.tblGkMaster.TRANS=55) "
-        ' This filter and the @ProjectID parameter below must stay paired. When all projects are
-        ' selected, no project filter is added, so the total covers every project for this cost
-        ' unit and source.
-        If cboProject.SelectedIndex > 0 Then sqlTekst = sqlTekst & " AND (dbo.tblGkMaster.ProjectID = @ProjectID) "
+        ' This filter and the @ProjectID parameter below must stay paired. The project filter is
+        ' always added, so the total covers only this row's project for this cost unit and
+        ' source.
+        sqlTekst = sqlTekst & " AND (dbo.tblGkMaster.ProjectID = @ProjectID) "
 
 
         Dim mCon As New SqlClient.SqlCommand(sqlTekst, AppGetDB())
@@ -326,11 +326,9 @@ Public Class BLPivotForm
         mP.Value = Valuta
         mCon.Parameters.Add(mP)
 
-        If cboProject.SelectedIndex > 0 Then
-            mP = New SqlClient.SqlParameter("@ProjectID", SqlDbType.Int)
-            mP.Value = ProjectID
-            mCon.Parameters.Add(mP)
-        End If
+        mP = New SqlClient.SqlParameter("@ProjectID", SqlDbType.Int)
+        mP.Value = ProjectID
+        mCon.Parameters.Add(mP)
 
 
         ' SUM over no matching rows returns NULL, so the result goes through NullToNula before
@@ -352,7 +350,7 @@ Public Class BLPivotForm
         sqlTekst = sqlTekst & " AND (dbo.tblTenderiBudget.IzvorID = @IzvorID) "
         sqlTekst = sqlTekst & " AND (dbo.tblTenderi.SignedOn <= @Datum)   " & vbCrLf
         ' This filter and the @ProjectID parameter below must stay paired.
-        If cboProject.SelectedIndex > 0 Then sqlTekst = sqlTekst & " AND (dbo.tblTenderi.ProjectID = @ProjectID) " & vbCrLf
+        sqlTekst = sqlTekst & " AND (dbo.tblTenderi.ProjectID = @ProjectID) " & vbCrLf
 
         Dim mCon As New SqlClient.SqlCommand(sqlTekst, AppGetDB())
         mCon.CommandType = CommandType.Text
@@ -374,11 +372,9 @@ Public Class BLPivotForm
         mP.Value = Valuta
         mCon.Parameters.Add(mP)
 
-        If cboProject.SelectedIndex > 0 Then
-            mP = New SqlClient.SqlParameter("@ProjectID", SqlDbType.Int)
-            mP.Value = ProjectID
-            mCon.Parameters.Add(mP)
-        End If
+        mP = New SqlClient.SqlParameter("@ProjectID", SqlDbType.Int)
+        mP.Value = ProjectID
+        mCon.Parameters.Add(mP)
 
         GetBL1_UgovorenoKM = CDec(NullToNula(mCon.ExecuteScalar))
         mCon.Dispose()
@@ -390,7 +386,7 @@ Public Class BLPivotForm
     Private Sub PopulatePG_BL2()
         Cursor.Current = Cursors.WaitCursor
         Dim SqlTekst As String = ""
-        SqlTekst = "SELECT dbo.tblAktivnostiSub.SubAktivnostNazivLOC, dbo.tblTroskovi.TrosakNazivLOC, dbo.tblTenderi.WBCode, dbo.tblPartners.PartnerName, dbo.tblObrJedinice.ObrJedLoc, dbo.tblIzvori.IzvorNazivLoc,  " & vbCrLf
+        SqlTekst = "SELECT dbo.tblAktivnostiSub.SubAktivnostNazivLOC, dbo.tblTroskovi.TrosakNazivLOC, dbo.tblTenderi.WBCode, dbo.tblPartners.PartnerName, dbo.tblObrJedinice.ObrJedLoc, dbo.tblIzvori.IzvorNazivLoc, dbo.tblProjects.ProjectShortName AS PROJECTSHORT,  " & vbCrLf
         SqlTekst = SqlTekst & " SUM(dbo.VratiKurs_fn(@VALUTA, dbo.tblGkMaster.DATDOK, dbo.tblGkMaster.POTRAZUJE)) AS POTRAZUJE " & vbCrLf
         SqlTekst = SqlTekst & " FROM dbo.tblGkMaster INNER JOIN " & vbCrLf
         SqlTekst = SqlTekst & " dbo.tblObrJedinice ON dbo.tblGkMaster.ObrJedID = dbo.tblObrJedinice.ObrJedID INNER JOIN " & vbCrLf
@@ -402,10 +398,11 @@ Public Class BLPivotForm
         ' missing any of the inner-joined references drops out of the totals.
         SqlTekst = SqlTekst & " dbo.tblPartners ON dbo.tblGkMaster.PartnerID = dbo.tblPartners.PartnerID LEFT OUTER JOIN " & vbCrLf
         SqlTekst = SqlTekst & " dbo.tblTenderi ON dbo.tblGkMaster.UgovorID = dbo.tblTenderi.TenderID " & vbCrLf
+        SqlTekst = SqlTekst & " LEFT OUTER JOIN dbo.tblProjects ON dbo.tblGkMaster.ProjectID = dbo.tblProjects.ProjectID " & vbCrLf
         SqlTekst = SqlTekst & " WHERE (dbo.tblKonta.KontoTypeID IN (3, 4)) AND (dbo.tblGkMaster.TRANS = 5) AND (dbo.tblGkMaster.DATDOK <= @Datum) " & vbCrLf
         ' This filter and the @ProjectID parameter below must stay paired.
         If cboProject.SelectedIndex > 0 Then SqlTekst = SqlTekst & " AND dbo.tblGkMaster.ProjectID=@ProjectID "
-        SqlTekst = SqlTekst & "GROUP BY dbo.tblAktivnostiSub.SubAktivnostNazivLOC, dbo.tblTroskovi.TrosakNazivLOC, dbo.tblTenderi.WBCode, dbo.tblPartners.PartnerName, dbo.tblObrJedinice.ObrJedLoc, dbo.tblIzvori.IzvorNazivLoc " & vbCrLf
+        SqlTekst = SqlTekst & "GROUP BY dbo.tblAktivnostiSub.SubAktivnostNazivLOC, dbo.tblTroskovi.TrosakNazivLOC, dbo.tblTenderi.WBCode, dbo.tblPartners.PartnerName, dbo.tblObrJedinice.ObrJedLoc, dbo.tblIzvori.IzvorNazivLoc, dbo.tblProjects.ProjectShortName " & vbCrLf
 
         Dim mCon As New SqlClient.SqlCommand(SqlTekst, AppGetDB())
         mCon.CommandType = CommandType.Text
