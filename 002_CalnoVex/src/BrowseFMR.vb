@@ -69,19 +69,19 @@ Public Class BrowseFMR
     ' The event used to sort the ListView
 
     Private Sub LV_ColumnClick(sender As Object, e As System.Windows.Forms.ColumnClickEventArgs) Handles LV.ColumnClick
-        ' Clicking the sorted column again toggles between Ascending and None; a newly chosen
-        ' column starts at None.
+        ' Clicking the sorted column again toggles between Ascending and Descending; a newly chosen
+        ' column starts at Ascending.
         If e.Column = Me.lvwColumnSorter.SortColumn Then
             ' Reverse the current sort direction for this column.
             If (lvwColumnSorter.Order = SortOrder.Ascending) Then
-                lvwColumnSorter.Order = SortOrder.None
+                lvwColumnSorter.Order = SortOrder.Descending
             Else
                 lvwColumnSorter.Order = SortOrder.Ascending
             End If
         Else
             ' Set the column number that is to be sorted.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.None
+            lvwColumnSorter.Order = SortOrder.Ascending
         End If
         ' Perform the sort with these new sort options.
         Me.LV.Sort()
