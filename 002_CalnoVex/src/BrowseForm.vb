@@ -654,9 +654,9 @@ Public Class BrowseForm
                 PaymentOrderForm.txtDetails.Focus()
             Case "PO_Details"
                 If CurrentUser.Language = "English" Then
-                    PaymentOrderForm.txtDetails.Text = LV.SelectedItems(0).SubItems(1).Text
-                Else
                     PaymentOrderForm.txtDetails.Text = LV.SelectedItems(0).SubItems(2).Text
+                Else
+                    PaymentOrderForm.txtDetails.Text = LV.SelectedItems(0).SubItems(1).Text
                 End If
                 PaymentOrderForm.txtMinistar.Focus()
 
