@@ -362,7 +362,7 @@ Public Class BrowseTenderi
                     ' The item Text is TenderID. SubItems index 0 is that same text, so indexes 3
                     ' and 4 are the fourth and fifth list columns.
                     My.Forms.GKSingleForm.txtUgovor.Text = Me.LV.SelectedItems(0).Text
-                    If CurrentUser.Language = "Local" Then
+                    If CurrentUser.Language = "English" Then
                         My.Forms.GKSingleForm.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(3).Text
                     Else
                         My.Forms.GKSingleForm.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(4).Text
@@ -377,7 +377,7 @@ Public Class BrowseTenderi
 
                 If Not MyCancel Then
                     My.Forms.GKSingleBEEP.txtUgovor.Text = Me.LV.SelectedItems(0).Text
-                    If CurrentUser.Language = "Local" Then
+                    If CurrentUser.Language = "English" Then
                         My.Forms.GKSingleBEEP.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(3).Text
                     Else
                         My.Forms.GKSingleBEEP.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(4).Text
@@ -391,7 +391,7 @@ Public Class BrowseTenderi
             Case "UgovoriFMR"
 
                 My.Forms.FMRTroskoviForm.txtUgovor.Text = Me.LV.SelectedItems(0).Text
-                If CurrentUser.Language = "Local" Then
+                If CurrentUser.Language = "English" Then
                     My.Forms.FMRTroskoviForm.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(3).Text
                 Else
                     My.Forms.FMRTroskoviForm.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(4).Text
@@ -401,7 +401,7 @@ Public Class BrowseTenderi
             Case "POMN_Ugovor"
 
                 My.Forms.PaymentOrders_MN.txtUgovor.Text = Me.LV.SelectedItems(0).Text
-                If CurrentUser.Language = "Local" Then
+                If CurrentUser.Language = "English" Then
                     My.Forms.PaymentOrders_MN.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(3).Text
                 Else
                     My.Forms.PaymentOrders_MN.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(4).Text
@@ -411,7 +411,7 @@ Public Class BrowseTenderi
             Case "UOD"
 
                 My.Forms.UgovoriODForm.txtUgovor.Text = Me.LV.SelectedItems(0).Text
-                If CurrentUser.Language = "Local" Then
+                If CurrentUser.Language = "English" Then
                     My.Forms.UgovoriODForm.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(3).Text
                 Else
                     My.Forms.UgovoriODForm.lbnUgovor.Text = Me.LV.SelectedItems(0).SubItems(4).Text
