@@ -150,7 +150,7 @@ Public Class BudgetDALDERIAForm
         Do While myDR.Read = True
             myCategor = New clsComboHolder
             myCategor.ID = CStr(myDR("TrosakGrupaID"))
-            myCategor.Naziv2 = CStr(myDR("TrosakGrupaEng"))
+            myCategor.Naziv2 = NullToPrazno(myDR("TrosakGrupaEng"))
             myCategor.Naziv = NullToPrazno(myDR("TrosakGrupaEng"))
 
             Me.cboCategory.Items.Add(myCategor)
@@ -201,13 +201,13 @@ Public Class BudgetDALDERIAForm
 
         ' Setting the project fires SelectedIndexChanged, which reloads sources and categories for
         ' that project before their indices are set. If a list is empty, the exception skips the
-        ' remaining fields, including the date and the amount.
+        ' remaining combo settings.
         Try
+            Me.txtDatum.Text = ""
+            Me.txtIznos.Text = FormatNumber(0, 2)
             Me.cboProject.SelectedIndex = 0
             Me.cboSource.SelectedIndex = 0
             Me.cboCategory.SelectedIndex = 0
-            Me.txtDatum.Text = ""
-            Me.txtIznos.Text = FormatNumber(0, 2)
         Catch
 
         End Try
@@ -380,6 +380,11 @@ Public Class BudgetDALDERIAForm
         ' An empty amount is stored as 0.00, but an empty date stops the save.
         If txtDatum.Text = "" Then
             MsgBox("Niste upisali datum ")
+            Exit Sub
+        End If
+
+        If Me.cboSource.SelectedItem Is Nothing OrElse Me.cboCategory.SelectedItem Is Nothing Then
+            MsgBox("Niste odabrali izvor ili kategoriju ")
             Exit Sub
         End If
 
