@@ -180,13 +180,19 @@ Public Class BudgetEUForm
 
                 lstData = New ListViewItem
                 lstData.Text = dtData.Rows(i)("TrosakGrupaEng")
-                ' Cells are appended by position, not matched to headers, so they line up only
-                ' when a group has exactly one budget row for every activity of the project, in
-                ' the same name order as the header query.
-                lstData.SubItems.Add(FormatNumber(dtData.Rows(i)("IZNOS"), 2))
+                ' Every activity column starts at zero, and each budget row is placed in the
+                ' column whose header equals its activity name.
+                For j = 1 To LV.Columns.Count - 2
+                    lstData.SubItems.Add(FormatNumber(0, 2))
+                Next
+                For j = 1 To LV.Columns.Count - 2
+                    If LV.Columns(j).Text = dtData.Rows(i)("AktivnostNazivENG") Then lstData.SubItems(j).Text = FormatNumber(dtData.Rows(i)("IZNOS"), 2) : Exit For
+                Next
                 dTotal += dtData.Rows(i)("IZNOS")
             Else
-                lstData.SubItems.Add(FormatNumber(dtData.Rows(i)("IZNOS"), 2))
+                For j = 1 To LV.Columns.Count - 2
+                    If LV.Columns(j).Text = dtData.Rows(i)("AktivnostNazivENG") Then lstData.SubItems(j).Text = FormatNumber(dtData.Rows(i)("IZNOS"), 2) : Exit For
+                Next
                 dTotal += dtData.Rows(i)("IZNOS")
             End If
             sPrevKat = dtData.Rows(i)("TrosakGrupaEng")
@@ -407,6 +413,8 @@ Public Class BudgetEUForm
         If Not IsNumeric(CType(sender, TextBox).Text) Then CType(sender, TextBox).Text = FormatNumber(0, 2)
 
         CType(sender, TextBox).Text = FormatNumber(CType(sender, TextBox).Text, 2)
+
+        Totals()
 
     End Sub
 
