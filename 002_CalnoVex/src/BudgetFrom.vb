@@ -641,6 +641,7 @@ Public Class BudgetFrom
     Private Sub Lock(ulaz As Boolean)
         If ulaz = False Then
             pnl.Visible = False
+            cboGodina.Enabled = True
             LB.Enabled = True
             LV.Enabled = True
             LV2.Enabled = True
@@ -653,6 +654,7 @@ Public Class BudgetFrom
             pnl.Visible = True
             ' The lists stay disabled while the panel is open, so the selected row Save reads its
             ' BudgetID from is the row Modify loaded.
+            cboGodina.Enabled = False
             LB.Enabled = False
             LV.Enabled = False
             LV2.Enabled = False
