@@ -336,6 +336,7 @@ Public Class BudgetKontaForm
             Me.cmdPrint.Text = JeziciStuff.LoadRes(44, 0)
             Me.cmdExit.Text = JeziciStuff.LoadRes(22, 0)
             lnkRefresh.Visible = True
+            cboGodina.Enabled = True
             Exit Sub
         End If
 
@@ -348,6 +349,7 @@ Public Class BudgetKontaForm
         Me.cmdPrint.Text = JeziciStuff.LoadRes(55, 0)
         Me.cmdExit.Text = JeziciStuff.LoadRes(45, 0)
         lnkRefresh.Visible = False
+        cboGodina.Enabled = False
 
     End Sub
 
