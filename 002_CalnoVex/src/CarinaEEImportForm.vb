@@ -106,8 +106,8 @@ Public Class CarinaEEImportForm
         Cursor.Current = Cursors.WaitCursor
 
         Dim strConnStringJET As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + txtFileName.Text + ";Extended Properties=""Excel 8.0;"""
-        Dim strConnStringACE12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + txtFileName.Text + ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
-        Dim strConnStringACE14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" + txtFileName.Text + ";ExtendedProperties=""Excel 12.0;HDR=YES;"""
+        Dim strConnStringACE12 As String = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + txtFileName.Text + ";Extended Properties='Excel 12.0 Xml;HDR=Yes;'"
+        Dim strConnStringACE14 As String = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" + txtFileName.Text + ";Extended Properties=""Excel 12.0;HDR=YES;"""
 
         Dim bConnectionAktiv As Boolean = False
         Dim conn As Data.OleDb.OleDbConnection
@@ -145,6 +145,7 @@ Public Class CarinaEEImportForm
             Exit Sub
         End If
 
+        Try
         If conn.State = ConnectionState.Open Then
             Dim dtTbl As New Data.DataTable
 
@@ -169,11 +170,11 @@ Public Class CarinaEEImportForm
                     ' Columns are taken by position: 0 JIB, 1 importer, 2 place, 3 tariff, 4
                     ' quantity. Import reads SubItems back by the same positions, so the file, the
                     ' ListView and the INSERT must keep this order.
-                    lvItem.Text = dt.Rows(i).Item(0)
-                    lvItem.SubItems.Add(dt.Rows(i).Item(1))
-                    lvItem.SubItems.Add(dt.Rows(i).Item(2))
-                    lvItem.SubItems.Add(dt.Rows(i).Item(3))
-                    lvItem.SubItems.Add(dt.Rows(i).Item(4))
+                    lvItem.Text = dt.Rows(i).Item(0).ToString()
+                    lvItem.SubItems.Add(dt.Rows(i).Item(1).ToString())
+                    lvItem.SubItems.Add(dt.Rows(i).Item(2).ToString())
+                    lvItem.SubItems.Add(dt.Rows(i).Item(3).ToString())
+                    lvItem.SubItems.Add(dt.Rows(i).Item(4).ToString())
                     Me.LV.Items.Add(lvItem)
                 Next
                 If Me.LV.Items.Count > 0 Then Me.LV.Items(0).Selected = True
@@ -186,8 +187,11 @@ Public Class CarinaEEImportForm
 Izlaz:
             conn.Close()
         End If
-
-        conn.Dispose()
+        Catch ex As Exception
+            MsgBox("Excel: " + ex.Message)
+        Finally
+            conn.Dispose()
+        End Try
 
         Cursor.Current = Cursors.Default
     End Sub
@@ -209,7 +213,7 @@ Izlaz:
 
 
         Try
-            Dim SR As New System.IO.StreamReader(FileName)
+            Using SR As New System.IO.StreamReader(FileName)
 
             Do While (SR.EndOfStream <> True)
                 ' Every kept line needs at least five fields. A shorter line throws, the catch
@@ -234,6 +238,7 @@ Izlaz:
                     End If
                 End If
             Loop
+            End Using
 
             DT.AcceptChanges()
 
@@ -276,14 +281,18 @@ Izlaz:
 
         Dim iZadnjaStavka As Integer = Me.LV.Items.Count - 1
 
-        ' A re-import replaces every row of the chosen year. This delete runs as its own command
-        ' before the inserts, so rows inserted before a failing insert stay stored alongside the
-        ' deleted year.
+        Dim cn As SqlClient.SqlConnection = AppGetDB
+        Dim trans As SqlClient.SqlTransaction = cn.BeginTransaction()
+        Try
+
+        ' A re-import replaces every row of the chosen year. This delete runs in one transaction
+        ' with the inserts, so a failing insert rolls back the delete and every insert.
         strSQL = "DELETE FROM tblCarinaEEPodaci "
         strSQL += " WHERE Godina=@Godina "
 
-        Dim cmdDelete As New SqlClient.SqlCommand(strSQL, AppGetDB)
+        Dim cmdDelete As New SqlClient.SqlCommand(strSQL, cn)
         cmdDelete.CommandType = CommandType.Text
+        cmdDelete.Transaction = trans
 
         myParam = New SqlClient.SqlParameter("@Godina", SqlDbType.Int)
         ' The year text from the combo is converted to Int by the parameter. The same value drives
@@ -300,8 +309,9 @@ Izlaz:
             strSQL += " (JIB, Uvoznik, Mjesto, Tarifa, Kolicina, Godina, Mjesec, Datum) " & vbCrLf
             strSQL += " VALUES (@JIB, @Uvoznik, @Mjesto, @Tarifa, @Kolicina, @Godina, @Mjesec, @Datum) " & vbCrLf
 
-            Dim cmd As New SqlClient.SqlCommand(strSQL, AppGetDB)
+            Dim cmd As New SqlClient.SqlCommand(strSQL, cn)
             cmd.CommandType = CommandType.Text
+            cmd.Transaction = trans
 
             myParam = New SqlClient.SqlParameter("@JIB", SqlDbType.NVarChar, 20)
             myParam.Value = Me.LV.Items(b).Text.Trim
@@ -347,6 +357,14 @@ Izlaz:
             If b Mod 10 = 0 Then Me.Text = "Proceisiram " + CType(b, String) + "/" + CType(iZadnjaStavka, String)
 
         Next
+        trans.Commit()
+        Catch ex As Exception
+            trans.Rollback()
+            Me.Text = myTitle
+            Cursor.Current = Cursors.Default
+            MsgBox("Import: " + ex.Message)
+            Exit Sub
+        End Try
 
         Me.Text = myTitle
 
