@@ -344,10 +344,13 @@ Public Class CopyPasteForm
         ' DataTable came from SELECT * on the same table. Without KeepIdentity, any identity
         ' column gets new values from the server.
         MyBulkCopy = New SqlClient.SqlBulkCopy(MySB, SqlClient.SqlBulkCopyOptions.Default)
-        MyBulkCopy.NotifyAfter = 100
-        MyBulkCopy.DestinationTableName = "tblGKMaster"
-        MyBulkCopy.WriteToServer(MyDataTable)
-        MyBulkCopy.Close()
+        Try
+            MyBulkCopy.NotifyAfter = 100
+            MyBulkCopy.DestinationTableName = "tblGKMaster"
+            MyBulkCopy.WriteToServer(MyDataTable)
+        Finally
+            MyBulkCopy.Close()
+        End Try
 
         MyDataTable.Dispose()
         '''
