@@ -155,6 +155,7 @@ Public Class CustomDataForm
             PN.Visible = False
             LVStavke.Enabled = True
             LVStavke.Visible = True
+            LV.Enabled = True
             cmdNew.Visible = True
             cmdModify.Visible = True
             cmdDelete.Visible = True
@@ -164,6 +165,7 @@ Public Class CustomDataForm
         Else
             LVStavke.Enabled = False
             LVStavke.Visible = False
+            LV.Enabled = False
             ' PN sits below the client area in the designer and is moved over the lists here.
             PN.Location = New Point(12, 12)
             PN.Visible = True
@@ -399,8 +401,8 @@ Public Class CustomDataForm
         SqlCom.Parameters.Add(pMyID)
 
         pProjectID = New SqlClient.SqlParameter("@ProjectID", SqlDbType.Int)
-        ' cmdNew runs only with a project selected, and edit mode blocks LV changes through the
-        ' hidden LVStavke, so this selection exists.
+        ' cmdNew runs only with a project selected, and edit mode disables LV, so this
+        ' selection exists.
         pProjectID.Value = LV.SelectedItems(0).Text
         SqlCom.Parameters.Add(pProjectID)
 
