@@ -11,6 +11,8 @@ Public Class Evaluacija2
     Friend MyReadOnly As Boolean = False
 
     Private lvwColumnSorter As ListViewColumnSorter
+    Private ReadOnly FontBold As New Font("Tahoma", 8, FontStyle.Bold)
+    Private ReadOnly FontRegular As New Font("Tahoma", 8, FontStyle.Regular)
 
     Private Sub EvaluacijaForm2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MyLoading = True
@@ -217,9 +219,9 @@ Public Class Evaluacija2
             ' Bold is the only marker of an entry linked to a tender. Delete refuses bold rows, so
             ' the font must stay in step with TenderID.
             If NullToNula(dr("TenderID")) <> 0 Then
-                LvItem.Font = New Font("Tahoma", 8, FontStyle.Bold)
+                LvItem.Font = FontBold
             Else
-                LvItem.Font = New Font("Tahoma", 8, FontStyle.Regular)
+                LvItem.Font = FontRegular
             End If
 
             ' New rows take the state of the select-all box, so a refresh keeps "all checked"
@@ -486,5 +488,10 @@ Public Class Evaluacija2
             LV.Items(i).Checked = cbSelect.Checked
         Next
 
+    End Sub
+
+    Private Sub Evaluacija2_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Disposed
+        FontBold.Dispose()
+        FontRegular.Dispose()
     End Sub
 End Class
