@@ -101,7 +101,7 @@ Public Class Evaluacija2Wizard
         Query = "SELECT ISNULL(" & myGroup & ", N'*n/a') AS ProjectShortName, "
         ' Shows the evaluation ID with its tender ID in brackets, e.g. EvID 15 and TenderID 7 give
         ' "15 (7)".
-        Query &= " CAST(dbo.tblEvaluacija2.EvID AS NVARCHAR) + ' (' + CAST(dbo.tblEvaluacija2.TenderID AS NVARCHAR) + ')' AS TenderID, "
+        Query &= " CAST(dbo.tblEvaluacija2.EvID AS NVARCHAR) + ISNULL(' (' + CAST(dbo.tblEvaluacija2.TenderID AS NVARCHAR) + ')', '') AS TenderID, "
         Query &= " dbo.tblEvaluacija2.BrojProtokola AS WBCode, dbo.tblEvaluacija2.RedniBroj AS NazivEng,  " & vbNewLine
         Query &= " dbo.tblEvaluacija2.Naziv AS NazivLoc, dbo.tblPartners.PartnerName, dbo.tblGradovi.GradNaziv, dbo.tblProjects.ProjectShortName AS Potpisan,  " & vbNewLine
         Query &= " dbo.tblEvaluacija2.Tip AS Ugovoreno, dbo.tblEvaluacija2.Kategorija AS Aneks, dbo.tblEvaluacija2.Status AS Dug, "
