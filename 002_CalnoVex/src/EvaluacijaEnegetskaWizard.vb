@@ -21,8 +21,8 @@ Public Class EvaluacijaEnegetskaWizard
         PopulateLVNamjenaObjekta()
         PopulateLVPrimjenjenost()
 
-        ' This triggers txtPovrsina_TextChanged, which shows it as 50,00 or 50.00 depending on
-        ' culture. The value is only applied when chkPovrsina is ticked.
+        ' FormatNumber shows it as 50,00 or 50.00 depending on culture. The value is only applied
+        ' when chkPovrsina is ticked.
         txtPovrsina.Text = FormatNumber(50, 2)
 
     End Sub
@@ -273,7 +273,7 @@ Public Class EvaluacijaEnegetskaWizard
     ''' Any empty or non-numeric entry is replaced with 0,00. A numeric entry is rewritten with two
     ''' decimals, so 120 shows as 120,00.
     ''' </summary>
-    Private Sub txtPovrsina_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtPovrsina.TextChanged
+    Private Sub txtPovrsina_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtPovrsina.Leave
         If txtPovrsina.Text = "" OrElse Not IsNumeric(txtPovrsina.Text) Then
             txtPovrsina.Text = FormatNumber(0, 2)
         Else
@@ -392,7 +392,7 @@ Public Class EvaluacijaEnegetskaWizard
 
         ' A condition is added only when some items are unchecked. Checking everything means "no
         ' restriction", so rows whose ProjectID is not in the list are still included.
-        If Me.LVProjekti.Items.Count <> Me.LVProjekti.CheckedItems.Count Then
+        If Me.LVProjekti.Items.Count <> Me.LVProjekti.CheckedItems.Count AndAlso Me.LVProjekti.CheckedItems.Count > 0 Then
             sGroup = ""
             For i = 0 To LVProjekti.CheckedItems.Count - 1
                 If sGroup = "" Then
@@ -405,7 +405,7 @@ Public Class EvaluacijaEnegetskaWizard
         End If
 
 
-        If Me.LVTip.Items.Count <> Me.LVTip.CheckedItems.Count Then
+        If Me.LVTip.Items.Count <> Me.LVTip.CheckedItems.Count AndAlso Me.LVTip.CheckedItems.Count > 0 Then
             sGroup = ""
             For i = 0 To LVTip.CheckedItems.Count - 1
                 If sGroup = "" Then
@@ -417,7 +417,7 @@ Public Class EvaluacijaEnegetskaWizard
             sMySQL = sMySQL & " AND dbo.tblEvaluacijaEfikasnost.TIP IN (" & sGroup & ") "
         End If
 
-        If Me.LVPartneri.Items.Count <> Me.LVPartneri.CheckedItems.Count Then
+        If Me.LVPartneri.Items.Count <> Me.LVPartneri.CheckedItems.Count AndAlso Me.LVPartneri.CheckedItems.Count > 0 Then
             sGroup = ""
             For i = 0 To LVPartneri.CheckedItems.Count - 1
                 If sGroup = "" Then
@@ -429,7 +429,7 @@ Public Class EvaluacijaEnegetskaWizard
             sMySQL = sMySQL & " AND dbo.tblEvaluacijaEfikasnost.PartnerID IN (" & sGroup & ") "
         End If
 
-        If Me.LVLokacije.Items.Count <> Me.LVLokacije.CheckedItems.Count Then
+        If Me.LVLokacije.Items.Count <> Me.LVLokacije.CheckedItems.Count AndAlso Me.LVLokacije.CheckedItems.Count > 0 Then
             sGroup = ""
             For i = 0 To LVLokacije.CheckedItems.Count - 1
                 If sGroup = "" Then
@@ -442,9 +442,10 @@ Public Class EvaluacijaEnegetskaWizard
         End If
 
         If chkPovrsina.Checked Then
-            ' Strictly greater than. CInt rounds the formatted text to the nearest whole number
-            ' with halves going to even, so 120,50 filters on Povrsina > 120 and 121,50 on > 122.
-            sMySQL = sMySQL & " AND dbo.tblEvaluacijaEfikasnost.Povrsina>" & CInt(Me.txtPovrsina.Text) & " "
+            ' Strictly greater than, with the entered decimals kept, so 120,50 filters on
+            ' Povrsina > 120.50.
+            txtPovrsina_TextChanged(txtPovrsina, EventArgs.Empty)
+            sMySQL = sMySQL & " AND dbo.tblEvaluacijaEfikasnost.Povrsina>" & CDec(Me.txtPovrsina.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & " "
         End If
 
         ' With nothing checked, no condition is added at all, so all rows pass this filter. With
@@ -587,15 +588,17 @@ Public Class EvaluacijaEnegetskaWizard
             sMySQL = sMySQL & " AND dbo.tblEvaluacijaEfikasnost.EF24_Nacin05 = 0 "
         End If
 
-        ' The text is split on '-', so "40-60" gives EFU_BB BETWEEN 40 AND 60. A failed conversion
-        ' is swallowed and any bound not yet set stays 0, so "40" alone gives BETWEEN 40 AND 0.
+        ' The text is split on '-', so "40-60" gives EFU_BB BETWEEN 40 AND 60. A failed conversion,
+        ' such as "40" alone, shows the error and nothing is printed.
         If chkBodovi.Checked Then
             Try
                 Dim aBodovi() As String = txtBodovi.Text.Split("-"c)
                 iStart = aBodovi(0)
                 iEnd = aBodovi(1)
             Catch ex As Exception
-
+                MsgBox(ex.Message)
+                Cursor.Current = Cursors.Default
+                Exit Sub
             End Try
 
             sMySQL = sMySQL & " AND (dbo.tblEvaluacijaEfikasnost.EFU_BB BETWEEN " & iStart & " AND " & iEnd & ") "
