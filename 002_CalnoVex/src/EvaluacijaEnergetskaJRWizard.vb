@@ -287,7 +287,7 @@ Public Class EvaluacijaEnergetskaJRWizard
 
         ' A list adds a condition only when some items are unchecked. With every item checked,
         ' rows are not limited to the listed IDs at all.
-        If LVProjekti.Items.Count <> LVProjekti.CheckedItems.Count Then
+        If LVProjekti.Items.Count <> LVProjekti.CheckedItems.Count AndAlso LVProjekti.CheckedItems.Count > 0 Then
             Dim sFilter As String
             sFilter = ""
             For ii = 0 To LVProjekti.CheckedItems.Count - 1
@@ -300,7 +300,7 @@ Public Class EvaluacijaEnergetskaJRWizard
             sSQL = sSQL & " AND dbo.tblEvaluacijaEfikasnost.ProjectID IN (" & sFilter & ") "
         End If
 
-        If LVTip.Items.Count <> LVTip.CheckedItems.Count Then
+        If LVTip.Items.Count <> LVTip.CheckedItems.Count AndAlso LVTip.CheckedItems.Count > 0 Then
             Dim sFilter As String
             sFilter = ""
             For ii = 0 To LVTip.CheckedItems.Count - 1
@@ -314,7 +314,7 @@ Public Class EvaluacijaEnergetskaJRWizard
         End If
 
         ' partner
-        If LVPartneri.Items.Count <> LVPartneri.CheckedItems.Count Then
+        If LVPartneri.Items.Count <> LVPartneri.CheckedItems.Count AndAlso LVPartneri.CheckedItems.Count > 0 Then
             Dim sFilter As String
             sFilter = ""
             For ii = 0 To LVPartneri.CheckedItems.Count - 1
@@ -327,7 +327,7 @@ Public Class EvaluacijaEnergetskaJRWizard
             sSQL = sSQL & " AND dbo.tblEvaluacijaEfikasnost.PartnerID IN (" & sFilter & ") "
         End If
         ' lokacije
-        If LVLokacije.Items.Count <> LVLokacije.CheckedItems.Count Then
+        If LVLokacije.Items.Count <> LVLokacije.CheckedItems.Count AndAlso LVLokacije.CheckedItems.Count > 0 Then
             Dim sFilter As String
             sFilter = ""
             For ii = 0 To LVLokacije.CheckedItems.Count - 1
@@ -415,8 +415,11 @@ Public Class EvaluacijaEnergetskaJRWizard
                 iBodoviOd = CInt(myList(0))
                 iBodoviDo = CInt(myList(1))
             Catch excf As Exception
+                System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.Default
+                MsgBox("Neispravan unos bodova (npr. 10-50).")
+                Exit Sub
             End Try
-            sSQL = sSQL & " AND (dbo.tblEvaluacijaEfikasnost.EFU_BB BETWEEN " & CInt(iBodoviOd) & " AND " & CInt(iBodoviDo) & ") "
+            sSQL = sSQL & " AND (dbo.tblEvaluacijaEfikasnost.JPU_BB BETWEEN " & CInt(iBodoviOd) & " AND " & CInt(iBodoviDo) & ") "
         End If
         ' redni broj
         If txtRedni.Text <> "" Then
