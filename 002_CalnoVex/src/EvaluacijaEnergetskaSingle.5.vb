@@ -846,6 +846,7 @@ Partial Public Class EvaluacijaEnergetskaSingle
             temp.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            temp.Dispose()
             Exit Sub
         End Try
 
