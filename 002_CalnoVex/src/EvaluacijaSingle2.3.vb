@@ -178,17 +178,19 @@ Partial Public Class EvaluacijaSingle2
         par.Value = Me.txtNaziv2.Text
         cmd.Parameters.Add(par)
 
-        cmd.ExecuteNonQuery()
+        Try
+            cmd.ExecuteNonQuery()
 
-        ' The output value is only filled for an insert. An update keeps the key it was opened
-        ' with.
-        If Me.MyID = -1 Then
-            EvID = cmd.Parameters("@EVID").Value
-        Else
-            EvID = Me.MyID
-        End If
-
-        cmd.Dispose()
+            ' The output value is only filled for an insert. An update keeps the key it was opened
+            ' with.
+            If Me.MyID = -1 Then
+                EvID = cmd.Parameters("@EVID").Value
+            Else
+                EvID = Me.MyID
+            End If
+        Finally
+            cmd.Dispose()
+        End Try
 
         ' Evaluators and totals are saved after the main row because they need its EvID.
         DynamicEvaluators(EvID)
