@@ -27,6 +27,7 @@ Partial Public Class EvaluacijaSingleForm
         ' its SQL type from the runtime type of MyID.
         cmdSelect.Parameters.AddWithValue("@EVID", MyID)
         myReader = cmdSelect.ExecuteReader()
+        Try
         ' The body is written for a single row. If several rows shared the EVID, each would
         ' overwrite the controls and the last one read would remain.
         While myReader.Read()
@@ -165,42 +166,42 @@ Partial Public Class EvaluacijaSingleForm
                 chkDOD.Checked = True
             End If
             '200918
-            cboMetodologija.SelectedIndex = myReader.Item("METODOLOGIJA")
-            ' METODOLOGIJA, just above, is assigned without NullToNula and outside this Try. It
-            ' must therefore hold a valid index for cboMetodologija, and a null or out-of-range
-            ' value throws and ends the load. Inside this block the N_ columns are also assigned
-            ' raw. The first null one fails when converted to String, the Catch discards the
-            ' error, and every combo after it in the block keeps its previous text.
+            cboMetodologija.SelectedIndex = NullToNula(myReader.Item("METODOLOGIJA"))
+            ' METODOLOGIJA, just above, passes through NullToNula but sits outside this Try. It
+            ' must therefore hold a valid index for cboMetodologija, and an out-of-range value
+            ' throws and ends the load. Inside this block the N_ columns pass through
+            ' NullToPrazno, so a null one shows as empty text. Any other failure is discarded by
+            ' the Catch, and every combo after it in the block keeps its previous text.
             Try
-                cboN_PRE_01.Text = myReader.Item("N_PRE_01")
-                cboN_PRE_02.Text = myReader.Item("N_PRE_02")
-                cboN_PRE_03.Text = myReader.Item("N_PRE_03")
-                cboN_PRE_04.Text = myReader.Item("N_PRE_04")
-                cboN_PRE_05.Text = myReader.Item("N_PRE_05")
+                cboN_PRE_01.Text = NullToPrazno(myReader.Item("N_PRE_01"))
+                cboN_PRE_02.Text = NullToPrazno(myReader.Item("N_PRE_02"))
+                cboN_PRE_03.Text = NullToPrazno(myReader.Item("N_PRE_03"))
+                cboN_PRE_04.Text = NullToPrazno(myReader.Item("N_PRE_04"))
+                cboN_PRE_05.Text = NullToPrazno(myReader.Item("N_PRE_05"))
 
-                cboN_PRE_06.Text = myReader.Item("N_PRE_06")
-                cboN_PRE_07.Text = myReader.Item("N_PRE_07")
-                cboN_PRE_08.Text = myReader.Item("N_PRE_08")
-                cboN_PRE_09.Text = myReader.Item("N_PRE_09")
-                cboN_PRE_10A.Text = myReader.Item("N_PRE_10A")
+                cboN_PRE_06.Text = NullToPrazno(myReader.Item("N_PRE_06"))
+                cboN_PRE_07.Text = NullToPrazno(myReader.Item("N_PRE_07"))
+                cboN_PRE_08.Text = NullToPrazno(myReader.Item("N_PRE_08"))
+                cboN_PRE_09.Text = NullToPrazno(myReader.Item("N_PRE_09"))
+                cboN_PRE_10A.Text = NullToPrazno(myReader.Item("N_PRE_10A"))
 
-                cboN_PRE_10B.Text = myReader.Item("N_PRE_10B")
-                cboN_PRE_11.Text = myReader.Item("N_PRE_11")
-                cboN_PRE_12.Text = myReader.Item("N_PRE_12")
-                cboN_PRE_13A.Text = myReader.Item("N_PRE_13A")
-                cboN_PRE_13B.Text = myReader.Item("N_PRE_13B")
+                cboN_PRE_10B.Text = NullToPrazno(myReader.Item("N_PRE_10B"))
+                cboN_PRE_11.Text = NullToPrazno(myReader.Item("N_PRE_11"))
+                cboN_PRE_12.Text = NullToPrazno(myReader.Item("N_PRE_12"))
+                cboN_PRE_13A.Text = NullToPrazno(myReader.Item("N_PRE_13A"))
+                cboN_PRE_13B.Text = NullToPrazno(myReader.Item("N_PRE_13B"))
 
-                cboN_PRE_14.Text = myReader.Item("N_PRE_14")
-                cboN_PRE_15.Text = myReader.Item("N_PRE_15")
-                cboN_PRE_16.Text = myReader.Item("N_PRE_16")
+                cboN_PRE_14.Text = NullToPrazno(myReader.Item("N_PRE_14"))
+                cboN_PRE_15.Text = NullToPrazno(myReader.Item("N_PRE_15"))
+                cboN_PRE_16.Text = NullToPrazno(myReader.Item("N_PRE_16"))
                 'MIN
-                cboN_MIN_01.Text = myReader.Item("N_MIN_01")
-                cboN_MIN_02.Text = myReader.Item("N_MIN_02")
-                cboN_MIN_03.Text = myReader.Item("N_MIN_03")
-                cboN_MIN_04.Text = myReader.Item("N_MIN_04")
+                cboN_MIN_01.Text = NullToPrazno(myReader.Item("N_MIN_01"))
+                cboN_MIN_02.Text = NullToPrazno(myReader.Item("N_MIN_02"))
+                cboN_MIN_03.Text = NullToPrazno(myReader.Item("N_MIN_03"))
+                cboN_MIN_04.Text = NullToPrazno(myReader.Item("N_MIN_04"))
 
-                cboN_PRE_17.Text = myReader.Item("N_PRE_17")
-                cboN_PRE_18.Text = myReader.Item("N_PRE_18")
+                cboN_PRE_17.Text = NullToPrazno(myReader.Item("N_PRE_17"))
+                cboN_PRE_18.Text = NullToPrazno(myReader.Item("N_PRE_18"))
 
             Catch
             End Try
@@ -587,10 +588,12 @@ Partial Public Class EvaluacijaSingleForm
             End If
 
         End While
+        Finally
         ' The reader and the command are released here, before the calculations run. The
         ' connection returned by AppGetDB() is not closed in this method.
         myReader.Close()
         cmdSelect.Dispose()
+        End Try
         ' Both routines run after every control is filled, including when no row matched EVID.
         RacunajPosto()
         Racunaj_NovaEvaluacija()
