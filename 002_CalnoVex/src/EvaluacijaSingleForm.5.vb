@@ -125,6 +125,9 @@ Partial Public Class EvaluacijaSingleForm
         txtF5BOD.Text = FormatNumber(0, 2, , , )
         txtF5A.Text = FormatNumber(0, 2, , , )
 
+        txtFTOTAL.Text = FormatNumber(0, 2, , , )
+        txtNapomena.Text = ""
+
         txtEvaluator.Text = ""
         lblRBRList.Text = ""
 
@@ -199,7 +202,8 @@ Partial Public Class EvaluacijaSingleForm
     ''' </summary>
     Private Sub txt_ovi_LostFocus(sender As Object, e As EventArgs) Handles txtF1MAX.LostFocus, txtF1A.LostFocus,
          txtF1B.LostFocus, txtF1C.LostFocus, txtF2MAX.LostFocus, txtF2C.LostFocus, txtF2B.LostFocus, txtF2A.LostFocus,
-         txtF3A.LostFocus, txtF4C.LostFocus, txtF4B.LostFocus, txtF4A.LostFocus, txtF5A.LostFocus
+         txtF3A.LostFocus, txtF4C.LostFocus, txtF4B.LostFocus, txtF4A.LostFocus, txtF5A.LostFocus,
+         txtF3MAX.LostFocus, txtF4MAX.LostFocus, txtF5MAX.LostFocus
 
         ' Runs on every focus loss, even when the value has not changed.
         Preracun()
