@@ -4,6 +4,8 @@ Imports CalnoVex.modDatabase
 Partial Public Class EvaluacijaSingleForm
     Inherits System.Windows.Forms.Form
 
+    Private mZoom As ZoomForm
+
     ''' <summary>
     ''' Averages the five criterion scores for evaluation MyID and saves them with their total.
     ''' </summary>
@@ -99,12 +101,14 @@ Partial Public Class EvaluacijaSingleForm
     Private Sub cmdZoomZajednicki_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdZoomZajednicki.Click
         Try
             ' Any error from closing is ignored, so the new editor opens either way.
+            If mZoom IsNot Nothing Then mZoom.Close()
             ZoomForm.Close()
         Catch ex As Exception
 
         End Try
 
         Dim zf As New ZoomForm
+        mZoom = zf
         zf.MyTekst = txtZajednickiStav.Text
         ' The delegate picks which box receives the edited text.
         zf._prenesi = New CalnoVex.modPomocneFunkcije.PrenesiDelegat(AddressOf ZajednickiCallBack)
@@ -117,12 +121,14 @@ Partial Public Class EvaluacijaSingleForm
 
     Private Sub cmdZoomOpis_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdZoomOpis.Click
         Try
+            If mZoom IsNot Nothing Then mZoom.Close()
             ZoomForm.Close()
         Catch ex As Exception
 
         End Try
 
         Dim zf As New ZoomForm
+        mZoom = zf
         zf.MyTekst = txtOpisProjekta.Text
         zf._prenesi = New CalnoVex.modPomocneFunkcije.PrenesiDelegat(AddressOf OpisCallBack)
         zf.Show()
