@@ -722,7 +722,7 @@ Public Class EvidencijaForm
 
         cmd.Dispose()
 
-        Call Log("Save TimeSheet:" & lblCode.Text)
+        Call Log("Save TimeSheet:" & iTemp)
 
 
         ' PopulateLV selects the first row. The loop below moves the selection to the saved entry,
