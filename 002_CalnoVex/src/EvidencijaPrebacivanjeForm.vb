@@ -329,6 +329,7 @@ Public Class EvidencijaPrebacivanjeForm
 
         cmdParam = New SqlParameter("@SignedOn", SqlDbType.SmallDateTime)
         cmdParam.Value = Nothing
+        cmdCommand.Parameters.Add(cmdParam)
         cmdParam = New SqlParameter("@NODate", SqlDbType.SmallDateTime)
         ' A parameter whose Value is Nothing is sent without a value, so the procedure's own
         ' default applies. DBNull.Value, as for @DatumEuriBor, sends an explicit NULL instead.
