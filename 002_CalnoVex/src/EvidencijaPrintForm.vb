@@ -237,7 +237,9 @@ Public Class EvidencijaPrintForm
             ' filter.
             MyDS.Tables(0).Rows(prolazi).Item("TROSKOVI") = MyPoTroskovaSatiTotal
 
-            If MyDS.Tables(0).Rows(prolazi).Item("Samoobaveza") = True Then _
+            ' Project 0's Samoobaveza hours are left out here, because they are spread over all
+            ' rows as ADMIN below.
+            If MyDS.Tables(0).Rows(prolazi).Item("Samoobaveza") = True And MyDS.Tables(0).Rows(prolazi).Item("ProjectID") <> 0 Then _
                 SatiPoTroskovimaOpci = SatiPoTroskovimaOpci + MyDS.Tables(0).Rows(prolazi).Item("SATI")
 
             SatiPoTroskovimaSvi = SatiPoTroskovimaSvi + MyDS.Tables(0).Rows(prolazi).Item("SATI")
@@ -258,7 +260,7 @@ Public Class EvidencijaPrintForm
         For prolazi = 0 To MyDS.Tables(0).Rows.Count - 1 Step 1
             If (MyDS.Tables(0).Rows(prolazi).Item("Samoobaveza") = True) Then
                 ' Samoobaveza rows get 0 because their hours have been spread onto the other rows
-                ' of the project.
+                ' of the project, or as ADMIN onto all rows for project 0.
                 MyDS.Tables(0).Rows(prolazi).Item("SATIPROJOPCI") = 0
             ElseIf MyDS.Tables(0).Rows(prolazi).Item("SATIPROJSVI") - MyDS.Tables(0).Rows(prolazi).Item("SATIPROJOPCI") = 0 Then
                 ' The project has only Samoobaveza hours, so there is nothing to spread onto, and
