@@ -227,8 +227,7 @@ Partial Public Class FMRTroskoviForm
         SQLString &= "                      dbo.tblKonta.KontoTypeID = 4) AND (dbo.tblGkMaster.DATDOK BETWEEN @OdDat AND @DoDat) " & vbCrLf
 
         If Me.txfVN.Text <> "" Then
-            SQLString = SQLString + " AND dbo.tblGkMaster.VNID IN (@VN) "
-            InParams.Add(New SqlParameter("@VN", Me.txfVN.Text))
+            SQLString = SQLString + " AND dbo.tblGkMaster.VNID IN (" + InParametri("@VN", Me.txfVN.Text, InParams) + ") "
         End If
         If Me.txfNalog.Text <> "" Then
             SQLString = SQLString + " AND dbo.tblGkMaster.NALOG IN (" + InParametri("@Nalog", Me.txfNalog.Text, InParams) + ") "
