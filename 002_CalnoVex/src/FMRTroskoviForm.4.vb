@@ -70,10 +70,8 @@ Partial Public Class FMRTroskoviForm
 		temp &= "                      @DoDat) " & vbCrLf
 
 		If txfVN.Text <> "" Then
-			' Only one parameter is used here, so a comma list in txfVN is compared as a single
-			' whole string.
-			temp = temp & " AND dbo.tblGkMaster.VNID IN (@VN) "
-			Params.Add(New SqlClient.SqlParameter("@VN", txfVN.Text))
+			' Each comma-separated value in txfVN gets its own parameter, as in the other filters.
+			temp = temp & " AND dbo.tblGkMaster.VNID IN (" & InParams(txfVN.Text, "VN", Params) & ") "
 		End If
 
 		If txfNalog.Text <> "" Then
