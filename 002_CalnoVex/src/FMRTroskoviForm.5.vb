@@ -439,8 +439,8 @@ Partial Public Class FMRTroskoviForm
         MySQLCmd.CommandType = CommandType.StoredProcedure
 
         parPreduzece = New SqlParameter("@ID", SqlDbType.Int)
-        ' A row must be selected, because SelectedItems(0) throws when nothing is selected.
-        parPreduzece.Value = LV.SelectedItems(0).Text
+        ' The entry is read by the ID that was passed in.
+        parPreduzece.Value = ID
         MySQLCmd.Parameters.Add(parPreduzece)
 
 
