@@ -16,15 +16,17 @@ Partial Public Class FMRTroskoviForm
         If LV.Items.Count = 0 Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
         ' Jet creates the workbook on Open when the file is missing, so deleting the old file
-        ' gives CREATE TABLE a fresh workbook; a failed delete is ignored.
+        ' gives CREATE TABLE a fresh workbook; a failed delete is raised to the caller.
         If File.Exists(ExcelFileName) = True Then
             Try
                 File.Delete(ExcelFileName)
             Catch ex As Exception
+                Throw
             End Try
         End If
         Dim conObj As OleDb.OleDbConnection = New OleDb.OleDbConnection(
  ConStr)
+        Try
         conObj.Open()
         'Create the new table
         SQLS = "CREATE TABLE ExportedData ( "
@@ -67,8 +69,10 @@ Partial Public Class FMRTroskoviForm
             Command.ExecuteNonQuery()
             Command.Dispose()
         Next Row
+        Finally
         conObj.Close()
         conObj.Dispose()
+        End Try
 
         Dim FileName As String = ""
         With sfd
