@@ -221,7 +221,7 @@ Public Class FifoCalcFrom
                     ElseIf varUkupnoUvoz > varDT.Rows(VarCount2).Item("POTRAZUJE_BAM") Then
                         varUkupnoKurs = varUkupnoKurs + (varDT.Rows(VarCount2).Item("POTRAZUJE_BAM") * varDT.Rows(VarCount2).Item("KURS"))
                         varUkupnoPotrazuje = varUkupnoPotrazuje + varDT.Rows(VarCount2).Item("POTRAZUJE_BAM")
-                        varUkupnoUvoz = varUkupnoUvoz - varDT_Source.Rows(varCount).Item("POTRAZUJE_BAM")
+                        varUkupnoUvoz = varUkupnoUvoz - varDT.Rows(VarCount2).Item("POTRAZUJE_BAM")
                     End If
                 End If
             Next
