@@ -1921,9 +1921,9 @@ Public Class GKDnevniForm
         ShowYesNo(JeziciStuff.LoadRes(58), LB.SelectedItems(0).Text & "-" & LB.SelectedItems(0).SubItems(1).Text & " (" & LB.SelectedItems(0).SubItems(2).Text & ")", JeziciStuff.LoadRes(128))  'Brisanje 
         If gYesNo Then
             Dim sSQL As String = ""
-            ' This removes every line with this type and number, whatever its date or posted flag.
+            ' This removes every unposted line with this type and number, whatever its date.
             ' It runs only when the view is not read-only.
-            sSQL = "DELETE FROM dbo.tblGKMaster WHERE VNID=@VNID AND NALOG=@NALOG"
+            sSQL = "DELETE FROM dbo.tblGKMaster WHERE VNID=@VNID AND NALOG=@NALOG AND Knjizeno=0"
             Dim command As New SqlClient.SqlCommand(sSQL, AppGetDB)
             command.CommandType = CommandType.Text
             command.Parameters.Add("@VNID", SqlDbType.NVarChar, 4).Value = LB.SelectedItems(0).Text
