@@ -79,7 +79,7 @@ Public Class GKImportBRITENEX
                 ' Only the last "Ukupno :" line counts, because each match overwrites porez.
                 If line.Contains("Ukupno :") Then
                     Dim pos As Integer = line.LastIndexOf(".")
-                    If pos <> 0 Then
+                    If pos > 0 Then
                         ' Takes the 10 characters before the last point, the point and the 3 after
                         ' it, so the line needs that many on each side or Substring throws.
                         ' Example: "Ukupno :      12345.67 " gives "     12345.67 ".
@@ -181,7 +181,7 @@ Public Class GKImportBRITENEX
 
     Private Sub Func_100(ByVal fileName As String)
 
-        Dim sr As StreamReader = New StreamReader(fileName)
+        Using sr As StreamReader = New StreamReader(fileName)
         Dim line As String = ""
         Dim konto As String = ""
         Dim porez As Decimal = 0
@@ -198,7 +198,8 @@ Public Class GKImportBRITENEX
                     konto = line.Substring(7, 6) & "-" & line.Substring(3, 2) & "-" & line.Substring(15, 3)
 
                     Dim pos As Integer = line.LastIndexOf(".")
-                    If pos <> 0 Then
+                    porez = 0
+                    If pos >= 10 Then
                         line = line.Substring(pos - 10, 14)
                         line = line.Replace(".", ",")
                         Try
@@ -226,6 +227,7 @@ Public Class GKImportBRITENEX
             ' 250, the debit is 350.
             Snimi("111112-04", 1, 0, "IZV.BR. ", suma, 0, "", 1, 7, 0, 0, 1)
         End If
+        End Using
 
     End Sub
 
