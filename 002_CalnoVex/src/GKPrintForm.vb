@@ -70,6 +70,7 @@ Public Class GKPrintForm
         Dim i As Integer
         Dim ds As DataSet
         Dim dt As DataTable
+        If cboGodina.Text = "" Then Exit Sub
         Cursor.Current = Cursors.WaitCursor
 
         sSQL = "SELECT DISTINCT VNID, NALOG FROM dbo.tblGKMaster "
