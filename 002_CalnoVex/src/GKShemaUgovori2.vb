@@ -158,19 +158,19 @@ Public Class GKShemaUgovori2
     End Sub
 
     Private Sub LV_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles LV.ColumnClick
-        ' Clicking the sorted column again switches between Ascending and None. Clicking a new
-        ' column starts at None.
+        ' Clicking the sorted column again switches between Ascending and Descending. Clicking a new
+        ' column starts at Ascending.
         If e.Column = lvwColumnSorter.SortColumn Then
             ' Switch the sort order for this column.
             If lvwColumnSorter.Order = SortOrder.Ascending Then
-                lvwColumnSorter.Order = SortOrder.None
+                lvwColumnSorter.Order = SortOrder.Descending
             Else
                 lvwColumnSorter.Order = SortOrder.Ascending
             End If
         Else
             ' Set the column number that is to be sorted.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.None
+            lvwColumnSorter.Order = SortOrder.Ascending
         End If
         ' Perform the sort with these new sort options.
         Me.LV.Sort()
@@ -331,8 +331,11 @@ Public Class GKShemaUgovori2
         Dim i As Integer
 
         ' Each checked contract gets one GKMasterNew call per scheme line, so 3 contracts on a
-        ' 4-line scheme write 12 entries. No transaction is opened here, so an exception stops
-        ' both loops and the calls already made stay as they were.
+        ' 4-line scheme write 12 entries. All calls run in one transaction, so an exception stops
+        ' both loops and the calls already made are rolled back.
+        Dim oConn As SqlClient.SqlConnection = AppGetDB
+        Dim oTran As SqlClient.SqlTransaction = oConn.BeginTransaction()
+        Try
         For k As Integer = 0 To LV.CheckedItems.Count - 1
             ' This parses the amount text from column 7, which Refresh_Grid formatted with
             ' FormatNumber. Parsing and formatting must use the same culture.
@@ -340,7 +343,7 @@ Public Class GKShemaUgovori2
             For i = 0 To dt.Rows.Count - 1
                 sSQL = "GKMasterNew"
 
-                oCMD = New SqlClient.SqlCommand(sSQL, AppGetDB)
+                oCMD = New SqlClient.SqlCommand(sSQL, oConn, oTran)
                 oCMD.CommandType = CommandType.StoredProcedure
 
                 oPar = New SqlClient.SqlParameter("@ID", SqlDbType.Int)
@@ -472,6 +475,11 @@ Public Class GKShemaUgovori2
                 oCMD.Dispose()
             Next
         Next
+            oTran.Commit()
+        Catch
+            oTran.Rollback()
+            Throw
+        End Try
         dt.Dispose()
         ' This reloads the journal list and selects the entry with the same journal type and
         ' number, then the first of its lines, so the new posting is shown.
