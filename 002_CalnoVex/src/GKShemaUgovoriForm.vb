@@ -119,10 +119,13 @@ Public Class GKShemaUgovoriForm
         LV.BeginUpdate()
         LV.Items.Clear()
         If chkKamate.Checked = False Then
+            LV.Columns(6).Text = JeziciStuff.LoadRes(295, -1)
+            LV.Columns(7).Text = JeziciStuff.LoadRes(657, -1)
+            LV.Columns(8).Text = JeziciStuff.LoadRes(175, -1)
             If chkAnaliticki.Checked = False Then
+                Dim TMP As String = "#tmp_" & Me.OcistiGuid(Guid.NewGuid.ToString).ToString
                 Try
                     Me.Text = "Temp.."
-                    Dim TMP As String = "#tmp_" & Me.OcistiGuid(Guid.NewGuid.ToString).ToString
                     SQL = "CREATE TABLE " & TMP & " (IDD INT) "
                     Cmd = New SqlClient.SqlCommand(SQL, AppGetDB)
                     Cmd.CommandType = CommandType.Text
@@ -251,13 +254,17 @@ Public Class GKShemaUgovoriForm
                     Me.Text = myTitle
                 Catch ex As Exception
                     MsgBox(Novi & vbNewLine & ex.ToString)
+                    DropTemp(TMP)
                     Me.Text = myTitle
+                    Cursor.Current = Cursors.Default
+                    LV.EndUpdate()
                     Exit Sub
                 End Try
             Else
                 Me.Text = "Temp..."
                 Dim TMP1 As String = "#tmp1_" & Me.OcistiGuid(Guid.NewGuid.ToString).ToString
                 Dim TMP2 As String = "#tmp2_" & Me.OcistiGuid(Guid.NewGuid.ToString).ToString
+                Try
                 SQL = "CREATE TABLE " & TMP1 & " (IDD INT) "
                 Cmd = New SqlClient.SqlCommand(SQL, AppGetDB)
                 Cmd.CommandType = CommandType.Text
@@ -383,7 +390,7 @@ Public Class GKShemaUgovoriForm
 
                 If txtOpPos.Text <> "" Then
                     Dim dv As New DataView(dt)
-                    dv.RowFilter = "Faktura LIKE '%" & txtOpPos.Text & "%'"
+                    dv.RowFilter = "Faktura LIKE '%" & txtOpPos.Text.Replace("'", "''") & "%'"
                     dt.Dispose()
                     dt = dv.ToTable
                     dv.Dispose()
@@ -412,6 +419,15 @@ Public Class GKShemaUgovoriForm
                 Next
                 dt.Dispose()
                 LV.EndUpdate()
+                Catch ex As Exception
+                    MsgBox(Novi & vbNewLine & ex.ToString)
+                    DropTemp(TMP1)
+                    DropTemp(TMP2)
+                    Me.Text = myTitle
+                    Cursor.Current = Cursors.Default
+                    LV.EndUpdate()
+                    Exit Sub
+                End Try
 
             End If
         Else
@@ -602,11 +618,14 @@ Public Class GKShemaUgovoriForm
         da.Dispose()
         Cmd.Dispose()
         Kol2 = 0
+        Dim Tr As SqlClient.SqlTransaction = AppGetDB.BeginTransaction()
+        Try
         For i = 0 To LV.CheckedItems.Count - 1
             Kol1 = FormatNumber(LV.CheckedItems(i).SubItems(6).Text, 2)
             For j = 0 To dt.Rows.Count - 1
                 SQL = "GKMasterNew"
                 Cmd = New SqlClient.SqlCommand(SQL, AppGetDB)
+                Cmd.Transaction = Tr
                 Cmd.CommandType = CommandType.StoredProcedure
                 xPar = New SqlClient.SqlParameter("@ID", SqlDbType.Int)
                 xPar.Direction = ParameterDirection.Output
@@ -711,6 +730,11 @@ Public Class GKShemaUgovoriForm
                 Cmd.Dispose()
             Next
         Next
+        Tr.Commit()
+        Catch ex As Exception
+            Tr.Rollback()
+            Throw
+        End Try
         dt.Dispose()
         GKDnevniForm.PopulateLB()
         For j = 0 To GKDnevniForm.LB.Items.Count - 1
@@ -755,6 +779,15 @@ Public Class GKShemaUgovoriForm
 
     Private Sub cmdRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRefresh.Click
         PopulateLV()
+    End Sub
+
+    Private Sub DropTemp(ByVal Naziv As String)
+        Try
+            Dim Cmd As New SqlClient.SqlCommand("IF OBJECT_ID('tempdb.." & Naziv & "') IS NOT NULL DROP TABLE " & Naziv, AppGetDB)
+            Cmd.ExecuteNonQuery()
+            Cmd.Dispose()
+        Catch
+        End Try
     End Sub
 
     Friend Function OcistiGuid(ByVal value As String) As String
