@@ -397,7 +397,7 @@ Public Class GKSingleBEEP
         If NullToPrazno(SinglesStuff.MojaFirma.CurrencyAutoConvert) <> "" Then
             '+++++++++++++++
             If txtDatDok.Text = "" Then
-                strSQL = "SELECT TOP 1 KURS FROM dbo.tblValute WHERE Valuta=@Valuta "
+                strSQL = "SELECT TOP 1 KURS FROM dbo.tblValute WHERE Valuta=@Valuta ORDER BY Datum DESC "
                 SqlCmd = New SqlClient.SqlCommand(strSQL, AppGetDB)
                 SqlCmd.CommandType = CommandType.Text
                 SqlCmd.Parameters.AddWithValue("@Valuta", SinglesStuff.MojaFirma.CurrencyAutoConvert)
