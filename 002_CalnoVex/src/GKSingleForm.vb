@@ -736,10 +736,10 @@ Public Class GKSingleForm
             IznosZaTransformisati = txtPotrazuje.Text
         End If
         If NullToPrazno(MojaFirma.CurrencyAutoConvert) <> "" Then
-            ' Without a document date TOP 1 has no ORDER BY, so any matching rate row may be
-            ' returned. With a date, the latest rate on or before that date is used.
+            ' Without a document date the latest rate for the currency is used. With a date, the
+            ' latest rate on or before that date is used.
             If txtDatDok.Text = "" Then
-                SQL = "SELECT TOP 1 KURS FROM dbo.tblValute WHERE Valuta=@Valuta "
+                SQL = "SELECT TOP 1 KURS FROM dbo.tblValute WHERE Valuta=@Valuta ORDER BY Datum DESC "
                 Dim com As New SqlClient.SqlCommand(SQL, AppGetDB())
                 com.CommandType = CommandType.Text
                 par = New SqlClient.SqlParameter("@Valuta", SqlDbType.NVarChar)
