@@ -97,6 +97,7 @@ Public Class HelpForm
             .Columns.Add("TOPIC", System.Type.GetType("System.String"))
             .Columns.Add("TEKST", System.Type.GetType("System.String"))
             For I = 1 To mColJezici.Count
+                Try
                 S = mColJezici.Item(I.ToString).ToString
                 If S.IndexOf("|") <> -1 Then
                     Dim arrTMP() As String = S.Split("|")
@@ -105,6 +106,8 @@ Public Class HelpForm
                     drTEMP.Item("TEKST") = arrTMP(1)
                     dttemp.Rows.Add(drTEMP)
                 End If
+                Catch ex As Exception
+                End Try
             Next
         End With
 
