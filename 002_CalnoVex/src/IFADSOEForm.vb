@@ -5,7 +5,7 @@ Public Class IFADSOEForm
     ''' Order matters. Setting the project selection inside PopulateCBOProject fires
     ''' cboProject_SelectedIndexChanged, which loads the loan number and applies source checks. The
     ''' checks only reach items already in LVIzvori, and PopulateLVIzvori clears and refills that
-    ''' list afterwards.
+    ''' list afterwards, so CheckirajIzvore runs again once the list is filled.
     ''' </summary>
     Private Sub IFADSOEForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Resursi()
@@ -13,6 +13,7 @@ Public Class IFADSOEForm
         PopulateCBOProject()
         PopulateCBOValuta()
         PopulateLVIzvori()
+        CheckirajIzvore()
 
         DefaultDates()
 
@@ -369,7 +370,9 @@ Public Class IFADSOEForm
                                                                Valuta)
 
             'F4
-            TrosakTable.Tables(0).Rows(i).Item("F4") = TrosakTable.Tables(0).Rows(i).Item("F5") / (TrosakTable.Tables(0).Rows(i).Item("Posto") / 100)
+            If TrosakTable.Tables(0).Rows(i).Item("Posto") <> 0 Then
+                TrosakTable.Tables(0).Rows(i).Item("F4") = TrosakTable.Tables(0).Rows(i).Item("F5") / (TrosakTable.Tables(0).Rows(i).Item("Posto") / 100)
+            End If
 
             'F6
             TrosakTable.Tables(0).Rows(i).Item("F6") = FormatDateTime(TrosakTable.Tables(0).Rows(i).Item("DATDOK"), DateFormat.ShortDate)
@@ -407,11 +410,12 @@ Public Class IFADSOEForm
         MySQL = MySQL & " dbo.tblKonta.KontoTypeID = 4) AND (dbo.tblGkMaster.TRANS = 5 OR "
         MySQL = MySQL & " dbo.tblGkMaster.TRANS = 55) AND "
 
-        ' Projekat, Izvor and Kat are Integer, so only digits and a sign can reach the SQL text
+        ' Projekat, Izvor, Kat and Akt are Integer, so only digits and a sign can reach the SQL text
         ' here.
         MySQL = MySQL & " (dbo.tblGkMaster.ProjectID = " & Projekat & ") AND "
         MySQL = MySQL & " (dbo.tblGkMaster.IzvorID = " & Izvor & ") AND "
         MySQL = MySQL & " (dbo.tblTroskovi.TrosakGrupaID = " & Kat & ") AND  "
+        MySQL = MySQL & " (dbo.tblGkMaster.AktivnostID = " & Akt & ") AND  "
         MySQL = MySQL & " (dbo.tblGkMaster.DatDok<@Datum) "
 
         CumCommand = New SqlCommand(MySQL, AppGetDB)
@@ -598,7 +602,7 @@ Public Class IFADSOEForm
         MySQL = MySQL & " WHERE (dbo.tblKonta.KontoTypeID = 3 OR "
         MySQL = MySQL & " dbo.tblKonta.KontoTypeID = 4) AND (dbo.tblGkMaster.TRANS = 5 OR "
         MySQL = MySQL & " dbo.tblGkMaster.TRANS = 55) AND (dbo.tblGkMaster.POTRAZUJE <> 0) AND (dbo.tblGkMaster.ProjectID = @ProjectID) AND  "
-        MySQL = MySQL & " (CAST(dbo.tblGkMaster.IzvorID AS nvarchar) LIKE @NizIzvora) AND (dbo.tblTroskovi.TrosakGrupaID = @TrosakGrupaID) AND  "
+        MySQL = MySQL & " (N',' + @NizIzvora + N',' LIKE N'%,' + CAST(dbo.tblGkMaster.IzvorID AS nvarchar) + N',%') AND (dbo.tblTroskovi.TrosakGrupaID = @TrosakGrupaID) AND  "
         MySQL = MySQL & " (dbo.tblGkMaster.AktivnostID = @AktivnostID) AND (dbo.tblGkMaster.DATDOK BETWEEN @OdDat AND @DoDat) "
         MySQL = MySQL & " ORDER BY dbo.tblGkMaster.DATDOK "
 
@@ -641,7 +645,7 @@ Public Class IFADSOEForm
         MySQL = MySQL & " WHERE (dbo.tblKonta.KontoTypeID = 3 OR "
         MySQL = MySQL & " dbo.tblKonta.KontoTypeID = 4) AND (dbo.tblGkMaster.TRANS = 5 OR "
         MySQL = MySQL & " dbo.tblGkMaster.TRANS = 55) AND (dbo.tblGkMaster.POTRAZUJE <> 0) AND (dbo.tblGkMaster.ProjectID = @ProjectID) AND  "
-        MySQL = MySQL & " (CAST(dbo.tblGkMaster.IzvorID AS nvarchar) LIKE @NizIzvora) AND (dbo.tblTroskovi.TrosakGrupaID = @TrosakGrupaID) AND  "
+        MySQL = MySQL & " (N',' + @NizIzvora + N',' LIKE N'%,' + CAST(dbo.tblGkMaster.IzvorID AS nvarchar) + N',%') AND (dbo.tblTroskovi.TrosakGrupaID = @TrosakGrupaID) AND  "
         MySQL = MySQL & " (dbo.tblGkMaster.AktivnostID = @AktivnostID) AND (dbo.tblGkMaster.DATDOK BETWEEN @OdDat AND @DoDat) "
         MySQL = MySQL & " ORDER BY dbo.tblGkMaster.DATDOK DESC "
 
@@ -742,7 +746,7 @@ Public Class IFADSOEForm
         strSQLTroskovi = strSQLTroskovi & " GROUP BY dbo.tblTroskoviGrupe.TrosakGrupaEng, dbo.tblGkMaster.ProjectID "
         ' The project filter sits in HAVING and applies after grouping. Groups whose credits net
         ' to zero are dropped.
-        strSQLTroskovi = strSQLTroskovi & " HAVING (dbo.tblGkMaster.ProjectID = @ProjectID) AND (SUM(dbo.tblGkMaster.POTRAZUJE) <> 0) "
+        strSQLTroskovi = strSQLTroskovi & " HAVING (CAST(dbo.tblGkMaster.ProjectID AS nvarchar) LIKE @ProjectID) AND (SUM(dbo.tblGkMaster.POTRAZUJE) <> 0) "
 
         myTrosakCommand = New SqlCommand(strSQLTroskovi, AppGetDB)
         myTrosakCommand.CommandType = CommandType.Text
