@@ -107,6 +107,7 @@ Public Class ImportExcelForm
 
             _oleDBComm.Dispose()
             oleDBAdapter.Dispose()
+            cnExcel.Dispose()
 
 
             sSQL = "GKMasterNew"
@@ -354,6 +355,7 @@ Public Class ImportExcelForm
 
             _oleDBComm.Dispose()
             oleDBAdapter.Dispose()
+            cnExcel.Dispose()
 
             ' This is a preview only. The grid shows the same columns Snimi will post, and nothing
             ' is written to the database.
