@@ -101,7 +101,8 @@ Public Class InfoForm
 
                     DT.Dispose()
                 End With
-            Catch
+            Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
         End If
 
