@@ -100,6 +100,7 @@ Public Class InterimForm
     Private Sub PopulateCBOIzvor()
 
         cboIzvor.Items.Clear()
+        If cboProject.SelectedItem Is Nothing Then Exit Sub
 
         Dim MyHolder As clsComboHolder
         Dim sqlstring As String = ""
@@ -108,7 +109,7 @@ Public Class InterimForm
         MyCommand.CommandType = CommandType.Text
         Dim param As New SqlParameter("@ProjectID", SqlDbType.Int)
         ' PopulateCBOIzvor reads the selected project, so it must run after PopulateCBOProject.
-        ' With no projects listed, SelectedItem is Nothing and this line throws.
+        ' With no projects listed, SelectedItem is Nothing and the sub has already returned.
         param.Value = cboProject.SelectedItem.ID
         MyCommand.Parameters.Add(param)
 
@@ -197,9 +198,8 @@ Public Class InterimForm
             Dim OdDatProsleGo As Date = CDate(GodinaDoDat.ToString & "-01-01")
             Dim DoDat As Date = CDate(txtDoDat.Text)
             GodinaDoDat = Year(txtDoDat.Text)
-            ' P1 always ends on 30 June of the cut-off year, whatever the cut-off date. A1 ends at
-            ' the cut-off date itself.
-            Dim DoDatTekuceGo As Date = CDate(GodinaDoDat.ToString & "-06-30")
+            ' P1 and A1 both end at the cut-off date itself.
+            Dim DoDatTekuceGo As Date = DoDat
             GodinaDoDat = Year(Me.txtDoDat.Text)
             Dim DoDatProsleGo As Date = CDate(GodinaDoDat.ToString & "-12-31")
 
@@ -385,7 +385,7 @@ Public Class InterimForm
             Dim OdDat As Date = CDate(GodinaDoDat.ToString & "-01-01")
             Dim DoDat As Date = CDate(txtDoDat.Text)
             GodinaDoDat = Year(txtDoDat.Text)
-            Dim DoDatTekuceGo As Date = CDate(GodinaDoDat.ToString & "-06-30")
+            Dim DoDatTekuceGo As Date = DoDat
 
             Dim OdDatPeriod As Date = CDate("2000-01-01")
             Dim DoDatPeriod As Date = CDate("2029-12-31")
