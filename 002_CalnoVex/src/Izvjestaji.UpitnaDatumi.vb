@@ -337,10 +337,10 @@ Partial Public Class UpitnaDatumiFrom
         Dim SQL As String = ""
         Dim cmdSQL As SqlCommand
 
-        ' ExecuteScalar returns only the first row's value. There is no project filter, so if
-        ' several projects budget the same source for one year, only one row counts. When no row
-        ' matches, nothing is returned. If any quarter is NULL, the whole sum is NULL.
-        SQL = "SELECT Q1 + Q2 + Q3 + Q4 AS IZNOS "
+        ' All matching rows are summed. There is no project filter, so if several projects
+        ' budget the same source for one year, every row counts. When no row matches, the sum is
+        ' NULL. A row with any NULL quarter is left out of the sum.
+        SQL = "SELECT SUM(Q1 + Q2 + Q3 + Q4) AS IZNOS "
         SQL = SQL & "FROM dbo.tblBudget "
         SQL = SQL & "WHERE (Konto = @IzvorID) AND (Godina = @Godina) "
 
@@ -399,9 +399,9 @@ Partial Public Class UpitnaDatumiFrom
         Dim SQL As String = ""
         Dim cmdSQL As SqlCommand
 
-        ' As with the source plan, only the first matching row is used, and there is no project
+        ' As with the source plan, all matching rows are summed, and there is no project
         ' filter.
-        SQL = "SELECT Q1 + Q2 + Q3 + Q4 AS IZNOS "
+        SQL = "SELECT SUM(Q1 + Q2 + Q3 + Q4) AS IZNOS "
         SQL = SQL & "FROM dbo.tblBudgetKategorije  "
         SQL = SQL & "WHERE (KategorijaID = @KategorijaID) AND (Godina = @Godina) "
 
