@@ -119,7 +119,7 @@ Partial Public Class IzvjestajiEvaluacija_DS
             MyBase.Columns.Add(Me.columnJPU_PO)
             Me.columnJPU_BB = New Global.System.Data.DataColumn("JPU_BB", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnJPU_BB)
-            Me.columnJP2_PO.Caption = "JP21_PO"
+            Me.columnJP2_PO.Caption = "JP2_PO"
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
