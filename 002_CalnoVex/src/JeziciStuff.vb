@@ -15,6 +15,7 @@ Module JeziciStuff
         mStream = mRezurs.GetManifestResourceStream(mFilename)
 
         Dim drReader As New StreamReader(mStream)
+        Try
 
         Dim drUnos As String = ""
         mColJezici = New Hashtable
@@ -27,12 +28,13 @@ Module JeziciStuff
                 mColJezici.Add(mPodatak(0), mPodatak(1))
             End If
         Loop
+        Finally
+            mStream.Close()
+            mStream.Dispose()
 
-        mStream.Close()
-        mStream.Dispose()
-
-        drReader.Close()
-        drReader.Dispose()
+            drReader.Close()
+            drReader.Dispose()
+        End Try
     End Sub
 
     Friend Sub RefreshColJezici2()
