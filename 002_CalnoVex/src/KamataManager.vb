@@ -414,7 +414,6 @@ Public Class KamataManager
         Me.Close()
     End Sub
     Private Sub cmdRefresh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdRefresh.Click
-        If LV.SelectedItems.Count = 0 Then Exit Sub
         PopulateLV()
     End Sub
 
