@@ -921,18 +921,13 @@ Public Class KarticeForm
 
         For Counter = 0 To dt.Rows.Count - 1
             OK = False
-            ' When every listed project is checked, rows are kept without any comparison. This
-            ' includes rows whose project is not in the list.
-            If LVProjects.Items.Count = LVProjects.CheckedItems.Count Then
-                OK = True
-            Else
-                For Counter2 = 0 To LVProjects.CheckedItems.Count - 1
-                    If dt.Rows.Item(Counter).Item("PROJECTID") = LVProjects.CheckedItems.Item(Counter2).Text Then
-                        OK = True
-                        Exit For
-                    End If
-                Next
-            End If
+            ' A row is kept only when its project is one of the checked projects.
+            For Counter2 = 0 To LVProjects.CheckedItems.Count - 1
+                If dt.Rows.Item(Counter).Item("PROJECTID") = LVProjects.CheckedItems.Item(Counter2).Text Then
+                    OK = True
+                    Exit For
+                End If
+            Next
             If OK = True Then
                 xDR = xDT.NewRow
                 xDR.Item("SUPER") = dt.Rows.Item(Counter).Item("PartnerID")
@@ -1013,16 +1008,12 @@ Public Class KarticeForm
 
         For Counter = 0 To dt.Rows.Count - 1
             OK = False
-            If LVProjects.Items.Count = LVProjects.CheckedItems.Count Then
-                OK = True
-            Else
-                For Counter2 = 0 To LVProjects.CheckedItems.Count - 1
-                    If dt.Rows.Item(Counter).Item("PROJECTID") = LVProjects.CheckedItems.Item(Counter2).Text Then
-                        OK = True
-                        Exit For
-                    End If
-                Next
-            End If
+            For Counter2 = 0 To LVProjects.CheckedItems.Count - 1
+                If dt.Rows.Item(Counter).Item("PROJECTID") = LVProjects.CheckedItems.Item(Counter2).Text Then
+                    OK = True
+                    Exit For
+                End If
+            Next
 
             If OK = True Then
                 xDR = xDT.NewRow
@@ -1466,7 +1457,7 @@ Public Class KarticeForm
         strSQL += " dbo.tblGkMaster ON dbo.tblKonta.Konto = dbo.tblGkMaster.KONTO INNER JOIN " & vbCrLf
         strSQL += " dbo.tblPartners ON dbo.tblGkMaster.PartnerID = dbo.tblPartners.PartnerID INNER JOIN " & vbCrLf
         strSQL += " dbo.tblProjects ON dbo.tblGkMaster.ProjectID = dbo.tblProjects.ProjectID " & vbCrLf
-        strSQL += " WHERE (dbo.tblGkMaster.POTRAZUJE > 0) AND (dbo.tblKonta.KontoTypeID = @Tip) "
+        strSQL += " WHERE (dbo.tblGkMaster.Knjizeno = 1) AND (dbo.tblGkMaster.POTRAZUJE > 0) AND (dbo.tblKonta.KontoTypeID = @Tip) "
         If OBV = False Then
             strSQL += " AND (dbo.tblGkMaster.DATDOK <= @DoDat) "
         Else
@@ -1485,7 +1476,7 @@ Public Class KarticeForm
         strSQL += " dbo.tblGkMaster ON dbo.tblKonta.Konto = dbo.tblGkMaster.KONTO INNER JOIN " & vbCrLf
         strSQL += " dbo.tblPartners ON dbo.tblGkMaster.PartnerID = dbo.tblPartners.PartnerID INNER JOIN " & vbCrLf
         strSQL += " dbo.tblProjects ON dbo.tblGkMaster.ProjectID = dbo.tblProjects.ProjectID " & vbCrLf
-        strSQL += " WHERE (dbo.tblGkMaster.POTRAZUJE < 0) AND (dbo.tblGkMaster.TRANS = 5 OR dbo.tblGkMaster.TRANS = 55) AND (dbo.tblKonta.KontoTypeID = 3 OR dbo.tblKonta.KontoTypeID = 4) "
+        strSQL += " WHERE (dbo.tblGkMaster.Knjizeno = 1) AND (dbo.tblGkMaster.POTRAZUJE < 0) AND (dbo.tblGkMaster.TRANS = 5 OR dbo.tblGkMaster.TRANS = 55) AND (dbo.tblKonta.KontoTypeID = 3 OR dbo.tblKonta.KontoTypeID = 4) "
         If OBV = False Then
             strSQL += " AND (dbo.tblGkMaster.DATDOK <= @DoDat) "
         Else
@@ -1532,7 +1523,7 @@ Public Class KarticeForm
         strSQL += " dbo.tblGkMaster ON dbo.tblKonta.Konto = dbo.tblGkMaster.KONTO INNER JOIN " & vbCrLf
         strSQL += " dbo.tblPartners ON dbo.tblGkMaster.PartnerID = dbo.tblPartners.PartnerID INNER JOIN " & vbCrLf
         strSQL += " dbo.tblProjects ON dbo.tblGkMaster.ProjectID = dbo.tblProjects.ProjectID " & vbCrLf
-        strSQL += " WHERE (dbo.tblGkMaster.POTRAZUJE > 0) AND (dbo.tblGkMaster.TRANS = 5 OR dbo.tblGkMaster.TRANS = 55) AND (dbo.tblKonta.KontoTypeID = 3 OR dbo.tblKonta.KontoTypeID = 4) "
+        strSQL += " WHERE (dbo.tblGkMaster.Knjizeno = 1) AND (dbo.tblGkMaster.POTRAZUJE > 0) AND (dbo.tblGkMaster.TRANS = 5 OR dbo.tblGkMaster.TRANS = 55) AND (dbo.tblKonta.KontoTypeID = 3 OR dbo.tblKonta.KontoTypeID = 4) "
         If OBV = False Then
             strSQL += " AND (dbo.tblGkMaster.DATDOK <= @DoDat) "
         Else
@@ -1540,13 +1531,13 @@ Public Class KarticeForm
         End If
         strSQL += " AND (dbo.tblGkMaster.PartnerID IN (" & ParamPartneri & ")) AND (dbo.tblGkMaster.ProjectID IN (" & ParamProjekti & ")) " & vbCrLf
         strSQL += " UNION ALL " & vbCrLf
-        strSQL += " SELECT dbo.tblGkMaster.ID, ISNULL(dbo.tblGkMaster.UgovorID,0) AS UgovorID, dbo.tblGkMaster.KONTO, dbo.tblGkMaster.ProjectID, dbo.tblGkMaster.PartnerID, 0.00 AS RAC, -dbo.tblGkMaster.POTRAZUJE AS UPL, " & vbCrLf
+        strSQL += " SELECT dbo.tblGkMaster.ID, ISNULL(dbo.tblGkMaster.UgovorID,0) AS UgovorID, CASE WHEN LEFT(dbo.tblGkMaster.KONTO,1)<=3 THEN '1. U Bilansu' ELSE '2. Van Bilansa' END AS KONTO, dbo.tblGkMaster.ProjectID, dbo.tblGkMaster.PartnerID, 0.00 AS RAC, -dbo.tblGkMaster.POTRAZUJE AS UPL, " & vbCrLf
         strSQL += " dbo.tblGkMaster.OPISLOC, dbo.tblGkMaster.DOK, dbo.tblGkMaster.DATDOK, dbo.tblProjects.ProjectShortName, dbo.tblPartners.PartnerName, 0.00 AS ZAT, 0.00 AS NEZATRAC, 0.00 AS NEZATUPL, 0.00 AS SALDO, dbo.tblGkMaster.VNID + N'-' + CAST(dbo.tblGkMaster.NALOG as nvarchar) AS NALOG " & vbCrLf
         strSQL += " FROM dbo.tblKonta INNER JOIN " & vbCrLf
         strSQL += " dbo.tblGkMaster ON dbo.tblKonta.Konto = dbo.tblGkMaster.KONTO INNER JOIN " & vbCrLf
         strSQL += " dbo.tblPartners ON dbo.tblGkMaster.PartnerID = dbo.tblPartners.PartnerID INNER JOIN " & vbCrLf
         strSQL += " dbo.tblProjects ON dbo.tblGkMaster.ProjectID = dbo.tblProjects.ProjectID " & vbCrLf
-        strSQL += " WHERE (dbo.tblGkMaster.POTRAZUJE < 0) AND (dbo.tblKonta.KontoTypeID = @Tip) "
+        strSQL += " WHERE (dbo.tblGkMaster.Knjizeno = 1) AND (dbo.tblGkMaster.POTRAZUJE < 0) AND (dbo.tblKonta.KontoTypeID = @Tip) "
         If OBV = False Then
             strSQL += " AND (dbo.tblGkMaster.DATDOK <= @DoDat) "
         Else
