@@ -95,7 +95,7 @@ Partial Class KreditiObavezePotrazivanjaForm
     Me.txtNalogPotrazivanja.BackColor = System.Drawing.Color.White
     Me.txtNalogPotrazivanja.DefaultNumber = 0.0R
     Me.txtNalogPotrazivanja.EnterFocusColor = System.Drawing.Color.FromArgb(CType(CType(181, Byte), Integer), CType(CType(190, Byte), Integer), CType(CType(214, Byte), Integer))
-    Me.txtNalogPotrazivanja.InputDataType = CalnoVex.ELTextVS8.TipPodataka.Tekst
+    Me.txtNalogPotrazivanja.InputDataType = CalnoVex.ELTextVS8.TipPodataka.Brojevi
     Me.txtNalogPotrazivanja.LeaveFocusColor = System.Drawing.Color.White
     Me.txtNalogPotrazivanja.Location = New System.Drawing.Point(191, 88)
     Me.txtNalogPotrazivanja.MandatoryErrorText = Nothing
