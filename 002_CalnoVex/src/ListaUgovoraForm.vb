@@ -416,8 +416,8 @@ Public Class ListaUgovoraForm
         parP = New SqlParameter("@DoDat", SqlDbType.SmallDateTime)
         parP.Value = txtDoDat.Text
         cmdP.Parameters.Add(parP)
-        ' The whole checked-ID list travels in this one parameter and must fit in 4000 characters.
-        parP = New SqlParameter("@NIZTENDERA", SqlDbType.NVarChar, 4000)
+        ' The whole checked-ID list travels in this one parameter, sent as nvarchar(max).
+        parP = New SqlParameter("@NIZTENDERA", SqlDbType.NVarChar, -1)
         parP.Value = RelatedID
         cmdP.Parameters.Add(parP)
         Dim da As SqlDataAdapter

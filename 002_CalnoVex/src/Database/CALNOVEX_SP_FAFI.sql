@@ -93,7 +93,7 @@ GO
 -- items of a list (fixed asset cards and others).
 IF OBJECT_ID(N'dbo.fn_SplitInputValues', N'IF') IS NOT NULL DROP FUNCTION dbo.fn_SplitInputValues
 GO
-CREATE FUNCTION dbo.fn_SplitInputValues (@Niz nvarchar(4000))
+CREATE FUNCTION dbo.fn_SplitInputValues (@Niz nvarchar(max))
 RETURNS TABLE
 AS
 RETURN
