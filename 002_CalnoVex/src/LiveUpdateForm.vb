@@ -138,6 +138,10 @@ Public Class LiveUpdateForm
       ret = True
     End If
 
+    If ret = False Then
+      Return ret
+    End If
+
     'switch.exe
     NazivFile = "switch.exe"
     If File.Exists(My.Application.Info.DirectoryPath & "\" & NazivFile) = False Then
@@ -183,8 +187,10 @@ Public Class LiveUpdateForm
     Dim ret As Boolean = False
     lblProgress.Text = "Obrađujem Zip..."
     lblProgress.Refresh()
+    Dim FS As FileStream = Nothing
+    Dim FClass As System.IO.FileStream = Nothing
     Try
-      Dim FS As New FileStream(TempPath & NazivZipFile, FileMode.Open)
+      FS = New FileStream(TempPath & NazivZipFile, FileMode.Open)
       Dim ZS As New ZipInputStream(FS)
       Dim ZE As ZipEntry
       ZE = ZS.GetNextEntry()
@@ -206,7 +212,7 @@ Public Class LiveUpdateForm
 
         Dim BufferSize As Integer = 2048
         Dim Buffer(BufferSize) As Byte
-        Dim FClass As System.IO.FileStream = File.Create(FileDiskName)
+        FClass = File.Create(FileDiskName)
         BufferSize = ZS.Read(Buffer, 0, Buffer.Length)
         Do While (BufferSize > 0)
           FClass.Write(Buffer, 0, BufferSize)
@@ -221,6 +227,12 @@ Public Class LiveUpdateForm
       ret = True
     Catch ex As Exception
       ret = False
+      If FClass IsNot Nothing Then
+        FClass.Close()
+      End If
+      If FS IsNot Nothing Then
+        FS.Close()
+      End If
       lblProgress.Text = ""
       lblProgress.Refresh()
       lblTip.Text = "Greška kod obrade Zip datoteke: " & ex.ToString
@@ -236,6 +248,9 @@ Public Class LiveUpdateForm
     Try
       Process.Start(ApplicationPath & "switch.exe")
     Catch ex As Exception
+      lblTip.Text = ex.Message
+      lblTip.Refresh()
+      Exit Sub
 
     End Try
 
@@ -248,7 +263,7 @@ Public Class LiveUpdateForm
     Dim ret As String
     Dim Myrequest As HttpWebRequest = WebRequest.Create(URLFajl)
     Dim myproxy As New System.Net.WebProxy
-    WebProxy.GetDefaultProxy()
+    myproxy = WebProxy.GetDefaultProxy()
     Myrequest.Proxy = myproxy
     Dim Myresponse As HttpWebResponse = Myrequest.GetResponse()
     Dim br As System.IO.Stream, fs As System.IO.FileStream
@@ -262,7 +277,7 @@ Public Class LiveUpdateForm
     Dim kolicinaDownBytes As Long = Myresponse.ContentLength
     PG1.Visible = True
     PG1.Value = 0
-    PG1.Maximum = kolicinaDownBytes
+    If kolicinaDownBytes > 0 Then PG1.Maximum = kolicinaDownBytes
     Try
       If File.Exists(Szinenjo & SnimljenoIme) Then
         File.Delete(Szinenjo & SnimljenoIme)
@@ -270,6 +285,7 @@ Public Class LiveUpdateForm
     Catch ex As Exception
       Greska = "Nemate pravo pisanja po disku"
       ret = Greska
+      Myresponse.Close()
       Return ret
     End Try
     Try
@@ -370,10 +386,10 @@ Public Class LiveUpdateForm
 
     If MajorVerzija2 > MajorVerzija1 Then
       ret = True
-    Else
+    ElseIf MajorVerzija2 = MajorVerzija1 Then
       If MinorVerzija2 > MinorVerzija1 Then
         ret = True
-      Else
+      ElseIf MinorVerzija2 = MinorVerzija1 Then
         If BuildVerzija2 > BuildVerzija1 Then
           ret = True
         End If
