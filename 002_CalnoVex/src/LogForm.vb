@@ -112,7 +112,7 @@ Public Class LogForm
         cmd.CommandType = CommandType.Text
 
         If LB.SelectedItems(0).Index <> 0 Then
-            Dim datumOd As DateTime = DateAdd(DateInterval.Day, -1, CDate(LB.SelectedItems(0).Text))
+            Dim datumOd As DateTime = CDate(LB.SelectedItems(0).Text)
             Dim datumDo As DateTime = DateAdd(DateInterval.Day, 1, CDate(LB.SelectedItems(0).Text))
 
             prm = New SqlClient.SqlParameter("@DatumOD", SqlDbType.SmallDateTime)
