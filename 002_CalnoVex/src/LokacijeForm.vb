@@ -244,16 +244,16 @@ Public Class LokacijeForm
         If e.Column = lvwColumnSorter.SortColumn Then
             'Toggle the sort order for this column.
             If lvwColumnSorter.Order = SortOrder.Ascending Then
-                ' Clicking the same column again switches between Ascending and None. A newly
-                ' clicked column starts at None.
-                lvwColumnSorter.Order = SortOrder.None
+                ' Clicking the same column again switches between Ascending and Descending. A newly
+                ' clicked column starts at Ascending.
+                lvwColumnSorter.Order = SortOrder.Descending
             Else
                 lvwColumnSorter.Order = SortOrder.Ascending
             End If
         Else
             'Set the column number that is to be sorted.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = SortOrder.None
+            lvwColumnSorter.Order = SortOrder.Ascending
         End If
 
         'Perform the sort with these new sort options.
