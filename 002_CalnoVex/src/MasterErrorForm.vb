@@ -294,6 +294,7 @@ Public Class MasterErrorForm
                 If NullToNula(dt.Rows(i).Item("IzvorID")) = 0 Then dt.Rows(i).Item("IzvorID") = 0
                 If IsDBNull(dt.Rows(i).Item("ProjectID")) = True Then dt.Rows(i).Item("ProjectID") = -1
                 If NullToNula(dt.Rows(i).Item("UgovorID")) = 0 Then dt.Rows(i).Item("UgovorID") = 0
+                If NullToNula(dt.Rows(i).Item("Duguje")) = 0 Then dt.Rows(i).Item("Duguje") = 0
                 ipID = "Nalog " & dt.Rows(i).Item("VNID") & "-" & dt.Rows(i).Item("NALOG") & " " & JeziciStuff.LoadRes(88, -1) & ":" & FormatNumber(dt.Rows(i).Item("DUGUJE"), 2) & " " & JeziciStuff.LoadRes(89, -1) & ":" & FormatNumber(dt.Rows(i).Item("POTRAZUJE"), 2) & " (" & NullToPrazno(dt.Rows(i).Item("OPISLOC")) & "): "
 
                 'Faktura a nema aktivnost
