@@ -528,11 +528,12 @@ Partial Public Class MojaFirmaForm
 
         Try
             ' A failed save, including text that will not convert to a parameter's Int or Float
-            ' type, only shows the exception text. The method then carries on: the registry
-            ' options are still written and the form still closes.
+            ' type, shows the exception text. The method then returns: the registry
+            ' options are not written and the form stays open.
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         Finally
             cmd.Dispose()
         End Try
@@ -560,7 +561,7 @@ Partial Public Class MojaFirmaForm
             cRegistryPath.Close()
         End If
 
-        ' These calls run whether or not the stored procedure succeeded.
+        ' These calls run only after the stored procedure succeeded.
         RefreshMojaFirma()
         MainForm.TitleMainForme()
         MainForm.UserRights()
