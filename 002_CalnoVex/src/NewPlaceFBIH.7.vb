@@ -6,10 +6,10 @@ Partial Public Class NewPlaceFBIH
     Friend Sub LoadSta(ByVal StaID As Object)
         Dim Sql As String = ""
 
-        ' The INNER JOIN returns no row when ZaposleniID has no matching tblUsers row, and the
-        ' form then behaves as if the line did not exist.
+        ' The LEFT JOIN still returns the line when ZaposleniID has no matching tblUsers row;
+        ' GODINE is then NULL.
         Sql = "SELECT dbo.tblNewPlaSta_FBIH.*, dbo.tblUsers.GODINE FROM dbo.tblNewPlaSta_FBIH "
-        Sql = Sql & " INNER JOIN dbo.tblUsers ON dbo.tblUsers.UserID=dbo.tblNewPlaSta_FBIH.ZaposleniID "
+        Sql = Sql & " LEFT JOIN dbo.tblUsers ON dbo.tblUsers.UserID=dbo.tblNewPlaSta_FBIH.ZaposleniID "
         Sql = Sql & " WHERE dbo.tblNewPlaSta_FBIH.PLSID=@StaID"
 
         Dim dbCommand As New SqlCommand(Sql, AppGetDB())
