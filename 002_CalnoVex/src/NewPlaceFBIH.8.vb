@@ -90,7 +90,7 @@ Partial Public Class NewPlaceFBIH
 
         ' Regular pay is the share of the monthly hour fund worked, times the coefficient and the
         ' base. Example: 160 of 176 hours, coefficient 2.5 and base 500 give 1136.36.
-        mRedIznos = ((mRedSati / mFondSati) * mKoef) * mOsnovica
+        mRedIznos = If(mFondSati = 0, 0, ((mRedSati / mFondSati) * mKoef) * mOsnovica)
         ' FormatNumber returns text, and assigning it back to the Double rounds to cents, so later
         ' sums use the same values the screen shows.
         mRedIznos = FormatNumber(mRedIznos, 2)
@@ -98,11 +98,11 @@ Partial Public Class NewPlaceFBIH
 
         ' The rate is a percentage of the hourly value. Example: a rate of 150 pays each hour at
         ' one and a half times its regular value.
-        mVanIznos = ((mVanSati / mFondSati) * mKoef) * mOsnovica * mVanStopa / 100
+        mVanIznos = If(mFondSati = 0, 0, ((mVanSati / mFondSati) * mKoef) * mOsnovica * mVanStopa / 100)
         mVanIznos = FormatNumber(mVanIznos, 2)
         txtVanIznos.Text = FormatNumber(mVanIznos, 2)
 
-        mBolIznos = ((mBolSati / mFondSati) * mKoef) * mOsnovica * mBolStopa / 100
+        mBolIznos = If(mFondSati = 0, 0, ((mBolSati / mFondSati) * mKoef) * mOsnovica * mBolStopa / 100)
         mBolIznos = FormatNumber(mBolIznos, 2)
         txtBolIznos.Text = FormatNumber(mBolIznos, 2)
 
