@@ -63,7 +63,7 @@ Public Class ODBCForm
             Progress.Value = Progress.Maximum
             ' Creates the key if it is missing and ignores any failure, then reopens it with write
             ' access.
-            Try : SQLReg = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(gRegistryName) : Catch : End Try
+            Try : SQLReg = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(gRegistryName) : SQLReg.Close() : Catch : End Try
             SQLReg = Microsoft.Win32.Registry.CurrentUser.OpenSubKey(gRegistryName, True)
             ApplicationPath = Application.ExecutablePath
 
@@ -94,7 +94,7 @@ Public Class ODBCForm
             gSQLPassword = txtSQLPassword.Text
             gSQLConnType = SQLServerConnectionType
 
-            Label2.Text = "Please call technical support. You can not continue working."
+            Label2.Text = "The database was created successfully."
             lblProgress.Text = "Initialisation of Data Completed"
             ' Busy-waits about two seconds on the UI thread so the completion message stays
             ' visible before the form closes.
