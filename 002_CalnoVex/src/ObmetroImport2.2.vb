@@ -216,8 +216,8 @@ Partial Public Class ObmetroImport2
         Dim XMLDokument As New XmlDocument
 
         Try
-            ' Loading is the only guarded step. Exceptions from the date conversions below
-            ' propagate to the caller.
+            ' Loading is guarded here. A period date that does not parse is shown as its raw
+            ' text.
             XMLDokument.Load(FullXMLDatoteka)
         Catch ex As Exception
             Naziv = ""
@@ -235,12 +235,18 @@ Partial Public Class ObmetroImport2
                 ElseIf NodeList.Name = "period-from" Then
                     ' With Option Strict Off, InnerText is converted to Date using the current
                     ' culture.
-                    Datum = NodeList.InnerText
-                    strNode = FormatDateTime(Datum, DateFormat.ShortDate)
+                    If Date.TryParse(NodeList.InnerText, Datum) Then
+                        strNode = FormatDateTime(Datum, DateFormat.ShortDate)
+                    Else
+                        strNode = NodeList.InnerText
+                    End If
                 ElseIf NodeList.Name = "period-to" Then
-                    Datum = NodeList.InnerText
                     ' If period-from is missing, the period starts with " - ".
-                    strNode = strNode & " - " & FormatDateTime(Datum, DateFormat.ShortDate)
+                    If Date.TryParse(NodeList.InnerText, Datum) Then
+                        strNode = strNode & " - " & FormatDateTime(Datum, DateFormat.ShortDate)
+                    Else
+                        strNode = strNode & " - " & NodeList.InnerText
+                    End If
                 End If
             Next Node
         Next NodeList
