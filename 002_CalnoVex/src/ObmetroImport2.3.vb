@@ -261,7 +261,12 @@ Partial Public Class ObmetroImport2
                         V_PL_NEP_BD_Dio = CDec(innerNode("bd-non-reusable-amount").InnerText.ToString().Replace(".", ","))
                         V_PL_POV_FBIH_Dio = CDec(innerNode("fbih-reusable-amount").InnerText.ToString().Replace(".", ","))
                         V_PL_POV_RS_Dio = CDec(innerNode("rs-reusable-amount").InnerText.ToString().Replace(".", ","))
-                        V_PL_POV_BD_Dio = CDec(innerNode("bd-non-reusable-amount").InnerText.ToString().Replace(".", ","))
+                        ' A report without bd-reusable-amount has no reusable amount for BD.
+                        If innerNode("bd-reusable-amount") Is Nothing Then
+                            V_PL_POV_BD_Dio = 0
+                        Else
+                            V_PL_POV_BD_Dio = CDec(innerNode("bd-reusable-amount").InnerText.ToString().Replace(".", ","))
+                        End If
                         V_ZS_Dio = CDec(innerNode("final-amount").InnerText.ToString().Replace(".", ","))
                         For Each innerInnerNode As XmlNode In innerNode
                             ' The category code comes from the last packaged-waste-category child
@@ -416,7 +421,7 @@ Partial Public Class ObmetroImport2
             cmdInsert.CommandType = CommandType.Text
             cmdInsert.Parameters.AddWithValue("@PartnerID", sPartnerID)
             ' The partner's city becomes LocationID for the new case.
-            iLocationID = NullToPrazno(cmdInsert.ExecuteScalar())
+            iLocationID = NullToNula(cmdInsert.ExecuteScalar())
             cmdInsert.Dispose()
             ' The rate for the year goes into A_KOEF_NAC. For example, 2014 gives 0.2. Every year
             ' from 2016 on, any year before 2012, and a year of 0 (no document-year text) all get
