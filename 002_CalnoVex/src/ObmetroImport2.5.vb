@@ -1,5 +1,6 @@
 Imports System.Xml
 Imports System.Data.SqlClient
+Imports System.Globalization
 
 Partial Public Class ObmetroImport2
     Inherits System.Windows.Forms.Form
@@ -132,7 +133,7 @@ Partial Public Class ObmetroImport2
             sc = New SqlCommand(sSQL, AppGetDB)
             sc.CommandType = CommandType.Text
             sc.Parameters.AddWithValue("@PartnerID", sPartnerID)
-            iPartnerLocationID = NullToPrazno(sc.ExecuteScalar)
+            iPartnerLocationID = NullToNula(sc.ExecuteScalar)
             sc.Dispose()
             ' =================================================================================================================
             ' INSERT NEW TENDER
@@ -190,8 +191,7 @@ Partial Public Class ObmetroImport2
 
 
             scp = New SqlParameter("@TenderID", SqlDbType.Int) : scp.Direction = ParameterDirection.Output : sc.Parameters.Add(scp)
-            ' An insert failure is reported in the status, and the item loop still runs
-            ' afterwards.
+            ' An insert failure is reported in the status, and the import stops there.
             Try
                 sc.ExecuteNonQuery()
                 iTenderID = sc.Parameters("@TenderID").Value
@@ -199,6 +199,8 @@ Partial Public Class ObmetroImport2
                 sc.Dispose()
             Catch ex As Exception
                 sImportStatus = sImportStatus & "GREŠKA: " & ex.Message & vbNewLine
+                sc.Dispose()
+                Return sImportStatus
             End Try
             For Each item As XmlNode In xmlDoc.DocumentElement.ChildNodes
                 For Each subItem As XmlNode In item
@@ -211,10 +213,10 @@ Partial Public Class ObmetroImport2
                                 If itemData.Name = "electronic-waste-grade" Then
                                     ' Spaces are removed from the code, and the group is the text
                                     ' before the first dot: " 1 .2" becomes "1.2" with group "1".
-                                    ' A code without a dot makes Substring throw, outside any Try.
+                                    ' A code without a dot is its own group.
                                     sKOD = itemData("code").InnerText.Trim.Replace(" ", "")
                                     iIndex = sKOD.IndexOf(".")
-                                    sGRP = sKOD.Substring(0, iIndex)
+                                    If iIndex >= 0 Then sGRP = sKOD.Substring(0, iIndex) Else sGRP = sKOD
                                 End If
                             Next
                             ' INSERT EE
@@ -246,21 +248,19 @@ Partial Public Class ObmetroImport2
                             scp = New SqlParameter("@TarifniBroj", SqlDbType.NVarChar, 20) : scp.Value = sEE_TarifniBroj : sc.Parameters.Add(scp)
                             ' Weight is always stored as zero on import.
                             scp = New SqlParameter("@Tezina", SqlDbType.Decimal) : scp.Value = 0D : sc.Parameters.Add(scp)
-                            ' Amounts are passed as text with dots swapped for commas, so their
-                            ' conversion relies on a comma decimal separator. A missing amount
-                            ' element throws while the parameters are built, before the Try below,
-                            ' and ends the whole import.
-                            scp = New SqlParameter("@PocStanje", SqlDbType.Decimal) : scp.Value = subItem("initial-amount").InnerText.Replace(".", ",") : sc.Parameters.Add(scp)
-                            scp = New SqlParameter("@Uvezeno", SqlDbType.Decimal) : scp.Value = subItem("imported-amount").InnerText.Replace(".", ",") : sc.Parameters.Add(scp)
-                            scp = New SqlParameter("@Proizvedeno", SqlDbType.Decimal) : scp.Value = subItem("manufactured-amount").InnerText.Replace(".", ",") : sc.Parameters.Add(scp)
-                            scp = New SqlParameter("@Izvezeno", SqlDbType.Decimal) : scp.Value = subItem("exported-amount").InnerText.Replace(".", ",") : sc.Parameters.Add(scp)
-                            scp = New SqlParameter("@PlasiranoFBIH", SqlDbType.Decimal) : scp.Value = subItem("fbih-placed").InnerText.Replace(".", ",") : sc.Parameters.Add(scp)
-                            scp = New SqlParameter("@PlasiranoRS", SqlDbType.Decimal) : scp.Value = subItem("rs-placed").InnerText.Replace(".", ",") : sc.Parameters.Add(scp)
-                            scp = New SqlParameter("@PlasiranoBD", SqlDbType.Decimal) : scp.Value = subItem("bd-placed").InnerText.Replace(".", ",") : sc.Parameters.Add(scp)
-                            scp = New SqlParameter("@ZakStanje", SqlDbType.Decimal) : scp.Value = subItem("final-amount").InnerText.Replace(".", ",") : sc.Parameters.Add(scp)
-                            ' A failed row is recorded in the status and the remaining items are
-                            ' still inserted.
+                            ' Amounts are passed as text with dots swapped for the current
+                            ' decimal separator. A failed row, including one with a missing
+                            ' amount element, is recorded in the status and the remaining items
+                            ' are still inserted.
                             Try
+                                scp = New SqlParameter("@PocStanje", SqlDbType.Decimal) : scp.Value = subItem("initial-amount").InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator) : sc.Parameters.Add(scp)
+                                scp = New SqlParameter("@Uvezeno", SqlDbType.Decimal) : scp.Value = subItem("imported-amount").InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator) : sc.Parameters.Add(scp)
+                                scp = New SqlParameter("@Proizvedeno", SqlDbType.Decimal) : scp.Value = subItem("manufactured-amount").InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator) : sc.Parameters.Add(scp)
+                                scp = New SqlParameter("@Izvezeno", SqlDbType.Decimal) : scp.Value = subItem("exported-amount").InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator) : sc.Parameters.Add(scp)
+                                scp = New SqlParameter("@PlasiranoFBIH", SqlDbType.Decimal) : scp.Value = subItem("fbih-placed").InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator) : sc.Parameters.Add(scp)
+                                scp = New SqlParameter("@PlasiranoRS", SqlDbType.Decimal) : scp.Value = subItem("rs-placed").InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator) : sc.Parameters.Add(scp)
+                                scp = New SqlParameter("@PlasiranoBD", SqlDbType.Decimal) : scp.Value = subItem("bd-placed").InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator) : sc.Parameters.Add(scp)
+                                scp = New SqlParameter("@ZakStanje", SqlDbType.Decimal) : scp.Value = subItem("final-amount").InnerText.Replace(".", CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator) : sc.Parameters.Add(scp)
                                 sc.ExecuteNonQuery()
                             Catch ex As Exception
                                 sImportStatus = sImportStatus & "GREŠKA: " & ex.Message & vbNewLine
