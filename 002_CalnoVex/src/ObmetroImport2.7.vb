@@ -162,7 +162,7 @@ Partial Public Class ObmetroImport2
         MyCommand = New SqlClient.SqlCommand(sSQL, AppGetDB)
         MyCommand.CommandType = CommandType.Text
         MyCommand.Parameters.AddWithValue("@PartnerID", PartnerID)
-        ReporterLocationID = NullToPrazno(MyCommand.ExecuteScalar)
+        ReporterLocationID = NullToNula(MyCommand.ExecuteScalar)
         MyCommand.Dispose()
 
         sSQL = ""
