@@ -138,7 +138,7 @@ Partial Public Class ObmetroImport2
         oCmd.CommandType = CommandType.Text
         oCmd.Parameters.AddWithValue("@PartnerID", vsPartnerID)
         ' The partner's city is stored as the case location.
-        vnPartnerCityID = NullToPrazno(oCmd.ExecuteScalar())
+        vnPartnerCityID = NullToNula(oCmd.ExecuteScalar())
         oCmd.Dispose()
 
         vsSQL = ""
