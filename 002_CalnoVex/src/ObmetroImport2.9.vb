@@ -142,10 +142,10 @@ Partial Public Class ObmetroImport2
                     End If
                 ElseIf xmlNodeMain.Name = "items" Then
                     If xmlNodeSub.Name = "item" Then
-                        ' The dot becomes a comma before CDec, which parses with the current
-                        ' culture; this relies on a comma decimal separator, e.g. "1234.5" becomes
-                        ' "1234,5" and reads as 1234.5.
-                        decK_UK = decK_UK + CDec(xmlNodeSub("fbih-placed").InnerText.ToString.Replace(".", ","))
+                        ' A comma becomes a dot and the text is parsed with the invariant
+                        ' culture, so either separator reads as decimal, e.g. "1234.5" and
+                        ' "1234,5" both read as 1234.5.
+                        decK_UK = decK_UK + Decimal.Parse(xmlNodeSub("fbih-placed").InnerText.ToString.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
                     End If
                 End If
             Next
@@ -175,7 +175,7 @@ Partial Public Class ObmetroImport2
         sqlCMD.CommandType = CommandType.Text
         ' The partner id is kept as a string and converted to Int when the command runs.
         sqlCMD.Parameters.Add("@PartnerID", SqlDbType.Int).Value = sPartnerID
-        iLocationID = NullToPrazno(sqlCMD.ExecuteScalar())
+        iLocationID = NullToNula(sqlCMD.ExecuteScalar())
         sqlCMD.Dispose()
         strSQL = ""
         strSQL &= " INSERT INTO tblTenderiKupci (OBMETRO,ProjectID,WBCODE,NazivLoc,NazivEng,PartnerID,LocationID,"
