@@ -92,7 +92,7 @@ Public Class ObrJediniceForm
         txtObrJedID.Text = ""
         txtNazivLoc.Text = ""
         txtNazivEng.Text = ""
-       
+        lblCode.Text = ""
 
     End Sub
     Private Sub LoadFields()
@@ -277,6 +277,7 @@ Public Class ObrJediniceForm
             ' The output value is read after ExecuteNonQuery and before the command is disposed;
             ' currid is then used to reselect the saved row.
             currid = CInt(cmd.Parameters.Item("@ObrJedID").Value)
+            txtObrJedID.Text = CStr(currid)
         Else
             currid = CInt(lblCode.Text)
         End If
