@@ -238,7 +238,7 @@ Partial Public Class OptionsForm
 
             ph = ""
 
-            mnd = CInt(DateDiff(DateInterval.Day, mindate, ds.Tables(0).Rows(i).Item("Received")))
+            If NullToPrazno(ds.Tables(0).Rows(i).Item("Received")) = "" Then mnd = 0 Else mnd = CInt(DateDiff(DateInterval.Day, mindate, ds.Tables(0).Rows(i).Item("Received")))
             ' Each block in the actual bar stands for 10 days. CInt rounds halves to even, so 25
             ' days gives 2 blocks and 35 gives 4.
             mnd = CInt(mnd / 10)
@@ -272,9 +272,9 @@ Partial Public Class OptionsForm
 
             ph = ""
             If NullToPrazno(ds.Tables(0).Rows(i).Item("ReceivedPlan")) = "" Then mnd = 0 Else mnd = CInt(DateDiff(DateInterval.Day, mindate, ds.Tables(0).Rows(i).Item("ReceivedPlan")))
-            ' Each block in the planned bar stands for 100 days, not 10. A missing ReceivedPlan
+            ' Each block in the planned bar stands for 10 days, as in the actual bar. A missing ReceivedPlan
             ' gives no lead blocks.
-            mnd = CInt(mnd / 100)
+            mnd = CInt(mnd / 10)
             For ix As Integer = 1 To mnd
                 ph = ph & "█"
             Next
