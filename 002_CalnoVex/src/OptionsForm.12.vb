@@ -142,8 +142,8 @@ Partial Public Class OptionsForm
         'ove vrijednosti smo dobavili kao fiksne šablon obrasca 1023-2
         'odnosno radnici su oporeziveni na ove cifre
         For mI1 = 0 To DTSagregat.Tables(0).Rows.Count - 1
-            ' Every row gets the same company totals from T25 to T27. Dio3 reads them back from
-            ' row 0. The per-employee amounts in Dio2 come from F11, F13 and F14 instead.
+            ' Every row gets the same company totals from T25 to T27. Dio3 writes the same
+            ' totals. The per-employee amounts in Dio2 come from F11, F13 and F14 instead.
             DTSagregat.Tables(0).Rows(mI1).Item("F25_PIO") = dblPIO
             DTSagregat.Tables(0).Rows(mI1).Item("F26_ZDR") = dblZDR
             DTSagregat.Tables(0).Rows(mI1).Item("F27_NEZ") = dblNEZ
@@ -169,6 +169,7 @@ Partial Public Class OptionsForm
         Dim writer As XmlTextWriter
         ' Creates or overwrites the chosen file. Encoding.UTF8 writes a byte order mark first.
         writer = New XmlTextWriter(Putanja, textEncoding)
+        Try
         writer.Formatting = Formatting.Indented
 
         writer.WriteStartDocument()
@@ -259,8 +260,8 @@ Partial Public Class OptionsForm
 
         writer.WriteEndElement() 'Dio2
 
-        ' These totals come from row 0. With an empty result, Rows(0) throws while the file is
-        ' still open and incomplete.
+        ' These totals are the T25 to T27 sums gathered in the first loop. With an empty
+        ' result they are zero.
         writer.WriteStartElement("Dio3")
 
         '2020.04.29: IZMJENA STRUKTURE U SKLADU SA SLUZBENIM NAPOMENAMA
@@ -274,9 +275,9 @@ Partial Public Class OptionsForm
         'pdv_osnovica
 
 
-        writer.WriteElementString("PIO", BrojUString(FormatNumber(DTSagregat.Tables(0).Rows(0).Item("F25_PIO"), 2)))
-        writer.WriteElementString("ZO", BrojUString(FormatNumber(DTSagregat.Tables(0).Rows(0).Item("F26_ZDR"), 2)))
-        writer.WriteElementString("OsiguranjeOdNezaposlenosti", BrojUString(FormatNumber(DTSagregat.Tables(0).Rows(0).Item("F27_NEZ"), 2)))
+        writer.WriteElementString("PIO", BrojUString(FormatNumber(dblPIO, 2)))
+        writer.WriteElementString("ZO", BrojUString(FormatNumber(dblZDR, 2)))
+        writer.WriteElementString("OsiguranjeOdNezaposlenosti", BrojUString(FormatNumber(dblNEZ, 2)))
 
         'total
         writer.WriteElementString("DodatniDoprinosiZO", BrojUString(FormatNumber(0, 2)))
@@ -312,7 +313,9 @@ Partial Public Class OptionsForm
 
 
         writer.WriteEndElement() 'PaketniUvozObrazaca
-        writer.Close()
+        Finally
+            writer.Close()
+        End Try
 
         If (DTSagregat IsNot Nothing) Then
             DTSagregat.Dispose()
