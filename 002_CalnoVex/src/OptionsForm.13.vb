@@ -282,11 +282,11 @@ Partial Public Class OptionsForm
         Dim MyArrCounter As Integer = 0
         Dim MyInput As String = ""
 
-        ' Cancel returns an empty string and nothing happens. A non-numeric entry makes CDbl
-        ' throw.
+        ' Cancel returns an empty string and nothing happens. A non-numeric entry is likewise
+        ' ignored.
         MyInput = InputBox("List Broj (1-7) ili 0-SVI listovi:", "Individualna stručna ocjena", 1)
 
-        If MyInput <> "" Then
+        If MyInput <> "" AndAlso IsNumeric(MyInput) Then
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             ' Choosing 0 always prints directly, even for one evaluation, because up to seven
             ' sheets are produced.
