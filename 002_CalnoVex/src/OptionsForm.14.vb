@@ -38,6 +38,7 @@ Partial Public Class OptionsForm
 
         ' One query pair and one report per evaluation ID. An empty MyArr runs no iterations,
         ' shows no message and still clears the flag.
+        Try
         For i = 0 To recordCount - 1
 
             sSQL = "SELECT      dbo.tblEvaluacija.EvID, dbo.tblEvaluacija.RedniBroj, dbo.tblEvaluacija.BrojProtokola AS PROJPROTOKOLA, dbo.tblEvaluacija.ListBr,  "
@@ -88,13 +89,13 @@ Partial Public Class OptionsForm
             sSQL += "                        0.00 AS F4A7, 0.00 AS F4B7, 0.00 AS F4C7, 0.00 AS F5MAX7, 0.00 AS F5PRO7, 0.00 AS F5BOD7, 0.00 AS F5A7, 0.00 AS FTOTAL7 "
             sSQL += " "
             sSQL += " "
-            ' All four joins are INNER, including the one to tblGradovi even though no city column
-            ' is selected. If the evaluation has no matching project, partner or city row, or the
-            ' EvID does not exist, the table comes back empty and the first Rows(0) access below
-            ' throws.
+            ' The joins to projects and partners are INNER, while the one to tblGradovi is LEFT
+            ' because no city column is selected. If the evaluation has no matching project or
+            ' partner row, or the EvID does not exist, the table comes back empty and the first
+            ' Rows(0) access below throws.
             sSQL += "FROM          dbo.tblEvaluacija INNER JOIN "
             sSQL += "                        dbo.tblProjects ON dbo.tblEvaluacija.ProjectID = dbo.tblProjects.ProjectID INNER JOIN "
-            sSQL += "                        dbo.tblPartners ON dbo.tblEvaluacija.PartnerID = dbo.tblPartners.PartnerID INNER JOIN "
+            sSQL += "                        dbo.tblPartners ON dbo.tblEvaluacija.PartnerID = dbo.tblPartners.PartnerID LEFT OUTER JOIN "
             sSQL += "                        dbo.tblGradovi ON dbo.tblEvaluacija.LokacijaID = dbo.tblGradovi.GradID "
             sSQL += "WHERE      (dbo.tblEvaluacija.EvID = @EVID) "
 
@@ -428,9 +429,11 @@ Partial Public Class OptionsForm
             MsgBox("Poslano direktno na printer")
         End If
 
-        ' The flag is cleared so later single reports do not inherit batch mode. An exception
-        ' inside the loop skips this line and leaves the flag at 1.
+        Finally
+        ' The flag is cleared so later single reports do not inherit batch mode, also when an
+        ' exception inside the loop ends the batch early.
         gDirectPrint = 0
+        End Try
 
     End Sub
 
