@@ -68,7 +68,7 @@ Partial Public Class OptionsForm
             MyCmdParameter.Value = MyArr(i)
             MyCommand.Parameters.Add(MyCmdParameter)
             MyDataReader = MyCommand.ExecuteReader
-            While MyDataReader.Read
+            While MyDataReader.Read AndAlso MyDataSet.Tables(0).Rows.Count > 0
                 MyDataSet.Tables(0).Rows(0)("EMAX") = NullToNula(MyDataReader("F1MAX"))
                 MyDataSet.Tables(0).Rows(0)("FMAX") = NullToNula(MyDataReader("F2MAX"))
                 MyDataSet.Tables(0).Rows(0)("GMAX") = NullToNula(MyDataReader("F3MAX"))
@@ -241,7 +241,7 @@ Partial Public Class OptionsForm
                 If MyDataSet.Tables(0).Rows(i)("VRIJEDNOST") <> 0 Then
                     ' DataTable column lookup ignores case, so LISTBR is the ListBr column.
                     ' Example: SUFINANSIRANJE 5000 with VRIJEDNOST 20000 gives 25.00.
-                    MyDataSet.Tables(0).Rows(i)("LISTBR") = FormatNumber(MyDataSet.Tables(0).Rows(i)("SUFINANSIRANJE") / MyDataSet.Tables(0).Rows(i)("VRIJEDNOST") * 100, 2)
+                    MyDataSet.Tables(0).Rows(i)("LISTBR") = FormatNumber(NullToNula(MyDataSet.Tables(0).Rows(i)("SUFINANSIRANJE")) / MyDataSet.Tables(0).Rows(i)("VRIJEDNOST") * 100, 2)
                     MyDataSet.Tables(0).Rows(i)("PROTOKOL") = FormatNumber(MyDataSet.Tables(0).Rows(i)("PRIJEDLOG") / MyDataSet.Tables(0).Rows(i)("VRIJEDNOST") * 100, 2)
                 Else
                     MyDataSet.Tables(0).Rows(i)("LISTBR") = 0
@@ -365,7 +365,7 @@ Partial Public Class OptionsForm
         ' The default is sheet 1; Cancel or an empty entry returns "" and ends the print.
         MySelectedValue = InputBox("List Broj (1-5) ili 0-SVI listovi:", "Individualna stručna ocjena", 1)
 
-        If MySelectedValue = "" Then
+        If MySelectedValue = "" OrElse Not IsNumeric(MySelectedValue) Then
             Exit Sub
         End If
 
