@@ -117,8 +117,7 @@ Partial Public Class OptionsForm
         For Brojac = 0 To myLen - 1
             ' EMAX to IMAX start as 0.00 placeholders and are filled by the second query below.
             ' The INNER JOIN on tblEvaluacijaListovi2 means an evaluation with no sheet rows
-            ' returns no rows at all. An evaluation with several sheet rows returns once per sheet
-            ' row.
+            ' returns no rows at all. An evaluation with several sheet rows still returns only once.
             sSQL = "SELECT      dbo.tblEvaluacija2.EvID, dbo.tblEvaluacija2.Naziv AS D, dbo.tblProjects.ProjectLongNameLoc AS PROJECT, dbo.tblEvaluacija2.TenderID,  " & vbCrLf
             sSQL = sSQL & "                        dbo.tblPartners.PartnerName AS C, dbo.tblEvaluacija2.RedniBroj AS RedniBr, dbo.tblEvaluacija2.BrojProtokola AS B,  " & vbCrLf
             sSQL = sSQL & "                        dbo.tblGradovi.GradNaziv AS LOKACIJA, dbo.tblEvaluacija2.Tip AS A, dbo.tblEvaluacija2.Napomena AS NAPOMENA, dbo.tblEvaluacija2.T1 AS E,  " & vbCrLf
@@ -130,7 +129,7 @@ Partial Public Class OptionsForm
             sSQL = sSQL & "                        dbo.tblEvaluacija2 ON dbo.tblProjects.ProjectID = dbo.tblEvaluacija2.ProjectID INNER JOIN " & vbCrLf
             sSQL = sSQL & "                        dbo.tblPartners ON dbo.tblEvaluacija2.PartnerID = dbo.tblPartners.PartnerID INNER JOIN " & vbCrLf
             sSQL = sSQL & "                        dbo.tblGradovi ON dbo.tblEvaluacija2.LokacijaID = dbo.tblGradovi.GradID INNER JOIN " & vbCrLf
-            sSQL = sSQL & "                        dbo.tblEvaluacijaListovi2 ON dbo.tblEvaluacija2.EvID = dbo.tblEvaluacijaListovi2.EVID " & vbCrLf
+            sSQL = sSQL & "                        (SELECT DISTINCT EVID FROM dbo.tblEvaluacijaListovi2) AS L2 ON dbo.tblEvaluacija2.EvID = L2.EVID " & vbCrLf
             sSQL = sSQL & "WHERE      (dbo.tblEvaluacija2.EvID = @EvID) " & vbCrLf
 
             cmdT = New SqlClient.SqlCommand(sSQL, AppGetDB)
@@ -179,7 +178,7 @@ Partial Public Class OptionsForm
             dsEVAL.AcceptChanges()
 
             ' Only the sheet with RBR = 1 supplies the maximum points. They are written into
-            ' Rows(0), so the first query must have returned at least one row. If several RBR = 1
+            ' Rows(0), and are skipped when the first query returned no row. If several RBR = 1
             ' rows exist, the last one read wins.
             sSQL = "SELECT * FROM dbo.tblEvaluacijaListovi2 WHERE EVID=@EVID AND RBR=1 "
             cmdT = New SqlClient.SqlCommand(sSQL, AppGetDB)
@@ -195,15 +194,17 @@ Partial Public Class OptionsForm
             ' unless MARS is enabled.
             rdr1 = cmdT.ExecuteReader
 
-            While rdr1.Read
-                dsEVAL.Tables(0).Rows(0).Item("EMAX") = NullToNula(rdr1.Item("F1MAX"))
-                dsEVAL.Tables(0).Rows(0).Item("FMAX") = NullToNula(rdr1.Item("F2MAX"))
-                dsEVAL.Tables(0).Rows(0).Item("GMAX") = NullToNula(rdr1.Item("F3MAX"))
-                dsEVAL.Tables(0).Rows(0).Item("HMAX") = NullToNula(rdr1.Item("F4MAX"))
-                dsEVAL.Tables(0).Rows(0).Item("IMAX") = NullToNula(rdr1.Item("F5MAX"))
-            End While
-
-            rdr1.Close()
+            Try
+                While dsEVAL.Tables(0).Rows.Count > 0 AndAlso rdr1.Read
+                    dsEVAL.Tables(0).Rows(0).Item("EMAX") = NullToNula(rdr1.Item("F1MAX"))
+                    dsEVAL.Tables(0).Rows(0).Item("FMAX") = NullToNula(rdr1.Item("F2MAX"))
+                    dsEVAL.Tables(0).Rows(0).Item("GMAX") = NullToNula(rdr1.Item("F3MAX"))
+                    dsEVAL.Tables(0).Rows(0).Item("HMAX") = NullToNula(rdr1.Item("F4MAX"))
+                    dsEVAL.Tables(0).Rows(0).Item("IMAX") = NullToNula(rdr1.Item("F5MAX"))
+                End While
+            Finally
+                rdr1.Close()
+            End Try
             cmdT.Dispose()
 
             OpenReport("Evaluacija2_E_EU_03", dsEVAL, "", "", "", "", "", "", "", "", "", "", "")
@@ -226,7 +227,7 @@ Partial Public Class OptionsForm
 
         Cursor.Current = Cursors.WaitCursor
 
-        sSQL = "SELECT ProjectID FROM dbo.tblEvaluacija WHERE EVID=" & MyID
+        sSQL = "SELECT ProjectID FROM dbo.tblEvaluacija2 WHERE EvID=" & MyID
         cmdT = New SqlClient.SqlCommand(sSQL, AppGetDB)
         cmdT.CommandType = CommandType.Text
         ' When no row matches, ExecuteScalar returns Nothing. A result of 0 after NullToNula stops
