@@ -153,7 +153,7 @@ Partial Public Class OptionsForm
 
         ' If E_KMP equals 0 the SamoOpca template opens; any other value opens the Obje template.
         ' For example, E_KMP = 0 gives EE_Word_SamoOpca and E_KMP = 150 gives EE_Word_Obje.
-        If dstTemp.Tables(0).Rows(0)("E_KMP") = 0D Then
+        If dstTemp.Tables(0).Rows.Count = 0 OrElse dstTemp.Tables(0).Rows(0)("E_KMP") = 0D Then
             lblIzvjestaj.Text = "EE_Word_SamoOpca"
             OpenReport("EE_Word_SamoOpca", dstTemp, "", "", "", "", "", "", "", "", "", "", "")
         Else
@@ -197,12 +197,12 @@ Partial Public Class OptionsForm
         ' EE_Word_Obje_2015, so the result depends on E_KMP alone. For example, E_KMO = 0 and
         ' E_KMP = 150 gives Obje_2015; E_KMO = 200 and E_KMP = 0 gives SamoOpca_2015; both 0 gives
         ' SamoOpca_2015.
-        If (dstTemp.Tables(0).Rows(0)("E_KMO") = 0D) And (dstTemp.Tables(0).Rows(0)("E_KMP") <> 0D) Then
+        If dstTemp.Tables(0).Rows.Count > 0 AndAlso ((dstTemp.Tables(0).Rows(0)("E_KMO") = 0D) And (dstTemp.Tables(0).Rows(0)("E_KMP") <> 0D)) Then
             lblIzvjestaj.Text = "EE_Word_Obje_2015"
             OpenReport("EE_Word_Obje_2015", dstTemp, "", "", "", "", "", "", "", "", "", "", "")
         Else
-            ' This point is reached when E_KMO is nonzero or E_KMP is 0.
-            If dstTemp.Tables(0).Rows(0)("E_KMP") = 0D Then
+            ' This point is reached when there is no row, E_KMO is nonzero or E_KMP is 0.
+            If dstTemp.Tables(0).Rows.Count = 0 OrElse dstTemp.Tables(0).Rows(0)("E_KMP") = 0D Then
                 lblIzvjestaj.Text = "EE_Word_SamoOpca_2015"
                 OpenReport("EE_Word_SamoOpca_2015", dstTemp, "", "", "", "", "", "", "", "", "", "", "")
             Else
@@ -245,11 +245,11 @@ Partial Public Class OptionsForm
 
         ' This branch and the inner Else both open EE_Word_Obje_2016. Only E_KMP = 0 leads to
         ' EE_Word_SamoOpca_2016.
-        If (dstTemp.Tables(0).Rows(0)("E_KMO") = 0D) And (dstTemp.Tables(0).Rows(0)("E_KMP") <> 0D) Then
+        If dstTemp.Tables(0).Rows.Count > 0 AndAlso ((dstTemp.Tables(0).Rows(0)("E_KMO") = 0D) And (dstTemp.Tables(0).Rows(0)("E_KMP") <> 0D)) Then
             lblIzvjestaj.Text = "EE_Word_Obje_2016"
             OpenReport("EE_Word_Obje_2016", dstTemp, "", "", "", "", "", "", "", "", "", "", "")
         Else
-            If dstTemp.Tables(0).Rows(0)("E_KMP") = 0D Then
+            If dstTemp.Tables(0).Rows.Count = 0 OrElse dstTemp.Tables(0).Rows(0)("E_KMP") = 0D Then
                 lblIzvjestaj.Text = "EE_Word_SamoOpca_2016"
                 OpenReport("EE_Word_SamoOpca_2016", dstTemp, "", "", "", "", "", "", "", "", "", "", "")
             Else
