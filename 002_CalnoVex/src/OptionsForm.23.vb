@@ -91,9 +91,10 @@ Partial Public Class OptionsForm
             Pregled.ShowRibbonPreview()
 
         ElseIf Me.rb14.Checked = True Then
-            ' Cancel or an empty entry returns an empty string, and CInt throws on it. Non-numeric
-            ' text throws the same way.
-            Dim MyEvaluator As Integer = CInt(InputBox("Evaluator:", "Upišite Evaluatora (1,2,3,4,5,6,7)", "1"))
+            ' Cancel or an empty entry returns an empty string. That, like non-numeric text, ends
+            ' the action without opening a report.
+            Dim MyEvaluator As Integer
+            If Not Integer.TryParse(InputBox("Evaluator:", "Upišite Evaluatora (1,2,3,4,5,6,7)", "1"), MyEvaluator) Then Exit Sub
             Dim xReport As New rptx_EVN_03a(Me.MyPrijenos, MyEvaluator)
             Dim Pregled As New ReportPrintTool(xReport)
             Pregled.ShowRibbonPreview()
