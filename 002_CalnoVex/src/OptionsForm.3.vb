@@ -435,7 +435,7 @@ Partial Public Class OptionsForm
         Cursor.Current = Cursors.WaitCursor
         cboProject.Items.Clear()
         ' Pregledi_Ostalo gets no "%" entry. There index 0 is the first project by
-        ' ProjectShortName, and with no projects at all the SelectedIndex = 0 below throws.
+        ' ProjectShortName, and with no projects at all nothing is selected.
         If MyPosiljalac <> "Pregledi_Ostalo" Then
             cb = New clsComboHolder
             ' PopulateCBOIzvor treats "%" as "no project filter".
@@ -473,7 +473,9 @@ Partial Public Class OptionsForm
         ' per connection unless MARS is enabled.
         dr.Close()
 
-        cboProject.SelectedIndex = 0
+        If cboProject.Items.Count > 0 Then
+            cboProject.SelectedIndex = 0
+        End If
 
         Cursor.Current = Cursors.Default
     End Sub
@@ -563,7 +565,7 @@ Partial Public Class OptionsForm
             cb.ID = dr("IzvorID")
             ' The source name is followed by the project short name. For example, source "S1" in
             ' project "P1" shows as "S1 (P1)".
-            If UserStuff.CurrentUser.Language = "Engish" Then
+            If UserStuff.CurrentUser.Language = "English" Then
                 cb.Naziv = NullToPrazno(dr("IzvorNazivEng")) & " (" & NullToPrazno(dr("ProjectShortName")) & ")"
             Else
                 cb.Naziv = NullToPrazno(dr("IzvorNazivLoc")) & " (" & NullToPrazno(dr("ProjectShortName")) & ")"
