@@ -406,6 +406,14 @@ Partial Public Class OptionsForm
                                             EE_Word_2015()
 
                                         End If
+                                    Case "Baterije"
+                                        BAT_Word()
+                                    Case "Gume"
+                                        GUM_Word()
+                                    Case "Vozila"
+                                        VOZ_Word()
+                                    Case "Ulja"
+                                        ULJA_Word()
                                 End Select
                             End If
 
