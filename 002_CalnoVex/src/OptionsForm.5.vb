@@ -263,11 +263,13 @@ Partial Public Class OptionsForm
         Dim xt As Integer
         ' xt goes to the report as "1", or as "2" for the monthly execution layout.
         xt = 1
+        If Me.rb2.Checked Then xt = 2
         Dim iz As String
         Dim x22 As Integer
         For x22 = 0 To dtb.Rows.Count - 1
             ' Each status code takes its date from a different column: Received, NoDate, SignedOn,
             ' Archive or Completed.
+            izvor = ""
             Select Case dtb.Rows(x22)("ProjectShortName")
                 Case "162"   'Draft
                     iz = JeziciStuff.LoadRes(dtb.Rows(x22)("ProjectShortName"), -1)
