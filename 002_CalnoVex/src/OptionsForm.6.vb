@@ -73,6 +73,7 @@ Partial Public Class OptionsForm
         For Tim1 = 0 To DT.Rows.Count - 1
             ' Each status code is shown as its resource text followed by the date column that
             ' belongs to it: 162 Received, 163 NODate, 164 SignedOn, 165 Archive, 750 Completed.
+            Tekst = ""
             Select Case DT.Rows(Tim1)("ProjectShortName")
                 Case "162"
                     Tekst = LoadRes(CType(DT.Rows(Tim1)("ProjectShortName"), String), -1) & " " & FormatDateTime(CType(DT.Rows(Tim1)("Received"), Date), DateFormat.ShortDate)
