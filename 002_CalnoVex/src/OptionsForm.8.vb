@@ -170,7 +170,7 @@ Partial Public Class OptionsForm
                 If cboProject.SelectedIndex = 0 Then
                     dtr("Ugov") = dtKartica.Rows(i)("Ugov")
                 Else
-                    dtr("Ugov") = GetKurs(cboProject.SelectedItem.ID, dtKartica.Rows(0)("Datum"), dtKartica.Rows(i)("Ugov"))
+                    dtr("Ugov") = GetKurs(cboProject.SelectedItem.ID, dtKartica.Rows(i)("Datum"), dtKartica.Rows(i)("Ugov"))
                 End If
                 dtr("Fakt") = 0
                 dtr("Plac") = 0
