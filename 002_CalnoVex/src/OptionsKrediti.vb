@@ -93,7 +93,9 @@ Public Class OptionsKrediti
         End While
         RadioReader.Close()
 
-        Me.cboProject.SelectedIndex = 0
+        If Me.cboProject.Items.Count > 0 Then
+            Me.cboProject.SelectedIndex = 0
+        End If
 
         Cursor.Current = Cursors.Default
     End Sub
@@ -147,13 +149,13 @@ Public Class OptionsKrediti
 
         Dim objRadioComm As New SqlCommand(RadioSQL, AppGetDB)
         objRadioComm.CommandType = CommandType.Text
-        objRadioComm.Parameters.AddWithValue("@ProjectID", cboProject.SelectedItem.ID)
+        objRadioComm.Parameters.AddWithValue("@ProjectID", If(cboProject.SelectedIndex >= 0, cboProject.SelectedItem.ID, DBNull.Value))
 
         Dim RadioReader As SqlDataReader = objRadioComm.ExecuteReader
         objRadioComm.Dispose()
 
         ' Item 0 "%" means all partners. The loan report skips the filter when index 0 is
-        ' selected. In Print_Documents, '%' + '%' + '%' matches every ID.
+        ' selected. In Print_Documents, '%' matches every ID.
         oCeo = New clsComboHolder
         oCeo.ID = "%"
         oCeo.Naziv = JeziciStuff.LoadRes(183, -1)
@@ -351,6 +353,12 @@ Public Class OptionsKrediti
 
         Next
 
+        If ds.Tables.Count = 0 Then
+            ds.Dispose()
+            Cursor.Current = Cursors.Default
+            Exit Sub
+        End If
+
         ' The loop runs backwards, so removing a row does not shift the rows not yet visited. Rows
         ' dated after the cut-off are dropped.
         For i = (ds.Tables(0).Rows.Count - 1) To 0 Step -1
@@ -383,22 +391,22 @@ Public Class OptionsKrediti
         Next
 
         'novi kursevi 
-        If Me.cboProject.SelectedIndex <> 0 Then
+        If Me.cboValuta.SelectedIndex <> 0 Then
 
-            ' Amounts are converted with GetKurs only when a project other than the first in the
-            ' list is selected. Contract amounts use the SignedOn date and schedule amounts use
+            ' Amounts are converted with GetKurs only when a currency other than the home
+            ' currency is selected. Contract amounts use the SignedOn date and schedule amounts use
             ' the row Datum. Zatvoreno is converted after it became the remainder.
             With ds.Tables(0)
                 For i = 0 To .Rows.Count - 1
-                    .Rows(i).Item("Ugovoreno") = GetKurs(Me.cboProject.SelectedItem.ID, .Rows(i).Item("SignedOn"), .Rows(i).Item("Ugovoreno"))
-                    .Rows(i).Item("Aneks") = GetKurs(Me.cboProject.SelectedItem.ID, .Rows(i).Item("SignedOn"), .Rows(i).Item("Aneks"))
-                    .Rows(i).Item("Isplata") = GetKurs(Me.cboProject.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Isplata"))
-                    .Rows(i).Item("Glavnica") = GetKurs(Me.cboProject.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Glavnica"))
-                    .Rows(i).Item("Kamata") = GetKurs(Me.cboProject.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Kamata"))
+                    .Rows(i).Item("Ugovoreno") = GetKurs(Me.cboValuta.SelectedItem.ID, .Rows(i).Item("SignedOn"), .Rows(i).Item("Ugovoreno"))
+                    .Rows(i).Item("Aneks") = GetKurs(Me.cboValuta.SelectedItem.ID, .Rows(i).Item("SignedOn"), .Rows(i).Item("Aneks"))
+                    .Rows(i).Item("Isplata") = GetKurs(Me.cboValuta.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Isplata"))
+                    .Rows(i).Item("Glavnica") = GetKurs(Me.cboValuta.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Glavnica"))
+                    .Rows(i).Item("Kamata") = GetKurs(Me.cboValuta.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Kamata"))
                     ' KNS can be null, so it is read as 0 before conversion.
-                    .Rows(i).Item("KNS") = GetKurs(Me.cboProject.SelectedItem.ID, .Rows(i).Item("Datum"), NullToNula(.Rows(i).Item("KNS")))
-                    .Rows(i).Item("Zatvoreno") = GetKurs(Me.cboProject.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Zatvoreno"))
-                    .Rows(i).Item("Rata") = GetKurs(Me.cboProject.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Rata"))
+                    .Rows(i).Item("KNS") = GetKurs(Me.cboValuta.SelectedItem.ID, .Rows(i).Item("Datum"), NullToNula(.Rows(i).Item("KNS")))
+                    .Rows(i).Item("Zatvoreno") = GetKurs(Me.cboValuta.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Zatvoreno"))
+                    .Rows(i).Item("Rata") = GetKurs(Me.cboValuta.SelectedItem.ID, .Rows(i).Item("Datum"), .Rows(i).Item("Rata"))
                 Next
             End With
 
@@ -431,12 +439,16 @@ Public Class OptionsKrediti
         sSQLCommand = sSQLCommand & " FROM dbo.tblTenderi INNER JOIN " & vbNewLine
         sSQLCommand = sSQLCommand & " dbo.tblPartners ON dbo.tblTenderi.PartnerID = dbo.tblPartners.PartnerID INNER JOIN " & vbNewLine
         sSQLCommand = sSQLCommand & " dbo.tblTenderiOtplatni ON dbo.tblTenderi.TenderID = dbo.tblTenderiOtplatni.TenderID " & vbNewLine
-        ' This query filters only by cut-off date, source and KR_Privremeni. The project and
-        ' partner choices do not narrow the summary.
+        ' This query filters by cut-off date, project, partner, source and KR_Privremeni.
         sSQLCommand = sSQLCommand & " WHERE (dbo.tblTenderiOtplatni.Datum <= @Datum) AND  " & vbNewLine
         sSQLCommand = sSQLCommand & " (ABS(dbo.tblTenderiOtplatni.Isplata + dbo.tblTenderiOtplatni.Glavnica + dbo.tblTenderiOtplatni.Kamata + ISNULL(dbo.tblTenderiOtplatni.KNS, 0)  " & vbNewLine
         sSQLCommand = sSQLCommand & " - dbo.tblTenderiOtplatni.Zatvoreno) > 0.02) " & vbNewLine
         sSQLCommand = sSQLCommand & " AND (dbo.tblTenderi.KR_Privremeni=0) "
+        sSQLCommand = sSQLCommand & " AND (dbo.tblTenderi.ProjectID=@ProjectID) "
+
+        If cboPartner.SelectedIndex > 0 Then
+            sSQLCommand = sSQLCommand & " AND dbo.tblTenderi.PartnerID=@PartnerID "
+        End If
 
         If cboIzvor.SelectedIndex > 0 Then
             sSQLCommand = sSQLCommand & " AND TmpIzvor=@IzvorID "
@@ -452,6 +464,10 @@ Public Class OptionsKrediti
         param = New SqlParameter("@Datum", SqlDbType.SmallDateTime)
         param.Value = Me.txtDoDat.Text
         cmdCommand.Parameters.Add(param)
+        cmdCommand.Parameters.AddWithValue("@ProjectID", cboProject.SelectedItem.ID)
+        If cboPartner.SelectedIndex > 0 Then
+            cmdCommand.Parameters.AddWithValue("@PartnerID", cboPartner.SelectedItem.ID)
+        End If
         If cboIzvor.SelectedIndex > 0 Then
             cmdCommand.Parameters.AddWithValue("@IzvorID", cboIzvor.SelectedItem.ID)
         End If
@@ -490,8 +506,8 @@ Public Class OptionsKrediti
         sSQLCommand = sSQLCommand & " dbo.tblPartners ON dbo.tblTenderi.PartnerID = dbo.tblPartners.PartnerID "
         ' IDs are cast to nvarchar so they can be matched with LIKE. That is also why both
         ' parameters are passed as strings.
-        sSQLCommand = sSQLCommand & " WHERE (dbo.tblTenderiDokumenti.Zavreno = 0) AND (CAST(dbo.tblTenderi.ProjectID as nvarchar) LIKE '%' + @ProjectID + '%') "
-        sSQLCommand = sSQLCommand & " AND CAST(dbo.tblTenderi.PartnerID as nvarchar) LIKE '%' + @PartnerID + '%' "
+        sSQLCommand = sSQLCommand & " WHERE (dbo.tblTenderiDokumenti.Zavreno = 0) AND (CAST(dbo.tblTenderi.ProjectID as nvarchar) LIKE @ProjectID) "
+        sSQLCommand = sSQLCommand & " AND CAST(dbo.tblTenderi.PartnerID as nvarchar) LIKE @PartnerID "
         sSQLCommand = sSQLCommand & " ORDER BY dbo.tblPartners.PartnerName, dbo.tblTenderi.NazivEng "
 
         cmdCommand = New SqlCommand(sSQLCommand, AppGetDB)
@@ -527,7 +543,7 @@ Public Class OptionsKrediti
         sSQLCommand = "SELECT dbo.tblPartners.PartnerName AS F1, CAST(dbo.tblTenderi.TenderID AS nvarchar) AS F2, dbo.tblTenderi.NazivLoc AS F3, N'Privremeni Otplani Plan a ima isplatu' AS F4, N'' AS F5 "
         sSQLCommand = sSQLCommand & " FROM dbo.tblTenderi INNER JOIN "
         sSQLCommand = sSQLCommand & " dbo.tblPartners ON dbo.tblTenderi.PartnerID = dbo.tblPartners.PartnerID "
-        sSQLCommand = sSQLCommand & " WHERE (CAST(dbo.tblTenderi.ProjectID as nvarchar) LIKE '%' + @ProjectID + '%') AND (dbo.tblTenderi.KR_Privremeni = 1) "
+        sSQLCommand = sSQLCommand & " WHERE (CAST(dbo.tblTenderi.ProjectID as nvarchar) LIKE @ProjectID) AND (dbo.tblTenderi.KR_Privremeni = 1) "
         sSQLCommand = sSQLCommand & " ORDER BY CAST(dbo.tblTenderi.TenderID AS nvarchar) "
 
         cmdCommand = New SqlCommand(sSQLCommand, AppGetDB)
