@@ -240,7 +240,7 @@ Partial Public Class PaymentOrders_MN
             ' separators taken from regional settings.
             lvItem.SubItems.Add(FormatNumber(NullToNula(dr("Ukupno")), 2))
             lvItem.SubItems.Add(NullToPrazno(dr("Protukonto")))
-            If NullToPrazno(dr("DC")) = 0 Then
+            If NullToNula(dr("DC")) = 0 Then
                 lvItem.SubItems.Add(LoadRes("57", -1))
             Else
                 lvItem.SubItems.Add(LoadRes("56", -1))
