@@ -88,6 +88,11 @@ Partial Public Class PaymentOrders_MN
         Me.txtKontoTroska.Text = ""
         Me.txtTrosak.Text = ""
         Me.txtAktivnost.Text = ""
+        Me.lbnKonto.Text = ""
+        Me.lbnProtu.Text = ""
+        Me.lbnKontoTroska.Text = ""
+        Me.lbnTrosak.Text = ""
+        Me.lbnAktivnost.Text = ""
 
     End Sub
     Private Sub LockSta(ByVal Ulaz As Boolean)
@@ -285,6 +290,7 @@ Partial Public Class PaymentOrders_MN
 
         Dim i As Integer
 
+        If Me.LVZag.SelectedItems.Count = 0 Then Exit Sub
         For i = 0 To Me.cboPartnerSta.Items.Count - 1
             ' The new item's partner defaults to the partner stored in the selected header row's
             ' Tag.
