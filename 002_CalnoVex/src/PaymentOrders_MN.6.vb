@@ -32,6 +32,7 @@ Partial Public Class PaymentOrders_MN
         Dim sParam As SqlParameter
         Dim cntStavke As Int32 = 0
         Dim BrojNaloga As Integer
+        Dim tran As SqlClient.SqlTransaction = Nothing
 
         dt = New DataTable
         dt2 = New DataTable
@@ -72,10 +73,13 @@ Partial Public Class PaymentOrders_MN
         ' IDA and VLADA on KONTO, and a debit of UKUPNO on PROTUKONTO. A zero amount skips its
         ' entry. For example, IDA 60, VLADA 40 and UKUPNO 100 give credits of 60 and 40 and a
         ' debit of 100. The entries balance only when UKUPNO equals IDA plus VLADA.
+        tran = AppGetDB.BeginTransaction()
+        Try
         For cntStavke = 0 To dt2.Rows.Count - 1
             If NullToNula(dt2.Rows(cntStavke).Item("IDA")) <> 0 Then
                 strSQL = "GKMasterNew"
                 cmd = New SqlClient.SqlCommand(strSQL, AppGetDB)
+                cmd.Transaction = tran
                 cmd.CommandType = CommandType.StoredProcedure
                 sParam = New SqlParameter("@ID", SqlDbType.Int)
                 sParam.Direction = ParameterDirection.Output
@@ -167,15 +171,16 @@ Partial Public Class PaymentOrders_MN
                 sParam = New SqlParameter("@ObrJedID", SqlDbType.Bit)
                 sParam.Value = 1
                 cmd.Parameters.Add(sParam)
-                ' No transaction is set on these commands, so each entry is stored on its own. If
-                ' any call throws, the method stops before the header is marked posted, and
-                ' entries already written stay in the ledger.
+                ' These commands share one transaction with the header update. If any call
+                ' throws, the method stops before the header is marked posted, and entries
+                ' already written are rolled back.
                 cmd.ExecuteNonQuery() : cmd.Dispose() : cmd = Nothing
             End If
 
             If NullToNula(dt2.Rows(cntStavke).Item("VLADA")) <> 0 Then
                 strSQL = "GKMasterNew"
                 cmd = New SqlClient.SqlCommand(strSQL, AppGetDB)
+                cmd.Transaction = tran
                 cmd.CommandType = CommandType.StoredProcedure
                 sParam = New SqlParameter("@ID", SqlDbType.Int)
                 sParam.Direction = ParameterDirection.Output
@@ -264,6 +269,7 @@ Partial Public Class PaymentOrders_MN
             If NullToNula(dt2.Rows(cntStavke).Item("UKUPNO")) <> 0 Then
                 strSQL = "GKMasterNew"
                 cmd = New SqlClient.SqlCommand(strSQL, AppGetDB)
+                cmd.Transaction = tran
                 cmd.CommandType = CommandType.StoredProcedure
                 sParam = New SqlParameter("@ID", SqlDbType.Int)
                 sParam.Direction = ParameterDirection.Output
@@ -356,10 +362,16 @@ Partial Public Class PaymentOrders_MN
         strSQL = "UPDATE dbo.tblPaymentOrdersZag_MN SET knjizeno=1 WHERE " + _
          "ZagID=@ZagID"
         cmd = New SqlClient.SqlCommand(strSQL, AppGetDB)
+        cmd.Transaction = tran
         cmd.CommandType = CommandType.Text
         cmd.Parameters.AddWithValue("@ZagID", Me.LVZag.SelectedItems(0).Text)
         cmd.ExecuteNonQuery()
         cmd.Dispose() : cmd = Nothing
+        tran.Commit()
+        Catch ex As Exception
+            tran.Rollback()
+            Throw
+        End Try
 
         dt.Dispose() : dt = Nothing
         dt2.Dispose() : dt2 = Nothing
