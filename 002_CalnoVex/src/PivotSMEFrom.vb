@@ -103,7 +103,7 @@ Public Class PivotSMEFrom
                     MyQuery = MyQuery & " ORDER BY CAST(dbo.tblTenderi.TenderID AS nvarchar) + N' - ' + dbo.tblTenderi.NazivEng "
                 Case "B"
                     MyQuery = "SELECT CAST(dbo.tblTenderi.TenderID AS nvarchar) + N' - ' + dbo.tblTenderi.NazivLoc AS Contract, dbo.tblTipDefinicije.TipNazivLoc AS Type,  " & _
-                            " dbo.tblTipPodaci.Broj AS Value, dbo.tblTipPodaci.Tekst AS Value2 "
+                            " dbo.tblTipPodaci.Broj AS Value, dbo.tblTipPodaci.Tekst AS Value2, dbo.tblTipDefinicije.TipNazivEng AS TypeEng "
                     MyQuery = MyQuery & " FROM dbo.tblTenderi INNER JOIN " & _
                              " dbo.tblTipPodaci ON dbo.tblTenderi.TenderID = dbo.tblTipPodaci.TenderID INNER JOIN " & _
                              " dbo.tblTipDefinicije ON dbo.tblTipPodaci.TipID = dbo.tblTipDefinicije.TipID "
@@ -140,7 +140,7 @@ Public Class PivotSMEFrom
             For MyRedova = 0 To dt.Rows.Count - 1
                 ' Substring(0, 2) throws on a Type shorter than two characters, so every type name
                 ' reaching this loop needs at least two.
-                MyV = dt.Rows(MyRedova).Item("Type").ToString.Substring(0, 2)
+                MyV = dt.Rows(MyRedova).Item(If(dt.Columns.Contains("TypeEng"), "TypeEng", "Type")).ToString.Substring(0, 2)
                 If MyV <> "B0" AndAlso MyV <> "B1" Then
                     ' Divides the KM figure by 1.95583 and rounds it to 2 decimals, so 195.58
                     ' becomes 100.00. Types whose name starts with B0 or B1 are left unconverted.
