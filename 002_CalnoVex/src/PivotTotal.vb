@@ -484,9 +484,9 @@ Public Class PivotTotal
 
         ' The invoiced and paid tables are rebuilt with the current date and currency before
         ' PopulatePG reads them for each row.
+        Call Defaults()
         Call InitializeFakturirano()
         Call InitializePlaceno()
-        Call Defaults()
         Call PopulatePG()
         Call dynResursi()
 
