@@ -113,16 +113,16 @@ Partial Public Class PlaceFBIH
 
         Dim SIRedniSati As Double = CDbl(txtRedSati.Text)
         Dim SIRedniProsjek As Double = 0
-        ' CInt rounds fractional overtime, sick-leave and other hours and rates to whole numbers,
-        ' with halves going to the even number (2.5 becomes 2). Regular hours stay Double.
-        Dim SIVanrSati As Integer = CInt(txtVanSati.Text)
-        Dim SIVanrStopa As Integer = CInt(txtVanStopa.Text)
+        ' Overtime, sick-leave and other hours and rates are read as Double, the same as regular
+        ' hours, so fractional values are kept.
+        Dim SIVanrSati As Double = CDbl(txtVanSati.Text)
+        Dim SIVanrStopa As Double = CDbl(txtVanStopa.Text)
         Dim SIVanrProsjek As Double = 0
-        Dim SIBolDaniSati As Integer = CInt(txtBolSati.Text)
-        Dim SIBolDaniStopa As Integer = CInt(txtBolStopa.Text)
+        Dim SIBolDaniSati As Double = CDbl(txtBolSati.Text)
+        Dim SIBolDaniStopa As Double = CDbl(txtBolStopa.Text)
         Dim SIBolDaniProsjek As Double = 0
 
-        Dim SIOstaliSati As Integer = CInt(txtOstSati.Text)
+        Dim SIOstaliSati As Double = CDbl(txtOstSati.Text)
         Dim SIOstaliIznos As Double = CDbl(txtOstIznos.Text)
         Dim UkupnoSati As Integer = 0
 
@@ -149,17 +149,17 @@ Partial Public Class PlaceFBIH
 
         ' Worked example: 168 of 176 hours, coefficient 1.5 and base 1000 give 168 / 176 * 1.5 *
         ' 1000 = 1431.818, shown as 1431.82.
-        SIRedniProsjek = (SIRedniSati / FondSati) * KoeficijentSati * Osnovica
+        If FondSati <> 0 Then SIRedniProsjek = (SIRedniSati / FondSati) * KoeficijentSati * Osnovica
         ' FormatNumber returns a string, so assigning it back to a Double rounds to 2 decimals;
         ' every later sum then uses the same figures the screen shows.
         SIRedniProsjek = FormatNumber(SIRedniProsjek, 2)
         txtRedIznos.Text = FormatNumber(SIRedniProsjek, 2)
         ' The rate is a percentage: 10 overtime hours at 150 with the example inputs give 10 / 176
         ' * 1500 * 150 / 100 = 127.84.
-        SIVanrProsjek = (((SIVanrSati / FondSati)) * KoeficijentSati * Osnovica) * SIVanrStopa / 100
+        If FondSati <> 0 Then SIVanrProsjek = (((SIVanrSati / FondSati)) * KoeficijentSati * Osnovica) * SIVanrStopa / 100
         SIVanrProsjek = FormatNumber(SIVanrProsjek, 2)
         txtVanIznos.Text = FormatNumber(SIVanrProsjek, 2)
-        SIBolDaniProsjek = (SIBolDaniSati / FondSati) * KoeficijentSati * Osnovica * SIBolDaniStopa / 100
+        If FondSati <> 0 Then SIBolDaniProsjek = (SIBolDaniSati / FondSati) * KoeficijentSati * Osnovica * SIBolDaniStopa / 100
         SIBolDaniProsjek = FormatNumber(SIBolDaniProsjek, 2)
         txtBolIznos.Text = FormatNumber(SIBolDaniProsjek, 2)
 
