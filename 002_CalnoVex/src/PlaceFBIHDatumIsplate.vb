@@ -148,7 +148,7 @@ Public Class PlaceFBIHDatumIsplate
 
             PARAM = New SqlClient.SqlParameter("@DATUM_ISPLATE", SqlDbType.SmallDateTime)
             If txtDatum.Text = "" Then
-                PARAM.Value = Nothing
+                PARAM.Value = DBNull.Value
             Else
                 PARAM.Value = CType(txtDatum.Text, Date)
             End If
