@@ -567,10 +567,12 @@ Public Class PlaceFBIHGodisnji
                 mySDA = New SqlDataAdapter(mycmd)
                 Try
                     ' myds starts empty, so Tables(0) in the loop below is this table. A fill
-                    ' error is only shown in a message box.
+                    ' error is shown in a message box and the report is not opened.
                     mySDA.Fill(myds, "Obrazac_3400")
                 Catch ex As Exception
                     MsgBox(ex.ToString)
+                    myds.Dispose()
+                    Exit Sub
                 Finally
                     mycmd.Dispose()
                     mySDA.Dispose()
@@ -851,6 +853,7 @@ Public Class PlaceFBIHGodisnji
 
         Dim connection As New OleDbConnection(StringKonekcije)
         Dim cmdhere As OleDbCommand
+        Try
         connection.Open()
 
         'tabela
@@ -899,8 +902,10 @@ Public Class PlaceFBIHGodisnji
         Next
         ' The connection is closed before the copy, so the temp workbook is complete when it is
         ' copied.
-        connection.Close()
-        connection.Dispose()
+        Finally
+            connection.Close()
+            connection.Dispose()
+        End Try
 
         Dim Ime As String = ""
         sfd.DefaultExt = "XLS"
