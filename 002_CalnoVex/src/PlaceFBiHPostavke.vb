@@ -406,6 +406,9 @@ Public Class PlaceFBiHPostavke
         ' The edit panel closes only after ExecuteNonQuery succeeded. If it throws, the panel
         ' stays open with the user's entries.
         Sviraj("STAVKA")
+        If LV.SelectedItems.Count > 0 Then
+            LV.SelectedItems(0).SubItems(1).Text = txtSifraOpcine.Text
+        End If
         Call Lock(False)
     End Sub
 
