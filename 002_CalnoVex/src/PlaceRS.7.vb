@@ -99,17 +99,17 @@ Partial Public Class PlaceRS
 
         ' Worked example: 168 regular hours in a 168-hour fund, coefficient 1.5 and base 1000 give
         ' 1500.00.
-        dRedIznos = ((dRedSati / dFondSati) * dKoef) * dOsnovica
+        dRedIznos = If(dFondSati = 0, 0, ((dRedSati / dFondSati) * dKoef) * dOsnovica)
         ' Assigning FormatNumber's text back to a Double is how the value is rounded to 2
         ' decimals.
         dRedIznos = FormatNumber(dRedIznos, 2)
         txtRedIznos.Text = FormatNumber(dRedIznos, 2)
         ' Worked example: 10 overtime hours out of 168, coefficient 1.5, base 1000 and rate 150
         ' give 133.928..., which rounds to 133.93.
-        dVanIznos = ((iVanSati / dFondSati) * dKoef) * dOsnovica * iVanStopa / 100
+        dVanIznos = If(dFondSati = 0, 0, ((iVanSati / dFondSati) * dKoef) * dOsnovica * iVanStopa / 100)
         dVanIznos = FormatNumber(dVanIznos, 2)
         txtVanIznos.Text = FormatNumber(dVanIznos, 2)
-        dBolIznos = ((iBolSati / dFondSati) * dKoef) * dOsnovica * iBolStopa / 100
+        dBolIznos = If(dFondSati = 0, 0, ((iBolSati / dFondSati) * dKoef) * dOsnovica * iBolStopa / 100)
         dBolIznos = FormatNumber(dBolIznos, 2)
         txtBolIznos.Text = FormatNumber(dBolIznos, 2)
         ' The hour total is rounded to a whole number, and the other hours count toward it.
