@@ -157,6 +157,7 @@ Public Class PlaceXMLForm
             Cursor.Current = Cursors.WaitCursor
 
             Dim objWriter As New XmlTextWriter(FileExport, Encoding.UTF8)
+            Try
             With objWriter
                 .Formatting = System.Xml.Formatting.Indented
 
@@ -410,6 +411,12 @@ Public Class PlaceXMLForm
             ' file, so the message that follows refers to a complete file.
             objWriter.WriteEndElement()  'ROOT
             objWriter.Close()
+            Catch
+                objWriter.Close()
+                File.Delete(FileExport)
+                Cursor.Current = Cursors.Default
+                Throw
+            End Try
 
             Me.Text = "XML"
             MsgBox(LoadRes(799, -1) & ": " & FileExport, vbInformation)
@@ -471,6 +478,7 @@ Public Class PlaceXMLForm
             numfilestotal = LV.CheckedItems.Count - 1
             Cursor.Current = Cursors.WaitCursor
             Dim objWriter As New XmlTextWriter(FileExport, Encoding.UTF8)
+            Try
             With objWriter
                 .Formatting = System.Xml.Formatting.Indented
 
@@ -625,7 +633,7 @@ Public Class PlaceXMLForm
                             .WriteElementString("IznosUplacenogPoreza", BrojUString(FormatNumber(CDbl(dvGip1022(i).Item("POREZ")), 2)))
                             .WriteElementString("NetoPlaca", BrojUString(FormatNumber(CDbl(dvGip1022(i).Item("NETO")), 2)))
 
-                            .WriteElementString("DatumUplate", XMLDatum(dvGip1022(i).Item("DATUM_ISPLATE")))
+                            .WriteElementString("DatumUplate", If(IsDBNull(dvGip1022(i).Item("DATUM_ISPLATE")), "2000-01-01", XMLDatum(dvGip1022(i).Item("DATUM_ISPLATE"))))
                             .WriteEndElement()  'PodaciOPrihodimaDoprinosimaIPorezu
 
                         Next i
@@ -674,6 +682,12 @@ Public Class PlaceXMLForm
 
             objWriter.WriteEndElement()  'ROOT
             objWriter.Close()
+            Catch
+                objWriter.Close()
+                File.Delete(FileExport)
+                Cursor.Current = Cursors.Default
+                Throw
+            End Try
             If Not ds Is Nothing Then
                 ds.Dispose()
             End If
