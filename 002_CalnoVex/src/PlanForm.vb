@@ -1153,11 +1153,11 @@ Public Class PlanForm
                 MySQL &= "                      dbo.tblUsers ON dbo.tblTenderi.PL_User = dbo.tblUsers.UserID "
                 ' The "not defined" node is recognised by its label, so a real Tekst value equal
                 ' to MyNijeDefinirano is queried as empty text. This branch filters on TipID as
-                ' well. The @Tekst branch below filters on text and project only.
+                ' well. The @Tekst branch below filters on text, project and TipID.
                 If TV.SelectedNode.Text = MyNijeDefinirano Then
                     MySQL &= " WHERE  ISNULL(dbo.tblTipPodaci.Tekst, N'')=N'' AND dbo.tblProjects.ProjectID=" & TV.SelectedNode.Parent.Parent.Tag & " AND dbo.tblTipPodaci.TipID=" & TV.SelectedNode.Tag
                 Else
-                    MySQL &= " WHERE  ISNULL(dbo.tblTipPodaci.Tekst, N'')=@Tekst AND dbo.tblProjects.ProjectID=" & TV.SelectedNode.Parent.Parent.Tag
+                    MySQL &= " WHERE  ISNULL(dbo.tblTipPodaci.Tekst, N'')=@Tekst AND dbo.tblProjects.ProjectID=" & TV.SelectedNode.Parent.Parent.Tag & " AND dbo.tblTipPodaci.TipID=" & TV.SelectedNode.Tag
                     MyTekst = TV.SelectedNode.Text
                 End If
         End Select
