@@ -337,7 +337,11 @@ Public Class PlanPrintanjeForm
             BrojSimbola = 0
 
             'Prvi brojevi: odavde pocinjemo simbole #Received i #Archive
-            BrojSimbola = CInt(DateDiff(DateInterval.Day, Pocetak, DS.Tables(0).Rows(I).Item("Received")))
+            If NullToPrazno(DS.Tables(0).Rows(I).Item("Received")) = "" Then
+                BrojSimbola = 0
+            Else
+                BrojSimbola = CInt(DateDiff(DateInterval.Day, Pocetak, DS.Tables(0).Rows(I).Item("Received")))
+            End If
 
             'sada broj simbola treba izmeniti jer se moze desiti da ima vise od 300 ovde
             BrojSimbola = CInt(BrojSimbola / K3)
@@ -393,9 +397,9 @@ Public Class PlanPrintanjeForm
             For J = 1 To BrojSimbola
                 ZZZ = ZZZ & "█"
             Next
-            If BrojSimbola = 0 Then BrojSimbola = 1
 
             BrojSimbola = CInt(DS.Tables(0).Rows(I).Item("DP_Assigned") / K3)
+            If BrojSimbola = 0 Then BrojSimbola = 1
             For J = 1 To BrojSimbola
                 ZZZ = ZZZ & "▓"
             Next
