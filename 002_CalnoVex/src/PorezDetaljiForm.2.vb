@@ -16,7 +16,7 @@ Partial Public Class PorezDetaljiForm
         Racunaj()
 
         ' Starts input at the spouse's name, the first entry field on the form.
-        txtBD_PrezimeIme.Focus()
+        Me.ActiveControl = txtBD_PrezimeIme
     End Sub
 
     Private Sub Resursi()
