@@ -271,7 +271,7 @@ Public Class PovratNalogaForm
     End Sub
 
     Private Sub Izvrsi()
-        If LV.SelectedItems.Count = 0 Then Exit Sub
+        If LV.SelectedItems.Count = 0 OrElse MyReadOnly Then Exit Sub
         With Me
             Select Case MyPosiljalac
                 Case "Povrat"
@@ -484,7 +484,7 @@ Public Class PovratNalogaForm
 
             ' After the fixed-asset journal is unposted, the matching VNID/NALOG rows are also
             ' deleted from tblGKMaster. If either statement throws, the message is shown and the
-            ' method still logs and reopens SSDnevni.
+            ' method returns without logging or reopening SSDnevni.
             mySQL = "DELETE FROM dbo.tblGKMaster WHERE VNID=@VNID AND NALOG=@NALOG"
             Dim mySQLCMD2 As New SqlCommand(mySQL, AppGetDB)
             mySQLCMD2.CommandType = CommandType.Text
@@ -501,6 +501,7 @@ Public Class PovratNalogaForm
             mySQLCMD2.Dispose()
         Catch ex As Exception
             MsgBox(ex.ToString)
+            Exit Sub
         End Try
 
         Log("Return Fixed Assets Journal:" & LV.SelectedItems(0).Text & "-" & LV.SelectedItems(0).SubItems(2).Text)
@@ -583,6 +584,7 @@ Public Class PovratNalogaForm
             End While
             gDirectPrint = 0
         End If
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub PrintNalogSS()
