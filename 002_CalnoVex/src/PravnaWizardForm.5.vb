@@ -738,6 +738,11 @@ Partial Public Class PravnaWizardForm
             tableKarticaKupca.AcceptChanges()
         End If
 
+        For i = 0 To tableKarticaKupca.Rows.Count - 1
+            tableKarticaKupca.Rows(i).Item("RBR") = i + 1
+        Next
+        tableKarticaKupca.AcceptChanges()
+
         Text = "Pripremam izvještaj..."
         ' CDate cannot fail here, since the as-of text was checked with IsDate at the start.
         Dim rpt As XtraReport = New rptx_PravnaWizard(tableKarticaKupca, "", CDate(txtStanjeNaDan.Text))
