@@ -163,7 +163,7 @@ Public Class PrometNalogaUpitna
         par.Value = CDate(txtOdDat.Text)
         cmd.Parameters.Add(par)
 
-        par = New SqlParameter("@dODat", SqlDbType.SmallDateTime)
+        par = New SqlParameter("@DoDat", SqlDbType.SmallDateTime)
         par.Value = CDate(txtDoDat.Text)
         cmd.Parameters.Add(par)
 
