@@ -118,7 +118,7 @@ Public Class ProtokolForm
         '..........................................................................................
         cmd = New SqlClient.SqlCommand(sSql, AppGetDB)
         cmd.CommandType = CommandType.Text
-        cmd.Parameters.AddWithValue("@Godina", cboGodina.Text)
+        cmd.Parameters.AddWithValue("@Godina", cboGodina.SelectedItem.ID)
         cmd.Parameters.AddWithValue("@Mjesec", cboMjesec.SelectedItem.ID)
         ' All five filter parameters are always added. Only those named in clauses appended above
         ' take part in the query. A % or _ typed into a filter acts as a LIKE wildcard.
@@ -395,14 +395,18 @@ Public Class ProtokolForm
         Dim dbRead As SqlClient.SqlDataReader
 
 
-        ' The next serial runs per year and uses the year shown in cboGodina, not the year of the
-        ' receipt date. Save, by contrast, sends the date's year as @Godina.
+        ' The next serial runs per year and uses the year shown in cboGodina. With the blank "all
+        ' years" entry it uses the year of the receipt date, which Save sends as @Godina.
         Dim SQL_MAX As String = "SELECT MAX(RBR) AS MMAX FROM dbo.tblProtokol WHERE YEAR(DatumPrijema)=@Godina"
 
         '..........................................................................................
         cmd = New SqlClient.SqlCommand(SQL_MAX, AppGetDB)
         cmd.CommandType = CommandType.Text
-        cmd.Parameters.AddWithValue("@Godina", cboGodina.Text)
+        If cboGodina.SelectedIndex = 0 Then
+            cmd.Parameters.AddWithValue("@Godina", Year(txtDatumPrijema.Text))
+        Else
+            cmd.Parameters.AddWithValue("@Godina", cboGodina.SelectedItem.ID)
+        End If
         dbRead = cmd.ExecuteReader
         '..........................................................................................
         While dbRead.Read
@@ -570,7 +574,7 @@ Public Class ProtokolForm
         End If
         cmd.Dispose()
         '..........................................................................................
-        Log("Save Protokol:" & lblCode.Text)
+        Log("Save Protokol:" & ID)
         '..........................................................................................
         'populate LV (manual insert)
         Dim LI As New ListViewItem
