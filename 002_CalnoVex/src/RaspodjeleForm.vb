@@ -476,9 +476,9 @@ Partial Public Class RaspodjeleForm
                 dr("F04") = GetPrometTacno("614114-02-" + lCounter.ToString().PadLeft(2, "0"c), "D", PREOD, PREDO)
             End If
             ' A period starting in January makes PREOD..PREDO equal the period itself. The
-            ' deduction is forced to zero whenever DODAT falls in January, so 30% of the same
-            ' turnover is not taken off again.
-            If DateAndTime.Month(DODAT) = 1 Then
+            ' deduction is forced to zero whenever ODDAT or DODAT falls in January, so 30% of the
+            ' same turnover is not taken off again.
+            If DateAndTime.Month(ODDAT) = 1 OrElse DateAndTime.Month(DODAT) = 1 Then
                 dr("F05") = 0D
             Else
                 lIznos = GetPromet("722551-" + lCounter.ToString().PadLeft(2, "0"c), "P", PREOD, PREDO)
