@@ -177,6 +177,8 @@ Public Class RealizacijaForm
             PrintGroupBy = 5
         ElseIf rbObrJed.Checked Then
             PrintGroupBy = 7
+        ElseIf rbPartneri.Checked Then
+            PrintGroupBy = 8
         End If
 
         ' ProjektiNazivi joins the checked project names with ", " and is passed to the report.
@@ -235,8 +237,8 @@ Public Class RealizacijaForm
         Dim DT As DataTable = New DataTable("DT")
 
         cbDetalji.Checked = True
-        ' rbProjekti makes GRUPA1 the project short name and GRUPA2 the sub-activity name, which
-        ' the renames to Projekat and Aktivnost below assume; a checked cbObrnuto swaps the two.
+        ' rbProjekti makes GRUPA1 the project short name and GRUPA2 the sub-activity name; a
+        ' checked cbObrnuto swaps the two, and the renames to Projekat and Aktivnost below follow it.
         ' The radio button stays selected afterwards.
         rbProjekti.Checked = True 'ProjektiNazivi = OK
         Call Printaj(DT)
@@ -372,8 +374,13 @@ Public Class RealizacijaForm
             DT.Rows(i)("Projekat_Vodi") = Projekat_Vodi
         Next
 
-        DT.Columns("GRUPA1").ColumnName = "Projekat"
-        DT.Columns("GRUPA2").ColumnName = "Aktivnost"
+        If cbObrnuto.Checked Then
+            DT.Columns("GRUPA1").ColumnName = "Aktivnost"
+            DT.Columns("GRUPA2").ColumnName = "Projekat"
+        Else
+            DT.Columns("GRUPA1").ColumnName = "Projekat"
+            DT.Columns("GRUPA2").ColumnName = "Aktivnost"
+        End If
 
         ' The order of these calls matters because each SetOrdinal shifts the columns after it.
         ' RBR ends first, WBCode third, Grad eighth and Kanton ninth.
@@ -603,6 +610,12 @@ Public Class RealizacijaForm
                 CBDetaljiChecked = 1
             Else
                 CBDetaljiChecked = 0
+            End If
+
+            If cbSvi.Checked Then
+                CBSviChecked = 1
+            Else
+                CBSviChecked = 0
             End If
 
             'REALIZACIJA PO KONTI
@@ -961,7 +974,7 @@ Public Class RealizacijaForm
                 ElseIf rbObrJed.Checked Then
                     SQLString = SQLString & " '' AS GRUPA2, "
                     SQLString = SQLString & " '' AS GRUPA1, "
-                    SQLString = SQLString & " tblGradovi.GradNaziv  AS F01, "
+                    SQLString = SQLString & " tblObrJedinice.ObrJedLoc  AS F01, "
                     SQLString = SQLString & " ''AS F01A, "
                 ElseIf rbPartneri.Checked Then
                     SQLString = SQLString & " '' AS GRUPA2, "
@@ -1117,9 +1130,9 @@ Public Class RealizacijaForm
                             DTX_ROCNOST.Rows(i)("F09") = 0D
                         End If
                     ElseIf NullToPrazno(DTX_ROCNOST.Rows(i)("SignedOn")) = "" OrElse DTX_ROCNOST.Rows(i)("SignedOn") > DODAT Then
-                        ' Both bounds are strict here, unlike the inclusive tests elsewhere, so a
-                        ' cancellation dated exactly on ODDAT or DODAT does not reach F12.
-                        If DTX_ROCNOST.Rows(i)("CanceledX") > ODDAT AndAlso DTX_ROCNOST.Rows(i)("CanceledX") < DODAT Then
+                        ' Both bounds are inclusive here, like the tests elsewhere, so a
+                        ' cancellation dated exactly on ODDAT or DODAT reaches F12.
+                        If DTX_ROCNOST.Rows(i)("CanceledX") >= ODDAT AndAlso DTX_ROCNOST.Rows(i)("CanceledX") <= DODAT Then
                             DTX_ROCNOST.Rows(i)("F12") = DTX_ROCNOST.Rows(i)("F02")
                         End If
                     Else
@@ -1407,9 +1420,14 @@ Public Class RealizacijaForm
         CommandText = ""
 
         Cursor.Current = Cursors.WaitCursor
-        ' A failed delete is ignored.
+        ' A failed delete stops the export with a message.
         If File.Exists(mFileForPrint) Then
-            Try : File.Delete(mFileForPrint) : Catch ex As Exception : End Try
+            Try
+                File.Delete(mFileForPrint)
+            Catch ex As Exception
+                MsgBox("ExportToExcel: " & ex.Message)
+                Exit Sub
+            End Try
         End If
 
         Dim ACEConnection As OleDbConnection
@@ -1449,7 +1467,7 @@ Public Class RealizacijaForm
         ' OLE DB binds parameters by position, so they must be added in the same column order as
         ' this list, which the loop below does.
         For i = 0 To DT.Columns.Count - 1
-            CommandText = CommandText + "@" + DT.Columns(i).ColumnName + ","
+            CommandText = CommandText + "?,"
         Next
         CommandText = CommandText.Substring(0, CommandText.Length - 1)
         CommandText = CommandText + ")"
@@ -1502,6 +1520,9 @@ Public Class RealizacijaForm
                 adoComm.ExecuteNonQuery()
             Catch ex As Exception
                 MsgBox("ExportToExcel: i:" & i & "  Kolona:" & ColumnName & "   Tip:" & DataTypeString & "  Petlja:" & PetljaString & "   Vrijednost:" & ColumnValue & vbNewLine & ex.ToString)
+                adoComm.Dispose()
+                ACEConnection.Close()
+                ACEConnection.Dispose()
                 Exit Sub
             End Try
             adoComm.Dispose()

@@ -45,7 +45,7 @@ Partial Public Class rptx_Realizacija_Peltavik
         Dim T As String = ""
 
         ' Summary mode only when GRUPA1, GRUPA2 and DETALJI are all 0. In that mode Vrsta picks
-        ' the grouping. Values other than 0–5 and 7 leave the subtitle suffix empty and lblDetalj
+        ' the grouping. Values other than 0–5, 7 and 8 leave the subtitle suffix empty and lblDetalj
         ' unchanged.
         If GRUPA1 = 0 And GRUPA2 = 0 And DETALJI = 0 Then
 
@@ -73,6 +73,9 @@ Partial Public Class rptx_Realizacija_Peltavik
                 Case 7
                     T = " po Obr.Jedinicama"
                     lblDetalj.Text = "Obr.Jedinica"
+                Case 8
+                    T = " po Parterima"
+                    lblDetalj.Text = "Partner"
             End Select
             lblKorisnik.Visible = False
             txtKorisnik.Visible = False
