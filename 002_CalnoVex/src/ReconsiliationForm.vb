@@ -664,9 +664,9 @@ Public Class ReconsiliationForm
 
         myParam = New SqlClient.SqlParameter("@P1_Date", SqlDbType.SmallDateTime)
         If txtP1_Date.Text = "" Then
-            ' The payment dates are optional, unlike Datum. An empty field is passed as Nothing
+            ' The payment dates are optional, unlike Datum. An empty field is passed as DBNull
             ' instead of being converted from an empty string.
-            myParam.Value = Nothing
+            myParam.Value = DBNull.Value
         Else
             myParam.Value = txtP1_Date.Text
         End If
@@ -686,7 +686,7 @@ Public Class ReconsiliationForm
 
         myParam = New SqlClient.SqlParameter("@P2_Date", SqlDbType.SmallDateTime)
         If txtP2_Date.Text = "" Then
-            myParam.Value = Nothing
+            myParam.Value = DBNull.Value
         Else
             myParam.Value = txtP2_Date.Text
         End If
@@ -707,7 +707,7 @@ Public Class ReconsiliationForm
 
         myParam = New SqlClient.SqlParameter("@P3_Date", SqlDbType.SmallDateTime)
         If txtP3_Date.Text = "" Then
-            myParam.Value = Nothing
+            myParam.Value = DBNull.Value
         Else
             myParam.Value = txtP3_Date.Text
         End If
