@@ -239,6 +239,20 @@ Public Class ReportCreatorForm
             MsgBox(modPomocneFunkcije.MME(Poruka))
             Exit Sub
         End If
+        If Me.lblCode.Text = "-1" Then 'Novi slog
+            SQLcmdSelect = New SqlClient.SqlCommand("SELECT COUNT(*) FROM dbo.tblReports WHERE ReportName=@ReportName", modDatabase.AppGetDB)
+            SQLcmdSelect.CommandType = CommandType.Text
+            pmt = New SqlClient.SqlParameter("@ReportName", SqlDbType.NVarChar, 128)
+            pmt.Value = Me.txtReportName.Text
+            SQLcmdSelect.Parameters.Add(pmt)
+            Dim Postoji As Integer = CInt(SQLcmdSelect.ExecuteScalar())
+            SQLcmdSelect.Dispose()
+            If Postoji > 0 Then
+                MsgBox(Me.lblReportName.Text & " " & Me.txtReportName.Text)
+                Me.txtReportName.Focus()
+                Exit Sub
+            End If
+        End If
         Cursor.Current = Cursors.WaitCursor
         'Delete
         SQLcmd = "DELETE FROM dbo.tblReports WHERE ReportName=@ReportName "
