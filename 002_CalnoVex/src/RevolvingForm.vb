@@ -91,7 +91,7 @@ Public Class RevolvingForm
         cboKvalifikacija.Size = New System.Drawing.Size(LV.Columns(7).Width, 21)
 
         txtNaziv.Location = New Point(LV.Columns(0).Width + LV.Columns(1).Width + LV.Columns(2).Width + LV.Columns(3).Width + LV.Columns(4).Width + LV.Columns(5).Width + LV.Columns(6).Width + LV.Columns(7).Width + 12, 12)
-        txtNaziv.Size = New System.Drawing.Size(LV.Columns(6).Width, 21)
+        txtNaziv.Size = New System.Drawing.Size(LV.Columns(8).Width, 21)
 
         txtKanton.Location = New Point(LV.Columns(0).Width + LV.Columns(1).Width + LV.Columns(2).Width + LV.Columns(3).Width + LV.Columns(4).Width + LV.Columns(5).Width + LV.Columns(6).Width + LV.Columns(7).Width + LV.Columns(8).Width + 12, 12)
         txtKanton.Size = New System.Drawing.Size(LV.Columns(8).Width, 21)
