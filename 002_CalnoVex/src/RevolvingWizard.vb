@@ -81,7 +81,7 @@ Public Class RevolvingWizard
         LVPartneri.Items.Clear()
         Do While dr.Read
             Dim lvI As New ListViewItem
-            lvI.Text = dr("Korisnik")
+            lvI.Text = NullToPrazno(dr("Korisnik"))
             lvI.SubItems.Add(NullToPrazno(dr("Korisnik")))
             lvI.Checked = True
             LVPartneri.Items.Add(lvI)
