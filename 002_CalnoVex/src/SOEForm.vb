@@ -352,7 +352,9 @@ Public Class SOEForm
                 ' a percentage. Example: UGOVORENO 500, POTRAZUJE 25 gives BANKSHARE 500 and
                 ' UGOVORENO 500 / 0.25 = 2000.
                 ds.Tables(0).Rows(i)("BANKSHARE") = ds.Tables(0).Rows(i)("UGOVORENO")
-                ds.Tables(0).Rows(i)("UGOVORENO") = ds.Tables(0).Rows(i)("BANKSHARE") / (ds.Tables(0).Rows(i)("POTRAZUJE") / 100)
+                If Not IsDBNull(ds.Tables(0).Rows(i)("POTRAZUJE")) AndAlso ds.Tables(0).Rows(i)("POTRAZUJE") <> 0 Then
+                    ds.Tables(0).Rows(i)("UGOVORENO") = ds.Tables(0).Rows(i)("BANKSHARE") / (ds.Tables(0).Rows(i)("POTRAZUJE") / 100)
+                End If
             Next
         End If
 
