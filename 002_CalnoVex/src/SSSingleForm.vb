@@ -180,7 +180,7 @@ Public Class SSSingleForm
     Private Sub PredloziSljedeciBrojNaloga()
         Dim Sql As String = ""
 
-        Sql = "SELECT MAX(NALOG) AS MMAX FROM dbo.tblGKMaster WHERE VNID=@VNID"
+        Sql = "SELECT MAX(NALOG) AS MMAX FROM dbo.tblSSMaster WHERE VNID=@VNID"
 
         Dim PredlozeniBroj As Integer = 0
         Dim SelektCommand As New SqlClient.SqlCommand(Sql, AppGetDB)
@@ -248,7 +248,7 @@ Public Class SSSingleForm
         Skakanje("SSOpisiLoc")
     End Sub
     Private Sub lblOpisEng_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblOpisEng.LinkClicked
-        Skakanje("OSSpisiEng")
+        Skakanje("SSOpisiEng")
     End Sub
 
     Private Sub lblProtu_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lblProtu.LinkClicked
