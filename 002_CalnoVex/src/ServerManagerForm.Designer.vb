@@ -108,7 +108,7 @@ Partial Class ServerManagerForm
         '
         'cmdDelete
         '
-        Me.cmdDelete.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdDelete.DialogResult = System.Windows.Forms.DialogResult.None
         Me.cmdDelete.Location = New System.Drawing.Point(425, 221)
         Me.cmdDelete.Name = "cmdDelete"
         Me.cmdDelete.Size = New System.Drawing.Size(86, 26)
