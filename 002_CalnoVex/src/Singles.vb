@@ -31,6 +31,7 @@ Module SinglesStuff
         ' Each row overwrites the same shared object, so with several rows the last one wins. With
         ' no rows nothing is assigned, and MojaFirma keeps whatever it held before the call. On a
         ' fresh instance that means Nothing for strings, 0 for numbers and 1 for DodOpis.
+        Try
         Do While rd.Read
             ' Properties are written one at a time, so until the last assignment of a row
             ' finishes, MojaFirma holds a mix of that row and earlier values.
@@ -146,9 +147,11 @@ Module SinglesStuff
 
             End With
         Loop
-        ' The reader is closed only after the loop has copied every row. An exception raised by an
-        ' assignment above leaves this line unreached.
-        rd.Close()
+        ' The reader is closed after the loop has copied every row. An exception raised by an
+        ' assignment above still closes it before propagating.
+        Finally
+            rd.Close()
+        End Try
     End Sub
 End Module
 
