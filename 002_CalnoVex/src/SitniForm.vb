@@ -114,9 +114,9 @@ Public Class SitniForm
             txtSifra.Text = CStr(ThisReader("Sifra"))
             txtNazivEng.Text = NullToPrazno(ThisReader("NazivEng"))
             txtNazivLoc.Text = NullToPrazno(ThisReader("NazivLoc"))
-            txtKol.Text = FormatNumber(NullToPrazno(ThisReader("KOL")), 2)
-            txtCijena.Text = FormatNumber(NullToPrazno(ThisReader("CIJENA")), 2)
-            txtIznos.Text = FormatNumber(NullToPrazno(ThisReader("IZNOS")), 2)
+            txtKol.Text = FormatNumber(NullToNula(ThisReader("KOL")), 2)
+            txtCijena.Text = FormatNumber(NullToNula(ThisReader("CIJENA")), 2)
+            txtIznos.Text = FormatNumber(NullToNula(ThisReader("IZNOS")), 2)
         Loop
         ThisReader.Close()
     End Sub
