@@ -21,17 +21,23 @@ Public Class SlikaForm
             mySQL = "SELECT Slika2 FROM dbo.tblTenderi WHERE TenderID=@TenderID"
         End If
         Dim Pr As New SqlCommand(mySQL, modDatabase.AppGetDB())
-        Pr.CommandType = CommandType.Text
-        Pr.Parameters.AddWithValue("@TenderID", MyTenderID)
-        Dim b() As Byte = Pr.ExecuteScalar()
-        Dim memStream As MemoryStream = New System.IO.MemoryStream(b)
-        Dim Img As Image = Image.FromStream(memStream)
-        PB.Image = Img
-        Pr.Dispose()
-        memStream.Dispose()
+        Dim memStream As MemoryStream = Nothing
+        Try
+            Pr.CommandType = CommandType.Text
+            Pr.Parameters.AddWithValue("@TenderID", MyTenderID)
+            Dim b() As Byte = Pr.ExecuteScalar()
+            memStream = New System.IO.MemoryStream(b)
+            Using srcImg As Image = Image.FromStream(memStream)
+                Dim Img As Image = New Bitmap(srcImg)
+                PB.Image = Img
+            End Using
+        Finally
+            Pr.Dispose()
+            If memStream IsNot Nothing Then memStream.Dispose()
+        End Try
         ' PB is AutoSize, so after the image is set its size equals the photo's pixel size, and
-        ' the window takes that size.
-        Me.Size = New Size(PB.Size.Width, PB.Size.Height)
+        ' the window's client area takes that size.
+        Me.ClientSize = New Size(PB.Size.Width, PB.Size.Height)
         ' Placed over TenderSingleForm's top-left corner, so CenterScreen from the designer has no
         ' lasting effect.
         Me.Location = New Point(TenderSingleForm.Location.X, TenderSingleForm.Location.Y)
