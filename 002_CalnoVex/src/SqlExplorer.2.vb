@@ -172,7 +172,7 @@ Partial Public Class SqlExplorer
             ' This runs one scalar query per row, so the run time grows with the row count.
             For brojac = 0 To DT.Rows.Count - 1
                 'ovo je vrsta otpada
-                DT.Rows(brojac).Item("VRSTA_OTPADA_N") = WMS_GetVrstaOtpadaN(DT.Rows(brojac).Item("VRSTA_OTPADA"))
+                DT.Rows(brojac).Item("VRSTA_OTPADA_N") = WMS_GetVrstaOtpadaN(NullToPrazno(DT.Rows(brojac).Item("VRSTA_OTPADA")))
             Next
             DT.AcceptChanges()
         End If
@@ -249,7 +249,9 @@ Partial Public Class SqlExplorer
             Try
                 System.IO.File.Delete(DatotekaTemp)
             Catch ex As Exception
-
+                Cursor.Current = Cursors.Default
+                MsgBox("ExportToExcel: " & ex.Message)
+                Exit Sub
             End Try
         End If
 
@@ -300,7 +302,7 @@ Partial Public Class SqlExplorer
         For j = 0 To DT.Columns.Count - 1
             ' OleDb binds parameters by position, not by name. The values must therefore be added
             ' in the same column order used here.
-            SQL = SQL & "@" & DT.Columns(j).ColumnName & ","
+            SQL = SQL & "?,"
         Next
         SQL = SQL.Substring(0, SQL.Length - 1)
         SQL = SQL + ")"
@@ -325,7 +327,7 @@ Partial Public Class SqlExplorer
                         OleInput.Value = NullToNula(DT.Rows(j).Item(Kol))
                     Case "System.DateTime"
                         ValTip = 1
-                        If NullToPrazno(DT.Rows(j).Item(Kol)) = "" Then
+                        If NullToPrazno(DT.Rows(j).Item(Kol)) <> "" Then
                             OleInput.Value = NullToPrazno(DT.Rows(j).Item(Kol))
                         Else
                             OleInput.Value = Nothing
@@ -361,6 +363,10 @@ Partial Public Class SqlExplorer
                 ' text. Export stops at that row, so no later rows are written and the save dialog
                 ' never appears.
                 MsgBox("ExportToExcel: i:" & j & "  Kolona:" & ValName & "   Tip:" & ValType & "  Petlja:" & ValTip & "   Vrijednost:" & ValTekst & vbCrLf & ex.ToString)
+                OleKomanda.Dispose()
+                AdoCon.Close()
+                AdoCon.Dispose()
+                Cursor.Current = Cursors.Default
                 Exit Sub
             End Try
             OleKomanda.Dispose()
