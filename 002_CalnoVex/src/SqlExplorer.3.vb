@@ -121,7 +121,7 @@ Partial Public Class SqlExplorer
             End If
         End If
         ' The table is disposed here, so the caller must not use it after the export.
-        tempDT.Dispose()
+        If Not tempDT Is Nothing Then tempDT.Dispose()
 
         ' The header is built only when there are rows, so an empty table yields just a line
         ' break.
@@ -185,7 +185,8 @@ Partial Public Class SqlExplorer
     End Sub
     Private Sub cmdCopy_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCopy.Click
         DG.SelectAll()
-        Clipboard.SetDataObject(DG.GetClipboardContent())
+        Dim content As DataObject = DG.GetClipboardContent()
+        If Not content Is Nothing Then Clipboard.SetDataObject(content)
     End Sub
 
 End Class
