@@ -14,7 +14,7 @@ Public Class StatementOfWithdrawal
     Private Sub StatementOfWithdrawal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         PopulateCBOProject()
         PopulateCBOValuta()
-        PopulateCBOIzvor()
+        If cboProject.SelectedItem IsNot Nothing Then PopulateCBOIzvor()
 
         DefaultDates()
         txtAmountLoan.Text = FormatNumber(0, 2)
@@ -227,6 +227,7 @@ Public Class StatementOfWithdrawal
             strSQL &= " WHERE (tblGkMaster.ProjectID = @PROJECTID) "
             strSQL &= " AND (tblKonta.KontoTypeID IN (3, 4)) AND (tblGkMaster.TRANS = 1)  " & vbNewLine
             strSQL &= " AND (tblGkMaster.IzvorID = @IZVORID) "
+            strSQL &= " AND (tblGkMaster.DATDOK <= @DODAT) " & vbNewLine
             strSQL &= " GROUP BY tblGkMaster.DATDOK " & vbNewLine
             strSQL &= " ORDER BY tblGkMaster.DATDOK  " & vbNewLine
 
