@@ -773,51 +773,50 @@ Public Class TEHListeForm
         For i = 0 To LVProjekti.CheckedItems.Count - 1
             tmpSifre = tmpSifre & LVProjekti.CheckedItems(i).Text & ","
         Next
-        ' Each list needs at least one checked item. With none, the string is empty and
-        ' Substring(0, -1) throws.
-        tmpSifre = tmpSifre.Substring(0, tmpSifre.Length - 1)
+        ' A list with no checked item becomes NULL, so its IN filter matches nothing.
+        If tmpSifre = "" Then tmpSifre = "NULL" Else tmpSifre = tmpSifre.Substring(0, tmpSifre.Length - 1)
 
         'IZVORI
         For i = 0 To LVIzvori.CheckedItems.Count - 1
             tmpStatusi = tmpStatusi & LVIzvori.CheckedItems(i).Text & ","
         Next
-        tmpStatusi = tmpStatusi.Substring(0, tmpStatusi.Length - 1)
+        If tmpStatusi = "" Then tmpStatusi = "NULL" Else tmpStatusi = tmpStatusi.Substring(0, tmpStatusi.Length - 1)
 
         'OUJ
         For i = 0 To LVObrJed.CheckedItems.Count - 1
             tmpObrJed = tmpObrJed & LVObrJed.CheckedItems(i).Text & ","
         Next
-        tmpObrJed = tmpObrJed.Substring(0, tmpObrJed.Length - 1)
+        If tmpObrJed = "" Then tmpObrJed = "NULL" Else tmpObrJed = tmpObrJed.Substring(0, tmpObrJed.Length - 1)
 
         'TROSKOVI
         For i = 0 To LVTroskovi.CheckedItems.Count - 1
             tmpTroskovi = tmpTroskovi & LVTroskovi.CheckedItems(i).Text & ","
         Next
-        tmpTroskovi = tmpTroskovi.Substring(0, tmpTroskovi.Length - 1)
+        If tmpTroskovi = "" Then tmpTroskovi = "NULL" Else tmpTroskovi = tmpTroskovi.Substring(0, tmpTroskovi.Length - 1)
 
         'KOMPONENTE
         For i = 0 To LVKomponente.CheckedItems.Count - 1
             tmpKomponente = tmpKomponente & LVKomponente.CheckedItems(i).Text & ","
         Next
-        tmpKomponente = tmpKomponente.Substring(0, tmpKomponente.Length - 1)
+        If tmpKomponente = "" Then tmpKomponente = "NULL" Else tmpKomponente = tmpKomponente.Substring(0, tmpKomponente.Length - 1)
 
         'AKTIVNOSTI
         For i = 0 To LVAktivnosti.CheckedItems.Count - 1
             tmpAktivnosti = tmpAktivnosti & LVAktivnosti.CheckedItems(i).Text & ","
         Next
-        tmpAktivnosti = tmpAktivnosti.Substring(0, tmpAktivnosti.Length - 1)
+        If tmpAktivnosti = "" Then tmpAktivnosti = "NULL" Else tmpAktivnosti = tmpAktivnosti.Substring(0, tmpAktivnosti.Length - 1)
 
         'PARTNERI
         For i = 0 To LVPartneri.CheckedItems.Count - 1
             tmpPartneri = tmpPartneri & LVPartneri.CheckedItems(i).Text & ","
         Next
-        tmpPartneri = tmpPartneri.Substring(0, tmpPartneri.Length - 1)
+        If tmpPartneri = "" Then tmpPartneri = "NULL" Else tmpPartneri = tmpPartneri.Substring(0, tmpPartneri.Length - 1)
 
         'GRADOVI
         For i = 0 To LVGradovi.CheckedItems.Count - 1
             tmpGradovi = tmpGradovi & LVGradovi.CheckedItems(i).Text & ","
         Next
-        tmpGradovi = tmpGradovi.Substring(0, tmpGradovi.Length - 1)
+        If tmpGradovi = "" Then tmpGradovi = "NULL" Else tmpGradovi = tmpGradovi.Substring(0, tmpGradovi.Length - 1)
 
         'KANTONI
         For i = 0 To LVKantoni.CheckedItems.Count - 1
@@ -829,12 +828,13 @@ Public Class TEHListeForm
                 tmpKantoni = tmpKantoni & "," & "@Regija" & i
             End If
         Next
+        If tmpKantoni = "" Then tmpKantoni = "NULL"
 
         'TIPOVI UGOVORA
         For i = 0 To LVTipoviUgovora.CheckedItems.Count - 1
             tmpTipoviUgovora = tmpTipoviUgovora & LVTipoviUgovora.CheckedItems(i).Text & ","
         Next
-        tmpTipoviUgovora = tmpTipoviUgovora.Substring(0, tmpTipoviUgovora.Length - 1)
+        If tmpTipoviUgovora = "" Then tmpTipoviUgovora = "NULL" Else tmpTipoviUgovora = tmpTipoviUgovora.Substring(0, tmpTipoviUgovora.Length - 1)
 
         'TipoviGrupa
         For i = 0 To LVGrupe.Items.Count - 1
