@@ -237,6 +237,7 @@ Partial Public Class TenderSingleForm
 
         LVOstalo.Items.Clear()
         Dim ListItem As ListViewItem
+        Try
         While MyReader.Read
             ListItem = New ListViewItem
             ListItem.Text = MyReader("ID")
@@ -275,7 +276,9 @@ Partial Public Class TenderSingleForm
             ListItem.SubItems.Add(MyReader("Izbornik"))
             LVOstalo.Items.Add(ListItem)
         End While
-        MyReader.Close()
+        Finally
+            MyReader.Close()
+        End Try
         ' The first attribute is selected if there is one. An empty list leaves nothing selected.
         If LVOstalo.Items.Count > 0 Then LVOstalo.Items(0).Selected = True
     End Sub
