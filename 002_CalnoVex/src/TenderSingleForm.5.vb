@@ -116,12 +116,8 @@ Partial Public Class TenderSingleForm
                 SQLText = "UPDATE dbo.tblTipPodaci SET Datum = @Vrijednost, Napomena=@Napomena WHERE ID = @ID"
                 SQLParam = New SqlParameter("@Vrijednost", SqlDbType.SmallDateTime)
                 If txtOstalo.Text = "" Then
-                    ' An empty date writes nothing: the panel closes, but the list is not reloaded
-                    ' and no row is reselected.
-                    SQLParam.Value = Nothing
-                    Sviraj("STAVKA")
-                    pnlOstalo.Visible = False
-                    Exit Sub
+                    ' An empty date clears the stored value.
+                    SQLParam.Value = DBNull.Value
                 Else
                     SQLParam.Value = CType(txtOstalo.Text, Date)
                 End If
