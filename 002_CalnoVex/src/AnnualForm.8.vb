@@ -145,7 +145,7 @@ Partial Public Class AnnualForm
         sqlKom = sqlKom & " FROM dbo.tblGkMaster INNER JOIN "
         sqlKom = sqlKom & " dbo.tblKonta ON dbo.tblGkMaster.KONTO = dbo.tblKonta.Konto  "
 
-        sqlKom = sqlKom & " WHERE (dbo.tblKonta.KontoTypeID = 4) AND (dbo.tblGkMaster.TRANS = 5) AND (dbo.tblGkMaster.IzvorID = " & IzvorID & ") AND "
+        sqlKom = sqlKom & " WHERE (dbo.tblKonta.KontoTypeID = 4) AND (dbo.tblGkMaster.TRANS = 5) AND (dbo.tblGkMaster.ProjectID = @ProjectID) AND (dbo.tblGkMaster.IzvorID = " & IzvorID & ") AND "
 
         If Vrsta = 2 Then 'vrsta 2 - pregled za tekuci mjesec
             sqlKom = sqlKom & " (dbo.tblGkMaster.DATDOK BETWEEN @OdDat AND @DoDat) "
@@ -159,6 +159,7 @@ Partial Public Class AnnualForm
         cmdKom.CommandType = CommandType.Text
 
         cmdKom.Parameters.AddWithValue("@ValutaID", ValutaID)
+        cmdKom.Parameters.AddWithValue("@ProjectID", cboProject.SelectedItem.ID)
 
         If Vrsta = 2 Then
             parKom = New SqlParameter("@OdDat", SqlDbType.SmallDateTime)
