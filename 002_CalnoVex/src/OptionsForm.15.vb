@@ -147,7 +147,7 @@ Partial Public Class OptionsForm
             MyCmdParameter.Value = MyArr(i)
             MyCommand.Parameters.Add(MyCmdParameter)
             MyDataReader = MyCommand.ExecuteReader
-            While MyDataReader.Read
+            While MyDataReader.Read AndAlso MyDataSet.Tables(0).Rows.Count > 0
                 MyDataSet.Tables(0).Rows(0)("EMAX") = NullToNula(MyDataReader("F1MAX"))
                 MyDataSet.Tables(0).Rows(0)("FMAX") = NullToNula(MyDataReader("F2MAX"))
                 MyDataSet.Tables(0).Rows(0)("GMAX") = NullToNula(MyDataReader("F3MAX"))
