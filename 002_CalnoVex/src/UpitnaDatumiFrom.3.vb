@@ -47,14 +47,14 @@ Partial Public Class UpitnaDatumiFrom
             TmpHolder = New clsComboHolder
             If MyPosiljalac = "DospjeleObaveze" Then
                 TmpHolder.ID = Reader("KONTO")
-                If UserStuff.CurrentUser.Language = "Engish" Then
+                If UserStuff.CurrentUser.Language = "English" Then
                     TmpHolder.Naziv = Reader("KONTO") & " - " & NullToPrazno(Reader("KontoEng"))
                 Else
                     TmpHolder.Naziv = Reader("KONTO") & " - " & NullToPrazno(Reader("KontoLoc"))
                 End If
             Else
                 TmpHolder.ID = Reader("IzvorID")
-                If UserStuff.CurrentUser.Language = "Engish" Then
+                If UserStuff.CurrentUser.Language = "English" Then
                     TmpHolder.Naziv = NullToPrazno(Reader("IzvorNazivEng"))
                 Else
                     TmpHolder.Naziv = NullToPrazno(Reader("IzvorNazivLoc"))
@@ -129,7 +129,7 @@ Partial Public Class UpitnaDatumiFrom
         While Reader.Read
             TmpHolder = New clsComboHolder
             TmpHolder.ID = Reader("TrosakGrupaID")
-            If UserStuff.CurrentUser.Language = "Engish" Then
+            If UserStuff.CurrentUser.Language = "English" Then
                 TmpHolder.Naziv = NullToPrazno(Reader("TrosakGrupaEng"))
             Else
                 TmpHolder.Naziv = NullToPrazno(Reader("TrosakGrupaLoc"))
