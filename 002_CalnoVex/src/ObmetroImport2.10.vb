@@ -125,7 +125,7 @@ Partial Public Class ObmetroImport2
         oCmd = New SqlClient.SqlCommand(vsSQL, AppGetDB())
         oCmd.CommandType = CommandType.Text
         oCmd.Parameters.AddWithValue("@PartnerID", vsPartnerID)
-        vnPartnerCityID = NullToPrazno(oCmd.ExecuteScalar())
+        vnPartnerCityID = NullToNula(oCmd.ExecuteScalar())
         oCmd.Dispose()
 
         vsSQL = ""
