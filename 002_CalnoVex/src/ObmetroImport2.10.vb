@@ -89,7 +89,7 @@ Partial Public Class ObmetroImport2
                         If vnDocumentYear = 0 Then vnDocumentYear = xmlNodeChild.InnerText
                     ElseIf xmlNode.Name = "items" Then
                         If xmlNodeChild.Name = "item" Then
-                            nUkupnoKG += xmlNodeChild.Item("fbih-placed").InnerText.ToString.Replace(".", ",")
+                            nUkupnoKG += Decimal.Parse(xmlNodeChild.Item("fbih-placed").InnerText.ToString.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
                         End If
                     End If
                 Next

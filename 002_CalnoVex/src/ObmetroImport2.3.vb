@@ -247,27 +247,25 @@ Partial Public Class ObmetroImport2
                     ' Per-item values are overwritten for each item, and only the category totals
                     ' accumulate across items.
                     If innerNode.Name = "item" Then
-                        ' CDec parses by the current culture, so the point is replaced by a comma
-                        ' and the XML amounts are read as if the culture's decimal separator were
-                        ' a comma. For example, "12.5" becomes "12,5", which is 12.5 under such a
-                        ' culture. Under a culture with a point as decimal separator the same text
-                        ' would not give 12.5.
-                        V_PS_Dio = CDec(innerNode("initial-amount").InnerText.ToString().Replace(".", ","))
-                        V_UU_Dio = CDec(innerNode("imported-amount").InnerText.ToString().Replace(".", ",")) 'uvezeno
-                        V_UP_Dio = CDec(innerNode("manufactured-amount").InnerText.ToString().Replace(".", ",")) 'industrija-proizvedeno
-                        V_UI_Dio = CDec(innerNode("exported-amount").InnerText.ToString().Replace(".", ",")) 'izvezeno
-                        V_PL_NEP_FBIH_Dio = CDec(innerNode("fbih-non-reusable-amount").InnerText.ToString().Replace(".", ","))
-                        V_PL_NEP_RS_Dio = CDec(innerNode("rs-non-reusable-amount").InnerText.ToString().Replace(".", ","))
-                        V_PL_NEP_BD_Dio = CDec(innerNode("bd-non-reusable-amount").InnerText.ToString().Replace(".", ","))
-                        V_PL_POV_FBIH_Dio = CDec(innerNode("fbih-reusable-amount").InnerText.ToString().Replace(".", ","))
-                        V_PL_POV_RS_Dio = CDec(innerNode("rs-reusable-amount").InnerText.ToString().Replace(".", ","))
+                        ' A comma becomes a point and the XML amounts are parsed with the
+                        ' invariant culture, so "12.5" and "12,5" both read as 12.5 under any
+                        ' culture.
+                        V_PS_Dio = Decimal.Parse(innerNode("initial-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
+                        V_UU_Dio = Decimal.Parse(innerNode("imported-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture) 'uvezeno
+                        V_UP_Dio = Decimal.Parse(innerNode("manufactured-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture) 'industrija-proizvedeno
+                        V_UI_Dio = Decimal.Parse(innerNode("exported-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture) 'izvezeno
+                        V_PL_NEP_FBIH_Dio = Decimal.Parse(innerNode("fbih-non-reusable-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
+                        V_PL_NEP_RS_Dio = Decimal.Parse(innerNode("rs-non-reusable-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
+                        V_PL_NEP_BD_Dio = Decimal.Parse(innerNode("bd-non-reusable-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
+                        V_PL_POV_FBIH_Dio = Decimal.Parse(innerNode("fbih-reusable-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
+                        V_PL_POV_RS_Dio = Decimal.Parse(innerNode("rs-reusable-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
                         ' A report without bd-reusable-amount has no reusable amount for BD.
                         If innerNode("bd-reusable-amount") Is Nothing Then
                             V_PL_POV_BD_Dio = 0
                         Else
-                            V_PL_POV_BD_Dio = CDec(innerNode("bd-reusable-amount").InnerText.ToString().Replace(".", ","))
+                            V_PL_POV_BD_Dio = Decimal.Parse(innerNode("bd-reusable-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
                         End If
-                        V_ZS_Dio = CDec(innerNode("final-amount").InnerText.ToString().Replace(".", ","))
+                        V_ZS_Dio = Decimal.Parse(innerNode("final-amount").InnerText.ToString().Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
                         For Each innerInnerNode As XmlNode In innerNode
                             ' The category code comes from the last packaged-waste-category child
                             ' of the item. sVrstaOtpada is not reset between items, so an item

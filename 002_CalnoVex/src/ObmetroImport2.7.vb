@@ -130,10 +130,10 @@ Partial Public Class ObmetroImport2
                     End If
                 ElseIf xnode.Name = "items" Then
                     If xnode2.Name = "item" Then
-                        ' Dots become commas so CDec parses the value under a culture that uses a
-                        ' comma decimal separator, e.g. "12.5" becomes "12,5", which is 12.5. An
+                        ' A comma becomes a dot and the text is parsed with the invariant
+                        ' culture, so "12.5" and "12,5" both read as 12.5 under any culture. An
                         ' item without an fbih-placed child throws a NullReferenceException here.
-                        K_UK = K_UK + CDec(xnode2("fbih-placed").InnerText.ToString.Replace(".", ","))
+                        K_UK = K_UK + Decimal.Parse(xnode2("fbih-placed").InnerText.ToString.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
                     End If
 
                 End If

@@ -100,11 +100,11 @@ Partial Public Class ObmetroImport2
                         If vnDocumentYear = 0 Then vnDocumentYear = xmlNodeChild.InnerText
                     ElseIf xmlNode.Name = "items" Then
                         If xmlNodeChild.Name = "item" Then
-                            ' The text is converted to Decimal with the current culture, so dots
-                            ' become commas for a culture that uses a comma separator, e.g.
-                            ' "1250.5" becomes "1250,5" and reads as 1250.5 kg. An item without
-                            ' "fbih-placed" or with non-numeric text throws.
-                            nUkupnoKG += xmlNodeChild.Item("fbih-placed").InnerText.ToString.Replace(".", ",")
+                            ' A comma becomes a dot and the text is parsed with the invariant
+                            ' culture, so "1250.5" and "1250,5" both read as 1250.5 kg under any
+                            ' culture. An item without "fbih-placed" or with non-numeric text
+                            ' throws.
+                            nUkupnoKG += Decimal.Parse(xmlNodeChild.Item("fbih-placed").InnerText.ToString.Replace(",", "."), Globalization.CultureInfo.InvariantCulture)
                         End If
                     End If
                 Next
