@@ -99,22 +99,22 @@ Public Class BrowseForm
     End Sub
 
     ''' <summary>
-    ''' A click on the sorted column toggles between Ascending and None, never Descending. A click
-    ''' on a new column starts it at None.
+    ''' A click on the sorted column toggles between Ascending and Descending. A click on a new
+    ''' column starts it at Ascending.
     ''' </summary>
     Private Sub LV_ColumnClick(sender As Object, e As ColumnClickEventArgs) Handles LV.ColumnClick
         ' Determine if clicked column is already the column that is being sorted.
         If e.Column = lvwColumnSorter.SortColumn Then
             ' Reverse the current sort direction for this column.
             If (lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending) Then
-                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
             Else
                 lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             ' Set the column number that is to be sorted.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
         End If
 
         ' Perform the sort with these new sort options.

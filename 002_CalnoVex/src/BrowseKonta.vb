@@ -278,16 +278,16 @@ Public Class BrowseKonta
         If (e.Column = lvwColumnSorter.SortColumn) Then
             ' Reverse the current sort direction for this column.
             If (lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending) Then
-                ' Clicking the same column alternates between None and Ascending; the first click
-                ' on a new column sets None.
-                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+                ' Clicking the same column alternates between Descending and Ascending; the first
+                ' click on a new column sets Ascending.
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
             Else
                 lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             ' Set the column number that is to be sorted.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
         End If
 
         ' Perform the sort with these new sort options.

@@ -302,19 +302,19 @@ Public Class BrowseTenderi
         ElseIf LV.Items.Count > 0 Then
             lvwColumnSorter.SetType = CStr(LV.Items(0).SubItems(e.Column).Tag)
         End If
-        ' Clicking the same column again switches between Ascending and None. A newly clicked
-        ' column always starts at None.
+        ' Clicking the same column again switches between Ascending and Descending. A newly clicked
+        ' column always starts at Ascending.
         If e.Column = lvwColumnSorter.SortColumn Then
             ' Switch the sort order for this column.
             If (lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending) Then
-                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
             Else
                 lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             ' Set the column number that is to be sorted.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
         End If
 
         ' Perform the sort with these new sort options.

@@ -272,9 +272,9 @@ Public Class BrowseUgovoriKupci
         If e.Column = lvwColumnSorter.SortColumn Then
             ' Reverse the current sort direction for this column.
             If lvwColumnSorter.Order = System.Windows.Forms.SortOrder.Ascending Then
-                ' Clicking the same column toggles between Ascending and None. A newly clicked
-                ' column starts at None.
-                lvwColumnSorter.Order = System.Windows.Forms.SortOrder.None
+                ' Clicking the same column toggles between Ascending and Descending. A newly
+                ' clicked column starts at Ascending.
+                lvwColumnSorter.Order = System.Windows.Forms.SortOrder.Descending
             Else
                 lvwColumnSorter.Order = System.Windows.Forms.SortOrder.Ascending
             End If
@@ -282,7 +282,7 @@ Public Class BrowseUgovoriKupci
         Else
             ' Set the column number that is to be sorted; default to ascending.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = System.Windows.Forms.SortOrder.None
+            lvwColumnSorter.Order = System.Windows.Forms.SortOrder.Ascending
 
         End If
 

@@ -161,19 +161,19 @@ Public Class DrzaveForm
     End Sub 'cmdPrint_Click
 
     Private Sub LV_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles LV.ColumnClick
-        ' A click on the current sort column toggles between Ascending and None; a click on
-        ' another column starts at None.
+        ' A click on the current sort column toggles between Ascending and Descending; a click
+        ' on another column starts at Ascending.
         If e.Column = lvwColumnSorter.SortColumn Then
             ' Toggle the sort order for this column.
             If lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending Then
-                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
             Else
                 lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             ' Set the column number that is to be sorted.
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
         End If
 
         ' Perform the sort with these new sort options.

@@ -224,13 +224,13 @@ Public Class StalnaForm
     Private Sub LV_ColumnClick(ByVal sender As Object, ByVal e As System.Windows.Forms.ColumnClickEventArgs) Handles LV.ColumnClick
         If e.Column = lvwColumnSorter.SortColumn Then
             If lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending Then
-                lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+                lvwColumnSorter.Order = Windows.Forms.SortOrder.Descending
             Else
                 lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
             End If
         Else
             lvwColumnSorter.SortColumn = e.Column
-            lvwColumnSorter.Order = Windows.Forms.SortOrder.None
+            lvwColumnSorter.Order = Windows.Forms.SortOrder.Ascending
         End If
         LV.Sort()
         If LV.Items.Count > 0 Then
