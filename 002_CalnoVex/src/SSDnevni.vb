@@ -307,7 +307,7 @@ Public Class SSDnevni
 
         ShowYesNo(LoadRes(58), LB.SelectedItems(0).Text & "-" & LB.SelectedItems(0).SubItems(1).Text & " (" & LB.SelectedItems(0).SubItems(2).Text & ")", LoadRes(128))
         If gYesNo Then
-            Dim command As New SqlCommand("DELETE FROM dbo.tblSSMaster WHERE VNID=@VNID AND NALOG=@NALOG", AppGetDB)
+            Dim command As New SqlCommand("DELETE FROM dbo.tblSSMaster WHERE VNID=@VNID AND NALOG=@NALOG AND ISNULL(Knjizeno, 0) = 0", AppGetDB)
             command.CommandType = CommandType.Text
             command.Parameters.Add("@VNID", SqlDbType.NVarChar, 4).Value = LB.SelectedItems(0).Text
             command.Parameters.Add("@NALOG", SqlDbType.Int).Value = LB.SelectedItems(0).SubItems(1).Text
