@@ -324,18 +324,22 @@ Partial Public Class EvaluacijaSingle2
     End Sub
 
 #Region "Zoom on Txt Boxes"
+    Private mZoom As ZoomForm
+
     Private Sub cmdZoomZajednicki_Click(sender As Object, e As EventArgs) Handles cmdZoomZajednicki.Click
         Dim ZoomFrm As ZoomForm
 
-        ' Any error from closing the default ZoomForm instance is ignored, so the zoom window
-        ' still opens.
+        ' Any error from closing the earlier editor or the default ZoomForm instance is ignored,
+        ' so the zoom window still opens.
         Try
+            If mZoom IsNot Nothing Then mZoom.Close()
             ZoomForm.Close()
         Catch ex As Exception
         End Try
 
 
         ZoomFrm = New ZoomForm
+        mZoom = ZoomFrm
         ZoomFrm.MyTekst = txtZajednickiStav.Text
         ' The edited text comes back only through this delegate, which writes it into
         ' txtZajednickiStav.
@@ -350,12 +354,14 @@ Partial Public Class EvaluacijaSingle2
         Dim ZoomFrm As ZoomForm
 
         Try
+            If mZoom IsNot Nothing Then mZoom.Close()
             ZoomForm.Close()
         Catch ex As Exception
         End Try
 
 
         ZoomFrm = New ZoomForm
+        mZoom = ZoomFrm
         ZoomFrm.MyTekst = txtOpisProjekta.Text
         ' The edited text comes back only through this delegate, which writes it into
         ' txtOpisProjekta.
