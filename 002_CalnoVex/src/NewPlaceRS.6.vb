@@ -10,14 +10,13 @@ Partial Public Class NewPlaceRS
     Friend Sub Preracun()
         Dim iGodina, iMjesec, iGodMjes, iMjesecOd, iGodinaOd, IGodinaDo, iMjesecDo As Integer
         Dim idDio, iDan, iUserID As Integer
-        Dim dKoef, dKoefPorez, dFondSATI, dOsnovica, dSIO, dZDR, dNEZ, dPOR, dDJE, dRedSATI, dRedIZNOS, dOstSATI, dLicOdb As Double
-        Dim iVanStopa, iBolStopa, iIzvSATI, iStrKonto, iOstSati, iSati, iVanSATI, iBolSATI As Integer
+        Dim dKoef, dKoefPorez, dFondSATI, dOsnovica, dSIO, dZDR, dNEZ, dPOR, dDJE, dRedSATI, dRedIZNOS, dOstSATI, dLicOdb, iVanStopa, iBolStopa As Double
+        Dim iIzvSATI, iStrKonto, iOstSati, iSati, iVanSATI, iBolSATI As Integer
         Dim dRedStopa, dVanIznos, dBolIznos, dSatiRad As Double
         Dim dOstIZNOS, dBrutoII, dBruto, dSIOSta, dZDRSta, dNEZSta, dPORSta, dDJESta, dNeto, dOB1Iznos, dOB2Iznos, dOB3Iznos, dDOD1Iznos, dDOD2Iznos, dIznosR As Double
         Dim dOsnovicaKS, dBrutoIIKS, dIznosKS, dBrutoKS As Double
         iDan = 0
-        ' A zero hours fund is accepted here, so the Double divisions below give Infinity or NaN
-        ' instead of throwing.
+        ' A zero hours fund is accepted here; the amounts worked out from it then stay 0.
         If txtFondSati.Text = "" Then txtFondSati.Text = FormatNumber(0, 0)
         If txtOsnovica.Text = "" Then txtOsnovica.Text = FormatNumber(1, 2)
         ' Text is converted to a number for this comparison, so a non-numeric base throws here. A
@@ -64,10 +63,10 @@ Partial Public Class NewPlaceRS
         ' CInt rounds fractional hours to the nearest whole number, halves to even (7.5 becomes
         ' 8). Only regular hours keep their decimals.
         iVanSATI = CInt(txtVanSati.Text)
-        iVanStopa = CInt(txtVanStopa.Text)
+        iVanStopa = CDbl(txtVanStopa.Text)
         dVanIznos = 0
         iBolSATI = CInt(txtBolSati.Text)
-        iBolStopa = CInt(txtBolStopa.Text)
+        iBolStopa = CDbl(txtBolStopa.Text)
         dBolIznos = 0
         iOstSati = CInt(txtOstSati.Text)
         dOstIZNOS = CDbl(txtOstIznos.Text)
@@ -89,7 +88,7 @@ Partial Public Class NewPlaceRS
 
         ' Pay is the share of the monthly hours fund times coefficient times base. For example,
         ' 160 / 160 * 1.5 * 1000 gives 1500.00.
-        dRedIZNOS = ((dRedSATI / dFondSATI) * dKoef) * dOsnovica
+        dRedIZNOS = If(dFondSATI = 0, 0, ((dRedSATI / dFondSATI) * dKoef) * dOsnovica)
         ' Storing FormatNumber's string back into a Double rounds to two decimals, so later sums
         ' use the displayed cents.
         dRedIZNOS = FormatNumber(dRedIZNOS, 2)
@@ -97,11 +96,11 @@ Partial Public Class NewPlaceRS
 
         ' The rate is a percentage of the hourly pay. For example, 8 / 160 * 1.5 * 1000 * 150 /
         ' 100 gives 112.50.
-        dVanIznos = ((iVanSATI / dFondSATI) * dKoef) * dOsnovica * iVanStopa / 100
+        dVanIznos = If(dFondSATI = 0, 0, ((iVanSATI / dFondSATI) * dKoef) * dOsnovica * iVanStopa / 100)
         dVanIznos = FormatNumber(dVanIznos, 2)
         txtVanIznos.Text = FormatNumber(dVanIznos, 2)
 
-        dBolIznos = ((iBolSATI / dFondSATI) * dKoef) * dOsnovica * iBolStopa / 100
+        dBolIznos = If(dFondSATI = 0, 0, ((iBolSATI / dFondSATI) * dKoef) * dOsnovica * iBolStopa / 100)
         dBolIznos = FormatNumber(dBolIznos, 2)
         txtBolIznos.Text = FormatNumber(dBolIznos, 2)
 
