@@ -156,11 +156,12 @@ Partial Public Class EvaluacijaSingle2
     End Sub
 
     ''' <summary>
-    ''' The maxima of criteria 1 and 2 and every A, B and C input recalculate the sheet.
+    ''' Every maximum and every A, B and C input recalculate the sheet.
     ''' </summary>
     Private Sub txt_ovi_LostFocus(sender As Object, e As EventArgs) Handles txtF1MAX.LostFocus, txtF1A.LostFocus,
          txtF1B.LostFocus, txtF1C.LostFocus, txtF2MAX.LostFocus, txtF2C.LostFocus, txtF2B.LostFocus, txtF2A.LostFocus,
-         txtF3A.LostFocus, txtF4C.LostFocus, txtF4B.LostFocus, txtF4A.LostFocus, txtF5A.LostFocus
+         txtF3A.LostFocus, txtF4C.LostFocus, txtF4B.LostFocus, txtF4A.LostFocus, txtF5A.LostFocus,
+         txtF3MAX.LostFocus, txtF4MAX.LostFocus, txtF5MAX.LostFocus
         Preracun()
     End Sub
 
