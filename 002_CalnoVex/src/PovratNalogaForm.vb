@@ -614,6 +614,7 @@ Public Class PovratNalogaForm
         Cursor = Cursors.WaitCursor
         OpenReport("SSDnevniReport", myDataSet, "", "", "", "", "", "", "", "", "", "", "")
         myDataSet.Dispose()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub PrintJournals()
@@ -658,6 +659,7 @@ Public Class PovratNalogaForm
         ' The combo text is passed to the report, so it shows which currency the amounts are in.
         OpenReport("GKDnevniJournalReport", myDataSet, cboValuta.Text, "", "", "", "", "", "", "", "", "", "")
         myDataSet.Dispose()
+        Cursor = Cursors.Default
     End Sub
 
     Private Sub cboValuta_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboValuta.SelectedIndexChanged
