@@ -247,9 +247,11 @@ Partial Public Class TenderSingleForm
 		myCB.NotifyAfter = 10
 		myCB.DestinationTableName = "tblTenderiOtplatni"
 		myCB.BatchSize = 10
-		myCB.WriteToServer(myDS.Tables(0))
-
-		myCB.Close()
+		Try
+			myCB.WriteToServer(myDS.Tables(0))
+		Finally
+			myCB.Close()
+		End Try
 		myDS.Dispose()
 
 		' The list is reloaded so that the passes below read the rows that were just generated.
