@@ -128,7 +128,8 @@ Public Class GKImportBRITENEX
                     ' Characters 17 to 19 of the total line hold the canton code, such as "003".
                     posJed = line.Substring(17, 3)
                     Dim pos As Integer = line.LastIndexOf(".")
-                    If pos <> 0 Then
+                    porez = 0
+                    If pos >= 10 Then
                         line = line.Substring(pos - 10, 14)
                         line = line.Replace(".", ",")
                         Try
