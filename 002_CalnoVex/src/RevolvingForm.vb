@@ -94,7 +94,7 @@ Public Class RevolvingForm
         txtNaziv.Size = New System.Drawing.Size(LV.Columns(8).Width, 21)
 
         txtKanton.Location = New Point(LV.Columns(0).Width + LV.Columns(1).Width + LV.Columns(2).Width + LV.Columns(3).Width + LV.Columns(4).Width + LV.Columns(5).Width + LV.Columns(6).Width + LV.Columns(7).Width + LV.Columns(8).Width + 12, 12)
-        txtKanton.Size = New System.Drawing.Size(LV.Columns(8).Width, 21)
+        txtKanton.Size = New System.Drawing.Size(LV.Columns(9).Width, 21)
 
         txtNapomena.Location = New Point(LV.Columns(0).Width + LV.Columns(1).Width + LV.Columns(2).Width + LV.Columns(3).Width + LV.Columns(4).Width + LV.Columns(5).Width + LV.Columns(6).Width + LV.Columns(7).Width + LV.Columns(8).Width + LV.Columns(9).Width + 12, 12)
         txtNapomena.Size = New System.Drawing.Size(LV.Columns(9).Width, 21)
