@@ -15,6 +15,8 @@ Public Class EvaluacijaEnergetska
     Friend MyReadOnly As Boolean = False
 
     Private lvwColumnSorter As ListViewColumnSorter
+    Private ReadOnly FontBold As New Font("Tahoma", 8, FontStyle.Bold)
+    Private ReadOnly FontRegular As New Font("Tahoma", 8, FontStyle.Regular)
 
     Private Sub EvaluacijaEnergetska_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MyLoading = True
@@ -176,9 +178,9 @@ Public Class EvaluacijaEnergetska
             LvItem.SubItems.Add(FormatNumber(NullToNula(dr("Bodovi")), 2)).Tag = "Broj"
             ' Bold marks an evaluation taken over into a tender; Delete refuses those.
             If NullToNula(dr("TenderID")) <> 0 Then
-                LvItem.Font = New Font("Tahoma", 8, FontStyle.Bold)
+                LvItem.Font = FontBold
             Else
-                LvItem.Font = New Font("Tahoma", 8, FontStyle.Regular)
+                LvItem.Font = FontRegular
             End If
             If cbSelect.Checked Then LvItem.Checked = True
             LV.Items.Add(LvItem)
@@ -354,5 +356,10 @@ Public Class EvaluacijaEnergetska
         For i As Integer = 0 To LV.Items.Count - 1
             LV.Items(i).Checked = cbSelect.Checked
         Next
+    End Sub
+
+    Private Sub EvaluacijaEnergetska_Disposed(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Disposed
+        FontBold.Dispose()
+        FontRegular.Dispose()
     End Sub
 End Class
