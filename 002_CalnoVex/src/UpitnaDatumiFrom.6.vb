@@ -272,7 +272,9 @@ Partial Public Class UpitnaDatumiFrom
                 ' is divided by 100, it acts as a percentage here. For example, 30000 at 60 gives
                 ' BANKSHARE 30000 and UGOVORENO 50000.
                 dsData.Tables(0).Rows(iCount).Item("BANKSHARE") = dsData.Tables(0).Rows(iCount).Item("UGOVORENO")
-                dsData.Tables(0).Rows(iCount).Item("UGOVORENO") = dsData.Tables(0).Rows(iCount).Item("BANKSHARE") / (dsData.Tables(0).Rows(iCount).Item("POTRAZUJE") / 100)
+                If Not IsDBNull(dsData.Tables(0).Rows(iCount).Item("POTRAZUJE")) AndAlso dsData.Tables(0).Rows(iCount).Item("POTRAZUJE") <> 0 Then
+                    dsData.Tables(0).Rows(iCount).Item("UGOVORENO") = dsData.Tables(0).Rows(iCount).Item("BANKSHARE") / (dsData.Tables(0).Rows(iCount).Item("POTRAZUJE") / 100)
+                End If
             Next iCount
 
         End If
