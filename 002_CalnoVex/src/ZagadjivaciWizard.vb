@@ -227,7 +227,9 @@ Public Class ZagadjivaciWizard
         If Me.rbKorisnik.Checked = True Then
             intI = 0
             For intI = 0 To ds.Tables(0).Rows.Count - 1 Step 1
-                ds.Tables(0).Rows(intI).Item("ProjectShortName") = GetUserIme(ds.Tables(0).Rows(intI).Item("ProjectShortName"))
+                If ds.Tables(0).Rows(intI).Item("ProjectShortName") <> "*n/a" Then
+                    ds.Tables(0).Rows(intI).Item("ProjectShortName") = GetUserIme(ds.Tables(0).Rows(intI).Item("ProjectShortName"))
+                End If
             Next
         End If
 
