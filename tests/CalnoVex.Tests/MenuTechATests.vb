@@ -287,6 +287,29 @@ Public Class MenuTechATests
             Assert.Equal({"Druga evaluacija", "Prva evaluacija"}, f.LV.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(4).Text).OrderBy(Function(x) x).ToArray())
         End Using
     End Sub
+    <Fact>
+    Public Sub EvaluationSummaryInPercentPrintsAnEvaluationWithoutCoFinancing()
+        Dim p = Seed("EVPCT")
+        Dim partner = db.Scalar("SELECT MAX(PartnerID) FROM dbo.tblTenderi WHERE ProjectID = " & p)
+        Dim grad = db.Scalar("SELECT MAX(GradID) FROM dbo.tblTenderi WHERE ProjectID = " & p)
+        db.Scalar("INSERT INTO dbo.tblEvaluacija (Naziv, ProjectID, PartnerID, LokacijaID, TT, VRIJEDNOST, PRIJEDLOG, DOD, PRE_13) VALUES ('Evaluacija bez sufinansiranja', " & p & ", " & partner & ", " & grad & ", 5, 20000, 5000, 0, 1)")
+        Using ui As New Ui, err As New Errors
+            Ui.Click(Ui.MainWindow().EvaluacijeToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.EvaluacijaForm
+            f.txtNaziv.Text = "bez sufinansiranja"
+            Ui.Pump(100)
+            Ui.SelectRow(f.LV, "Evaluacija bez sufinansiranja")
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Dim o = CalnoVex.My.MyProject.Forms.OptionsForm
+            o.rb8.Checked = True
+            o.cmdPrint.PerformClick()
+            Ui.Pump()
+            Quiet(ui, err)
+            Dim t = ReportText()
+            Assert.True(t.Contains("Evaluacija bez sufinansiranja") AndAlso t.Contains(FormatNumber(25, 2)), t)
+        End Using
+    End Sub
     ' Transfers an evaluation of the table to a contract through EvidencijaPrebacivanjeForm as the job opens it.
     Private Sub TransferEvaluation(item As Func(Of MainForm, ToolStripMenuItem), table As String, naziv As String)
         Dim p = Seed(naziv.ToUpper())
