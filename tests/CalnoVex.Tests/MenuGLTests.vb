@@ -126,6 +126,28 @@ Public Class MenuGLTests
         End Using
     End Sub
 
+    ' A closing entered again under the number of a posted one: deleting the new journal (Delete on the journal list)
+    ' leaves the posted lines of that number.
+    <Fact>
+    Public Sub DataEntryDeletesAnUnpostedJournalAndKeepsThePostedLinesOfItsNumber()
+        StandIn.Exec("INSERT INTO dbo.tblVrsteNaloga (VNID, VNLoc, VNEng) VALUES (@p0, @p1, @p1)", "GZ", "Zatvaranje GZ")
+        For Each knjizeno In {1, 0}
+            StandIn.Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, ObrJedID, DOK, DatDok, DUGUJE, POTRAZUJE, TRANS, SOE, Knjizeno) " &
+                 "VALUES (N'GZ', 1, @p0, N'65091', @p1, @p2, N'Z-1', @p0, 0, 0, 0, 0, @p3)", Dan, ProjectID, ObrJedID, knjizeno)
+        Next
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().DataentryToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.GKDnevniForm
+            Ui.SelectRow(f.LB, "GZ")
+            ui.OnDialog("YesNoForm", Sub(d) CType(d, YesNoForm).cmdDa.PerformClick())
+            f.GetType().GetMethod("LB_KeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f, {f.LB, New KeyEventArgs(Keys.Delete)})
+            Ui.Pump()
+            Assert.Equal(0, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblGkMaster WHERE VNID='GZ' AND Knjizeno=0")))
+            Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblGkMaster WHERE VNID='GZ' AND Knjizeno=1")))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CustomerQuickAccountListsThePostedLinesOfTheCustomer()
         Using ui As New Ui
@@ -560,4 +582,5 @@ Public Class MenuGLTests
             Assert.Empty(ui.Messages)
         End Using
     End Sub
+
 End Class
