@@ -583,4 +583,19 @@ Public Class MenuGLTests
         End Using
     End Sub
 
+    ' A new report under the name of a saved one is refused, and the saved report keeps its account.
+    <Fact>
+    Public Sub ReportCreatorRefusesANewReportUnderTheNameOfASavedOne()
+        StandIn.Exec("INSERT INTO dbo.tblReports (ReportName, Rekapitulacija, Grupa, Konto) VALUES (@p0, @p1, @p1, @p2)", "GL postojeci", "GL rekap", "65090")
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().ReportcreatorToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.ReportCreatorForm
+            f.cmdNew.PerformClick()
+            f.txtReportName.Text = "GL postojeci"
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Assert.Single(ui.Messages)
+            Assert.Equal(1, CInt(db.Scalar("SELECT COUNT(*) FROM dbo.tblReports WHERE ReportName='GL postojeci' AND Konto='65090'")))
+        End Using
+    End Sub
 End Class
