@@ -310,6 +310,24 @@ Public Class MenuTechATests
             Assert.True(t.Contains("Evaluacija bez sufinansiranja") AndAlso t.Contains(FormatNumber(25, 2)), t)
         End Using
     End Sub
+    <Fact>
+    Public Sub EvaluationsOpensOneStoredWithoutItsMethodology()
+        Dim p = Seed("EVALOLD")
+        db.Scalar("INSERT INTO dbo.tblEvaluacija (Naziv, ProjectID, RedniBroj, BrojProtokola) VALUES ('Evaluacija bez metodologije', " & p & ", '5', '55')")
+        Using ui As New Ui, err As New Errors
+            Ui.Click(Ui.MainWindow().EvaluacijeToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.EvaluacijaForm
+            f.txtNaziv.Text = "Evaluacija bez metodologije"
+            Ui.Pump(100)
+            f.LV.Items(0).Selected = True
+            f.cmdModify.PerformClick()
+            Ui.Pump()
+            Quiet(ui, err)
+            Dim e = CalnoVex.My.MyProject.Forms.EvaluacijaSingleForm
+            Assert.Equal("Evaluacija bez metodologije", e.txtNaziv.Text)
+            Assert.Equal(0, e.cboMetodologija.SelectedIndex)
+        End Using
+    End Sub
     ' Transfers an evaluation of the table to a contract through EvidencijaPrebacivanjeForm as the job opens it.
     Private Sub TransferEvaluation(item As Func(Of MainForm, ToolStripMenuItem), table As String, naziv As String)
         Dim p = Seed(naziv.ToUpper())
