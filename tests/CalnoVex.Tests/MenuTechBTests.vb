@@ -139,6 +139,27 @@ Public Class MenuTechBTests
     End Sub
 
     <Fact>
+    Public Sub PivotSmeBInEurLeavesTheB0IndicatorsUnconverted()
+        Dim tip = StandIn.NewID("tblTipDefinicije", "TipID", "ProjectID, TipNazivLoc, TipNazivEng, TipType", 9, "TB zaposleni", "B0 TB employees", 0)
+        StandIn.Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID, Broj, Tekst) VALUES (@p0, @p1, 12, N'TB zaposleni')", tip, SmeID)
+        ' The users' own language: the Type column shows the local names, which lack the English B0/B1 prefix.
+        Dim before = UserStuff.CurrentUser.Language
+        UserStuff.CurrentUser.Language = "Bosanski"
+        Try
+            Using ui As New Ui
+                Ui.Click(Ui.MainWindow().BToolStripMenuItem)
+                CalnoVex.My.MyProject.Forms.PivotSMEFrom.cmdEUR.PerformClick()
+                CalnoVex.My.MyProject.Forms.PivotSMEFrom.cmdPrint.PerformClick()
+                Dim text = Ui.PreviewText()
+                Assert.Matches("TB zaposleni +\| +12,00 \|", text)
+                Assert.Empty(ui.Messages)
+            End Using
+        Finally
+            UserStuff.CurrentUser.Language = before
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub PivotSmeCShowsTheCValues()
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().CToolStripMenuItem)
