@@ -90,6 +90,23 @@ Public Class MenuPayrollOldTests
     End Sub
 
     <Fact>
+    Public Sub PayrollPaysSickLeaveAtARateWithDecimals()
+        Dim plzid = SeedRun(2015, 6)
+        StandIn.Exec("UPDATE dbo.tblPlaSta_FBIH SET RED_SATI = 144, BOL_SATI = 16, BOL_STOPA = 87.5 WHERE PLZID = @p0 AND ZaposleniID = @p1", plzid, Ana)
+        Ui.WithLocalisation(1, Sub()
+                     Using ui As New Ui
+                         ' Saving the run's header again works out its lines anew.
+                         Dim f = OpenRun(plzid)
+                         f.cmdModifyZag.PerformClick()
+                         f.cmdNewSta.PerformClick()
+                         Ui.Pump()
+                     End Using
+                 End Sub)
+        ' 16 of the 160 hours at the coefficient 1.5 times the base 1000, paid at 87.5 %.
+        Assert.Equal(131.25, CDbl(StandIn.Exec("SELECT BOL_IZNOS FROM dbo.tblPlaSta_FBIH WHERE PLZID = @p0 AND ZaposleniID = @p1", plzid, Ana)))
+    End Sub
+
+    <Fact>
     Public Sub PayrollServicesPostTheRunToTheJournal()
         StandIn.Exec("UPDATE dbo.tblSingles SET NetoOB = 230, NetoTR = 520, ObustaveOB = N'231', PioOB = N'232', PioTR = N'521', PorOB = N'233', PorTR = N'522'")
         Ui.WithLocalisation(1, Sub()
