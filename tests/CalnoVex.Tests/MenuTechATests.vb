@@ -452,6 +452,23 @@ Public Class MenuTechATests
         End Using
     End Sub
 
+    ' Every partner unchecked (as a click on the list's header does when all are checked): no partner condition.
+    <Fact>
+    Public Sub EnergyWizardWithNoPartnerCheckedReportsTheBuildings()
+        SeedEnergy("Zgrada bez partnera", "Nestambeni Objekti")
+        Using ui As New Ui, err As New Errors
+            Ui.Click(Ui.MainWindow().EnergetkaWizardToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.EvaluacijaEnegetskaWizard
+            For Each i As ListViewItem In f.LVPartneri.Items
+                i.Checked = False
+            Next
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Quiet(ui, err)
+            Assert.Contains("Zgrada bez partnera", ReportText())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PublicLightingWizardReportsTheApplications()
         SeedEnergy("Rasvjeta za wizard", "Javna Rasvjeta")
