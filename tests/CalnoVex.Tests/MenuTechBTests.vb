@@ -231,10 +231,11 @@ Public Class MenuTechBTests
 
     ' ---- loan reports window ----
 
-    Private Shared Function PrintKrediti(item As ToolStripMenuItem) As String
+    Private Shared Function PrintKrediti(item As ToolStripMenuItem, Optional valuta As String = Nothing) As String
         Ui.Click(item)
         Dim f = CalnoVex.My.MyProject.Forms.OptionsKrediti
         f.cboProject.SelectedIndex = f.cboProject.Items.Cast(Of clsComboHolder)().ToList().FindIndex(Function(h) h.Naziv.StartsWith("TBPRJ"))
+        If valuta IsNot Nothing Then Ui.Choose(f.cboValuta, valuta)
         f.txtDoDat.Text = Ui.D(Now)
         f.cmdPrint.PerformClick()
         Return Ui.ReportText()
@@ -246,6 +247,17 @@ Public Class MenuTechBTests
             Dim text = PrintKrediti(Ui.MainWindow().KreditiIzvjestajObavPotrToolStripMenuItem)
             Assert.Contains("TB kredit" & vbTab & "TB loan", text)
             Assert.Matches("\t2\.0\t[^\t]*\t0\t250\t40\t", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    ' A foreign currency chosen: the schedule is shown at that currency's rate (2 to the home currency).
+    <Fact>
+    Public Sub KreditiIzvjestajShowsTheScheduleInTheChosenCurrency()
+        StandIn.Exec("INSERT INTO dbo.tblValute (Kurs, Valuta, Datum) VALUES (2, N'GBP', @p0)", Dan.AddYears(-1))
+        Using ui As New Ui
+            Dim text = PrintKrediti(Ui.MainWindow().KreditiIzvjestajObavPotrToolStripMenuItem, "GBP")
+            Assert.Matches("\t2\.0\t[^\t]*\t0\t125\t20\t", text)
             Assert.Empty(ui.Messages)
         End Using
     End Sub
