@@ -40,10 +40,10 @@ Public Class MenuGLTests
         Posted(901, "76090", 0, "IF-5", 0, 234, 0, 0)
     End Sub
 
-    Private Shared Sub Posted(nalog As Integer, konto As String, partner As Integer, dok As String, duguje As Double, potrazuje As Double, pdv As Double, povrat As Integer)
+    Private Shared Sub Posted(nalog As Integer, konto As String, partner As Integer, dok As String, duguje As Double, potrazuje As Double, pdv As Double, povrat As Integer, Optional dana As Integer = 0)
         StandIn.Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, ObrJedID, PartnerID, DOK, DatDok, DUGUJE, POTRAZUJE, PDVDA, PDVNE, OpisLoc, OpisEng, TRANS, SOE, PDVPovrat, Knjizeno) " &
              "VALUES (N'GL', @p0, @p1, @p2, @p3, @p4, @p5, @p6, @p1, @p7, @p8, @p9, 0, @p6, @p6, 0, 0, @p10, 1)",
-             nalog, Dan, konto, ProjectID, ObrJedID, partner, dok, duguje, potrazuje, pdv, povrat)
+             nalog, Dan.AddDays(dana), konto, ProjectID, ObrJedID, partner, dok, duguje, potrazuje, pdv, povrat)
     End Sub
 
     Private Shared Function Descendants(c As Control) As List(Of Control)
@@ -256,6 +256,33 @@ Public Class MenuGLTests
             Assert.Contains("UF-17", text)
             Assert.Empty(ui.Messages)
         End Using
+    End Sub
+
+    ' A new supplier's bill UF-30 (the day before, reversed with a negative credit the same day) and a later bill UF-31 of
+    ' 20,00 (journal 903, taken out again at the end): the open-item statement closes UF-30 with its reversal.
+    <Fact>
+    Public Sub SupplierOpenItemsCloseABillWithItsReversal()
+        StandIn.Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerJIB, PIB) VALUES (@p0, @p1, @p2, @p3)", "GL Storno d.o.o.", "Ulica 3", "4200000000003", "200000000003")
+        Dim storno As Integer = StandIn.Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
+        Posted(903, "43290", storno, "UF-30", 0, 50, 0, 0, -1)
+        Posted(903, "43290", storno, "UF-30S", 0, -50, 0, 0, -1)
+        Posted(903, "43290", storno, "UF-31", 0, 20, 0, 0)
+        Try
+            Using ui As New Ui
+                Ui.Click(Ui.MainWindow().SupsaldokontiToolStripMenuItem)
+                Dim f = CalnoVex.My.MyProject.Forms.KarticeForm
+                CheckOnly(f.LVKonta, CStr(storno))
+                f.rb3.Checked = True
+                f.txtDoDat.Text = Ui.D(Today)
+                f.cmdPrint.PerformClick()
+                Dim text = Ui.ReportText()
+                Assert.Contains("UF-31", text)
+                Assert.DoesNotContain("UF-30", text)
+                Assert.Empty(ui.Messages)
+            End Using
+        Finally
+            StandIn.Exec("DELETE FROM dbo.tblGkMaster WHERE VNID = N'GL' AND Nalog = @p0", 903)
+        End Try
     End Sub
 
     <Fact>
