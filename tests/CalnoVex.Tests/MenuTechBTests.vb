@@ -89,6 +89,21 @@ Public Class MenuTechBTests
         End Using
     End Sub
 
+    ' A cleared date falls back to today before the invoiced and paid sums are read.
+    <Fact>
+    Public Sub PivotTotalRefreshesWithAClearedDate()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().PivotTotalToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.PivotTotal
+            f.txtNaDan.Text = ""
+            f.cmdRefresh.PerformClick()
+            Assert.Equal(Ui.D(Today), f.txtNaDan.Text)
+            f.cmdPrint.PerformClick()
+            Assert.Matches("TB komponenta \| " & TenderID & " - TB kredit +\| +1\.200,00", Ui.PreviewText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub PivotIzvoriPrintsTheContractsBySource()
         Using ui As New Ui
