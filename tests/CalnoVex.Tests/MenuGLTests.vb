@@ -393,6 +393,40 @@ Public Class MenuGLTests
         End Try
     End Sub
 
+    ' A 100% BRITENEX statement imported into the unposted journal 904 (taken out again at the end) whose second line has
+    ' no decimal point: the first line is credited and the debit on 111112-04 balances it.
+    <Fact>
+    Public Sub BritenexImportSkipsALineWithoutAPointAndBalancesTheJournal()
+        Posted(904, "65090", 0, "BR-1", 1, 0, 0, 0)
+        StandIn.Exec("UPDATE dbo.tblGkMaster SET Knjizeno = 0 WHERE VNID = N'GL' AND Nalog = 904")
+        Dim txt = Path.Combine(Path.GetTempPath(), "gl-britenex-" & Guid.NewGuid().ToString("N") & ".txt")
+        IO.File.WriteAllLines(txt, {"  010  614114  005       123.45 ", "  010  614114  006       12345 "})
+        Dim shortName = MojaFirma.ShortName
+        MojaFirma.ShortName = "BRITENEX"
+        Try
+            Using ui As New Ui
+                Ui.Click(Ui.MainWindow().DataentryToolStripMenuItem)
+                Dim f = CalnoVex.My.MyProject.Forms.GKDnevniForm
+                Ui.SelectRow(f.LB, "904")
+                f.cboServisi.SelectedIndex = 3
+                Dim import = CalnoVex.My.MyProject.Forms.GKImportBRITENEX
+                import.rb100.Checked = True
+                ui.OnDialog("Open TXT file", Sub(d)
+                                                 d.Controls.OfType(Of ComboBox)().First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.Text = "").Text = txt
+                                                 d.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
+                                             End Sub)
+                import.cmdImport.PerformClick()
+                Const Journal = "FROM dbo.tblGkMaster WHERE VNID = N'GL' AND Nalog = 904 AND "
+                Assert.Equal(123.45, CDbl(db.Scalar("SELECT SUM(POTRAZUJE) " & Journal & "Konto LIKE N'614114%'")))
+                Assert.Equal(123.45, CDbl(db.Scalar("SELECT SUM(DUGUJE) " & Journal & "Konto = N'111112-04'")))
+                Assert.Empty(ui.Messages)
+            End Using
+        Finally
+            MojaFirma.ShortName = shortName
+            StandIn.Exec("DELETE FROM dbo.tblGkMaster WHERE VNID = N'GL' AND Nalog = @p0", 904)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AccountTurnoverSumsThePostedLinesByMonth()
         Using ui As New Ui
