@@ -193,6 +193,24 @@ Public Class MenuTechATests
         End Using
     End Sub
 
+    ' A header click unchecks a whole list: the report then has no contract of it.
+    <Fact>
+    Public Sub TechnicalListsReportNothingWithNoContractTypeChecked()
+        Seed("TEHN")
+        Using ui As New Ui, err As New Errors
+            Ui.Click(Ui.MainWindow().TEHlisteToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.TEHListeForm
+            Check(f.LVProjekti, "TEHN")
+            For Each i As ListViewItem In f.LVTipoviUgovora.Items
+                i.Checked = False
+            Next
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Quiet(ui, err)
+            Assert.DoesNotContain("TEHN contract", ReportText())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub ContractListsReportTheProjectsContracts()
         Seed("LISTA")
