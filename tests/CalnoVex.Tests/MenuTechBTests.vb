@@ -507,6 +507,18 @@ Public Class MenuTechBTests
     End Sub
 
     <Fact>
+    Public Sub AmbalazaPregledPrintsTheElectricalWasteRegister()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().AmbalazaPregledToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.AmbazalaWizard
+            f.rbROEE.Checked = True
+            f.cmdPrint.PerformClick()
+            Assert.Contains("TB Ambalaza d.o.o.", Ui.ReportText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AmbPravnaWizardPrintsTheDecisionsWithTheirBalance()
         Using ui As New Ui
             Ui.Click(Ui.MainWindow().AmbPravnaZizzardToolStripMenuItem)
