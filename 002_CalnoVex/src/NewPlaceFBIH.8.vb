@@ -53,13 +53,13 @@ Partial Public Class NewPlaceFBIH
         Dim mPorezV As Double = CDbl(txtPorezV.Text)
         Dim mRedSati As Double = CDbl(txtRedSati.Text)
         Dim mRedIznos As Double = 0
-        ' CInt rounds fractional entries, so overtime, sick and other hours and rates are whole
-        ' numbers, while regular hours stay Double.
+        ' CInt rounds fractional entries, so overtime, sick and other hours are whole numbers,
+        ' while regular hours and the rates stay Double.
         Dim mVanSati As Integer = CInt(txtVanSati.Text)
-        Dim mVanStopa As Integer = CInt(txtVanStopa.Text)
+        Dim mVanStopa As Double = CDbl(txtVanStopa.Text)
         Dim mVanIznos As Double = 0
         Dim mBolSati As Integer = CInt(txtBolSati.Text)
-        Dim mBolStopa As Integer = CInt(txtBolStopa.Text)
+        Dim mBolStopa As Double = CDbl(txtBolStopa.Text)
         Dim mBolIznos As Double = 0
         Dim mOstSAti As Integer = CInt(txtOstSati.Text)
         Dim mOstIznos As Double = CDbl(txtOstIznos.Text)

@@ -60,14 +60,14 @@ Partial Public Class PlaceRS
         Dim dRedSati As Double = CDbl(txtRedSati.Text)
         Dim dRedIznos As Double = 0
 
-        ' CInt rounds overtime, sick and other hours and their rates to whole numbers, so
-        ' fractional hours or percentages entered here are lost.
+        ' CInt rounds overtime, sick and other hours to whole numbers, so fractional hours
+        ' entered here are lost; their rates keep their decimals.
         Dim iVanSati As Integer = CInt(txtVanSati.Text)
-        Dim iVanStopa As Integer = CInt(txtVanStopa.Text)
+        Dim iVanStopa As Double = CDbl(txtVanStopa.Text)
         Dim dVanIznos As Double = 0
 
         Dim iBolSati As Integer = CInt(txtBolSati.Text)
-        Dim iBolStopa As Integer = CInt(txtBolStopa.Text)
+        Dim iBolStopa As Double = CDbl(txtBolStopa.Text)
         Dim dBolIznos As Double = 0
 
         Dim iOstSati As Integer = CInt(txtOstSati.Text)
