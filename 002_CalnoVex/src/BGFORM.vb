@@ -1498,11 +1498,7 @@ Public Class BGForm
         GetRowB(5, 73, "  4. Potpore (grantovi)", "S", 0)
         GetRowB(6, 813, "  5. Primljene otplate danih zajmova i povrata učešća u kapitalu", "S", 0)
         GetRowB(7, 722792, "  6. Prihodi iz ranijih perioda", "S", 0)
-        If chkPoFormulama.Checked Then
-            GetRowB_Niz(1, 700000, "I PRIHODI I PRIMICI (1+2+3+4+5+6)", "2,3,4,5,6", 1, False)
-        Else
-            GetRowB_Niz(1, 700000, "I PRIHODI I PRIMICI (1+2+3+4+5+6)", "2,3,4,5,6", 1, False)
-        End If
+        GetRowB_Niz(1, 700000, "I PRIHODI I PRIMICI (1+2+3+4+5+6)", "2,3,4,5,6", 1, False)
 
         GetRowB(9, 61, "  1. Tekući rashodi", "S", 0)
         GetRowB_Blank(10, "  2. Kapitalni rashodi", False)
