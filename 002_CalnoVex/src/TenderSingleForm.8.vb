@@ -13,7 +13,7 @@ Partial Public Class TenderSingleForm
         Dim conStr3 As String
         conStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & fileName & ";Extended Properties=""Excel 8.0;"""
         conStr2 = "Provider=Microsoft.ACE.OLEDB.12.0;" & "Data Source=" & fileName & ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
-        conStr3 = "Provider=Microsoft.ACE.OLEDB.14.0;" & "Data Source=" & fileName & ";" & "ExtendedProperties=""Excel 12.0;HDR=YES;"""
+        conStr3 = "Provider=Microsoft.ACE.OLEDB.14.0;" & "Data Source=" & fileName & ";" & "Extended Properties=""Excel 12.0;HDR=YES;"""
         Dim sql As String = ""
         Dim command As OleDb.OleDbCommand
 
@@ -31,12 +31,15 @@ Partial Public Class TenderSingleForm
         Dim Connex As OleDb.OleDbConnection
 
         ' Every export reuses the same temporary file name, so the previous file is removed first.
-        ' A failed delete is ignored here, and the table creation below then runs against whatever
-        ' is left.
+        ' If the delete fails, the export stops with a message rather than writing into the old
+        ' file.
         If IO.File.Exists(fileName) Then
             Try
                 IO.File.Delete(fileName)
             Catch ex As Exception
+                Windows.Forms.Cursor.Current = Cursors.Default
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
 
@@ -69,7 +72,14 @@ Partial Public Class TenderSingleForm
 
 
         command = New OleDb.OleDbCommand(sql, Connex)
-        command.ExecuteNonQuery()
+        Try
+            command.ExecuteNonQuery()
+        Catch
+            command.Dispose()
+            Connex.Close()
+            Connex.Dispose()
+            Throw
+        End Try
         command.Dispose()
 
         sql = ""
@@ -81,12 +91,12 @@ Partial Public Class TenderSingleForm
         sql = sql.Substring(0, sql.Length - 1)
         sql = sql & ") VALUES ("
         For J = 0 To DT.Columns.Count - 1
-            sql = sql & "@" & DT.Columns.Item(J).ColumnName & ","
+            sql = sql & "?,"
         Next
         sql = sql.Substring(0, sql.Length - 1)
         sql = sql & ")"
 
-        ' OLE DB binds these parameters by position, not by the @name in the text. They must be
+        ' OLE DB binds these parameters by position to the ? markers in the text. They must be
         ' added in the same column order used in the VALUES list.
         For I = 0 To DT.Rows.Count - 1
             command = New OleDb.OleDbCommand(sql, Connex)
@@ -107,11 +117,11 @@ Partial Public Class TenderSingleForm
 
                     Case "System.DateTime"
                         petlja = 1
-                        ' An empty date cell is bound as Nothing rather than as an empty string.
+                        ' An empty date cell is bound as DBNull rather than as an empty string.
                         If NullToPrazno(DT.Rows(I).Item(J)) <> "" Then
                             par.Value = NullToPrazno(DT.Rows(I).Item(J))
                         Else
-                            par.Value = Nothing
+                            par.Value = DBNull.Value
                         End If
                     Case "System.Boolean"
                         petlja = 2
@@ -143,6 +153,9 @@ Partial Public Class TenderSingleForm
                 ' the last column bound, not necessarily the one at fault. Rows already inserted
                 ' stay in the temporary file, and the save dialog is not shown.
                 MsgBox("ExportToExcel: i:" & I & "  Kolona:" & rb & "   Tip:" & tp & "  Petlja:" & petlja & "   Vrijednost:" & vrij & vbNewLine & ex.ToString)
+                command.Dispose()
+                Connex.Close()
+                Connex.Dispose()
                 Exit Sub
             End Try
             command.Dispose()
@@ -177,11 +190,11 @@ Partial Public Class TenderSingleForm
         Select Case Tip
             Case "System.String"
                 ExcelType = "VARCHAR(255)"
-            Case "System.Decimal", "System.Double", "System.Single", "Double"
+            Case "System.Decimal", "System.Double", "System.Single", "Double", "System.Int64", "System.UInt32", "System.UInt64"
                 ExcelType = "Double"
             Case "System.DateTime"
                 ExcelType = "Date"
-            Case "System.Int16", "System.Int32", "System.Int64", "System.Integer", "System.UInt16", "System.UInt32", "System.UInt64", "System.UInteger"
+            Case "System.Int16", "System.Int32", "System.Integer", "System.UInt16", "System.UInteger"
                 ExcelType = "Integer"
             Case "System.Boolean"
                 ExcelType = "YesNo"
@@ -194,11 +207,11 @@ Partial Public Class TenderSingleForm
         Select Case Tip
             Case "System.String"
                 OleType = OleDb.OleDbType.VarChar
-            Case "System.Decimal", "System.Double", "System.Single", "Double"
+            Case "System.Decimal", "System.Double", "System.Single", "Double", "System.Int64", "System.UInt32", "System.UInt64"
                 OleType = OleDb.OleDbType.Double
             Case "System.DateTime"
                 OleType = OleDb.OleDbType.Date
-            Case "System.Int16", "System.Int32", "System.Int64", "System.Integer", "System.UInt16", "System.UInt32", "System.UInt64", "System.UInteger"
+            Case "System.Int16", "System.Int32", "System.Integer", "System.UInt16", "System.UInteger"
                 OleType = OleDb.OleDbType.Integer
             Case "System.Boolean"
                 OleType = OleDb.OleDbType.Boolean
@@ -269,7 +282,7 @@ Partial Public Class TenderSingleForm
                 Next
             End If
         End If
-        DT.Dispose()
+        If Not DT Is Nothing Then DT.Dispose()
         sLineCSV = sLine2 & vbNewLine & sb.ToString
         ' Encoding.GetBytes writes no byte order mark.
         Dim encodedText() As Byte = System.Text.Encoding.UTF8.GetBytes(sLineCSV)
