@@ -182,7 +182,7 @@ Public Class TipUgovoraForm
             NewID = lblCode.Text
         End If
         SQLC.Dispose()
-        Log("Save Contract Type:" & lblCode.Text & "-" & txtTipUgovoraNazivEng.Text)
+        Log("Save Contract Type:" & NewID & "-" & txtTipUgovoraNazivEng.Text)
         PopulateLV()
         ' After reloading, the saved row is found by NewID and reselected, so the user stays on
         ' it.
