@@ -304,8 +304,8 @@ Public Class TroskoviProcentiForm
         lblCode.Text = -1
         txtProject.Text = LB.SelectedItems(0).SubItems(1).Text
         cboTrosak.Enabled = True
-        cboTrosak.Focus()
         Lock(True)
+        cboTrosak.Focus()
 
         Return
     End Sub
@@ -376,8 +376,12 @@ Public Class TroskoviProcentiForm
 
         'PROVERA OBAVEZNIH UNOSA
         s1 = ""
-        If txtDatum.Text = "" Then
+        If txtDatum.Text = "" OrElse Not IsDate(txtDatum.Text) Then
             s1 += MM(lblDatum.Text)
+        End If
+
+        If Not IsNumeric(txtPosto.Text) Then
+            s1 += MM(lblPosto.Text)
         End If
 
         If cboTrosak.Text = "" Then
