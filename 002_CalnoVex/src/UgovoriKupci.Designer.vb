@@ -151,7 +151,7 @@ Partial Class UgovoriKupci
         '
         'cmdDelete
         '
-        Me.cmdDelete.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.cmdDelete.DialogResult = System.Windows.Forms.DialogResult.None
         Me.cmdDelete.Location = New System.Drawing.Point(856, 534)
         Me.cmdDelete.Name = "cmdDelete"
         Me.cmdDelete.Size = New System.Drawing.Size(86, 26)
