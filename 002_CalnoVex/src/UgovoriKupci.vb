@@ -514,13 +514,13 @@ Public Class UgovoriKupci
         Dim Duguje As Double = 0
         Dim I As Integer
 
-        ' Empty text counts as 0, so CDbl is never given an empty string.
-        If txtUgovoreno.Text = "" Then
+        ' Empty or non-numeric text counts as 0, so CDbl is never given text it cannot convert.
+        If txtUgovoreno.Text = "" OrElse Not IsNumeric(txtUgovoreno.Text) Then
             Ugovoreno = 0
         Else
             Ugovoreno = CDbl(txtUgovoreno.Text)
         End If
-        If txtAneks.Text = "" Then
+        If txtAneks.Text = "" OrElse Not IsNumeric(txtAneks.Text) Then
             Aneks = 0
         Else
             Aneks = CDbl(txtAneks.Text)
