@@ -169,9 +169,9 @@ Partial Public Class UgovoriODForm
             cboProject.Items.Add(Jedan)
         Loop
         DR.Close()
-        ' This needs at least one project row. With none, index 0 is out of range and the setter
-        ' throws.
-        cboProject.SelectedIndex = 0
+        ' The first project is selected when there is at least one project row; with none,
+        ' nothing is selected.
+        If cboProject.Items.Count > 0 Then cboProject.SelectedIndex = 0
     End Sub
     Private Sub PopulateCBOGodine()
         Dim i As Integer
