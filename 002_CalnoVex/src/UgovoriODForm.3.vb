@@ -289,6 +289,11 @@ Partial Public Class UgovoriODForm
             da.Fill(DS)
             da.Dispose()
 
+            If DS.Tables(0).Rows.Count = 0 Then
+                DS.Dispose()
+                Exit Sub
+            End If
+
             ' The report layout is chosen by the Vrsta of the first returned row only: 2 prints
             ' ASD, anything else AUG.
             If NullToNula(DS.Tables(0).Rows(0)("Vrsta")) = 2 Then
