@@ -43,6 +43,11 @@ Partial Public Class UgovoriODForm
         ' For localization 3, pension and health are both deducted from the tax base and from net.
         ' Example: base 800, pension 17% gives 136, health 12.5% gives 100, tax base 564, tax 10%
         ' gives 56.40, net 707.60.
+        If txtBruto.Text = "" Then txtBruto.Text = FormatNumber(0, 2)
+        If txtOlaksicaPosto.Text = "" Then txtOlaksicaPosto.Text = FormatNumber(0, 2)
+        If txtZdravstvoPosto.Text = "" Then txtZdravstvoPosto.Text = FormatNumber(0, 2)
+        If txtPorezPosto.Text = "" Then txtPorezPosto.Text = FormatNumber(0, 2)
+        If txtPIOPosto.Text = "" Then txtPIOPosto.Text = FormatNumber(0, 2)
         txtOlaksicaIznos.Text = FormatNumber(CDec(txtBruto.Text) * CDec(txtOlaksicaPosto.Text) / 100, 2)
         txtOsnovica.Text = FormatNumber(CDec(txtBruto.Text) - CDec(txtOlaksicaIznos.Text), 2)
         txtPIOIznos.Text = FormatNumber(CDec(txtOsnovica.Text) * CDec(txtPIOPosto.Text) / 100, 2)
