@@ -26,6 +26,7 @@ Partial Public Class UgovoriODForm
         Dim LocPF As Boolean = False
         ' The cut-off test below uses only the first selected item's period (sub-item 3), so the
         ' whole batch is treated as before or after GRENZE1 together.
+        If LV.SelectedItems.Count = 0 Then Exit Sub
         Dim ObracPeriod As DateTime = LV.SelectedItems(0).SubItems(3).Text
         Dim ObracPeriodStr As String = ""
         Dim GRENZE1 As DateTime = CDate("2016-12-31")
@@ -38,7 +39,6 @@ Partial Public Class UgovoriODForm
             If ObracPeriod >= GRENZE1 Then SolLocPF = True
         End If
 
-        If LV.SelectedItems.Count = 0 Then Exit Sub
         If MyReadonly Then Exit Sub
 
         ' The user must confirm before anything is written. Answering no here leaves the table
@@ -842,10 +842,10 @@ Partial Public Class UgovoriODForm
             Catch X As Exception
                 MsgBox(X.ToString)
                 Exit Sub
+            Finally
+                bcVirmani.Close()
+                DTVirmani.Dispose()
             End Try
-
-            bcVirmani.Close()
-            DTVirmani.Dispose()
 
             ' After a successful write, the user chooses whether to open the payment order screen.
             ShowYesNo(JeziciStuff.LoadRes(491, -1), JeziciStuff.LoadRes(640, -1), JeziciStuff.LoadRes(198, -1))
