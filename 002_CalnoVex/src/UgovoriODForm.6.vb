@@ -109,10 +109,10 @@ Partial Public Class UgovoriODForm
 
         'SOL
         For k = 0 To DT.Rows.Count - 1
-            ' This repeats the SQL rule without the rounding, so solidarnost is the unrounded
-            ' total of the same levy. It is used only when Lokalizacija is 3.
+            ' This sums the rounded SOL of each contract, so solidarnost is the total of the same
+            ' amounts deducted from net. It is used only when Lokalizacija is 3.
             If DT.Rows(k).Item("Neto") > 500D Then
-                solidarnost = solidarnost + (DT.Rows(k).Item("Neto") * 0.004D)
+                solidarnost = solidarnost + DT.Rows(k).Item("SOL")
             End If
         Next
 
@@ -337,7 +337,8 @@ Golaruka:
         ProjectIDunos = 0
         ' The entered code is passed to every posting. Per the prompt, 0 means the source is taken
         ' from the tender.
-        ProjectIDunos = InputBox("Upišite Šifru Izvora (0 da preuzme automatski iz Tendera):", "Izvor", "0")
+        Dim IzvorUnos As String = InputBox("Upišite Šifru Izvora (0 da preuzme automatski iz Tendera):", "Izvor", "0")
+        If Not Integer.TryParse(IzvorUnos, ProjectIDunos) Then Exit Sub
 
         ' Unlike Knjizi, every component is posted per contract, carrying its partner and tender.
         For k = 0 To DT.Rows.Count - 1
@@ -367,8 +368,8 @@ Golaruka:
             If DT.Rows(k).Item("SOL") > 0 Then
 
                 'SOL
-                SnimiStavku(BrojNaloga, MojaFirma.ODKontoPORNT, DT.Rows(k).Item("SOL"), 0, DT.Rows(k).Item("PartnerID"), DT.Rows(0).Item("ProjectID"), Datum, Datum, NullToNula(DT.Rows(k).Item("TenderID")), "Solidarnost", NAPOMENA, ProjectIDunos)
-                SnimiStavku(BrojNaloga, MojaFirma.ODKontoPORNO, 0, DT.Rows(k).Item("SOL"), DT.Rows(k).Item("PartnerID"), DT.Rows(0).Item("ProjectID"), Datum, Datum, NullToNula(DT.Rows(k).Item("TenderID")), "Solidarnost", NAPOMENA, ProjectIDunos)
+                SnimiStavku(BrojNaloga, MojaFirma.ODKontoPORNT, DT.Rows(k).Item("SOL"), 0, DT.Rows(k).Item("PartnerID"), DT.Rows(k).Item("ProjectID"), Datum, Datum, NullToNula(DT.Rows(k).Item("TenderID")), "Solidarnost", NAPOMENA, ProjectIDunos)
+                SnimiStavku(BrojNaloga, MojaFirma.ODKontoPORNO, 0, DT.Rows(k).Item("SOL"), DT.Rows(k).Item("PartnerID"), DT.Rows(k).Item("ProjectID"), Datum, Datum, NullToNula(DT.Rows(k).Item("TenderID")), "Solidarnost", NAPOMENA, ProjectIDunos)
 
             End If
 
