@@ -418,6 +418,7 @@ Public Class UgovoriODImport
                         ' The tender column is optional. A row with fewer than 17 fields sends
                         ' "0".
                         tenderID = NullToPrazno(arr(16).ToString()).Trim()
+                        If tenderID = "" Then tenderID = "0"
                     Catch ex As Exception
                         tenderID = "0"
                     End Try
@@ -606,6 +607,17 @@ Public Class UgovoriODImport
                 If iPartnerID = 0 Then
                     sGreske &= "Nesipravan JMBG " & sJMBG & " " & arr(0).ToString() & vbNewLine
                 End If
+
+                Dim dNeto As Decimal = 0D
+                Try
+                    dNeto = CDec(arr(15).ToString())
+                Catch ex As Exception
+                    Try
+                        dNeto = CDec(arr(13).ToString())
+                    Catch ex2 As Exception
+                        sGreske &= "Nesipravan neto iznos " & arr(0).ToString() & vbNewLine
+                    End Try
+                End Try
 
             End If
         Loop
