@@ -21,7 +21,7 @@ Partial Public Class UgovoriODjelu_MN
 			If cboGodina.Text = "" Then Poruka &= MM(lblGodina.Text)
 			If cboProject.Text = "" Then Poruka &= MM(lblProject.Text)
 			If cboPripremio.Text = "" Then Poruka &= MM(lblPripremio.Text)
-			If txtDatum.Text = "" Then Poruka &= MM(lblDatum.Text)
+			If txtDatum.Text = "" OrElse Not IsDate(txtDatum.Text) Then Poruka &= MM(lblDatum.Text)
 			If cboUgovor.Text = "" Then Poruka &= MM(lblUgovor.Text)
 			' Both source combos share one label, so "1 " and "2 " tell the two messages apart.
 			If cboIzvor.Text = "" Then Poruka &= MM(lblIzvor.Text) & "1 "
@@ -137,8 +137,8 @@ Partial Public Class UgovoriODjelu_MN
 			Cmd.Parameters.Add(SqlParam)
 
 			SqlParam = New SqlParameter("@Datum", SqlDbType.SmallDateTime)
-			' CDate throws if the date text cannot be parsed. The check above only rejects an
-			' empty box.
+			' CDate throws if the date text cannot be parsed. The check above rejects an
+			' empty box or text that is not a date.
 			SqlParam.Value = CDate(txtDatum.Text)
 			Cmd.Parameters.Add(SqlParam)
 
@@ -155,17 +155,19 @@ Partial Public Class UgovoriODjelu_MN
 			SqlParam.Value = txtKontoNaloga.Text
 			Cmd.Parameters.Add(SqlParam)
 
-			Cmd.ExecuteNonQuery()
+			Try
+				Cmd.ExecuteNonQuery()
 
-			' The key is read before the command is disposed. A new record takes the output value,
-			' and an edited one keeps its own code.
-			If lblCode.Text = "-1" Then
-				MyID = CInt(Cmd.Parameters("@ID").Value)
-			Else
-				MyID = CInt(lblCode.Text)
-			End If
-
-			Cmd.Dispose()
+				' The key is read before the command is disposed. A new record takes the output value,
+				' and an edited one keeps its own code.
+				If lblCode.Text = "-1" Then
+					MyID = CInt(Cmd.Parameters("@ID").Value)
+				Else
+					MyID = CInt(lblCode.Text)
+				End If
+			Finally
+				Cmd.Dispose()
+			End Try
 
 			Log("Save Contract Employees MN:" & lblCode.Text & "-" & LB.SelectedItems(0).SubItems(1).Text)
 
