@@ -2773,6 +2773,7 @@ Partial Public Class UgovoriODjelu_MN
             MsgBox(ex.ToString)
             ' Rollback undoes the journal lines and the contract flag together.
             Trans.Rollback()
+            Exit Sub
         Finally
             ' The transaction is disposed after either Commit or Rollback.
             Trans.Dispose()
@@ -2782,9 +2783,8 @@ Partial Public Class UgovoriODjelu_MN
         dtKorisnik.Dispose()
         dtUgovor.Dispose()
 
-        ' This is reached after a commit and after a rolled-back failure alike, because the Catch
-        ' does not leave the method. The sound, the closing of the form and the final message
-        ' follow in both cases.
+        ' This is reached only after a commit, because the Catch leaves the method after the
+        ' rollback. The sound, the closing of the form and the final message follow only then.
         modPomocneFunkcije.Sviraj("STAVKA")
 
         ' The form closes before the final message appears.
