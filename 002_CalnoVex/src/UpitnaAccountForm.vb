@@ -391,7 +391,7 @@ Public Class UpitnaAccountForm
             tmpSQL &= " CASE WHEN @Jezik = 'English' THEN TrosakNazivEng ELSE TrosakNazivLoc END AS Trosak, " & vbNewLine
             tmpSQL &= " CASE WHEN @Jezik = 'English' THEN SubAktivnostNazivEng ELSE SubAktivnostNazivLoc END AS Aktivnost, N'' AS Jezik2, N'' AS Jezik3, " & vbNewLine
             tmpSQL &= " N'' AS Jezik4, CASE WHEN @Jezik = 'English' THEN ObrJedEng ELSE ObrJedLoc END AS ObrJed, " & vbNewLine
-            tmpSQL &= " CASE WHEN @Jezik = 'English' THEN TrosakGrupaLoc ELSE TrosakGrupaEng END AS Kategorija" & vbNewLine
+            tmpSQL &= " CASE WHEN @Jezik = 'English' THEN TrosakGrupaEng ELSE TrosakGrupaLoc END AS Kategorija" & vbNewLine
 
             ' The RIGHT OUTER JOIN keeps ledger lines that have no cost or cost group. The INNER
             ' JOIN to tblObrJedinice, however, drops any ledger line whose ObrJedID has no match.
@@ -816,7 +816,7 @@ Public Class UpitnaAccountForm
             'F5
             tmpSQL = "SELECT SUM(dbo.VratiKurs_fn(@Valuta, DATDOK, DUGUJE - POTRAZUJE)) AS IZNOS "
             tmpSQL &= "FROM dbo.tblGkMaster "
-            tmpSQL &= "WHERE (KONTO = @Konto) AND (DATDOK <= @DoDat) "
+            tmpSQL &= "WHERE (KONTO = @Konto) AND (" & If(tmpBool1, "DATNALOG", "DATDOK") & " <= @DoDat) "
             If cboProject.SelectedIndex <> 0 Then
                 tmpSQL &= " AND (ProjectID = @ProjectID) "
             End If
