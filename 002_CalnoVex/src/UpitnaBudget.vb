@@ -475,32 +475,32 @@ Public Class UpitnaBudget
             curRow("ProjectID") = DTSource.Rows(Itemas)("ProjectID")
             curRow("KategorijaID") = DTSource.Rows(Itemas)("KategorijaID")
             '-----------------------Q1
-            curRow("OdDat") = "01/01/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "31/03/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 1, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 3, 31)
             curRow("KM") = DTSource.Rows(Itemas)("Q1")
             DTTarget.Rows.Add(curRow)
             '-----------------------Q2
             curRow = DTTarget.NewRow
             curRow("ProjectID") = DTSource.Rows(Itemas)("ProjectID")
             curRow("KategorijaID") = DTSource.Rows(Itemas)("KategorijaID")
-            curRow("OdDat") = "01/04/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "30/06/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 4, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 6, 30)
             curRow("KM") = DTSource.Rows(Itemas)("Q2")
             DTTarget.Rows.Add(curRow)
             '-----------------------Q3
             curRow = DTTarget.NewRow
             curRow("ProjectID") = DTSource.Rows(Itemas)("ProjectID")
             curRow("KategorijaID") = DTSource.Rows(Itemas)("KategorijaID")
-            curRow("OdDat") = "01/07/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "30/09/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 7, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 9, 30)
             curRow("KM") = DTSource.Rows(Itemas)("Q3")
             DTTarget.Rows.Add(curRow)
             '-----------------------Q4
             curRow = DTTarget.NewRow
             curRow("ProjectID") = DTSource.Rows(Itemas)("ProjectID")
             curRow("KategorijaID") = DTSource.Rows(Itemas)("KategorijaID")
-            curRow("OdDat") = "01/10/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "31/12/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 10, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 12, 31)
             curRow("KM") = DTSource.Rows(Itemas)("Q4")
             DTTarget.Rows.Add(curRow)
 
@@ -758,32 +758,32 @@ Public Class UpitnaBudget
             curRow("ProjectID") = DTSource.Rows(Itemas)("ProjectID")
             curRow("IzvorID") = DTSource.Rows(Itemas)("Konto")
             '-----------------------Q1
-            curRow("OdDat") = "01/01/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "31/03/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 1, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 3, 31)
             curRow("KM") = DTSource.Rows(Itemas)("Q1")
             DTTarget.Rows.Add(curRow)
             '-----------------------Q2
             curRow = DTTarget.NewRow
             curRow("ProjectID") = DTSource.Rows(Itemas)("ProjectID")
             curRow("IzvorID") = DTSource.Rows(Itemas)("Konto")
-            curRow("OdDat") = "01/04/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "30/06/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 4, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 6, 30)
             curRow("KM") = DTSource.Rows(Itemas)("Q2")
             DTTarget.Rows.Add(curRow)
             '-----------------------Q3
             curRow = DTTarget.NewRow
             curRow("ProjectID") = DTSource.Rows(Itemas)("ProjectID")
             curRow("IzvorID") = DTSource.Rows(Itemas)("Konto")
-            curRow("OdDat") = "01/07/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "30/09/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 7, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 9, 30)
             curRow("KM") = DTSource.Rows(Itemas)("Q3")
             DTTarget.Rows.Add(curRow)
             '-----------------------Q4
             curRow = DTTarget.NewRow
             curRow("ProjectID") = DTSource.Rows(Itemas)("ProjectID")
             curRow("IzvorID") = DTSource.Rows(Itemas)("Konto")
-            curRow("OdDat") = "01/10/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "31/12/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 10, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 12, 31)
             curRow("KM") = DTSource.Rows(Itemas)("Q4")
             DTTarget.Rows.Add(curRow)
         Next
@@ -1068,8 +1068,8 @@ Public Class UpitnaBudget
             curRow("GRUPA2ID") = Strings.Left(DTSource.Rows(Itemas)("Konto"), 3)
             curRow("DETAILID") = DTSource.Rows(Itemas)("Konto")
             '-----------------------Q1
-            curRow("OdDat") = "01/01/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "31/03/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 1, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 3, 31)
             curRow("KM") = DTSource.Rows(Itemas)("Q1")
             DTTarget.Rows.Add(curRow)
             '-----------------------Q2
@@ -1077,8 +1077,8 @@ Public Class UpitnaBudget
             curRow("GRUPA1ID") = Strings.Left(DTSource.Rows(Itemas)("Konto"), 1)
             curRow("GRUPA2ID") = Strings.Left(DTSource.Rows(Itemas)("Konto"), 3)
             curRow("DETAILID") = DTSource.Rows(Itemas)("Konto")
-            curRow("OdDat") = "01/04/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "30/06/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 4, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 6, 30)
             curRow("KM") = DTSource.Rows(Itemas)("Q2")
             DTTarget.Rows.Add(curRow)
             '-----------------------Q3
@@ -1086,8 +1086,8 @@ Public Class UpitnaBudget
             curRow("GRUPA1ID") = Strings.Left(DTSource.Rows(Itemas)("Konto"), 1)
             curRow("GRUPA2ID") = Strings.Left(DTSource.Rows(Itemas)("Konto"), 3)
             curRow("DETAILID") = DTSource.Rows(Itemas)("Konto")
-            curRow("OdDat") = "01/07/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "30/09/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 7, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 9, 30)
             curRow("KM") = DTSource.Rows(Itemas)("Q3")
             DTTarget.Rows.Add(curRow)
             '-----------------------Q4
@@ -1095,8 +1095,8 @@ Public Class UpitnaBudget
             curRow("GRUPA1ID") = Strings.Left(DTSource.Rows(Itemas)("Konto"), 1)
             curRow("GRUPA2ID") = Strings.Left(DTSource.Rows(Itemas)("Konto"), 3)
             curRow("DETAILID") = DTSource.Rows(Itemas)("Konto")
-            curRow("OdDat") = "01/10/" & DTSource.Rows(Itemas)("Godina")
-            curRow("DoDat") = "31/12/" & DTSource.Rows(Itemas)("Godina")
+            curRow("OdDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 10, 1)
+            curRow("DoDat") = New Date(CInt(DTSource.Rows(Itemas)("Godina")), 12, 31)
             curRow("KM") = DTSource.Rows(Itemas)("Q4")
             DTTarget.Rows.Add(curRow)
 
