@@ -113,7 +113,7 @@ Partial Public Class UpitnaDatumiFrom
 
         ' Index 0 of cboProject counts as "all projects" here, while PopulateCBOIzvor checks for
         ' the "%" ID. Cost groups with ProjectID -1 are listed for every chosen project.
-        If cboProject.SelectedIndex = 0 Then
+        If cboProject.SelectedIndex <= 0 Then
             SQL = "SELECT * FROM dbo.tblTroskoviGrupe"
         Else
             SQL = "SELECT * FROM dbo.tblTroskoviGrupe WHERE ProjectID=-1 OR ProjectID=@ProjectID"
