@@ -399,6 +399,7 @@ Partial Public Class UpitnaDatumiFrom
             FMRCmdStr = FMRCmdStr & " GROUP BY dbo.tblTenderi.WBCode, dbo.tblPartners.PartnerName, dbo.tblTenderi.SignedOn, dbo.VratiKurs_fn(@Valuta, dbo.tblTenderi.SignedOn,  " & vbCrLf
             FMRCmdStr = FMRCmdStr & " dbo.tblTenderi.Ugovoreno + dbo.tblTenderi.Aneks), dbo.tblTenderi.NODate, dbo.VratiPosto_fn(dbo.tblGkMaster.TrosakID, dbo.tblGkMaster.ProjectID,  " & vbCrLf
             FMRCmdStr = FMRCmdStr & " dbo.tblGkMaster.DATDOK), dbo.tblGkMaster.UgovorID " & vbCrLf
+            FMRCmdStr = FMRCmdStr & " ORDER BY dbo.tblGkMaster.UgovorID " & vbCrLf
 
         Else
             FMRCmdStr = " SELECT dbo.tblGkMaster.UgovorID, dbo.tblTenderi.WBCode, dbo.tblPartners.PartnerName, dbo.tblTenderi.SignedOn, dbo.VratiKurs_fn(@Valuta,  " & vbCrLf
@@ -431,6 +432,7 @@ Partial Public Class UpitnaDatumiFrom
 
             ' dodato da traži samo ugovore koje su obraðeni u periodu
             FMRCmdStr = FMRCmdStr & " HAVING (dbo.tblTenderi.SignedOn BETWEEN @OdDat AND @DoDat) " & vbCrLf
+            FMRCmdStr = FMRCmdStr & " ORDER BY dbo.tblGkMaster.UgovorID " & vbCrLf
 
         End If
 
