@@ -21,9 +21,9 @@ Partial Public Class UpitnaDatumiFrom
         sSQL = sSQL & " dbo.tblStalnaSredstva.NazivEng, SUM(CASE WHEN DatDok < @OdDat THEN Duguje ELSE 0 END) AS POC_DUG,  " & vbCrLf
         sSQL = sSQL & " SUM(CASE WHEN DatDok < @OdDat THEN Potrazuje ELSE 0 END) AS POC_POT,  " & vbCrLf
         sSQL = sSQL & " SUM(CASE WHEN DatDok < @OdDat THEN Duguje - Potrazuje ELSE 0 END) AS POC_SAL, SUM(CASE WHEN DatDok BETWEEN @OdDat AND  " & vbCrLf
-        ' Period acquisitions take debits of every document type except AMORT and RASH; the RASH
+        ' Period acquisitions take debits of every document type except AMRT and RASH; the RASH
         ' debits and credits get their own columns.
-        sSQL = sSQL & " @DoDat AND VNID <> 'AMORT' AND VNID <> 'RASH' THEN Duguje ELSE 0 END) AS TEK_NAB, SUM(CASE WHEN DatDok BETWEEN @OdDat AND  " & vbCrLf
+        sSQL = sSQL & " @DoDat AND VNID <> 'AMRT' AND VNID <> 'RASH' THEN Duguje ELSE 0 END) AS TEK_NAB, SUM(CASE WHEN DatDok BETWEEN @OdDat AND  " & vbCrLf
         sSQL = sSQL & " @DoDat AND VNID = 'RASH' THEN Duguje ELSE 0 END) AS TEK_RAS_NAB, SUM(CASE WHEN DatDok BETWEEN @OdDat AND @DoDat AND  " & vbCrLf
         sSQL = sSQL & " VNID = 'RASH' THEN Potrazuje ELSE 0 END) AS TEK_RAS_OTP, SUM(CASE WHEN DatDok BETWEEN @OdDat AND @DoDat AND  " & vbCrLf
         ' The closing columns (KRAJ_*) have no date condition of their own: they sum every row the
@@ -195,7 +195,7 @@ Partial Public Class UpitnaDatumiFrom
                 oDS.Tables(0).Rows(iCounter)("ContractValue") = GetKurs(sValuta, dDat, oDS.Tables(0).Rows(iCounter)("ContractValue"))
             End If
             oDS.Tables(0).Rows(iCounter)("NoDate") = FirstLastDisbursement(oDS.Tables(0).Rows(iCounter)("TenderID"), 0)
-            oDS.Tables(0).Rows(iCounter)("SignedOn") = FirstLastDisbursement(oDS.Tables(0).Rows(iCounter)("TenderID"), 0)
+            oDS.Tables(0).Rows(iCounter)("SignedOn") = FirstLastDisbursement(oDS.Tables(0).Rows(iCounter)("TenderID"), 1)
             oDS.Tables(0).Rows(iCounter)("AKNaziv") = InterestSME(oDS.Tables(0).Rows(iCounter)("TenderID"))
             oDS.Tables(0).Rows(iCounter)("NazivEng") = GetGradIme(oDS.Tables(0).Rows(iCounter)("NazivEng"))
         Next
