@@ -65,7 +65,7 @@ Partial Public Class UpitnaDatumiFrom
             Mesec = 1
             Godina += 1
         End If
-        Datum = "01-" & Mesec & "-" & Godina
+        Datum = New Date(Godina, Mesec, 1)
 
         ' The 0.00 columns are placeholders the loop fills per contract. KAMATA_POSTO is the rate
         ' in percent that the daily interest divides by 100 and 360.
