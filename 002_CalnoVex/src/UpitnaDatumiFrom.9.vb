@@ -246,9 +246,9 @@ Partial Public Class UpitnaDatumiFrom
         mSQLCommand += " dbo.tblGkMaster.DATDOK, @Datum) AS DANA, "
         ' A negative debit counts as an obligation of the same size, so DUGUJE -40 gives RACUN 40.
         mSQLCommand += " CASE WHEN dbo.tblGkMaster.POTRAZUJE>0 THEN dbo.tblGkMaster.POTRAZUJE ELSE -dbo.tblGkMaster.DUGUJE END AS RACUN, "
-        ' RAZLIKA starts as the credit amount. Rows that receive no payment allocation keep this
+        ' RAZLIKA starts as the obligation amount (RACUN). Rows that receive no payment allocation keep this
         ' value.
-        mSQLCommand += " 0.00 AS UPLATA, dbo.tblGkMaster.POTRAZUJE AS RAZLIKA, "
+        mSQLCommand += " 0.00 AS UPLATA, CASE WHEN dbo.tblGkMaster.POTRAZUJE>0 THEN dbo.tblGkMaster.POTRAZUJE ELSE -dbo.tblGkMaster.DUGUJE END AS RAZLIKA, "
         mSQLCommand += " dbo.tblGkMaster.OPISLOC "
         mSQLCommand += " FROM dbo.tblGkMaster INNER JOIN "
         mSQLCommand += " dbo.tblKonta ON dbo.tblGkMaster.KONTO = dbo.tblKonta.Konto INNER JOIN "
