@@ -369,7 +369,7 @@ Public Class UpitnaOstaliForm
                         dt.Rows(i).Item("Tekst") = dt.Rows(i).Item("Datum")
                 End Select
                 ' Empty values are shown as "<n/a>" instead of a blank cell.
-                If dt.Rows(i).Item("Tekst") = "" Then dt.Rows(i).Item("Tekst") = "<n/a>"
+                If modPomocneFunkcije.NullToPrazno(dt.Rows(i).Item("Tekst")) = "" Then dt.Rows(i).Item("Tekst") = "<n/a>"
             Next
 
             da.Dispose()
