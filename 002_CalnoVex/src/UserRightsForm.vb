@@ -124,6 +124,8 @@ Public Class UserRightsForm
                     NoviListItem.SubItems.Add("Read Only")
                 Case 2
                     NoviListItem.SubItems.Add("Read/Write")
+                Case Else
+                    NoviListItem.SubItems.Add(CStr(MyAccessLevel))
             End Select
 
             ' The raw level is kept in a zero-width column so the modify handler can read it
