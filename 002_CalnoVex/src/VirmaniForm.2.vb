@@ -157,6 +157,7 @@ Partial Public Class VirmaniForm
 
         rs = command.ExecuteReader
         command.Dispose()
+        Try
         ' The list is cleared before refilling, so calling this again replaces the rows instead of
         ' duplicating them.
         LV.Items.Clear()
@@ -181,7 +182,9 @@ Partial Public Class VirmaniForm
             LV.Items.Add(L)
 
         End While
-        rs.Close()
+        Finally
+            rs.Close()
+        End Try
         ' The first row is selected while MyStillLoading is still True. An empty result leaves
         ' nothing selected.
         If LV.Items.Count > 0 Then LV.Items(0).Selected = True
@@ -199,6 +202,7 @@ Partial Public Class VirmaniForm
 
         rs = command.ExecuteReader
         command.Dispose()
+        Try
         LVPlace.Items.Clear()
 
         While rs.Read()
@@ -215,7 +219,9 @@ Partial Public Class VirmaniForm
             End If
             LVPlace.Items.Add(L)
         End While
-        rs.Close()
+        Finally
+            rs.Close()
+        End Try
         If LVPlace.Items.Count > 0 Then LVPlace.Items(0).Selected = True
         MyStillLoading = False
         Cursor.Current = Cursors.Default
@@ -231,6 +237,7 @@ Partial Public Class VirmaniForm
 
         rs = command.ExecuteReader
         command.Dispose()
+        Try
         LVOstalo.Items.Clear()
 
         While rs.Read()
@@ -247,7 +254,9 @@ Partial Public Class VirmaniForm
             End If
             LVOstalo.Items.Add(L)
         End While
-        rs.Close()
+        Finally
+            rs.Close()
+        End Try
         If LVOstalo.Items.Count > 0 Then LVOstalo.Items(0).Selected = True
         MyStillLoading = False
         Cursor.Current = Cursors.Default
