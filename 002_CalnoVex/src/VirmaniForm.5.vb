@@ -65,7 +65,7 @@ Partial Public Class VirmaniForm
             End If
         End If
         ' This disposes the caller's table, so the caller must not use it afterwards.
-        DT.Dispose()
+        If Not DT Is Nothing Then DT.Dispose()
         Sadrzaj = TextLineKolone + vbNewLine
         Sadrzaj = Sadrzaj + sb.ToString
         Dim csvData As Byte() = encoding.GetBytes(Sadrzaj)
