@@ -73,6 +73,7 @@ Partial Public Class WMSPredmetiForm
         cboGodinaFilter.Items.Add(2023.ToString())
         cboGodinaFilter.Items.Add(2024.ToString())
         cboGodinaFilter.Items.Add(2025.ToString())
+        cboGodinaFilter.Items.Add(2026.ToString())
     End Sub
 
     Private Sub PopulateCBOGodine()
