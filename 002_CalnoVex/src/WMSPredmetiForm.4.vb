@@ -23,12 +23,16 @@ Partial Class WMSPredmetiForm
         ' items, for example before its list is loaded. The empty Catch lets the reset carry on
         ' with the remaining fields instead of stopping here.
         Try
-            ' Both boxes share one Try, so if cboPartner is empty the exception skips
-            ' cboDjelatnost as well and it keeps its current selection. Each assignment that
+            ' Each box has its own Try, so an empty cboPartner does not keep cboDjelatnost from
+            ' being reset. Each assignment that
             ' changes the index raises SelectedIndexChanged, so any handler attached to it runs in
             ' the middle of the reset. The reset picks the first entry rather than -1, so a filled
             ' list never ends up with nothing selected.
             cboPartner.SelectedIndex = 0
+        Catch ex As Exception
+
+        End Try
+        Try
             cboDjelatnost.SelectedIndex = 0
         Catch ex As Exception
 
