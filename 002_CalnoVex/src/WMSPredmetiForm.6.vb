@@ -19,8 +19,8 @@ Partial Public Class WMSPredmetiForm
         ' Nothing selected means nothing to load. The method returns before touching the loading
         ' flag or the fields.
         If Me.LV.SelectedItems.Count = 0 Then Exit Sub
-        ' Stays True for the whole fill and is cleared only after the lock at the end. There is no
-        ' Try/Finally, so if any step below throws, the flag is left True.
+        ' Stays True for the whole fill and is cleared only after the lock at the end. If reading
+        ' the record throws, the flag is cleared before the exception is passed on.
         myLoading = True
         ' Every code-name label below is assigned only when its code is non-blank. Without this
         ' reset, a record with a blank code would keep the name shown for the previously opened
@@ -42,6 +42,7 @@ Partial Public Class WMSPredmetiForm
         ' ID should select at most one row. With no matching row, the body never runs and the
         ' cleared form is still locked below. With several rows, each later row overwrites the
         ' fields set by the earlier one.
+        Try
         Do While myDR.Read
 
             ' The key is taken from the returned row, not from the list text, so myID holds the
@@ -748,8 +749,8 @@ Partial Public Class WMSPredmetiForm
             Me.txtI_3_4_20_K.Text = FormatNumber(NullToNula(myDR("I_3_4_20_K")), 2)
 
 
-            Me.txtIII_02_10_S.Text = NullToPrazno(myDR("III_02_10_S")).Trim
-            If Me.txtIII_02_10_S.Text <> "" Then Me.lbnIII_02_10_S.Text = Me.Get_VONaziv(Me.txtIII_02_10_S.Text)
+            Me.txtIII_02_11_S.Text = NullToPrazno(myDR("III_02_11_S")).Trim
+            If Me.txtIII_02_11_S.Text <> "" Then Me.lbnIII_02_11_S.Text = Me.Get_VONaziv(Me.txtIII_02_11_S.Text)
             Me.txtIII_02_11_J.Text = NullToPrazno(myDR("III_02_11_J")).Trim
             Me.txtIII_02_11_K.Text = FormatNumber(NullToNula(myDR("III_02_11_K")), 2)
 
@@ -992,9 +993,14 @@ Partial Public Class WMSPredmetiForm
             Me.txtIII_02_25_C_P.Text = NullToPrazno(myDR("III_02_25_C_P")).Trim
 
         Loop
-        ' An open SqlDataReader keeps its connection busy. It is closed here, before tab setup and
-        ' locking, and this point is reached only when the loop finishes without an exception.
-        myDR.Close()
+        Catch
+            myLoading = False
+            Throw
+        Finally
+            ' An open SqlDataReader keeps its connection busy. It is closed here, before tab setup
+            ' and locking, whether or not the loop finishes without an exception.
+            myDR.Close()
+        End Try
 
         ' Always opens on the first tab, whichever tab was showing for the previous record, before
         ' PostavkeTabova sets up the tabs.

@@ -22,3 +22,7 @@ FROM dbo.tblTenderi t INNER JOIN
 WHERE t.TenderID = @TenderID
 ORDER BY o.Datum, o.RBr
 GO
+
+-- Packaging-waste cases (WMSPredmetiForm) load and save the code of item 11 of section III_02 like every other item.
+IF COL_LENGTH('dbo.wmsPredmeti', 'III_02_11_S') IS NULL ALTER TABLE dbo.wmsPredmeti ADD III_02_11_S nvarchar(255) NULL
+GO
