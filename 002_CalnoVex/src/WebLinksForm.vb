@@ -214,7 +214,7 @@ Public Class WebLinksForm
         End While
         citac.Close()
 
-        lblProject.Text = LV.SelectedItems(0).SubItems(1).Text
+        lblProject.Text = LB.SelectedItems(0).SubItems(1).Text
 
     End Sub
 
