@@ -431,7 +431,7 @@ Public Class WebOglasiForm
 
     SQLComm.Dispose()
 
-    Log("Save Oglas:" & lblCode.Text)
+    Log("Save Oglas:" & Cod)
 
     Call PopulateLV()
 
@@ -492,7 +492,9 @@ Public Class WebOglasiForm
 
         OvoRijec = txtTekstEng.SelectedText
 
-        If txtTekstEng.SelectionFont.Bold = True Then
+        If txtTekstEng.SelectionFont Is Nothing Then
+          OvoRijec = txtTekstEng.SelectedText
+        ElseIf txtTekstEng.SelectionFont.Bold = True Then
           OvoRijec = "<STRONG>" & txtTekstEng.SelectedText & "</STRONG>"
         ElseIf txtTekstEng.SelectionFont.Italic = True Then
           OvoRijec = "<EM>" & txtTekstEng.SelectedText & "</EM>"
@@ -571,7 +573,9 @@ Public Class WebOglasiForm
 
         OvoRijec = txtTekstLoc.SelectedText
 
-        If txtTekstLoc.SelectionFont.Bold = True Then
+        If txtTekstLoc.SelectionFont Is Nothing Then
+          OvoRijec = txtTekstLoc.SelectedText
+        ElseIf txtTekstLoc.SelectionFont.Bold = True Then
           OvoRijec = "<STRONG>" & txtTekstLoc.SelectedText & "</STRONG>"
         ElseIf txtTekstLoc.SelectionFont.Italic = True Then
           OvoRijec = "<EM>" & txtTekstLoc.SelectedText & "</EM>"
