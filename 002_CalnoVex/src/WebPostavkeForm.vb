@@ -48,6 +48,7 @@ Public Class WebPostavkeForm
         mycommand.CommandType = CommandType.Text
 
         myReader = mycommand.ExecuteReader()
+        Try
 
         While myReader.Read() = True
 
@@ -62,8 +63,10 @@ Public Class WebPostavkeForm
 
 
         End While
+        Finally
         myReader.Close()
         mycommand.Dispose()
+        End Try
     End Sub
 
     Private Sub cmdExit_Click(sender As Object, e As EventArgs) Handles cmdExit.Click
