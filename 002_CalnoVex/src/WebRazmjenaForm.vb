@@ -90,6 +90,7 @@ Public Class WebRazmjenaForm
         Dim DestConnection As SqlConnection
         Dim DestCom As SqlCommand
         Dim DestParam As SqlParameter
+        Dim DestTran As SqlTransaction = Nothing
 
         Dim bulkCopy As SqlBulkCopy
         Dim iAccount As Integer = -1
@@ -231,19 +232,34 @@ Public Class WebRazmjenaForm
             lblProgres.Refresh()
             '''''''''''''''''''''''''
             DestConnection = New SqlConnection(DestConnString)
-            DestConnection.Open()
+            Try
+                DestConnection.Open()
+                DestTran = DestConnection.BeginTransaction()
 
-            'obrisi sve za taj Organization
-            sSQL = "DELETE FROM dbo.tblMaster WHERE OrganizationID=@OrganizationID"
+                'obrisi sve za taj Organization
+                sSQL = "DELETE FROM dbo.tblMaster WHERE OrganizationID=@OrganizationID"
 
-            DestCom = New SqlCommand(sSQL, DestConnection)
-            DestCom.CommandType = CommandType.Text
-            DestCom.Parameters.AddWithValue("@OrganizationID", iOrganizationID)
-            DestCom.ExecuteNonQuery()
+                DestCom = New SqlCommand(sSQL, DestConnection, DestTran)
+                DestCom.CommandType = CommandType.Text
+                DestCom.Parameters.AddWithValue("@OrganizationID", iOrganizationID)
+                DestCom.ExecuteNonQuery()
 
-            DestCom.Dispose()
-            DestConnection.Close()
-            DestConnection.Dispose()
+                DestCom.Dispose()
+            Catch ex As Exception
+                DestConnection.Dispose()
+                lblProgres.Text = "Cleaning Destination Error"
+                lblProgres.Refresh()
+
+                cmdExit.Enabled = True
+                cmdSave.Enabled = True
+                Cursor.Current = Cursors.Default
+                DT.Dispose()
+
+                pb.Visible = False
+
+                MsgBox(ex.ToString, vbInformation, "ERROR")
+                Exit Sub
+            End Try
             '''''''''''''''''''''''''
 
             lblProgres.Text = "Coping Data..."
@@ -256,7 +272,7 @@ Public Class WebRazmjenaForm
             pb.Visible = True
             pb.Update()
             pb.Refresh()
-            bulkCopy = New SqlBulkCopy(DestConnString, SqlBulkCopyOptions.Default)
+            bulkCopy = New SqlBulkCopy(DestConnection, SqlBulkCopyOptions.Default, DestTran)
             AddHandler bulkCopy.SqlRowsCopied, AddressOf OnSqlRowsCopied
             bulkCopy.NotifyAfter = 50
 
@@ -272,6 +288,7 @@ Public Class WebRazmjenaForm
                 cmdExit.Enabled = True
                 cmdSave.Enabled = True
                 bulkCopy.Close()
+                DestConnection.Dispose()
                 Cursor.Current = Cursors.Default
                 DT.Dispose()
 
@@ -286,6 +303,7 @@ Public Class WebRazmjenaForm
                 cmdExit.Enabled = True
                 cmdSave.Enabled = True
                 bulkCopy.Close()
+                DestConnection.Dispose()
                 Cursor.Current = Cursors.Default
                 DT.Dispose()
 
@@ -297,6 +315,9 @@ Public Class WebRazmjenaForm
 
 
             bulkCopy.Close()
+            DestTran.Commit()
+            DestConnection.Close()
+            DestConnection.Dispose()
             DT.Dispose()
 
             pb.Visible = False
@@ -326,23 +347,22 @@ Public Class WebRazmjenaForm
         '''''''''''''''''''''''''
         DestConnection = New SqlConnection(DestConnString)
         DestConnection.Open()
+        DestTran = DestConnection.BeginTransaction()
         'obrisi sve za taj Organization
         sSQL = "DELETE FROM dbo.tblNews WHERE OrganizationID=@OrganizationID"
 
-        DestCom = New SqlCommand(sSQL, DestConnection)
+        DestCom = New SqlCommand(sSQL, DestConnection, DestTran)
         DestCom.CommandType = CommandType.Text
         DestCom.Parameters.AddWithValue("@OrganizationID", iOrganizationID)
         DestCom.ExecuteNonQuery()
 
         DestCom.Dispose()
-        DestConnection.Close()
-        DestConnection.Dispose()
         '''''''''''''''''''''''''
 
         lblProgres.Text = "Coping News Data..."
         lblProgres.Refresh()
 
-        bulkCopy = New SqlBulkCopy(DestConnString, SqlBulkCopyOptions.Default)
+        bulkCopy = New SqlBulkCopy(DestConnection, SqlBulkCopyOptions.Default, DestTran)
         bulkCopy.NotifyAfter = 10
 
         bulkCopy.DestinationTableName = "tblNews"
@@ -356,6 +376,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -370,6 +391,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -380,6 +402,9 @@ Public Class WebRazmjenaForm
         End Try
 
         bulkCopy.Close()
+        DestTran.Commit()
+        DestConnection.Close()
+        DestConnection.Dispose()
         DT.Dispose()
 
         ''''''''''''''''''''''''''''''''''''''
@@ -407,23 +432,22 @@ Public Class WebRazmjenaForm
         '-------------------------------------------------------------------------------------------
         DestConnection = New SqlConnection(DestConnString)
         DestConnection.Open()
+        DestTran = DestConnection.BeginTransaction()
         'obrisi sve za taj Organization
         sSQL = "DELETE FROM dbo.tblProjects WHERE OrganizationID=@OrganizationID"
 
-        DestCom = New SqlCommand(sSQL, DestConnection)
+        DestCom = New SqlCommand(sSQL, DestConnection, DestTran)
         DestCom.CommandType = CommandType.Text
         DestCom.Parameters.AddWithValue("@OrganizationID", iOrganizationID)
         DestCom.ExecuteNonQuery()
 
         DestCom.Dispose()
-        DestConnection.Close()
-        DestConnection.Dispose()
         '-------------------------------------------------------------------------------------------
 
         lblProgres.Text = "Coping Projects Data..."
         lblProgres.Refresh()
 
-        bulkCopy = New SqlBulkCopy(DestConnString, SqlBulkCopyOptions.Default)
+        bulkCopy = New SqlBulkCopy(DestConnection, SqlBulkCopyOptions.Default, DestTran)
         bulkCopy.NotifyAfter = 10
 
         bulkCopy.DestinationTableName = "tblProjects"
@@ -436,6 +460,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -449,6 +474,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -459,6 +485,9 @@ Public Class WebRazmjenaForm
 
 
         bulkCopy.Close()
+        DestTran.Commit()
+        DestConnection.Close()
+        DestConnection.Dispose()
         DT.Dispose()
 
         ''''''''''''''''''''''''''''''''''''''
@@ -485,23 +514,22 @@ Public Class WebRazmjenaForm
         '''''''''''''''''''''''''
         DestConnection = New SqlConnection(DestConnString)
         DestConnection.Open()
+        DestTran = DestConnection.BeginTransaction()
         'obrisi sve za taj Organization
         sSQL = "DELETE FROM dbo.tblLinks WHERE OrganizationID=@OrganizationID"
 
-        DestCom = New SqlCommand(sSQL, DestConnection)
+        DestCom = New SqlCommand(sSQL, DestConnection, DestTran)
         DestCom.CommandType = CommandType.Text
         DestCom.Parameters.AddWithValue("@OrganizationID", iOrganizationID)
         DestCom.ExecuteNonQuery()
 
         DestCom.Dispose()
-        DestConnection.Close()
-        DestConnection.Dispose()
         '''''''''''''''''''''''''
 
         lblProgres.Text = "Coping Links Data..."
         lblProgres.Refresh()
 
-        bulkCopy = New SqlBulkCopy(DestConnString, SqlBulkCopyOptions.Default)
+        bulkCopy = New SqlBulkCopy(DestConnection, SqlBulkCopyOptions.Default, DestTran)
         bulkCopy.NotifyAfter = 10
 
         bulkCopy.DestinationTableName = "tblLinks"
@@ -514,6 +542,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -527,6 +556,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -536,6 +566,9 @@ Public Class WebRazmjenaForm
         End Try
 
         bulkCopy.Close()
+        DestTran.Commit()
+        DestConnection.Close()
+        DestConnection.Dispose()
         DT.Dispose()
 
         ''''''''''''''''''''''''''''''''''''''
@@ -562,23 +595,22 @@ Public Class WebRazmjenaForm
         '''''''''''''''''''''''''
         DestConnection = New SqlConnection(DestConnString)
         DestConnection.Open()
+        DestTran = DestConnection.BeginTransaction()
         'obrisi sve za taj Organization
         sSQL = "DELETE FROM dbo.tblUsers WHERE OrganizationID=@OrganizationID"
 
-        DestCom = New SqlCommand(sSQL, DestConnection)
+        DestCom = New SqlCommand(sSQL, DestConnection, DestTran)
         DestCom.CommandType = CommandType.Text
         DestCom.Parameters.AddWithValue("@OrganizationID", iOrganizationID)
         DestCom.ExecuteNonQuery()
 
         DestCom.Dispose()
-        DestConnection.Close()
-        DestConnection.Dispose()
         '''''''''''''''''''''''''
 
         lblProgres.Text = "Coping Users Data..."
         lblProgres.Refresh()
 
-        bulkCopy = New SqlBulkCopy(DestConnString, SqlBulkCopyOptions.Default)
+        bulkCopy = New SqlBulkCopy(DestConnection, SqlBulkCopyOptions.Default, DestTran)
         bulkCopy.NotifyAfter = 10
 
         bulkCopy.DestinationTableName = "tblUsers"
@@ -591,6 +623,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -604,6 +637,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -613,6 +647,9 @@ Public Class WebRazmjenaForm
         End Try
 
         bulkCopy.Close()
+        DestTran.Commit()
+        DestConnection.Close()
+        DestConnection.Dispose()
         DT.Dispose()
 
         ''''''''''''''''''''''''''''''''''''''
@@ -639,23 +676,22 @@ Public Class WebRazmjenaForm
         '''''''''''''''''''''''''
         DestConnection = New SqlConnection(DestConnString)
         DestConnection.Open()
+        DestTran = DestConnection.BeginTransaction()
         'obrisi sve za taj Organization
         sSQL = "DELETE FROM dbo.tblReportsWeb WHERE OrganizationID=@OrganizationID"
 
-        DestCom = New SqlCommand(sSQL, DestConnection)
+        DestCom = New SqlCommand(sSQL, DestConnection, DestTran)
         DestCom.CommandType = CommandType.Text
         DestCom.Parameters.AddWithValue("@OrganizationID", iOrganizationID)
         DestCom.ExecuteNonQuery()
 
         DestCom.Dispose()
-        DestConnection.Close()
-        DestConnection.Dispose()
         '''''''''''''''''''''''''
 
         lblProgres.Text = "Coping Reports Data..."
         lblProgres.Refresh()
 
-        bulkCopy = New SqlBulkCopy(DestConnString, SqlBulkCopyOptions.Default)
+        bulkCopy = New SqlBulkCopy(DestConnection, SqlBulkCopyOptions.Default, DestTran)
         bulkCopy.NotifyAfter = 10
 
         bulkCopy.DestinationTableName = "tblReportsWeb"
@@ -668,6 +704,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -681,6 +718,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -690,6 +728,9 @@ Public Class WebRazmjenaForm
         End Try
 
         bulkCopy.Close()
+        DestTran.Commit()
+        DestConnection.Close()
+        DestConnection.Dispose()
         DT.Dispose()
 
         ''''''''''''''''''''''''''''''''''''''''''''''
@@ -716,23 +757,22 @@ Public Class WebRazmjenaForm
         '''''''''''''''''''''''''
         DestConnection = New SqlConnection(DestConnString)
         DestConnection.Open()
+        DestTran = DestConnection.BeginTransaction()
         'obrisi sve za taj Organization
         sSQL = "DELETE FROM dbo.tblOglasi WHERE OrganizationID=@OrganizationID"
 
-        DestCom = New SqlCommand(sSQL, DestConnection)
+        DestCom = New SqlCommand(sSQL, DestConnection, DestTran)
         DestCom.CommandType = CommandType.Text
         DestCom.Parameters.AddWithValue("@OrganizationID", iOrganizationID)
         DestCom.ExecuteNonQuery()
 
         DestCom.Dispose()
-        DestConnection.Close()
-        DestConnection.Dispose()
         '''''''''''''''''''''''''
 
         lblProgres.Text = "Coping Adds Data..."
         lblProgres.Refresh()
 
-        bulkCopy = New SqlBulkCopy(DestConnString, SqlBulkCopyOptions.Default)
+        bulkCopy = New SqlBulkCopy(DestConnection, SqlBulkCopyOptions.Default, DestTran)
         bulkCopy.NotifyAfter = 10
 
         bulkCopy.DestinationTableName = "tblOglasi"
@@ -745,6 +785,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -759,6 +800,7 @@ Public Class WebRazmjenaForm
             cmdExit.Enabled = True
             cmdSave.Enabled = True
             bulkCopy.Close()
+            DestConnection.Dispose()
             Cursor.Current = Cursors.Default
             DT.Dispose()
 
@@ -769,6 +811,9 @@ Public Class WebRazmjenaForm
         End Try
 
         bulkCopy.Close()
+        DestTran.Commit()
+        DestConnection.Close()
+        DestConnection.Dispose()
         DT.Dispose()
         '------------------------------------------------------------------------------------------------
         '-------------------- N O T E --- E N G - L O K ---- H T M L - R T F ---------------------------
