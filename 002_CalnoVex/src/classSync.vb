@@ -53,10 +53,14 @@ Public Class classSync
         End Try
         If sVerzija = "Nasao" Then
             ' The result is the server version only when it is newer, otherwise empty.
-            If TrebaUpdate(sVerSifra, sVerzijaServer) Then
-                sVerzija = sVerzijaServer
-            Else : sVerzija = ""
-            End If
+            Try
+                If TrebaUpdate(sVerSifra, sVerzijaServer) Then
+                    sVerzija = sVerzijaServer
+                Else : sVerzija = ""
+                End If
+            Catch ex As Exception
+                sVerzija = ""
+            End Try
         End If
         'Javi formu sta se desava
         CallClient(Threading.Thread.CurrentThread.Name, sVerzija, sNovosti)
@@ -79,7 +83,7 @@ Public Class classSync
     End Sub
     ''' <summary>
     ''' Both strings need at least two dots with numeric parts, otherwise Substring or CShort throws
-    ''' outside the caller's Try.
+    ''' and the caller treats it as no new version.
     ''' </summary>
     Private Function TrebaUpdate(ByVal ver1 As String, ByVal ver2 As String) As Boolean
         TrebaUpdate = False
@@ -90,19 +94,19 @@ Public Class classSync
         sindex = ver1.IndexOf(".")
         sVer1Major = CShort(ver1.Substring(0, ver1.Length - (ver1.Length - sindex)))
         sindex2 = ver1.Substring(sindex + 1).IndexOf(".") + 1 + sindex
-        sVer1Minor = CShort(ver1.Substring(sindex + 1, sindex2 - sindex))
+        sVer1Minor = CShort(ver1.Substring(sindex + 1, sindex2 - sindex - 1))
         sVer1Bugfix = CShort(ver1.Substring(sindex2 + 1))
         sindex = ver2.IndexOf(".")
         sVer2Major = CShort(ver2.Substring(0, ver2.Length - (ver2.Length - sindex)))
         sindex2 = ver2.Substring(sindex + 1).IndexOf(".") + 1 + sindex
-        sVer2Minor = CShort(ver2.Substring(sindex + 1, sindex2 - sindex))
+        sVer2Minor = CShort(ver2.Substring(sindex + 1, sindex2 - sindex - 1))
         sVer2Bugfix = CShort(ver2.Substring(sindex2 + 1))
-        If sVer2Major > sVer1Major Then
-            TrebaUpdate = True
-        ElseIf sVer2Minor > sVer1Minor Then
-            TrebaUpdate = True
-        ElseIf sVer2Bugfix > sVer1Bugfix Then
-            TrebaUpdate = True
+        If sVer2Major <> sVer1Major Then
+            TrebaUpdate = sVer2Major > sVer1Major
+        ElseIf sVer2Minor <> sVer1Minor Then
+            TrebaUpdate = sVer2Minor > sVer1Minor
+        Else
+            TrebaUpdate = sVer2Bugfix > sVer1Bugfix
         End If
     End Function
 
