@@ -68,17 +68,25 @@ Public Class classSyncKurs
                                         End Try
                                         '---Provjera da li postoji
                                         conKurs = New SqlClient.SqlConnection(DBLocal)
-                                        conKurs.Open()
-                                        sKaKo = "SELECT COUNT(ID) AS ICount FROM dbo.tblValute WHERE (Datum = @Datum)"
-                                        Dim cm As New SqlClient.SqlCommand(sKaKo, conKurs)
-                                        cm.CommandType = CommandType.Text
-                                        Dim param1 As New SqlClient.SqlParameter("@Datum", SqlDbType.SmallDateTime)
-                                        param1.Value = dtDatum
-                                        cm.Parameters.Add(param1)
-                                        Dim lICount As Integer = NullToNula(cm.ExecuteScalar)
-                                        cm.Dispose()
-                                        conKurs.Close()
-                                        conKurs.Dispose()
+                                        Dim cm As SqlClient.SqlCommand = Nothing
+                                        Dim lICount As Integer = 0
+                                        Try
+                                            conKurs.Open()
+                                            sKaKo = "SELECT COUNT(ID) AS ICount FROM dbo.tblValute WHERE (Datum = @Datum)"
+                                            cm = New SqlClient.SqlCommand(sKaKo, conKurs)
+                                            cm.CommandType = CommandType.Text
+                                            Dim param1 As New SqlClient.SqlParameter("@Datum", SqlDbType.SmallDateTime)
+                                            param1.Value = dtDatum
+                                            cm.Parameters.Add(param1)
+                                            lICount = NullToNula(cm.ExecuteScalar)
+                                        Catch ex As Exception
+                                            sVerzija = ""
+                                            GoTo Kraj
+                                        Finally
+                                            If cm IsNot Nothing Then cm.Dispose()
+                                            conKurs.Close()
+                                            conKurs.Dispose()
+                                        End Try
                                         If lICount = 0 Then
                                             ' The form gets a short date only when no rows exist
                                             ' for that date, otherwise an empty string.
