@@ -362,10 +362,10 @@ Public Class clsScheduler
 			End If
 
 			' A disbursement restarts the series. intD goes back to 0 and the remaining term is
-			' reduced by the instalments counted so far.
+			' reduced by the instalments of the series just ended.
 			If bolPlata = True Then
+				intTerm = intTerm - intD
 				intD = 0
-				intTerm = intTerm - intDiscountY
 				dblPreviousBalance = dblPreviousBalance - dblPayAmount
 
 				bolFirstPay = True
@@ -553,8 +553,8 @@ Public Class clsScheduler
 			curint = 0
 
 			If datFirstDate = datNextDisb Then
+				intTerm = intTerm - intD
 				intD = 0
-				intTerm = intTerm - intDiscountY
 
 				dblPreviousBalance = dblPreviousBalance + dblAmt(intTempPeriod) - dblTotalAnuitet
 				dblStanje = dblPreviousBalance
@@ -663,14 +663,14 @@ Public Class clsScheduler
 				dblNeCeToEnd = dblNeCeToEnd + dblPayAmount
 
 				AdvanceDate(datGrejsRateGlavnice, intGlavnicaPeriod)
-				' Here the day is realigned for every period type, not only monthly and longer.
-				DotjerajDatumNaDan(datGrejsRateGlavnice, intDanGrejsGlavnica)
+				' The principal day is realigned only for monthly and longer periods.
+				If intGlavnicaPeriod >= 3 Then DotjerajDatumNaDan(datGrejsRateGlavnice, intDanGrejsGlavnica)
 
 			End If
 
 			If datFirstDate = datGrejsRateKamata Then
 				AdvanceDate(datGrejsRateKamata, intKamataPeriod)
-				DotjerajDatumNaDan(datGrejsRateKamata, intDanGrejsKamata)
+				If intKamataPeriod >= 3 Then DotjerajDatumNaDan(datGrejsRateKamata, intDanGrejsKamata)
 
 				If intD < 1 Then
 					'Nova serija 
@@ -751,11 +751,7 @@ Public Class clsScheduler
 				Dim dblRounding As Decimal = 0
 				If intD = intTerm Then
 					dblRounding = m_dLoanAmount - dblNeCeToEnd
-					If dblRounding > 0 Then
-						dblPayAmount -= dblRounding
-					Else
-						dblPayAmount += dblRounding
-					End If
+					dblPayAmount += dblRounding
 				End If
 				cmpParameter.Value = FormatNumber(dblPayAmount, 2)
 				cmdTemp.Parameters.Add(cmpParameter)
