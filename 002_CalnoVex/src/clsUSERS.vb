@@ -19,6 +19,7 @@ Module UserStuff
 
         myObj = Cmd.ExecuteReader
         Cmd.Dispose()
+        Try
 
         Do While myObj.Read
             With CurrentUser
@@ -66,7 +67,9 @@ Module UserStuff
             End With
 
         Loop
-        myObj.Close()
+        Finally
+            myObj.Close()
+        End Try
     End Sub
     ''' <summary>
     ''' Returns "English" for DBNull and CStr of the value otherwise.
