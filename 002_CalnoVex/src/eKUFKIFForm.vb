@@ -79,8 +79,8 @@ Public Class eKUFKIFForm
     End Sub
     Private Sub cmdPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrint.Click
         ' The date in this box is written into the header line as the submission date, so an empty
-        ' box falls back to today.
-        If txtDatum.Text = "" Then txtDatum.Text = FormatDateTime(Now, DateFormat.ShortDate)
+        ' box, or one that holds no date, falls back to today.
+        If txtDatum.Text = "" OrElse Not IsDate(txtDatum.Text) Then txtDatum.Text = FormatDateTime(Now, DateFormat.ShortDate)
 
         Dim izKUFKIF As String = ""
         Dim izOBR As Integer
@@ -323,10 +323,12 @@ Public Class eKUFKIFForm
                         sbSTAVKA.Append(EKK_Number(tt.Rows(i)("PDVDA")) & ";")
                         sbSTAVKA.Append(EKK_Number(0) & ";")
                         sbSTAVKA.Append(EKK_Number(0))
+                        tUKUPNO_07 += tt.Rows(i)("PDVDA")
                     Else
                         sbSTAVKA.Append(EKK_Number(0) & ";")
                         sbSTAVKA.Append(EKK_Number(tt.Rows(i)("PDVDA")) & ";")
                         sbSTAVKA.Append(EKK_Number(0))
+                        tUKUPNO_08 += tt.Rows(i)("PDVDA")
                     End If
                 Else
                     sbSTAVKA.Append(EKK_Number(0) & ";")
@@ -419,7 +421,7 @@ Public Class eKUFKIFForm
     Private Function EKK_MMAX(ByVal Ulaz As String, ByVal Duzina As Integer) As String
         EKK_MMAX = NullToPrazno(Ulaz).Trim
 
-        If EKK_MMAX.Length > Duzina Then EKK_MMAX = EKK_MMAX.Substring(0, Duzina - 1)
+        If EKK_MMAX.Length > Duzina Then EKK_MMAX = EKK_MMAX.Substring(0, Duzina)
     End Function
     ''' <summary>
     ''' Formats a date as yyyy-MM-dd, e.g. 5 March 2024 gives "2024-03-05".
