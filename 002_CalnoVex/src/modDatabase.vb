@@ -113,11 +113,11 @@ Module modDatabase
     End If
 
     ' Yields e.g. "server=S;database=CALNOVEX;uid=U;pwd=P;connection timeout=60;", with the values
-    ' appended unescaped.
-    ConnectSettings.Append("server=" & sServer)
-    ConnectSettings.Append(";database=" & sDatabaseName)
-    ConnectSettings.Append(";uid=" & sLogin)
-    ConnectSettings.Append(";pwd=" & sPWD)
+    ' quoted where needed.
+    System.Data.Common.DbConnectionStringBuilder.AppendKeyValuePair(ConnectSettings, "server", sServer)
+    System.Data.Common.DbConnectionStringBuilder.AppendKeyValuePair(ConnectSettings, "database", sDatabaseName)
+    System.Data.Common.DbConnectionStringBuilder.AppendKeyValuePair(ConnectSettings, "uid", sLogin)
+    System.Data.Common.DbConnectionStringBuilder.AppendKeyValuePair(ConnectSettings, "pwd", sPWD)
     ConnectSettings.Append(";connection timeout=" & CStr(iConnTimeOut) & ";")
 
     Return ConnectSettings.ToString
