@@ -160,7 +160,7 @@ Partial Module modPomocneFunkcije
         sqlCmd.Dispose()
 
         strSQL = "DELETE FROM dbo.tblBudgetKategorije "
-        strSQL += "WHERE     (NOT (KategorijaID IN (SELECT KategorijaID FROM dbo.tblTroskoviGrupe))) "
+        strSQL += "WHERE     (NOT (KategorijaID IN (SELECT TrosakGrupaID FROM dbo.tblTroskoviGrupe))) "
         sqlCmd = New SqlCommand(strSQL, AppGetDB)
         sqlCmd.CommandType = CommandType.Text
         sqlCmd.ExecuteNonQuery()
@@ -170,9 +170,9 @@ Partial Module modPomocneFunkcije
             For j = 0 To dtTroskoviGrupe.Rows.Count - 1
                 ' This pass must run after the insert loop above, which adds rows for every cost
                 ' group with no check on group type. Here a project with PosebnoTroskovi 0 loses
-                ' rows for non-shared groups and one with 1 loses rows for shared groups
-                ' (ProjectID -1). Moved before the inserts, the removed rows would simply be added
-                ' back.
+                ' rows for non-shared groups and one with 1 loses rows for every group that is not
+                ' its own, shared ones (ProjectID -1) included. Moved before the inserts, the removed
+                ' rows would simply be added back.
                 If dtProjekti.Rows(i)("PosebnoTroskovi") = 0 And dtTroskoviGrupe.Rows(j)("ProjectID") <> -1 Then
                     strSQL = "DELETE FROM dbo.tblBudgetKategorije "
                     strSQL = strSQL & "WHERE KategorijaID=@KategorijaID AND ProjectID=@ProjectID"
@@ -182,7 +182,7 @@ Partial Module modPomocneFunkcije
                     sqlCmd.Parameters.AddWithValue("@ProjectID", dtProjekti.Rows(i)("ProjectID"))
                     sqlCmd.ExecuteNonQuery()
                     sqlCmd.Dispose()
-                ElseIf dtProjekti.Rows(i)("PosebnoTroskovi") = 1 And dtTroskoviGrupe.Rows(j)("ProjectID") = -1 Then
+                ElseIf dtProjekti.Rows(i)("PosebnoTroskovi") = 1 And dtTroskoviGrupe.Rows(j)("ProjectID") <> dtProjekti.Rows(i)("ProjectID") Then
                     strSQL = "DELETE FROM dbo.tblBudgetKategorije "
                     strSQL = strSQL & "WHERE KategorijaID=@KategorijaID AND ProjectID=@ProjectID"
                     sqlCmd = New SqlCommand(strSQL, AppGetDB)
