@@ -420,6 +420,10 @@ Partial Module modPomocneFunkcije
             End Try
         End If
 
+        If Not reg1 Is Nothing Then
+            reg1.Close()
+        End If
+
         sSQL = GetDBMaster("Ime Servera-Inace je gSrv", "Korisnicko Ime-Inace je gLogin", "Korisnicka Lozinka-Inace je gPWD", 60, "Baza-Inace je CALNOVEX")
         con = New SqlClient.SqlConnection(sSQL)
         con.Open()
@@ -668,7 +672,7 @@ Partial Module modPomocneFunkcije
     ''' rounds half to even, so 0.125 gives 12.5 and then 12.
     ''' </summary>
     Friend Function BrojUBazu(Value As Object) As Long
-        If Value = "" Or IsDBNull(Value) Or Value = Nothing Then
+        If IsDBNull(Value) OrElse Value = "" OrElse Value = Nothing Then
             BrojUBazu = 0
         Else
             BrojUBazu = Value * 100
@@ -721,7 +725,8 @@ Partial Module modPomocneFunkcije
         Dim i As Short
         Dim psJedan As String
         Dim psDva As String
-        For i = 1 To Len(psIn)
+        i = 1
+        Do While i <= Len(psIn)
             If Mid(psIn, i, 1) = "'" Then
                 If Mid(psIn, i + 1, 1) <> "'" Then
                     psJedan = Mid(psIn, 1, i)
@@ -730,7 +735,8 @@ Partial Module modPomocneFunkcije
                     i = i + 1
                 End If
             End If
-        Next i
+            i = i + 1
+        Loop
 
         StringUBazu = psIn
     End Function
