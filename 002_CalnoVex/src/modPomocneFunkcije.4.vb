@@ -291,9 +291,7 @@ Partial Module modPomocneFunkcije
             sb = New StringBuilder
             Dim byteTemp() As Byte = memStream.ToArray
 
-            For i = 0 To UBound(byteTemp)
-                sb.Append(Chr(byteTemp(i)))
-            Next
+            sb.Append(Encoding.UTF8.GetString(byteTemp))
 
             strResult = sb.ToString
 
