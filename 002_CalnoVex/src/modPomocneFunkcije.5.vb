@@ -723,7 +723,7 @@ Partial Module modPomocneFunkcije
 
         Do While MyRead.Read()
 
-            CheckDefaultSOE = NullToPrazno(MyRead("DefaultSOE"))
+            CheckDefaultSOE = CInt(NullToNula(MyRead("DefaultSOE")))
 
         Loop
 
@@ -751,7 +751,7 @@ Partial Module modPomocneFunkcije
 
         Do While MyRead.Read()
 
-            CheckDefaultTrosak = NullToPrazno(MyRead("TrosakID"))
+            CheckDefaultTrosak = CInt(NullToNula(MyRead("TrosakID")))
 
         Loop
 
@@ -779,7 +779,7 @@ Partial Module modPomocneFunkcije
 
         Do While MyRead.Read()
 
-            CheckDefaultAktivnost = NullToPrazno(MyRead("AktivnostID"))
+            CheckDefaultAktivnost = CInt(NullToNula(MyRead("AktivnostID")))
 
         Loop
 
