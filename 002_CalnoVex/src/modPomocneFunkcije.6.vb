@@ -511,8 +511,8 @@ Partial Module modPomocneFunkcije
         Catch sqlex As SqlException
             Dim sMSG As String
             sMSG = sqlex.Message
-            ret = InStr(1, sMSG, "Login failed for user")
-            If ret = 1 Or sqlex.Number = 18456 Then
+            ret = 2
+            If InStr(1, sMSG, "Login failed for user") = 1 Or sqlex.Number = 18456 Then
                 ret = 3
             End If
         Catch ex As System.Exception
@@ -557,8 +557,7 @@ Partial Module modPomocneFunkcije
         Dim outStream As FileStream
         Dim request As HttpWebRequest = WebRequest.Create(URLFajl)
 
-        Dim p As New WebProxy
-        WebProxy.GetDefaultProxy()
+        Dim p As IWebProxy = WebRequest.DefaultWebProxy
         request.Proxy = p
 
         Dim response As HttpWebResponse = request.GetResponse
@@ -578,6 +577,8 @@ Partial Module modPomocneFunkcije
             If File.Exists(path & SnimljenoIme) Then File.Delete(path & SnimljenoIme)
         Catch ex As Exception
             strError = "No Write Access Rights"
+            instream.Close()
+            response.Close()
             DownLoadUpdate = strError
             Exit Function
         End Try
@@ -620,8 +621,7 @@ Partial Module modPomocneFunkcije
         Dim fsread As StreamReader
         Dim request As HttpWebRequest = WebRequest.Create(URL)
 
-        Dim p As New WebProxy
-        WebProxy.GetDefaultProxy()
+        Dim p As IWebProxy = WebRequest.DefaultWebProxy
         request.Proxy = p
 
         Dim instream As Stream
@@ -639,8 +639,8 @@ Partial Module modPomocneFunkcije
     End Function
     Private Function TrebaUpdate(ByVal ver1 As String, ByVal ver2 As String) As Boolean
         'provjerava da li treba update aplikacije
-        'ver1 - pok. sa weba
-        'ver2 - trenutna verzija
+        'ver1 - trenutna verzija
+        'ver2 - pok. sa weba
         Dim bTrebaUpdate As Boolean = False
         Dim dotPos As Short
         Dim dotNextPos As Short
@@ -659,9 +659,9 @@ Partial Module modPomocneFunkcije
 
         If kMajor > lMajor Then
             bTrebaUpdate = True
-        ElseIf kMinor1 > lMinor1 Then
+        ElseIf kMajor = lMajor AndAlso kMinor1 > lMinor1 Then
             bTrebaUpdate = True
-        ElseIf kMinor2 > lMinor2 Then
+        ElseIf kMajor = lMajor AndAlso kMinor1 = lMinor1 AndAlso kMinor2 > lMinor2 Then
             bTrebaUpdate = True
         End If
         Return bTrebaUpdate
