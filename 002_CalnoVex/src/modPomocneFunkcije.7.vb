@@ -80,9 +80,9 @@ Partial Module modPomocneFunkcije
                 ' The reader is still read after the command is disposed, and it is closed
                 ' explicitly once reading ends.
                 MyCMD.Dispose()
-                ' MIN without GROUP BY returns exactly one row, so this loop assigns once.
+                ' MIN without GROUP BY returns exactly one row, so this loop runs once.
                 While MyRDR.Read()
-                    MyMin = CDate(MyRDR("MYDATE"))
+                    If Not IsDBNull(MyRDR("MYDATE")) Then MyMin = CDate(MyRDR("MYDATE"))
                 End While
                 MyRDR.Close()
                 MyDatum0 = CDate(FormatDateTime(MyMin, DateFormat.ShortDate))
@@ -97,7 +97,7 @@ Partial Module modPomocneFunkcije
                 MyRDR = MyCMD.ExecuteReader()
                 MyCMD.Dispose()
                 While MyRDR.Read()
-                    MyMin = CDate(MyRDR("MYDATE"))
+                    If Not IsDBNull(MyRDR("MYDATE")) Then MyMin = CDate(MyRDR("MYDATE"))
                 End While
                 MyRDR.Close()
                 MyDatum0 = CDate(FormatDateTime(MyMin, DateFormat.ShortDate))
