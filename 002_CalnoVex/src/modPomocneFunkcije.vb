@@ -504,7 +504,7 @@ Partial Module modPomocneFunkcije
                 For K = 0 To vObrJedinice.Rows.Count - 1
                     ' The project match is tested inside the unit loop, so the loop runs projects
                     ' x sources x units times even for sources of other projects.
-                    If vProjects.Rows(I).Item("ProjectID") = vIzvori.Rows(J).Item("ProjectID") Then
+                    If vProjects.Rows(I).Item("ProjectID") = NullToNula(vIzvori.Rows(J).Item("ProjectID")) Then
                         vSQL = "Select Count(ID) From dbo.tblBudgetObrJed WHERE ProjectID=" & vProjects.Rows(I).Item("ProjectID") & " AND IzvorID=" & vIzvori.Rows(J).Item("IzvorID") & " AND ObrJedID=" & vObrJedinice.Rows(K).Item("ObrJedID")
                         sqlCommand = New SqlCommand(vSQL, AppGetDB)
                         sqlCommand.CommandType = CommandType.Text
