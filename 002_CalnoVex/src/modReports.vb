@@ -25,8 +25,9 @@ Module modReports
     Private Function LoadImageFromFile(ByVal FileName As String) As Byte()
         Dim fs As FileInfo = New FileInfo(FileName)
         Dim strm As FileStream = fs.OpenRead
-        Dim Temp() As Byte = New Byte(CInt(strm.Length)) {}
+        Dim Temp() As Byte = New Byte(CInt(strm.Length) - 1) {}
         strm.Read(Temp, 0, CInt(fs.Length))
+        strm.Close()
         Return Temp
     End Function
 #End Region
