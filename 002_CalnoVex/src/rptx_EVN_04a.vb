@@ -27,8 +27,8 @@ Public Class rptx_EVN_04a
         SqlQ &= " dbo.tblEvaluacija ON dbo.tblPartners.PartnerID = dbo.tblEvaluacija.PartnerID INNER JOIN " & vbNewLine
         SqlQ &= " dbo.tblProjects ON dbo.tblEvaluacija.ProjectID = dbo.tblProjects.ProjectID INNER JOIN " & vbNewLine
         SqlQ &= " dbo.tblGradovi ON dbo.tblEvaluacija.LokacijaID = dbo.tblGradovi.GradID " & vbNewLine
-        ' With no IDs the list is "IN ()", which SQL Server rejects, so Fill throws.
-        SqlQ &= " WHERE dbo.tblEvaluacija.EvID IN (" & String.Join(", ", idNames) & ") " & vbNewLine
+        ' With no IDs the list is "IN (NULL)", which matches no row, so the report is empty.
+        SqlQ &= " WHERE dbo.tblEvaluacija.EvID IN (" & If(idNames.Count = 0, "NULL", String.Join(", ", idNames)) & ") " & vbNewLine
 
         DataCmd = New SqlClient.SqlCommand(SqlQ, AppGetDB())
         DataCmd.CommandType = CommandType.Text
