@@ -27,8 +27,10 @@ Public Class rptx_Gume
 
         DS_IZVJESTAJIX1.Tables.Clear()
         ' The report's DataMember is "DTGume", so the copied table must carry that name.
-        DS_IZVJESTAJIX1.Tables.Add(DT.Copy)
-        DT.Dispose()
+        If Not DT Is Nothing Then
+            DS_IZVJESTAJIX1.Tables.Add(DT.Copy)
+            DT.Dispose()
+        End If
         Call Footer()
     End Sub
 
