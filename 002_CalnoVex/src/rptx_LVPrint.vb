@@ -38,7 +38,7 @@ Public Class rptx_LVPrint
             For C = 0 To LV.Columns.Count - 1
                 ' Only the first fifteen list columns fit the report; later ones are skipped, and
                 ' unfilled fields stay DBNull.
-                If C <= 14 Then
+                If C <= 14 AndAlso C < LV.Items(R).SubItems.Count Then
                     ' The column index gives the field name, so C = 7 writes "F07".
                     DR("F" & C.ToString.PadLeft(2, "0"c)) = LV.Items(R).SubItems(C).Text
                 End If
