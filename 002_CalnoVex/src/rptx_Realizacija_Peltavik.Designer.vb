@@ -616,7 +616,7 @@ Partial Class rptx_Realizacija_Peltavik
         Me.XrLabel30.StylePriority.UseFont = False
         Me.XrLabel30.StylePriority.UseTextAlignment = False
         XrSummary2.FormatString = "{0:n2}"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel30.Summary = XrSummary2
         Me.XrLabel30.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -634,7 +634,7 @@ Partial Class rptx_Realizacija_Peltavik
         Me.XrLabel27.StylePriority.UseFont = False
         Me.XrLabel27.StylePriority.UseTextAlignment = False
         XrSummary3.FormatString = "{0:n2}"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel27.Summary = XrSummary3
         Me.XrLabel27.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -652,7 +652,7 @@ Partial Class rptx_Realizacija_Peltavik
         Me.XrLabel11.StylePriority.UseFont = False
         Me.XrLabel11.StylePriority.UseTextAlignment = False
         XrSummary4.FormatString = "{0:n2}"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel11.Summary = XrSummary4
         Me.XrLabel11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -670,7 +670,7 @@ Partial Class rptx_Realizacija_Peltavik
         Me.XrLabel72.StylePriority.UseFont = False
         Me.XrLabel72.StylePriority.UseTextAlignment = False
         XrSummary5.FormatString = "{0:n2}"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel72.Summary = XrSummary5
         Me.XrLabel72.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -688,7 +688,7 @@ Partial Class rptx_Realizacija_Peltavik
         Me.XrLabel63.StylePriority.UseFont = False
         Me.XrLabel63.StylePriority.UseTextAlignment = False
         XrSummary6.FormatString = "{0:n2}"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel63.Summary = XrSummary6
         Me.XrLabel63.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -706,7 +706,7 @@ Partial Class rptx_Realizacija_Peltavik
         Me.XrLabel56.StylePriority.UseFont = False
         Me.XrLabel56.StylePriority.UseTextAlignment = False
         XrSummary7.FormatString = "{0:n2}"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel56.Summary = XrSummary7
         Me.XrLabel56.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
@@ -724,7 +724,7 @@ Partial Class rptx_Realizacija_Peltavik
         Me.XrLabel41.StylePriority.UseFont = False
         Me.XrLabel41.StylePriority.UseTextAlignment = False
         XrSummary8.FormatString = "{0:n2}"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.XrLabel41.Summary = XrSummary8
         Me.XrLabel41.TextAlignment = DevExpress.XtraPrinting.TextAlignment.TopRight
         '
