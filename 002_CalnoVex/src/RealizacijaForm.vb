@@ -1416,7 +1416,7 @@ Public Class RealizacijaForm
         mFileForPrint = System.IO.Path.GetTempPath & "\Export.xls"
         ACEProvider = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + mFileForPrint + ";Extended Properties=""Excel 8.0;"""
         ACEProvider12 = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + mFileForPrint + ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
-        ACEProvider14 = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" + mFileForPrint + ";ExtendedProperties=""Excel 12.0;HDR=YES;"""
+        ACEProvider14 = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" + mFileForPrint + ";Extended Properties=""Excel 12.0;HDR=YES;"""
         CommandText = ""
 
         Cursor.Current = Cursors.WaitCursor

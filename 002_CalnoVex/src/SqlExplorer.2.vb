@@ -257,7 +257,7 @@ Partial Public Class SqlExplorer
 
         SQLCon = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & DatotekaTemp & ";Extended Properties=""Excel 8.0;"""
         SQLCon2 = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & DatotekaTemp & ";Extended Properties='Excel 12.0 Xml;HDR=No;'"
-        SQLCon3 = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & DatotekaTemp & ";ExtendedProperties=""Excel 12.0;HDR=YES;"""
+        SQLCon3 = "Provider=Microsoft.ACE.OLEDB.14.0;Data Source=" & DatotekaTemp & ";Extended Properties=""Excel 12.0;HDR=YES;"""
 
         Dim AdoCon As OleDb.OleDbConnection
         ' Jet 4.0 is tried first, then ACE 12, then ACE 14. Only the last attempt's failure
