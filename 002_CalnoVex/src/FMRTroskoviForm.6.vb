@@ -96,11 +96,11 @@ Partial Public Class FMRTroskoviForm
         Select Case Tip
             Case "System.String"
                 Rez = "VARCHAR"
-            Case "System.Decimal", "System.Double", "System.Single"
+            Case "System.Decimal", "System.Double", "System.Single", "System.Int64", "System.UInt32", "System.UInt64"
                 Rez = "Double"
             Case "System.DateTime"
                 Rez = "Date"
-            Case "System.Int16", "System.Int32", "System.Int64", "System.Integer", "System.UInt16", "System.UInt32", "System.UInt64", "System.UInteger"
+            Case "System.Int16", "System.Int32", "System.Integer", "System.UInt16", "System.UInteger"
                 Rez = "Integer"
             Case "System.Boolean"
                 Rez = "YesNo"
@@ -115,11 +115,11 @@ Partial Public Class FMRTroskoviForm
         Select Case Tip
             Case "System.String"
                 Rez = OleDb.OleDbType.VarChar
-            Case "System.Decimal", "System.Double", "System.Single"
+            Case "System.Decimal", "System.Double", "System.Single", "System.Int64", "System.UInt32", "System.UInt64"
                 Rez = OleDb.OleDbType.Double
             Case "System.DateTime"
                 Rez = OleDb.OleDbType.Date
-            Case "System.Int16", "System.Int32", "System.Int64", "System.Integer", "System.UInt16", "System.UInt32", "System.UInt64", "System.UInteger"
+            Case "System.Int16", "System.Int32", "System.Integer", "System.UInt16", "System.UInteger"
                 Rez = OleDb.OleDbType.Integer
             Case "System.Boolean"
                 Rez = OleDb.OleDbType.Boolean

@@ -1556,11 +1556,11 @@ Public Class RealizacijaForm
         Select Case Tip
             Case "System.String"
                 ExcelType = "VARCHAR(255)"
-            Case "System.Decimal", "System.Double", "System.Single"
+            Case "System.Decimal", "System.Double", "System.Single", "System.Int64", "System.UInt32", "System.UInt64"
                 ExcelType = "Double"
             Case "System.DateTime"
                 ExcelType = "Date"
-            Case "System.Int16", "System.Int32", "System.Int64", "System.Integer", "System.UInt16", "System.UInt32", "System.UInt64", "System.UInteger"
+            Case "System.Int16", "System.Int32", "System.Integer", "System.UInt16", "System.UInteger"
                 ExcelType = "Integer"
             Case "System.Boolean"
                 ExcelType = "YesNo"
@@ -1576,11 +1576,11 @@ Public Class RealizacijaForm
         Select Case Tip
             Case "System.String"
                 OleType = OleDbType.VarChar
-            Case "System.Decimal", "System.Double", "System.Single"
+            Case "System.Decimal", "System.Double", "System.Single", "System.Int64", "System.UInt32", "System.UInt64"
                 OleType = OleDbType.Double
             Case "System.DateTime"
                 OleType = OleDbType.Date
-            Case "System.Int16", "System.Int32", "System.Int64", "System.Integer", "System.UInt16", "System.UInt32", "System.UInt64", "System.UInteger"
+            Case "System.Int16", "System.Int32", "System.Integer", "System.UInt16", "System.UInteger"
                 OleType = OleDbType.Integer
             Case "System.Boolean"
                 OleType = OleDbType.Boolean
