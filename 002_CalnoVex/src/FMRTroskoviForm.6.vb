@@ -50,7 +50,7 @@ Partial Public Class FMRTroskoviForm
         SQLS = SQLS.Substring(0, SQLS.Length - 1)
         SQLS = SQLS & ") VALUES ("
         For i = 0 To DT.Columns.Count - 1
-            SQLS = SQLS & "@" & DT.Columns(i).ColumnName & ","
+            SQLS = SQLS & "?,"
         Next
         SQLS = SQLS.Substring(0, SQLS.Length - 1)
         SQLS = SQLS & ")"
