@@ -330,7 +330,7 @@ Partial Public Class SqlExplorer
                         If NullToPrazno(DT.Rows(j).Item(Kol)) <> "" Then
                             OleInput.Value = NullToPrazno(DT.Rows(j).Item(Kol))
                         Else
-                            OleInput.Value = Nothing
+                            OleInput.Value = DBNull.Value
                         End If
                     Case "System.Boolean"
                         ValTip = 2
