@@ -1454,7 +1454,14 @@ Public Class RealizacijaForm
         CommandText = CommandText.Substring(0, CommandText.Length - 1)
         CommandText = CommandText + ")"
         adoComm = New OleDbCommand(CommandText, ACEConnection)
-        adoComm.ExecuteNonQuery()
+        Try
+            adoComm.ExecuteNonQuery()
+        Catch
+            adoComm.Dispose()
+            ACEConnection.Close()
+            ACEConnection.Dispose()
+            Throw
+        End Try
         adoComm.Dispose()
 
         CommandText = ""

@@ -287,7 +287,14 @@ Partial Public Class SqlExplorer
         SQL = SQL.Substring(0, SQL.Length - 1)
         SQL = SQL + ")"
         OleKomanda = New OleDb.OleDbCommand(SQL, AdoCon)
-        OleKomanda.ExecuteNonQuery()
+        Try
+            OleKomanda.ExecuteNonQuery()
+        Catch
+            OleKomanda.Dispose()
+            AdoCon.Close()
+            AdoCon.Dispose()
+            Throw
+        End Try
         OleKomanda.Dispose()
 
 
