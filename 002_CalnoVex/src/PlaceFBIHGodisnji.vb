@@ -842,12 +842,14 @@ Public Class PlaceFBIHGodisnji
         Next
 
         ' A workbook left over from an earlier export would already contain ExportedData, and
-        ' CREATE TABLE would fail. A failed delete is ignored here.
+        ' CREATE TABLE would fail. A failed delete stops the export with a message.
         If File.Exists(BazaAdresa) Then
             Try
                 File.Delete(BazaAdresa)
             Catch ex As Exception
-
+                Cursor.Current = Cursors.Default
+                MsgBox(ex.Message)
+                Exit Sub
             End Try
         End If
 
