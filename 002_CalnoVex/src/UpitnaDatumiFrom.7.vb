@@ -302,7 +302,7 @@ Partial Public Class UpitnaDatumiFrom
         iMonth = iMonth + 1
         If iMonth = 13 Then iMonth = 1 : iYear = iYear + 1
 
-        dDateStanje = CDate("01-" & iMonth & "-" & iYear)
+        dDateStanje = New Date(iYear, iMonth, 1)
 
         ' IZVOR is cast to text so it can be replaced by the source name, and the 0.00 columns are
         ' placeholders filled per tender in the loop.

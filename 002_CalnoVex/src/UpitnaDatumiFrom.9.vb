@@ -92,7 +92,7 @@ Partial Public Class UpitnaDatumiFrom
             mMonth = 1
             mYear += 1
         End If
-        Dim PocDatNS As Date = CDate("01-" & mMonth & "-" & mYear)
+        Dim PocDatNS As Date = New Date(mYear, mMonth, 1)
 
         ' Three months before the start date, for example 15.05 gives 15.02. It is also passed to
         ' the FMF report.
