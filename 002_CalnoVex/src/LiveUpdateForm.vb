@@ -375,13 +375,13 @@ Public Class LiveUpdateForm
     Ind = ver1.IndexOf(".")
     MajorVerzija1 = ver1.Substring(0, ver1.Length - (ver1.Length - Ind))
     Ind2 = CInt(ver1.Substring(Ind + 1).IndexOf(".")) + 1 + Ind
-    MinorVerzija1 = ver1.Substring(Ind + 1, Ind2 - Ind)
+    MinorVerzija1 = ver1.Substring(Ind + 1, Ind2 - Ind - 1)
     BuildVerzija1 = ver1.Substring(Ind2 + 1)
 
     Ind = ver2.IndexOf(".")
     MajorVerzija2 = ver2.Substring(0, ver2.Length - (ver2.Length - Ind))
     Ind2 = CInt(ver2.Substring(Ind + 1).IndexOf(".")) + 1 + Ind
-    MinorVerzija2 = ver2.Substring(Ind + 1, Ind2 - Ind)
+    MinorVerzija2 = ver2.Substring(Ind + 1, Ind2 - Ind - 1)
     BuildVerzija2 = ver2.Substring(Ind2 + 1)
 
     If MajorVerzija2 > MajorVerzija1 Then
