@@ -332,6 +332,24 @@ Public Class MenuPrintsTests
         End Using
     End Sub
 
+    ' A date field of a new contract WB-PRN-3 left empty prints as "<n/a>".
+    <Fact>
+    Public Sub OtherDataPrintsNaForAnEmptyDateField()
+        StandIn.Exec("INSERT INTO dbo.tblTipDefinicije (ProjectID, TipNazivLoc, TipNazivEng, TipType, Izbornik) VALUES (@p0, N'PRN Rok', N'PRN Rok', 2, 0)", ProjectID)
+        StandIn.Exec("INSERT INTO dbo.tblTenderi (WBCode, NazivLoc, NazivEng, ProjectID) VALUES (N'WB-PRN-3', N'Ugovor PRN 3', N'Contract PRN 3', @p0)", ProjectID)
+        StandIn.Exec("INSERT INTO dbo.tblTipPodaci (TipID, TenderID) SELECT @p0, TenderID FROM dbo.tblTenderi WHERE WBCode = N'WB-PRN-3'", StandIn.Exec("SELECT MAX(TipID) FROM dbo.tblTipDefinicije"))
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().OstalipodaciToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.UpitnaOstaliForm
+            Ui.SelectRow(f.LB, "PRN")
+            Ui.SelectRow(f.LV1, "PRN Rok")
+            f.cbZajedno.Checked = True
+            f.cmdPrint.PerformClick()
+            Assert.Contains("<n/a>" & vbTab, Ui.ReportText())
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     ' Raises an event of a control of the program that a click of the user raises (a double click on a list, a link).
     Private Shared Sub Raise(c As Control, method As String, e As EventArgs)
         c.GetType().GetMethod(method, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(c, {e})
