@@ -262,6 +262,35 @@ Public Class MenuPrintsTests
         End Using
     End Sub
 
+    ' For BRITENEX every total of the one-year statement goes by the journal date: a debit of 70 on account 64093 journaled
+    ' this year (TRANS 1) under a document of next January closes the year at 70 (account and line taken out at the end).
+    <Fact>
+    Public Sub AccountStatementOneYearClosesByTheJournalDateForBritenex()
+        StandIn.Exec("INSERT INTO dbo.tblKonta (Konto, KontoTypeID, ProjectID, KontoLoc, KontoEng) VALUES (N'64093', 4, 0, N'PRN nalog', N'PRN journal')")
+        StandIn.Exec("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, DOK, DatDok, DUGUJE, POTRAZUJE, TRANS, Knjizeno) VALUES (N'PR', 93, @p0, N'64093', @p1, N'PRN-N', @p2, 70, 0, 1, 1)",
+                     Dan, ProjectID, New Date(Dan.Year + 1, 1, 10))
+        Dim shortName = MojaFirma.ShortName
+        MojaFirma.ShortName = "BRITENEX"
+        Try
+            Using ui As New Ui
+                Ui.Click(Ui.MainWindow().FFAccountStatementToolStripMenuItem)
+                Dim f = CalnoVex.My.MyProject.Forms.UpitnaAccountForm
+                Ui.SelectRow(f.LVKonta, "64093")
+                Ui.Choose(f.cboProject, "PRN")
+                f.rb1e.Checked = True
+                f.txtOdDat.Text = Ui.D(New Date(Dan.Year, 1, 1)) : f.txtDoDat.Text = Ui.D(New Date(Dan.Year, 12, 31))
+                f.cmdPrint.PerformClick()
+                ' F3 (opening plus debits), F4A, F4B, F4C, F4 (credits) and F5 (closing balance).
+                Assert.Contains(vbTab & "70" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "0" & vbTab & "70" & vbTab, Ui.ReportText())
+                Assert.Empty(ui.Messages)
+            End Using
+        Finally
+            MojaFirma.ShortName = shortName
+            StandIn.Exec("DELETE FROM dbo.tblGkMaster WHERE Konto = N'64093'")
+            StandIn.Exec("DELETE FROM dbo.tblKonta WHERE Konto = N'64093'")
+        End Try
+    End Sub
+
     <Fact>
     Public Sub AnnualAccountStatementPrintsTheYearOfTheAccount()
         Using ui As New Ui
