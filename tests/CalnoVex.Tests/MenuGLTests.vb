@@ -349,6 +349,27 @@ Public Class MenuGLTests
         End Using
     End Sub
 
+    ' A new supplier's bill UF-40 of 60,00 booked as a negative debit (journal 905, taken out again at the end) and never
+    ' paid: the due obligations keep it.
+    <Fact>
+    Public Sub DueObligationsKeepAnUnpaidBillBookedAsANegativeDebit()
+        StandIn.Exec("INSERT INTO dbo.tblPartners (PartnerName, PartnerAddress, PartnerJIB, PIB) VALUES (@p0, @p1, @p2, @p3)", "GL Minus d.o.o.", "Ulica 4", "4200000000004", "200000000004")
+        Dim minus As Integer = StandIn.Exec("SELECT MAX(PartnerID) FROM dbo.tblPartners")
+        Posted(905, "43290", minus, "UF-40", -60, 0, 0, 0)
+        Try
+            Using ui As New Ui
+                Dim f = Upitna(Ui.MainWindow().DospjeleObavezeToolStripMenuItem)
+                f.cmdPrint.PerformClick()
+                Dim text = Ui.ReportText()
+                Assert.Contains("GL Minus d.o.o.", text)
+                Assert.Contains("UF-40", text)
+                Assert.Empty(ui.Messages)
+            End Using
+        Finally
+            StandIn.Exec("DELETE FROM dbo.tblGkMaster WHERE VNID = N'GL' AND Nalog = @p0", 905)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub JournalsListTheLinesOfThePeriod()
         Using ui As New Ui
