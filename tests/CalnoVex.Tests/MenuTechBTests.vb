@@ -582,4 +582,29 @@ Public Class MenuTechBTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub WmsShowsTheCodeOfItem11AsSaved()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().WMSToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.WMSPredmetiForm
+            f.cmdNew.PerformClick()
+            f.cboGodina.SelectedIndex = 0
+            Pick(f.cboPartner, "TB Ambalaza d.o.o.")
+            f.txtOvlastenoLice.Text = "TB Jedanaest"
+            f.cmdDelete.PerformClick()
+            Dim id = CStr(db.Scalar("SELECT ID FROM dbo.wmsPredmeti WHERE OVLASTENOLICE = N'TB Jedanaest'"))
+            Ui.SelectRow(f.LV, id)
+            f.cmdModify.PerformClick()
+            f.chkF2C.Checked = True
+            f.txtIII_02_10_S.Text = "150110"
+            f.txtIII_02_11_S.Text = "150111"
+            f.cmdDelete.PerformClick()
+            Ui.SelectRow(f.LV, id)
+            f.cmdModify.PerformClick()
+            Assert.Equal("150110", f.txtIII_02_10_S.Text)
+            Assert.Equal("150111", f.txtIII_02_11_S.Text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
 End Class
