@@ -81,6 +81,34 @@ Public Class WebExchangeTests
     End Sub
 
     <Fact>
+    Public Sub WebExchangeKeepsThePublishedLedgerWhenThePortalRefusesTheCopy()
+        Dim id = ProjectWithNewsAndAdverts()
+        db.Scalar("INSERT INTO dbo.tblGkMaster (VNID, Nalog, DatNalog, Konto, ProjectID, DUGUJE, POTRAZUJE, OpisLoc) VALUES (N'WX', 1, '" & Today.ToString("yyyyMMdd") & "', N'1000', " & id & ", 10, 0, N'Web ledger')")
+        db.Scalar("UPDATE dbo.tblSingles SET WEB_SendType = 0, WEB_OrganizationID = 1")
+        ' A portal whose ledger table lacks a column that the program sends: the copy fails after the old rows went.
+        Using older As New WebPortal
+            older.Scalar("INSERT INTO dbo.tblMaster (ID, Konto, OrganizationID) VALUES (1, N'1000', 1)")
+            older.Scalar("ALTER TABLE dbo.tblMaster DROP COLUMN PDVPovrat")
+            CalnoVex.My.MySettings.Default("WebRazmjenaDestConnString") = older.ConnString
+            Try
+                Using ui As New Ui
+                    Ui.Click(Ui.MainWindow().WebrazmjenaToolStripMenuItem)
+                    Dim f = CalnoVex.My.MyProject.Forms.WebRazmjenaForm
+                    f.cmdSave.PerformClick()
+                    Ui.Pump()
+                    Assert.True(f.cmdSave.Enabled)
+                    Assert.Single(ui.Messages)
+                    Assert.StartsWith("BULK ERROR:", ui.Messages(0))
+                End Using
+                Assert.Equal(1, older.Scalar("SELECT COUNT(*) FROM dbo.tblMaster WHERE OrganizationID = 1"))
+            Finally
+                CalnoVex.My.MySettings.Default("WebRazmjenaDestConnString") = CalnoVex.My.MySettings.Default.Properties("WebRazmjenaDestConnString").DefaultValue
+                db.Scalar("UPDATE dbo.tblProjects SET WEB = 0 WHERE ProjectID = " & id)
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub WebExchangeSendsNothingForAnOrganizationThePortalDoesNotKnow()
         Dim id = ProjectWithNewsAndAdverts()
         db.Scalar("UPDATE dbo.tblSingles SET WEB_SendType = 0, WEB_OrganizationID = 404")
