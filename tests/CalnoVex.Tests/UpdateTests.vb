@@ -90,6 +90,40 @@ Public Class UpdateTests
     Public Sub RateCheckIsSilentWhenTheDaysRatesAreStored()
         Assert.Empty(RateRows(True))
     End Sub
+
+    ' A version published with an older major number, though with higher minor and build numbers, is no new version:
+    ' the reminder panel, once the version file has been read, offers no update.
+    <Fact>
+    Public Sub VersionCheckOffersNoOlderVersion()
+        Dim folder = Path.Combine(Path.GetTempPath(), "calnovex-version-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(folder)
+        Dim v = CalnoVex.My.MyProject.Application.Info.Version
+        File.WriteAllText(Path.Combine(folder, "fmssinfo.xml"), "<?xml version=""1.0"" encoding=""utf-8""?><FMS><Info>" &
+            "<Verzija>" & (v.Major - 1) & "." & (v.Minor + 1) & "." & (v.Build + 1) & "</Verzija><Novosti>Stara verzija.</Novosti></Info></FMS>")
+        Dim log As New List(Of String)
+        Dim url As String = Nothing
+        Dim server = StartServer(folder, log, url)
+        Dim settings = CalnoVex.My.MySettings.Default
+        Dim before = settings("VerzijaServer")
+        Try
+            settings("VerzijaServer") = url
+            Using ui As New Ui
+                Ui.Click(Ui.MainWindow().PodsjetnikToolStripMenuItem)
+                Dim f = CalnoVex.My.MyProject.Forms.InfoForm
+                Dim limit = DateTime.Now.AddSeconds(20)
+                Do Until Served(log, "GET /fmssinfo.xml 200") OrElse DateTime.Now > limit
+                    Ui.Pump(100)
+                Loop
+                Assert.True(Served(log, "GET /fmssinfo.xml 200"), "the version file was not read")
+                ' The check has a few seconds to answer.
+                Ui.Pump(3000)
+                Assert.Empty(f.LV.Items.Cast(Of ListViewItem)().Where(Function(i) CStr(i.Tag) = "-1"))
+            End Using
+        Finally
+            settings("VerzijaServer") = before
+            server.Kill()
+        End Try
+    End Sub
 End Class
 
 ' The live update as the user meets it: CalnoVex.exe under Mono in a folder of its own, pointed at the update server
