@@ -317,8 +317,9 @@ Public Class MenuTechBTests
     ' ---- repayment plans made on the tender screen ----
 
     ' A loan of the project with no annex and no Libor date, opened from Technical > Tenders: 6.000 paid out on
-    ' 15 December, its plan made on the loan's page by the method, in 4 monthly payments at 6 % from 1 January.
-    Private Shared Function Plan(ui As Ui, code As String, metod As String, godina As Integer) As TenderSingleForm
+    ' 15 December (and 3.000 on each later day given), its plan made on the loan's page by the method, in 4 monthly
+    ' payments at 6 % from 1 January.
+    Private Shared Function Plan(ui As Ui, code As String, metod As String, godina As Integer, ParamArray kasnije() As Date) As TenderSingleForm
         StandIn.Exec("INSERT INTO dbo.tblTenderi (ProjectID, NazivLoc, NazivEng, WBCode, SignedOn, Aneks) VALUES (@p0, @p1, @p1, @p1, @p2, 0)", ProjectID, code, Dan)
         Ui.Click(Ui.MainWindow().TendersToolStripMenuItem)
         Dim list = CalnoVex.My.MyProject.Forms.TenderiForm
@@ -332,6 +333,12 @@ Public Class MenuTechBTests
         f.txtKR_Datum.Text = Ui.D(New Date(godina, 12, 15))
         f.txtKR_Isplata.Text = "6000"
         f.cmdModifyKredit.PerformClick()
+        For Each d In kasnije
+            f.cmdNewKredit.PerformClick()
+            f.txtKR_Datum.Text = Ui.D(d)
+            f.txtKR_Isplata.Text = "3000"
+            f.cmdModifyKredit.PerformClick()
+        Next
         Ui.Choose(f.cboMetod, metod)
         f.cboGlavnica.SelectedIndex = 3
         f.txtNoPayments.Text = "4"
@@ -364,6 +371,21 @@ Public Class MenuTechBTests
             Assert.Equal(7, f.LVKrediti.Items.Count)
             Assert.Equal({0, 1488.8, 1496.24, 1503.72, 1511.24}, Ui.Texts(f.LVKrediti, 4).Take(5).Select(Function(t) CDbl(t)))
             Assert.Equal({0, 17, 22.56, 15.07, 7.56}, Ui.Texts(f.LVKrediti, 5).Take(5).Select(Function(t) CDbl(t)))
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
+    ' Three pay-outs, with an instalment between each two: all four instalments come and repay all 12.000.
+    <Theory>
+    <InlineData("TB-PLAN-3D", "Declining Balance")>
+    <InlineData("TB-PLAN-3S", "Simple")>
+    Public Sub PlanOfThreePayOutsRepaysThemAllInItsFourInstalments(code As String, metod As String)
+        Using ui As New Ui
+            Dim godina = Year(Now) + 4
+            Plan(ui, code, metod, godina, New Date(godina + 1, 1, 15), New Date(godina + 1, 2, 15))
+            Dim rate = Function(sql As String) StandIn.Exec(sql & " FROM dbo.tblTenderiOtplatni WHERE Isplata = 0 AND Glavnica <> 0 AND TenderID = (SELECT TenderID FROM dbo.tblTenderi WHERE WBCode = @p0)", code)
+            Assert.Equal(4, CInt(rate("SELECT COUNT(*)")))
+            Assert.Equal(12000.0, CDbl(rate("SELECT SUM(Glavnica)")))
             Assert.Empty(ui.Messages)
         End Using
     End Sub
