@@ -414,6 +414,45 @@ Public Class MenuGLTests
         End Try
     End Sub
 
+    ' A customer without a tax number (PIB) with an invoice of 117,00 that carries 17,00 of VAT (journal 903, taken out
+    ' again at the end): the sales ledger repeats that VAT in the trailing columns of its line, and the totals line
+    ' totals those columns as the lines have them.
+    <Fact>
+    Public Sub ElectronicSalesLedgerTotalsTheTrailingVatColumnsAsItsLines()
+        Dim grad = StandIn.Exec("SELECT PartnerCityID FROM dbo.tblPartners WHERE PartnerID = @p0", KupacID)
+        Dim kupac = StandIn.NewID("tblPartners", "PartnerID", "PartnerName, PartnerAddress, PartnerCityID, PartnerJIB", "GL Kupac bez PIB-a", "Ulica 3", grad, "4200000000003")
+        Posted(903, "21190", kupac, "IF-117", 117, 0, 17, 0)
+        Try
+            Using ui As New Ui
+                Ui.Click(Ui.MainWindow().EKUFeKIFToolStripMenuItem)
+                Dim f = CalnoVex.My.MyProject.Forms.eKUFKIFForm
+                f.rbEKIF.Checked = True
+                f.cboMjesec.SelectedIndex = Dan.Month - 1
+                Dim file = Path.Combine(Path.GetTempPath(), "gl-ekif-" & Guid.NewGuid().ToString("N") & ".csv")
+                ui.OnDialog("DialogForm", Sub(d)
+                                              Dim all = Descendants(d)
+                                              all.OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                                              all.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                                          End Sub)
+                f.cmdPrint.PerformClick()
+                Dim lines = IO.File.ReadAllLines(file)
+                Dim stavke = lines.Where(Function(l) l.StartsWith("2;")).Select(Function(l) l.Split(";"c)).ToList()
+                Assert.Contains(stavke, Function(l) l.Contains("IF-117") AndAlso String.Join(";", l.Skip(l.Length - 3)) = "17.00;0.00;0.00")
+                ' A line ends with the three trailing columns; the totals line has the count of lines after them.
+                Dim ukupno = lines.Last().Split(";"c)
+                Dim broj = Function(t As String) Decimal.Parse(t, Globalization.CultureInfo.InvariantCulture)
+                For k = 1 To 3
+                    Dim kolona = k
+                    Assert.Equal(stavke.Sum(Function(l) broj(l(l.Length - kolona))), broj(ukupno(ukupno.Length - 1 - kolona)))
+                Next
+                Assert.Empty(ui.Messages)
+            End Using
+        Finally
+            StandIn.Exec("DELETE FROM dbo.tblGkMaster WHERE VNID = N'GL' AND Nalog = @p0", 903)
+            StandIn.Exec("DELETE FROM dbo.tblPartners WHERE PartnerID = @p0", kupac)
+        End Try
+    End Sub
+
     ' A 100% BRITENEX statement imported into the unposted journal 904 (taken out again at the end) whose second line has
     ' no decimal point: the first line is credited and the debit on 111112-04 balances it.
     <Fact>
