@@ -35,6 +35,22 @@ Public Class DatabaseTests
         End Try
     End Sub
 
+    ' The first start on a server whose login has a password with a semicolon in it.
+    <Fact>
+    Public Sub TryCreateDatabaseLogsInWithASemicolonInThePassword()
+        Dim folder = Path.Combine(Path.GetTempPath(), "calnovex-create-" & Guid.NewGuid().ToString("N"))
+        Dim port = StandIn.FreePort()
+        Dim psi As New ProcessStartInfo("mono", String.Format("SqlServer.exe {0} ""{1}"" sa ""pass;word""", port, folder))
+        psi.WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory
+        psi.UseShellExecute = False
+        Dim server = StandIn.Listening(Process.Start(psi), port, "SQL Server")
+        Try
+            Assert.True(New clsKreiranjeBaze().TryCreateDatabase("127.0.0.1," & port, True, "sa", "pass;word"))
+        Finally
+            server.Kill()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub StartFindsTheSameVersionAndUpdatesAnOlderDatabase()
         Using ui As New Ui
