@@ -126,6 +126,26 @@ Public Class MenuGLTests
         End Using
     End Sub
 
+    ' A supplier line on a contract that names no default SOE, cost or activity: the line keeps the contract and takes none.
+    <Fact>
+    Public Sub DataEntryTakesAContractWithoutDefaultsOnASupplierLine()
+        Dim ugovor = StandIn.NewID("tblTenderi", "TenderID", "ProjectID, PartnerID, NazivLoc, NazivEng", ProjectID, DobavljacID, "GL ugovor", "GL contract")
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().DataentryToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.GKDnevniForm
+            f.cmdNew.PerformClick()
+            Ui.Pump()
+            Dim s = CalnoVex.My.MyProject.Forms.GKSingleForm
+            s.txtKonto.Text = "43290" : s.txtProject.Text = CStr(ProjectID) : s.txtUgovor.Text = CStr(ugovor)
+            s.GetType().GetMethod("txtUgovor_Leave", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(s, {s, EventArgs.Empty})
+            Assert.NotEqual("", s.lbnUgovor.Text)
+            Assert.Equal(0, s.cboSOE.SelectedIndex)
+            Assert.Equal("0", s.txtTrosak.Text)
+            Assert.Equal("0", s.txtAktivnost.Text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     ' A closing entered again under the number of a posted one: deleting the new journal (Delete on the journal list)
     ' leaves the posted lines of that number.
     <Fact>
