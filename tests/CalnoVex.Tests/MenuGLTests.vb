@@ -550,6 +550,26 @@ Public Class MenuGLTests
         End Using
     End Sub
 
+    ' Date suggestion E (from the first posting to today) while nothing is posted yet: the journal is emptied in a
+    ' transaction that is rolled back afterwards.
+    <Fact>
+    Public Sub GrossBalanceSuggestsTheDatesFromTheFirstPostingOnAnEmptyJournal()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().BlaToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.BrutoForm
+            db.Scalar("BEGIN TRANSACTION")
+            Try
+                db.Scalar("DELETE FROM dbo.tblGkMaster")
+                f.cboDatum.SelectedIndex = 4
+                Assert.Equal(Ui.D(New Date(2000, 1, 1)), f.txtOdDat.Text)
+                Assert.Equal(Ui.D(Today), f.txtDoDat.Text)
+            Finally
+                db.Scalar("ROLLBACK TRANSACTION")
+            End Try
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CustomerTurnoverListsTheCustomers()
         Using ui As New Ui
