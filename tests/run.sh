@@ -29,6 +29,7 @@ run Switch.Tests/bin/Debug/net48/Switch.Tests.dll
 # The start and live-update tests drive whole CalnoVex processes with xdotool: each in a run of its own, apart from the
 # in-process tests.
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.FirstStartCreatesTheDatabaseAndAWrongPasswordIsRefused
+run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.FirstStartWarnsWhenNoServerAnswers
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.StartTests.SecondStartGoesToTheLoginAndSpeaksTheUsersLanguage
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.LiveUpdateTests.PokreniPutsTheNewVersionInPlaceThroughSwitch
 run CalnoVex.Tests/bin/Debug/net48/CalnoVex.Tests.dll -method CalnoVex.Tests.LiveUpdateTests.TheSameVersionIsAlreadyTheNewest

@@ -44,6 +44,19 @@ Public Class StartTests
         Assert.NotEqual("", Ui.Window(App, "^FMS.Sys Ver .* - My Company - FMS.Sys Administrator \(unregistered\)$"))
     End Sub
 
+    ' An address where no server answers: the dialog says the server is not running and stays for another address.
+    <Fact>
+    Public Sub FirstStartWarnsWhenNoServerAnswers()
+        StartApp()
+        Dim odbc = Ui.Window(App, "^FMS.Sys - SQL Server$")
+        Ui.Type(odbc, "127.0.0.1," & StandIn.FreePort())
+        Ui.Click(Ui.Window(App, "^&OK$"))
+
+        Assert.NotEqual("", Ui.Window(App, "^FMS.Sys - Warning$", 90))
+        Assert.NotEqual("", Ui.Window(App, "^FMS.Sys - SQL Server$"))
+        Assert.False(App.HasExited)
+    End Sub
+
     <Fact>
     Public Sub SecondStartGoesToTheLoginAndSpeaksTheUsersLanguage()
         StartApp()
