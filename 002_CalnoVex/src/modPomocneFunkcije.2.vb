@@ -411,7 +411,7 @@ Partial Module modPomocneFunkcije
             For j = 0 To dtIzvori.Rows.Count - 1
                 ' A tender is paired only with funding sources of its own project. For example, a
                 ' tender in a project with 3 sources gets 3 share rows.
-                If dtTrosak.Rows(i)("ProjectID") = dtIzvori.Rows(j)("ProjectID") Then
+                If dtTrosak.Rows(i)("ProjectID") = NullToNula(dtIzvori.Rows(j)("ProjectID")) Then
                     ' Checking the count first means a repeated run adds nothing for pairs that
                     ' already exist.
                     strSQL = "Select Count(*) From dbo.tblTenderiPosto WHERE TenderID=@TenderID" & _
