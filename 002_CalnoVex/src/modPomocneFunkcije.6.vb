@@ -648,13 +648,13 @@ Partial Module modPomocneFunkcije
         dotPos = ver1.IndexOf(".")
         Dim lMajor As Short = ver1.Substring(0, ver1.Length - (ver1.Length - dotPos))
         dotNextPos = ver1.Substring(dotPos + 1).IndexOf(".") + 1 + dotPos
-        Dim lMinor1 As Short = ver1.Substring(dotPos + 1, dotNextPos - dotPos)
+        Dim lMinor1 As Short = ver1.Substring(dotPos + 1, dotNextPos - dotPos - 1)
         Dim lMinor2 As Short = ver1.Substring(dotNextPos + 1)
 
         dotPos = ver2.IndexOf(".")
         Dim kMajor As Short = ver2.Substring(0, ver2.Length - (ver2.Length - dotPos))
         dotNextPos = ver2.Substring(dotPos + 1).IndexOf(".") + 1 + dotPos
-        Dim kMinor1 As Short = ver2.Substring(dotPos + 1, dotNextPos - dotPos)
+        Dim kMinor1 As Short = ver2.Substring(dotPos + 1, dotNextPos - dotPos - 1)
         Dim kMinor2 As Short = ver2.Substring(dotNextPos + 1)
 
         If kMajor > lMajor Then
