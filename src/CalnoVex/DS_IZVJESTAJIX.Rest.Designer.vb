@@ -1,4 +1,4 @@
-' The members of typed DataSet DS_IZVJESTAJIX that none of its pieces (DS_IZVJESTAJIX.Designer.vb, DS_IZVJESTAJIX.2.Designer.vb ...) holds,
+' The members of typed DataSet DS_IZVJESTAJIX that none of its pieces (DS_IZVJESTAJIX.Designer.vb and the other DS_IZVJESTAJIX.*.Designer.vb files) holds,
 ' written in the form the typed-DataSet generator gives them.
 Option Strict Off
 Option Explicit On
