@@ -1,4 +1,4 @@
-' The members of typed DataSet IZVJESTAJI_AMBALAZA that none of its pieces (IZVJESTAJI_AMBALAZA.Designer.vb, IZVJESTAJI_AMBALAZA.2.Designer.vb ...) holds,
+' The members of typed DataSet IZVJESTAJI_AMBALAZA that none of its pieces (IZVJESTAJI_AMBALAZA.Designer.vb and the other IZVJESTAJI_AMBALAZA.*.Designer.vb files) holds,
 ' written in the form the typed-DataSet generator gives them.
 Option Strict Off
 Option Explicit On
