@@ -1,4 +1,4 @@
-' The members of typed DataSet IZVJESTAJI_ZAGADJIVACI that none of its pieces (IZVJESTAJI_ZAGADJIVACI.Designer.vb, IZVJESTAJI_ZAGADJIVACI.2.Designer.vb ...) holds,
+' The members of typed DataSet IZVJESTAJI_ZAGADJIVACI that none of its pieces (IZVJESTAJI_ZAGADJIVACI.Designer.vb and IZVJESTAJI_ZAGADJIVACI.DT_ObracniIspustiRow.Designer.vb) holds,
 ' written in the form the typed-DataSet generator gives them.
 Option Strict Off
 Option Explicit On
