@@ -1,4 +1,4 @@
-' The members of typed DataSet IzvjestajiEvaluacija_DS that none of its pieces (IzvjestajiEvaluacija_DS.Designer.vb, IzvjestajiEvaluacija_DS.2.Designer.vb ...) holds,
+' The members of typed DataSet IzvjestajiEvaluacija_DS that none of its pieces (IzvjestajiEvaluacija_DS.Designer.vb and the other IzvjestajiEvaluacija_DS.*.Designer.vb files) holds,
 ' written in the form the typed-DataSet generator gives them.
 Option Strict Off
 Option Explicit On
