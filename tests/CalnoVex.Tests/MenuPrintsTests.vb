@@ -1,4 +1,4 @@
-' The prints and screens that stopped on a missing stored procedure (issue 23), each opened from the main window as the
+' Prints and screens that read their data through stored procedures, each opened from the main window as the
 ' user does, over project PRN that the first test seeds: two sources, two cost groups with a cost each, two
 ' sub-activities, two partners of two countries, and two posted payments (PRN-A 700.00 and PRN-B 300.00, both paid
 ' this year under contract WB-PRN of Partner Alfa).
