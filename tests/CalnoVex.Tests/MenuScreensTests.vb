@@ -1,7 +1,7 @@
-' Jobs of the screens that issue 18 (part C) added, each opened from its menu item of the main window and
+' Jobs of list and entry screens of several menus, each opened from its menu item of the main window and
 ' run once against the stand-in as a user would: list, new entry saved, entry opened again.
 <Collection("StandIn")>
-Public Class MenuScreensCTests
+Public Class MenuScreensTests
 
     Private ReadOnly db As StandIn
 
