@@ -47,13 +47,13 @@ Public Class GKImportBRITENEX
 
         ' rb30 starts checked and the buttons share one group box, so exactly one branch runs.
         If rb30.Checked Then
-            Func_30(FileName)
+            Import30PercentTransfer(FileName)
         ElseIf rb70.Checked Then
-            Func_70(FileName)
+            Import70PercentCantonTotals(FileName)
         ElseIf rb100.Checked Then
-            Func_100(FileName)
+            Import100PercentAccountLines(FileName)
         ElseIf rbVodne.Checked Then
-            Func_Vodne2(FileName)
+            ImportWaterFees(FileName)
         End If
 
         ' The callback fires after every chosen import, including one that stopped on an invalid
@@ -67,7 +67,7 @@ Public Class GKImportBRITENEX
 
     End Sub
 
-    Private Sub Func_30(ByVal fileName As String)
+    Private Sub Import30PercentTransfer(ByVal fileName As String)
 
         Dim sr As StreamReader = New StreamReader(fileName)
         Dim line As String = ""
@@ -112,7 +112,7 @@ Public Class GKImportBRITENEX
         Snimi("111112-04", 1, 0, "IZV.BR. ", 0, porez, "Prijenos 30% sredstava nak.reg.mot.voz.", 7, 5, 0, 0, 1)
     End Sub
 
-    Private Sub Func_70(ByVal fileName As String)
+    Private Sub Import70PercentCantonTotals(ByVal fileName As String)
 
         Dim sr As StreamReader = New StreamReader(fileName)
         Dim line As String = ""
@@ -180,7 +180,7 @@ Public Class GKImportBRITENEX
         sr.Dispose()
     End Sub
 
-    Private Sub Func_100(ByVal fileName As String)
+    Private Sub Import100PercentAccountLines(ByVal fileName As String)
 
         Using sr As StreamReader = New StreamReader(fileName)
         Dim line As String = ""
@@ -232,7 +232,7 @@ Public Class GKImportBRITENEX
 
     End Sub
 
-    Private Sub Func_Vodne(ByVal fileName As String)
+    Private Sub ImportWaterFeesMerged(ByVal fileName As String)
 
         Dim sr As StreamReader = New StreamReader(fileName)
         Dim line As String = ""
@@ -335,7 +335,7 @@ Public Class GKImportBRITENEX
 
     End Sub
 
-    Private Sub Func_Vodne2(ByVal fileName As String)
+    Private Sub ImportWaterFees(ByVal fileName As String)
 
         Dim sr As StreamReader = New StreamReader(fileName)
         Dim line As String = ""
@@ -380,7 +380,7 @@ Public Class GKImportBRITENEX
                                     Case "001", "002", "003", "004", "005", "006", "007", "008", "009", "010"
                                         Select Case konto
                                             Case "722521", "722522", "722523", "722524", "722525", "722526", "722527", "722528", "721225", "777776"
-                                                ' Unlike Func_Vodne, the account read from the line
+                                                ' Unlike ImportWaterFeesMerged, the account read from the line
                                                 ' is kept. Example: "722521", unit "005", vodic
                                                 ' "123" give "722521-05-123". The first character of
                                                 ' the unit code is dropped.
