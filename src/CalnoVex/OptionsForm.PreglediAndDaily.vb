@@ -259,47 +259,47 @@ Partial Public Class OptionsForm
         dtaSumProjecs.Fill(dtb)
 
         dtaSumProjecs.Dispose()
-        Dim num1 As Double
+        Dim percentPaid As Double
         Dim xt As Integer
         ' xt goes to the report as "1", or as "2" for the monthly execution layout.
         xt = 1
         If Me.rb2.Checked Then xt = 2
         Dim iz As String
-        Dim x22 As Integer
-        For x22 = 0 To dtb.Rows.Count - 1
+        Dim i As Integer
+        For i = 0 To dtb.Rows.Count - 1
             ' Each status code takes its date from a different column: Received, NoDate, SignedOn,
             ' Archive or Completed.
             izvor = ""
-            Select Case dtb.Rows(x22)("ProjectShortName")
+            Select Case dtb.Rows(i)("ProjectShortName")
                 Case "162"   'Draft
-                    iz = JeziciStuff.LoadRes(dtb.Rows(x22)("ProjectShortName"), -1)
-                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(x22)("Received")), DateFormat.ShortDate)
+                    iz = JeziciStuff.LoadRes(dtb.Rows(i)("ProjectShortName"), -1)
+                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(i)("Received")), DateFormat.ShortDate)
                 Case "163"  'NoDate
-                    iz = JeziciStuff.LoadRes(dtb.Rows(x22)("ProjectShortName"), -1)
-                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(x22)("NoDate")), DateFormat.ShortDate)
+                    iz = JeziciStuff.LoadRes(dtb.Rows(i)("ProjectShortName"), -1)
+                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(i)("NoDate")), DateFormat.ShortDate)
                 Case "164"  'Final
-                    iz = JeziciStuff.LoadRes(dtb.Rows(x22)("ProjectShortName"), -1)
-                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(x22)("SignedOn")), DateFormat.ShortDate)
+                    iz = JeziciStuff.LoadRes(dtb.Rows(i)("ProjectShortName"), -1)
+                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(i)("SignedOn")), DateFormat.ShortDate)
                 Case "165"  'Completed
-                    iz = JeziciStuff.LoadRes(dtb.Rows(x22)("ProjectShortName"), -1)
-                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(x22)("Archive")), DateFormat.ShortDate)
+                    iz = JeziciStuff.LoadRes(dtb.Rows(i)("ProjectShortName"), -1)
+                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(i)("Archive")), DateFormat.ShortDate)
                 Case "750"  'Completed 
-                    iz = JeziciStuff.LoadRes(dtb.Rows(x22)("ProjectShortName"), -1)
-                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(x22)("Completed")), DateFormat.ShortDate)
+                    iz = JeziciStuff.LoadRes(dtb.Rows(i)("ProjectShortName"), -1)
+                    izvor = iz + " " + FormatDateTime(CDate(dtb.Rows(i)("Completed")), DateFormat.ShortDate)
             End Select
-            dtb.Rows(x22)("ProjectShortName") = izvor
+            dtb.Rows(i)("ProjectShortName") = izvor
 
             ' In the monthly layout, DETAIL no longer holds the partner name. It holds percent
             ' paid of contracted. Example: PLACENO 2500 and UGOVORENO 10000 give "25.00". A zero
             ' contract amount gives 0 instead of dividing by zero.
             If Me.rb2.Checked Then   '-- Mjesecni pregled izvršenja 20.05.2013.
                 xt = 2
-                If CDbl(dtb.Rows(x22)("UGOVORENO")) <> 0.0 Then
-                    num1 = (dtb.Rows(x22)("PLACENO") / dtb.Rows(x22)("UGOVORENO")) * 100
+                If CDbl(dtb.Rows(i)("UGOVORENO")) <> 0.0 Then
+                    percentPaid = (dtb.Rows(i)("PLACENO") / dtb.Rows(i)("UGOVORENO")) * 100
                 Else
-                    num1 = 0.0
+                    percentPaid = 0.0
                 End If
-                dtb.Rows(x22)("DETAIL") = FormatNumber(num1, 2)
+                dtb.Rows(i)("DETAIL") = FormatNumber(percentPaid, 2)
 
             End If
         Next
