@@ -393,7 +393,7 @@ Public Class BudgetMasterForm
 
                         prm = New SqlParameter("@Datum", SqlDbType.SmallDateTime)
                         ' Only the date part of the current time is sent, as a short date string.
-                        prm.Value = CStr(FormatDateTime(Now, DateFormat.ShortDate))
+                        prm.Value = FormatDateTime(Now, DateFormat.ShortDate)
                         cmd.Parameters.Add(prm)
 
                         prm = New SqlParameter("@Remarks", SqlDbType.NVarChar, 512)

@@ -419,7 +419,7 @@ Public Class EvaluacijaEnergetskaJRWizard
                 MsgBox("Neispravan unos bodova (npr. 10-50).")
                 Exit Sub
             End Try
-            sSQL = sSQL & " AND (dbo.tblEvaluacijaEfikasnost.JPU_BB BETWEEN " & CInt(iBodoviOd) & " AND " & CInt(iBodoviDo) & ") "
+            sSQL = sSQL & " AND (dbo.tblEvaluacijaEfikasnost.JPU_BB BETWEEN " & iBodoviOd & " AND " & iBodoviDo & ") "
         End If
         ' redni broj
         If txtRedni.Text <> "" Then

@@ -872,7 +872,7 @@ Public Class InterimForm
     Private Function MjesecOpisno(ByVal Mjesec As Integer) As String
         Dim tr As String = ""
 
-        Select Case CInt(Mjesec)
+        Select Case Mjesec
 
             Case 1
                 tr = "Jan"

@@ -463,7 +463,7 @@ Partial Public Class RaspodjeleForm
 
         For lCounter = 1 To 10
             dr = dt.NewRow
-            dr("F01") = CInt(lCounter)
+            dr("F01") = lCounter
             dr("F02") = GetKanton(lCounter)
             ' F03 is credit turnover on the region's 722551 account across the whole cumulative
             ' window, up to the end of the period.

@@ -430,7 +430,7 @@ Public Class UsersForm
                 txtPassword.Text = ""
             Else
                 Try
-                    txtPassword.Text = DecryptString(CType(NullToPrazno(RDR("Password")), String))
+                    txtPassword.Text = DecryptString(NullToPrazno(RDR("Password")))
                 Catch EX As Exception
                     txtPassword.Text = ""
                 End Try
