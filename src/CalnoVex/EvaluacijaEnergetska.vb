@@ -95,7 +95,7 @@ Public Class EvaluacijaEnergetska
     ''' </summary>
     Private Sub UserRights()
         '0=FULL, 1=READ ONLY
-        If GetBRITENEXRight(BRITENEXRight.BRITENEX_Energetska) = 1 Then
+        If GetBRITENEXRight(BRITENEXRight.BRITENEX_Energetska) = BRITENEXAccess.Read_Only Then
             cmdNew.Visible = False
             MyReadOnly = True
         End If
