@@ -1,6 +1,5 @@
-' The members the first commit left empty and the two slips in Users, each used from the main window as the user does:
-' the budget master's buttons, the web prints, the legal wizard's outcome list, a flat repayment schedule, Users > New
-' and Save, and the reports whose layouts were written here.
+' Jobs of several menus, each used from the main window as the user does: the budget master's buttons, the web prints,
+' the legal wizard's outcome list, a flat repayment schedule, Users > New and Save, and reports of several menus.
 <Collection("StandIn")>
 Public Class MenuEmptyMembersTests
 
