@@ -519,7 +519,7 @@ Partial Public Class OptionsForm
         lblIzvjestaj.Text = Izvjestaj
 
         ' The free text is taken as typed in the combo, not from the selected item.
-        Dim U03Txt As String = CStr(cboU03Tekst.Text)
+        Dim U03Txt As String = cboU03Tekst.Text
         ' The arguments are positional. The checkbox states travel as the strings "True" or
         ' "False", and the report must parse them in this order.
         modReports.OpenReport(Izvjestaj, docNew, Prijenos, U03Txt, chkU03DodatniTekst.Checked.ToString, CStr(Polugod), chkDodatniTroskovnik.Checked.ToString, "", "", "", "", "", "")
