@@ -259,7 +259,7 @@ Partial Public Class OptionsForm
         dtaSumProjecs.Fill(dtb)
 
         dtaSumProjecs.Dispose()
-        Dim percentPaid As Double
+        Dim postoPlaceno As Double
         Dim xt As Integer
         ' xt goes to the report as "1", or as "2" for the monthly execution layout.
         xt = 1
@@ -295,11 +295,11 @@ Partial Public Class OptionsForm
             If Me.rb2.Checked Then   '-- Mjesecni pregled izvršenja 20.05.2013.
                 xt = 2
                 If CDbl(dtb.Rows(i)("UGOVORENO")) <> 0.0 Then
-                    percentPaid = (dtb.Rows(i)("PLACENO") / dtb.Rows(i)("UGOVORENO")) * 100
+                    postoPlaceno = (dtb.Rows(i)("PLACENO") / dtb.Rows(i)("UGOVORENO")) * 100
                 Else
-                    percentPaid = 0.0
+                    postoPlaceno = 0.0
                 End If
-                dtb.Rows(i)("DETAIL") = FormatNumber(percentPaid, 2)
+                dtb.Rows(i)("DETAIL") = FormatNumber(postoPlaceno, 2)
 
             End If
         Next
