@@ -22,6 +22,7 @@ Partial Module modPomocneFunkcije
         Dim SQLqueryCmd As SqlCommand
         Dim SQLparam As SqlParameter
         Dim Kamate As DataTable
+        Dim SQLtrans As SqlTransaction
         Dim CVor As Integer = 0
         ' Summary text for the final prompt. It stays empty when no instalment was selected, and
         ' that decides which message appears at the end.
@@ -52,6 +53,10 @@ Partial Module modPomocneFunkcije
         SQLAdapter.Dispose()
         SQLqueryCmd.Dispose()
 
+        ' All postings and markings go in one transaction, so an error on any call rolls back
+        ' the lines already posted and leaves every instalment unmarked for the next run.
+        SQLtrans = AppGetDB().BeginTransaction()
+        Try
         ' With no rows the loop body never runs, Knjizeno stays empty, and the nothing-due message
         ' is shown instead.
         For CVor = 0 To Kamate.Rows.Count - 1
@@ -67,6 +72,7 @@ Partial Module modPomocneFunkcije
             ' the side carrying the amount and the descriptions change.
             StrSQL = "GKMasterNew"
             SQLqueryCmd = New SqlCommand(StrSQL, AppGetDB())
+            SQLqueryCmd.Transaction = SQLtrans
             SQLqueryCmd.CommandType = CommandType.StoredProcedure
             SQLparam = New SqlParameter("@ID", SqlDbType.Int)
             SQLparam.Direction = ParameterDirection.Output
@@ -188,6 +194,7 @@ Partial Module modPomocneFunkcije
             ' Second call: debit interest (Kamata) to KR_KontoPotKam.
             StrSQL = "GKMasterNew"
             SQLqueryCmd = New SqlCommand(StrSQL, AppGetDB())
+            SQLqueryCmd.Transaction = SQLtrans
             SQLqueryCmd.CommandType = CommandType.StoredProcedure
             SQLparam = New SqlParameter("@ID", SqlDbType.Int)
             SQLparam.Direction = ParameterDirection.Output
@@ -303,6 +310,7 @@ Partial Module modPomocneFunkcije
             StrSQL = "GKMasterNew"
             ' Third call: debit KNS to KR_KontoKNSPot.
             SQLqueryCmd = New SqlCommand(StrSQL, AppGetDB())
+            SQLqueryCmd.Transaction = SQLtrans
             SQLqueryCmd.CommandType = CommandType.StoredProcedure
             SQLparam = New SqlParameter("@ID", SqlDbType.Int)
             SQLparam.Direction = ParameterDirection.Output
@@ -419,6 +427,7 @@ Partial Module modPomocneFunkcije
             ' Fourth call: credit principal to KR_KontoDugKred, balancing the first debit.
             StrSQL = "GKMasterNew"
             SQLqueryCmd = New SqlCommand(StrSQL, AppGetDB())
+            SQLqueryCmd.Transaction = SQLtrans
             SQLqueryCmd.CommandType = CommandType.StoredProcedure
             SQLparam = New SqlParameter("@ID", SqlDbType.Int)
             SQLparam.Direction = ParameterDirection.Output
@@ -532,6 +541,7 @@ Partial Module modPomocneFunkcije
             ' Fifth call: credit interest to KR_KontoPrihKam, balancing the second debit.
             StrSQL = "GKMasterNew"
             SQLqueryCmd = New SqlCommand(StrSQL, AppGetDB())
+            SQLqueryCmd.Transaction = SQLtrans
             SQLqueryCmd.CommandType = CommandType.StoredProcedure
             SQLparam = New SqlParameter("@ID", SqlDbType.Int)
             SQLparam.Direction = ParameterDirection.Output
@@ -644,6 +654,7 @@ Partial Module modPomocneFunkcije
             ' Sixth call: credit KNS to KR_KontoKNSPrih, balancing the third debit.
             StrSQL = "GKMasterNew"
             SQLqueryCmd = New SqlCommand(StrSQL, AppGetDB())
+            SQLqueryCmd.Transaction = SQLtrans
             SQLqueryCmd.CommandType = CommandType.StoredProcedure
             SQLparam = New SqlParameter("@ID", SqlDbType.Int)
             SQLparam.Direction = ParameterDirection.Output
@@ -764,6 +775,7 @@ Partial Module modPomocneFunkcije
             StrSQL &= "SET VN=@VN, Nalog=@Nalog "
             StrSQL &= "WHERE ID=@ID"
             SQLqueryCmd = New SqlCommand(StrSQL, AppGetDB())
+            SQLqueryCmd.Transaction = SQLtrans
             SQLqueryCmd.CommandType = CommandType.Text
             SQLparam = New SqlParameter("@VN", SqlDbType.NVarChar)
             SQLparam.Value = MojaFirma.KR_VNPotrazivanja
@@ -779,6 +791,11 @@ Partial Module modPomocneFunkcije
             SQLqueryCmd.ExecuteNonQuery()
             SQLqueryCmd.Dispose()
         Next
+        SQLtrans.Commit()
+        Catch ex As Exception
+            SQLtrans.Rollback()
+            Throw
+        End Try
         Kamate.Dispose()
         Cursor.Current = Cursors.Default
 
