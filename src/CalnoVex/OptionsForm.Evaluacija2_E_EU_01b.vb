@@ -10,9 +10,10 @@ Partial Public Class OptionsForm
 
 
     ''' <summary>
-    ''' Builds one evaluation sheet per id in MyArr and passes it to OpenReport. The sheet is a
-    ''' master row from tblEvaluacija2 with empty slots for seven evaluators, filled from
-    ''' tblEvaluacijaListovi2 by RBR. Each id gets its own DataSet, so sheets share no data.
+    ''' Builds one evaluation sheet per id in MyArr that the master query finds, and passes it to
+    ''' OpenReport. The sheet is a master row from tblEvaluacija2 with empty slots for seven
+    ''' evaluators, filled from tblEvaluacijaListovi2 by RBR. Each id gets its own DataSet, so
+    ''' sheets share no data.
     ''' </summary>
     Private Sub Evaluacija2_E_EU_01b()
         Dim sSQL As String
@@ -103,12 +104,12 @@ Partial Public Class OptionsForm
             ' čitanje mastera
             daSQL = New SqlDataAdapter(cmdSQL)
             ds = New DataSet
-            ' Table 0 must hold at least one row for this id, since every step below writes to
-            ' Rows(0). An id that the WHERE or the inner joins remove makes the first Rows(0)
-            ' throw.
+            ' Every step below writes to Rows(0) of table 0. An id that the WHERE or the inner
+            ' joins remove gets no sheet, and the next id follows.
             daSQL.Fill(ds)
             daSQL.Dispose()
             cmdSQL.Dispose()
+            If ds.Tables(0).Rows.Count = 0 Then Continue For
 
             ' SELECT * returns whatever columns the table has. The copy below reads RBR, EVALUATOR
             ' and the F columns by name, and a missing one throws.
@@ -419,8 +420,8 @@ Partial Public Class OptionsForm
             If NullToPrazno(ds.Tables(0).Rows(0).Item("EVALUATOR7")) = "" Then
                 ds.Tables(0).Rows(0).Item("EVALUATOR7") = "-"
             End If
-            ' OpenReport is called once per id, after all seven slots of the master row have been
-            ' filled or dashed.
+            ' OpenReport is called once per id with a master row, after all seven slots of that row
+            ' have been filled or dashed.
             OpenReport("Evaluacija2_E_EU_01b", ds, "", "", "", "", "", "", "", "", "", "", "")
             ds.Dispose()
             dt.Dispose()

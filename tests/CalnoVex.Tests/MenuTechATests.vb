@@ -405,6 +405,26 @@ Public Class MenuTechATests
     End Sub
 
     <Fact>
+    Public Sub Evaluations2SheetOfAnEvaluationWithoutItsCityShowsNoError()
+        Dim p = Seed("EVNOGRAD")
+        db.Scalar("INSERT INTO dbo.tblEvaluacija2 (Naziv, ProjectID, PartnerID) VALUES ('Evaluacija II bez grada', " & p & ", (SELECT MAX(PartnerID) FROM dbo.tblTenderi WHERE ProjectID = " & p & "))")
+        Using ui As New Ui, err As New Errors
+            Ui.Click(Ui.MainWindow().Evaluacije2ToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.Evaluacija2
+            f.txtNaziv.Text = "bez grada"
+            Ui.Pump(100)
+            Ui.SelectRow(f.LV, "Evaluacija II bez grada")
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Dim o = CalnoVex.My.MyProject.Forms.OptionsForm
+            o.rb2.Checked = True
+            o.cmdPrint.PerformClick()
+            Ui.Pump()
+            Quiet(ui, err)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Evaluation2WizardReportsTheEvaluationsByPartner()
         Dim p = Seed("EVWIZ")
         Dim partner = db.Scalar("SELECT MAX(PartnerID) FROM dbo.tblTenderi WHERE ProjectID = " & p)
