@@ -5,10 +5,10 @@ Partial Public Class OptionsForm
 
 
     ''' <summary>
-    ''' Builds one flat row per selected evaluation from MyArr. The row holds the evaluation header
-    ''' with its project and partner, plus up to seven evaluators' sheets side by side in suffixed
-    ''' columns 1 to 7. Each row is passed to the EvaluacijaE4B report, and the method ends by
-    ''' telling the user if output went straight to the printer.
+    ''' Builds one flat row per selected evaluation from MyArr that the query below finds. The row
+    ''' holds the evaluation header with its project and partner, plus up to seven evaluators'
+    ''' sheets side by side in suffixed columns 1 to 7. Each row is passed to the EvaluacijaE4B
+    ''' report, and the method ends by telling the user if output went straight to the printer.
     ''' </summary>
     Private Sub EvaluacijaE4B()
 
@@ -36,8 +36,8 @@ Partial Public Class OptionsForm
 
         Cursor.Current = Cursors.WaitCursor
 
-        ' One query pair and one report per evaluation ID. An empty MyArr runs no iterations,
-        ' shows no message and still clears the flag.
+        ' One query pair and one report per evaluation ID that the first query finds. An empty
+        ' MyArr runs no iterations, shows no message and still clears the flag.
         Try
         For i = 0 To recordCount - 1
 
@@ -91,8 +91,8 @@ Partial Public Class OptionsForm
             sSQL += " "
             ' The joins to projects and partners are INNER, while the one to tblGradovi is LEFT
             ' because no city column is selected. If the evaluation has no matching project or
-            ' partner row, or the EvID does not exist, the table comes back empty and the first
-            ' Rows(0) access below throws.
+            ' partner row, or the EvID does not exist, the table comes back empty and the evaluation
+            ' gets no report.
             sSQL += "FROM          dbo.tblEvaluacija INNER JOIN "
             sSQL += "                        dbo.tblProjects ON dbo.tblEvaluacija.ProjectID = dbo.tblProjects.ProjectID INNER JOIN "
             sSQL += "                        dbo.tblPartners ON dbo.tblEvaluacija.PartnerID = dbo.tblPartners.PartnerID LEFT OUTER JOIN "
@@ -114,6 +114,7 @@ Partial Public Class OptionsForm
             ' next query reuses the variables.
             da.Dispose()
             cmd.Dispose()
+            If ds.Tables(0).Rows.Count = 0 Then Continue For
 
             ' RBR picks the evaluator slot. The ORDER BY fixes which row wins on a duplicate: for
             ' two sheets with RBR 2, the one sorted later overwrites the first. Rows with RBR

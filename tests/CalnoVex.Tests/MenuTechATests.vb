@@ -329,6 +329,25 @@ Public Class MenuTechATests
         End Using
     End Sub
     <Fact>
+    Public Sub EvaluationsE4BSheetOfAnEvaluationWithoutItsPartnerShowsNoError()
+        Dim p = Seed("EVNOPART")
+        db.Scalar("INSERT INTO dbo.tblEvaluacija (Naziv, ProjectID, RedniBroj, BrojProtokola) VALUES ('Evaluacija bez partnera', " & p & ", '6', '66')")
+        Using ui As New Ui, err As New Errors
+            Ui.Click(Ui.MainWindow().EvaluacijeToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.EvaluacijaForm
+            f.txtNaziv.Text = "bez partnera"
+            Ui.Pump(100)
+            Ui.SelectRow(f.LV, "Evaluacija bez partnera")
+            f.cmdPrint.PerformClick()
+            Ui.Pump()
+            Dim o = CalnoVex.My.MyProject.Forms.OptionsForm
+            o.rb4.Checked = True
+            o.cmdPrint.PerformClick()
+            Ui.Pump()
+            Quiet(ui, err)
+        End Using
+    End Sub
+    <Fact>
     Public Sub EvaluationsOpensOneStoredWithoutItsMethodology()
         Dim p = Seed("EVALOLD")
         db.Scalar("INSERT INTO dbo.tblEvaluacija (Naziv, ProjectID, RedniBroj, BrojProtokola) VALUES ('Evaluacija bez metodologije', " & p & ", '5', '55')")
