@@ -208,7 +208,7 @@ Partial Public Class AnnualForm
         Dim i As Integer
 
 
-        Dim red As String = "All Sources"
+        Dim red As String = ""
 
         Dim sviIzvori As String = ""
 
