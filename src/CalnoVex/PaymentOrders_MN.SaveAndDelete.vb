@@ -140,6 +140,8 @@ Partial Public Class PaymentOrders_MN
         If txtKontoTroska.Text = "" Then ST &= MM(lblKontoTroska.Text)
         If txtTrosak.Text = "" Then ST &= MM(lblTrosak.Text)
         If txtAktivnost.Text = "" Then ST &= MM(lblAktivnost.Text)
+        ' A line belongs to the order selected in LVZag; with none selected it is not saved.
+        If LVZag.SelectedItems.Count = 0 Then ST &= MM(lblBroj.Text)
         If ST <> "" Then
             MsgBox(MME(ST))
             Exit Sub
@@ -161,7 +163,7 @@ Partial Public Class PaymentOrders_MN
             End If
             .Parameters.Add(Param)
             Param = New SqlParameter("@ZagID", SqlDbType.Int)
-            ' A header must be selected in LVZag; with none selected this line throws.
+            ' The check above makes sure a header is selected in LVZag.
             Param.Value = Me.LVZag.SelectedItems(0).Text
             .Parameters.Add(Param)
             Param = New SqlParameter("@PartnerID", SqlDbType.Int)
