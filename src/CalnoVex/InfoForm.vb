@@ -317,7 +317,7 @@ Public Class InfoForm
 
         If GetBRITENEXRight(BRITENEXRight.BRITENEX_PravnaSluzba) = 2 Then
             '1.PRIJEM dana
-            s = "SELECT TenderID, DATEDIFF(day, F03_DATUM_PRIJEMA, getdate()) AS DD, F03_DATUM_PRIJEMA FROM dbo.tblTenderiKupci "
+            s = "SELECT TenderID, VRSTA, DATEDIFF(day, F03_DATUM_PRIJEMA, getdate()) AS DD, F03_DATUM_PRIJEMA FROM dbo.tblTenderiKupci "
             s = s & " WHERE ISNULL(F03_DATUM_PRIJEMA,'')<>'' "
             s = s & " AND ISNULL(F12_BROJ,'')='' "
             s = s & " AND DATEDIFF(day, F03_DATUM_PRIJEMA, getdate()) >= 20 "
@@ -349,13 +349,14 @@ Public Class InfoForm
                     IT.Text = "  • Ug." & DT.Rows(i)("TenderID") & "   1.Prij.rješenja dana: " & DT.Rows(i)("DD") & "  (" & DT.Rows(i)("F03_DATUM_PRIJEMA") & ")"
                     IT.Tag = "6"
                     IT.ToolTipText = DT.Rows(i)("TenderID")
+                    IT.Name = NullToPrazno(DT.Rows(i)("VRSTA"))
                     LV.Items.Add(IT)
                 Next
 
                 DT.Dispose()
             End With
 
-            s = "SELECT TenderID, DATEDIFF(day,F12_DATUM_PRIJEMA,getdate()) AS DD, F12_DATUM_PRIJEMA FROM dbo.tblTenderiKupci "
+            s = "SELECT TenderID, VRSTA, DATEDIFF(day,F12_DATUM_PRIJEMA,getdate()) AS DD, F12_DATUM_PRIJEMA FROM dbo.tblTenderiKupci "
             s = s & " WHERE ISNULL(F12_DATUM_PRIJEMA,'')<>'' "
             s = s & " AND ISNULL(F17_DATUM,'')='' "
             ' The row shows from day 38 after F12_DATUM_PRIJEMA until F17_DATUM is filled in.
@@ -385,13 +386,14 @@ Public Class InfoForm
                     IT.Text = "  • Ug." & DT.Rows(i)("TenderID") & "   3.Prij.prin. dana: " & DT.Rows(i)("DD") & "  (" & DT.Rows(i)("F12_DATUM_PRIJEMA") & ")"
                     IT.Tag = "8"
                     IT.ToolTipText = DT.Rows(i)("TenderID")
+                    IT.Name = NullToPrazno(DT.Rows(i)("VRSTA"))
                     LV.Items.Add(IT)
                 Next
 
                 DT.Dispose()
             End With
 
-            s = "SELECT TenderID, DATEDIFF(day,F09_DATUM_ZAPRIMANJA, getdate()) AS DD, F09_DATUM_ZAPRIMANJA FROM dbo.tblTenderiKupci "
+            s = "SELECT TenderID, VRSTA, DATEDIFF(day,F09_DATUM_ZAPRIMANJA, getdate()) AS DD, F09_DATUM_ZAPRIMANJA FROM dbo.tblTenderiKupci "
             s = s & " WHERE ISNULL(F09_DATUM_ZAPRIMANJA,'')<>'' "
             s = s & " AND ISNULL(F17_DATUM,'')='' "
             ' The row shows from day 15 after receipt until F17_DATUM is filled in.
@@ -421,13 +423,14 @@ Public Class InfoForm
                     IT.Text = "  • Ug." & DT.Rows(i)("TenderID") & "   4.Dat.zapr.rješ.: " & DT.Rows(i)("DD") & "  (" & DT.Rows(i)("F09_DATUM_ZAPRIMANJA") & ")"
                     IT.Tag = "9"
                     IT.ToolTipText = DT.Rows(i)("TenderID")
+                    IT.Name = NullToPrazno(DT.Rows(i)("VRSTA"))
                     LV.Items.Add(IT)
                 Next
 
                 DT.Dispose()
             End With
 
-            s = "SELECT TenderID, DATEDIFF(day,F10_DATUM_ZAPRIMANJA, getdate()) AS DD, F10_DATUM_ZAPRIMANJA FROM dbo.tblTenderiKupci "
+            s = "SELECT TenderID, VRSTA, DATEDIFF(day,F10_DATUM_ZAPRIMANJA, getdate()) AS DD, F10_DATUM_ZAPRIMANJA FROM dbo.tblTenderiKupci "
             s = s & " WHERE ISNULL(F10_DATUM_ZAPRIMANJA,'')<>'' "
             s = s & " AND ISNULL(F17_DATUM,'')='' "
             s = s & " AND DATEDIFF(day,F10_DATUM_ZAPRIMANJA, getdate()) >= 15 "
@@ -456,13 +459,14 @@ Public Class InfoForm
                     IT.Text = "  • Ug." & DT.Rows(i)("TenderID") & "   5.Dat.zapr.II-step.: " & DT.Rows(i)("DD") & "  (" & DT.Rows(i)("F10_DATUM_ZAPRIMANJA") & ")"
                     IT.Tag = "10"
                     IT.ToolTipText = DT.Rows(i)("TenderID")
+                    IT.Name = NullToPrazno(DT.Rows(i)("VRSTA"))
                     LV.Items.Add(IT)
                 Next
 
                 DT.Dispose()
             End With
 
-            s = "SELECT TenderID, DATEDIFF(day,F16_DATUM_ISTORIJAT, getdate()) AS DD, F16_DATUM_ISTORIJAT FROM dbo.tblTenderiKupci "
+            s = "SELECT TenderID, VRSTA, DATEDIFF(day,F16_DATUM_ISTORIJAT, getdate()) AS DD, F16_DATUM_ISTORIJAT FROM dbo.tblTenderiKupci "
             s = s & " WHERE ISNULL(F16_DATUM_ISTORIJAT,'')<>'' "
             ' DD counts days since F16_DATUM_ISTORIJAT. The window of -3 to 3 covers the three
             ' days before and the three days after that date.
@@ -486,6 +490,7 @@ Public Class InfoForm
                     IT.Text = "  • Ug." & DT.Rows(i)("TenderID") & "   6.Rok Op.ističe: " & DT.Rows(i)("DD") & "  (" & DT.Rows(i)("F16_DATUM_ISTORIJAT") & ")"
                     IT.Tag = "11"
                     IT.ToolTipText = DT.Rows(i)("TenderID")
+                    IT.Name = NullToPrazno(DT.Rows(i)("VRSTA"))
                     LV.Items.Add(IT)
                 Next
 
@@ -563,8 +568,8 @@ Public Class InfoForm
                 TenderSingleForm.SetPosiljalac("Plan")
                 TenderSingleForm.Show()
                 TenderSingleForm.BringToFront()
-            Case "77" 'rokovi za 0.Slanj.Opom. dana
-                ' Name holds VRSTA from the delivery query. "0" opens UgovoriKupcizagadjivaci, and
+            Case "77", "6", "8", "9", "10", "11" 'rokovi za 0.Slanj.Opom. dana i pravne službe
+                ' Name holds VRSTA from the contract queries. "0" opens UgovoriKupcizagadjivaci, and
                 ' any other value opens UgovoriKupciAmbalaza.
                 If LV.SelectedItems(0).Name = "0" Then 'nabavke
                     Try
