@@ -986,7 +986,7 @@ Public Class UpitnaAllForm
         nizObrJed = nizObrJed.Substring(0, nizObrJed.Length - 1)
 
         For I = 0 To LVKantoni.CheckedItems.Count - 1  'Kantoni
-            If nizKantoni = "" Then nizKantoni = "'" & LVKantoni.CheckedItems(I).Text & "'" Else nizKantoni &= ",'" & LVKantoni.CheckedItems(I).Text & "'"
+            If nizKantoni = "" Then nizKantoni = "@Kanton" & I Else nizKantoni &= ",@Kanton" & I
         Next
 
 
@@ -1090,8 +1090,18 @@ Public Class UpitnaAllForm
         ' Only rows with a non-zero KNJIZENO are read. The leading space keeps this apart from the
         ' WHERE text above.
         strSQL &= " AND dbo.tblGkMaster.KNJIZENO<>0 "
+        ' The regions filter only when some, not all, are checked: a row counts in the region of its
+        ' contract's city, as the region list is built from the contracts' cities.
+        If nizKantoni <> "" AndAlso LVKantoni.CheckedItems.Count < LVKantoni.Items.Count Then
+            strSQL &= " AND dbo.tblGkMaster.UgovorID IN (SELECT dbo.tblTenderi.TenderID FROM dbo.tblTenderi INNER JOIN dbo.tblGradovi ON dbo.tblTenderi.GradID = dbo.tblGradovi.GradID WHERE ISNULL(dbo.tblGradovi.Regija,'') IN (" & nizKantoni & ")) "
+        End If
         objCmd2 = New SqlCommand(strSQL, AppGetDB)
         objCmd2.CommandType = CommandType.Text
+        For I = 0 To LVKantoni.CheckedItems.Count - 1
+            sqlParam = New SqlParameter("@Kanton" & I, SqlDbType.NVarChar, 64)
+            sqlParam.Value = LVKantoni.CheckedItems(I).Text
+            objCmd2.Parameters.Add(sqlParam)
+        Next
         sqlParam = New SqlParameter("@OdDat", SqlDbType.SmallDateTime)
         sqlParam.Value = txtOdDat.Text
         objCmd2.Parameters.Add(sqlParam)

@@ -510,6 +510,29 @@ Public Class MenuFAFITests
             Assert.Empty(ui.Messages)
         End Using
     End Sub
+    ' Contract C-FAFI in region Kanton FAFI A, another contract in Kanton FAFI B: with only B checked, the Travel
+    ' expense of C-FAFI is left out.
+    <Fact>
+    Public Sub CostsWizardLeavesOutTheUncheckedRegions()
+        Dim grad = Function(n As String) db.Scalar("IF NOT EXISTS (SELECT * FROM dbo.tblGradovi WHERE GradNaziv = N'Grad " & n & "') INSERT INTO dbo.tblGradovi (GradNaziv, Regija) VALUES (N'Grad " & n & "', N'Kanton " & n & "'); SELECT GradID FROM dbo.tblGradovi WHERE GradNaziv = N'Grad " & n & "'")
+        db.Scalar("UPDATE dbo.tblTenderi SET GradID = " & CInt(grad("FAFI A")) & " WHERE WBCode = N'C-FAFI'")
+        db.Scalar("INSERT INTO dbo.tblTenderi (WBCode, GradID) VALUES (N'C-FAFI-B', " & CInt(grad("FAFI B")) & ")")
+        Try
+            Using ui As New Ui
+                Ui.Click(Ui.MainWindow().FINTroskoviToolStripMenuItem)
+                Dim f = CalnoVex.My.MyProject.Forms.UpitnaAllForm
+                For Each i As ListViewItem In f.LVKantoni.Items
+                    i.Checked = (i.Text = "Kanton FAFI B")
+                Next
+                f.txtOdDat.Text = DanText : f.txtDoDat.Text = DanText
+                f.cmdPrint.PerformClick()
+                Assert.DoesNotContain("Travel", Ui.Shown("ReportForm"))
+                Assert.Empty(ui.Messages)
+            End Using
+        Finally
+            db.Scalar("UPDATE dbo.tblTenderi SET GradID = NULL WHERE WBCode = N'C-FAFI'; DELETE FROM dbo.tblTenderi WHERE WBCode = N'C-FAFI-B'")
+        End Try
+    End Sub
     <Fact>
     Public Sub BudgetChangesAndPrintsTheQuartersOfASourcesBudget()
         Using ui As New Ui
