@@ -181,6 +181,8 @@ Public Class UpitnaBudget
                 If txtOdDat.Text = "" Then txtOdDat.Text = FormatDateTime(CDate("1-1-" & Year(Now)), DateFormat.ShortDate)
                 If txtDoDat.Text = "" Then txtDoDat.Text = FormatDateTime(Now, DateFormat.ShortDate)
                 PrintajKonta()
+            Case "BudgetKonta"
+                PrintBudgetKonta()
         End Select
     End Sub
     Private Sub PrintajTroskovi()
@@ -902,6 +904,35 @@ Public Class UpitnaBudget
             OpenReport("BudgetKategorijeReport", DTMaster, PrijektiLista1)
             DTMaster.Dispose()
         End If
+    End Sub
+    ''' <summary>
+    ''' The plan of the accounts for MyGodina, the report the accounts budget prints.
+    ''' </summary>
+    Private Sub PrintBudgetKonta()
+        Dim CMD As SqlClient.SqlCommand
+        Dim DTMaster As New DataSet
+        Dim PARAM As SqlClient.SqlParameter
+
+        Cursor.Current = Cursors.WaitCursor
+
+        CMD = New SqlClient.SqlCommand("BudgetKontaReport", AppGetDB)
+        CMD.CommandType = CommandType.StoredProcedure
+
+        PARAM = New SqlClient.SqlParameter("@Jezik", SqlDbType.NVarChar, 16)
+        PARAM.Value = CurrentUser.Language
+        CMD.Parameters.Add(PARAM)
+
+        PARAM = New SqlClient.SqlParameter("@Godina", SqlDbType.NVarChar, 16)
+        PARAM.Value = MyGodina
+        CMD.Parameters.Add(PARAM)
+
+        Dim TempDataAdapter As New SqlClient.SqlDataAdapter(CMD)
+        TempDataAdapter.Fill(DTMaster)
+        TempDataAdapter.Dispose()
+        CMD.Dispose()
+
+        OpenReport("BudgetKontaReport", DTMaster, MyGodina)
+        DTMaster.Dispose()
     End Sub
     Private Sub PrintajKonta()
         Dim Itemas As Integer
