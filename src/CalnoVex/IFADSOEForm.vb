@@ -583,7 +583,7 @@ Public Class IFADSOEForm
         FinalTable.Dispose()
         DatasetDS.Dispose()
     End Sub
-    Private Function GetMinMaxDate(ByVal ProjectID As Integer, ByVal AktivnostID As Integer, ByVal TrosakGrupaID As Integer, ByVal OdDat As Date, ByVal DoDat As Date, ByVal NizIzvora As String) As String
+    Private Function GetMinMaxDate(ByVal ProjectID As String, ByVal AktivnostID As Integer, ByVal TrosakGrupaID As Integer, ByVal OdDat As Date, ByVal DoDat As Date, ByVal NizIzvora As String) As String
         ' Returns "" when nothing matches, a single date when the first and last match are equal,
         ' and "first-last" otherwise. The two queries differ only in sort direction.
         GetMinMaxDate = ""
@@ -601,7 +601,7 @@ Public Class IFADSOEForm
         MySQL = MySQL & " dbo.tblKonta ON dbo.tblGkMaster.KONTO = dbo.tblKonta.Konto "
         MySQL = MySQL & " WHERE (dbo.tblKonta.KontoTypeID = 3 OR "
         MySQL = MySQL & " dbo.tblKonta.KontoTypeID = 4) AND (dbo.tblGkMaster.TRANS = 5 OR "
-        MySQL = MySQL & " dbo.tblGkMaster.TRANS = 55) AND (dbo.tblGkMaster.POTRAZUJE <> 0) AND (dbo.tblGkMaster.ProjectID = @ProjectID) AND  "
+        MySQL = MySQL & " dbo.tblGkMaster.TRANS = 55) AND (dbo.tblGkMaster.POTRAZUJE <> 0) AND (CAST(dbo.tblGkMaster.ProjectID AS nvarchar) LIKE @ProjectID) AND  "
         MySQL = MySQL & " (N',' + @NizIzvora + N',' LIKE N'%,' + CAST(dbo.tblGkMaster.IzvorID AS nvarchar) + N',%') AND (dbo.tblTroskovi.TrosakGrupaID = @TrosakGrupaID) AND  "
         MySQL = MySQL & " (dbo.tblGkMaster.AktivnostID = @AktivnostID) AND (dbo.tblGkMaster.DATDOK BETWEEN @OdDat AND @DoDat) "
         MySQL = MySQL & " ORDER BY dbo.tblGkMaster.DATDOK "
@@ -644,7 +644,7 @@ Public Class IFADSOEForm
         MySQL = MySQL & " dbo.tblKonta ON dbo.tblGkMaster.KONTO = dbo.tblKonta.Konto "
         MySQL = MySQL & " WHERE (dbo.tblKonta.KontoTypeID = 3 OR "
         MySQL = MySQL & " dbo.tblKonta.KontoTypeID = 4) AND (dbo.tblGkMaster.TRANS = 5 OR "
-        MySQL = MySQL & " dbo.tblGkMaster.TRANS = 55) AND (dbo.tblGkMaster.POTRAZUJE <> 0) AND (dbo.tblGkMaster.ProjectID = @ProjectID) AND  "
+        MySQL = MySQL & " dbo.tblGkMaster.TRANS = 55) AND (dbo.tblGkMaster.POTRAZUJE <> 0) AND (CAST(dbo.tblGkMaster.ProjectID AS nvarchar) LIKE @ProjectID) AND  "
         MySQL = MySQL & " (N',' + @NizIzvora + N',' LIKE N'%,' + CAST(dbo.tblGkMaster.IzvorID AS nvarchar) + N',%') AND (dbo.tblTroskovi.TrosakGrupaID = @TrosakGrupaID) AND  "
         MySQL = MySQL & " (dbo.tblGkMaster.AktivnostID = @AktivnostID) AND (dbo.tblGkMaster.DATDOK BETWEEN @OdDat AND @DoDat) "
         MySQL = MySQL & " ORDER BY dbo.tblGkMaster.DATDOK DESC "

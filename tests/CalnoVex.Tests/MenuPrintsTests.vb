@@ -226,6 +226,24 @@ Public Class MenuPrintsTests
         End Using
     End Sub
 
+    ' The statement by sub-activity over all projects (the first entry), which checks every source.
+    <Fact>
+    Public Sub IFADSOEPrintsTheStatementBySubActivityOfAllProjects()
+        Using ui As New Ui
+            Ui.Click(Ui.MainWindow().IFADSOEToolStripMenuItem)
+            Dim f = CalnoVex.My.MyProject.Forms.IFADSOEForm
+            f.cboProject.SelectedIndex = 0
+            f.txtOdDat.Text = Ui.D(New Date(Dan.Year, 1, 1))
+            f.txtDoDat.Text = Ui.D(New Date(Dan.Year, 12, 31))
+            f.rbSS2_B_Sin.Checked = True
+            f.cmdPrint.PerformClick()
+            Dim text = Ui.ReportText()
+            Assert.Contains("PRN Group A" & vbTab & "PRN Activity A" & vbTab, text)
+            Assert.Contains(vbTab & Ui.D(Dan) & vbTab, text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub BudgetExecutionBySourcePrintsWhatEachSourcePaid()
         Using ui As New Ui
