@@ -134,7 +134,7 @@ Partial Public Class UpitnaDatumiFrom
             tmpDataSet.Tables(0).Rows(Counter)("F08") = (tmpDataSet.Tables(0).Rows(Counter)("F08") / 1000) / 1.95583
             tmpDataSet.Tables(0).Rows(Counter)("F09") = tmpDataSet.Tables(0).Rows(Counter)("F09") / 1000
 
-            tmpDataSet.Tables(0).Rows(Counter)("F11") = Get_Izvori_Real(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), DateAdd(DateInterval.Day, -1, CDate(txtOdDat.Text))) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F11") = Get_Izvori_Real(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), DateAdd(DateInterval.Day, -1, CDate(txtOdDat.Text))) / 1000
             ' Each even column is derived from the odd column set just before it, so the odd
             ' assignment must come first. The real total is taken up to the day before OdDat, i.e.
             ' everything before the chosen range.
@@ -142,19 +142,19 @@ Partial Public Class UpitnaDatumiFrom
 
             ' Plan columns cover the year of DoDat (F13) and the three following years (F17, F19,
             ' F21).
-            tmpDataSet.Tables(0).Rows(Counter)("F13") = Get_Izvori_Plan(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), Year(CDate(txtDoDat.Text))) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F13") = Get_Izvori_Plan(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), Year(CDate(txtDoDat.Text))) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F12") = tmpDataSet.Tables(0).Rows(Counter)("F13") / 1.95583
 
-            tmpDataSet.Tables(0).Rows(Counter)("F15") = Get_Izvori_Real(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), CDate(txtDoDat.Text)) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F15") = Get_Izvori_Real(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), CDate(txtDoDat.Text)) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F14") = tmpDataSet.Tables(0).Rows(Counter)("F15") / 1.95583
 
-            tmpDataSet.Tables(0).Rows(Counter)("F17") = Get_Izvori_Plan(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), Year(CDate(txtDoDat.Text)) + 1) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F17") = Get_Izvori_Plan(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), Year(CDate(txtDoDat.Text)) + 1) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F16") = tmpDataSet.Tables(0).Rows(Counter)("F17") / 1.95583
 
-            tmpDataSet.Tables(0).Rows(Counter)("F19") = Get_Izvori_Plan(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), Year(CDate(txtDoDat.Text)) + 2) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F19") = Get_Izvori_Plan(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), Year(CDate(txtDoDat.Text)) + 2) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F18") = tmpDataSet.Tables(0).Rows(Counter)("F19") / 1.95583
 
-            tmpDataSet.Tables(0).Rows(Counter)("F21") = Get_Izvori_Plan(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), Year(CDate(txtDoDat.Text)) + 3) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F21") = Get_Izvori_Plan(tmpDataSet.Tables(0).Rows(Counter)("IzvorID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), Year(CDate(txtDoDat.Text)) + 3) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F20") = tmpDataSet.Tables(0).Rows(Counter)("F21") / 1.95583
 
             If VRSTA = "B" Then
@@ -232,22 +232,22 @@ Partial Public Class UpitnaDatumiFrom
 
             ' The real amount before the range is taken as of the day before OdDat, matching the
             ' source report.
-            tmpDataSet.Tables(0).Rows(Counter)("F11") = Get_Kategorije_Real(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), DateAdd(DateInterval.Day, -1, CDate(txtOdDat.Text))) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F11") = Get_Kategorije_Real(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), DateAdd(DateInterval.Day, -1, CDate(txtOdDat.Text))) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F10") = tmpDataSet.Tables(0).Rows(Counter)("F11") / 1.95583
 
-            tmpDataSet.Tables(0).Rows(Counter)("F13") = Get_Kategorije_Plan(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), Year(CDate(txtDoDat.Text))) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F13") = Get_Kategorije_Plan(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), Year(CDate(txtDoDat.Text))) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F12") = tmpDataSet.Tables(0).Rows(Counter)("F13") / 1.95583
 
-            tmpDataSet.Tables(0).Rows(Counter)("F15") = Get_Kategorije_Real(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), CDate(txtDoDat.Text)) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F15") = Get_Kategorije_Real(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), CDate(txtDoDat.Text)) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F14") = tmpDataSet.Tables(0).Rows(Counter)("F15") / 1.95583
 
-            tmpDataSet.Tables(0).Rows(Counter)("F17") = Get_Kategorije_Plan(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), Year(CDate(txtDoDat.Text)) + 1) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F17") = Get_Kategorije_Plan(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), Year(CDate(txtDoDat.Text)) + 1) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F16") = tmpDataSet.Tables(0).Rows(Counter)("F17") / 1.95583
 
-            tmpDataSet.Tables(0).Rows(Counter)("F19") = Get_Kategorije_Plan(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), Year(CDate(txtDoDat.Text)) + 2) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F19") = Get_Kategorije_Plan(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), Year(CDate(txtDoDat.Text)) + 2) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F18") = tmpDataSet.Tables(0).Rows(Counter)("F19") / 1.95583
 
-            tmpDataSet.Tables(0).Rows(Counter)("F21") = Get_Kategorije_Plan(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), Year(CDate(txtDoDat.Text)) + 3) / 1000
+            tmpDataSet.Tables(0).Rows(Counter)("F21") = Get_Kategorije_Plan(tmpDataSet.Tables(0).Rows(Counter)("KategorijaID"), tmpDataSet.Tables(0).Rows(Counter)("ProjectID"), Year(CDate(txtDoDat.Text)) + 3) / 1000
             tmpDataSet.Tables(0).Rows(Counter)("F20") = tmpDataSet.Tables(0).Rows(Counter)("F21") / 1.95583
         Next
 
@@ -297,7 +297,7 @@ Partial Public Class UpitnaDatumiFrom
         Return ReturnValue
 
     End Function
-    Private Function Get_Izvori_Real(ByVal IzvorID As Integer, ByVal Datum As Date) As Double
+    Private Function Get_Izvori_Real(ByVal IzvorID As Integer, ByVal ProjectID As Integer, ByVal Datum As Date) As Double
         Dim ReturnValue As Double
         Dim SQL As String = ""
         Dim cmdSQL As SqlCommand
@@ -308,7 +308,7 @@ Partial Public Class UpitnaDatumiFrom
         SQL = SQL & " FROM dbo.tblGkMaster INNER JOIN "
         SQL = SQL & " dbo.tblKonta ON dbo.tblGkMaster.KONTO = dbo.tblKonta.Konto "
         ' Transactions with TRANS 55 are counted here as well as 5.
-        SQL = SQL & " WHERE (dbo.tblGkMaster.IzvorID = @IzvorID) AND (dbo.tblGkMaster.TRANS = 5 OR "
+        SQL = SQL & " WHERE (dbo.tblGkMaster.IzvorID = @IzvorID) AND (dbo.tblGkMaster.ProjectID = @ProjectID) AND (dbo.tblGkMaster.TRANS = 5 OR "
         SQL = SQL & " dbo.tblGkMaster.TRANS = 55) AND (dbo.tblKonta.KontoTypeID = 3 OR "
         ' The date column name comes from GetDDDN and is spliced into the text, because a column
         ' name cannot be passed as a parameter.
@@ -321,6 +321,10 @@ Partial Public Class UpitnaDatumiFrom
         prmPar.Value = IzvorID
         cmdSQL.Parameters.Add(prmPar)
 
+        prmPar = New SqlParameter("@ProjectID", SqlDbType.Int)
+        prmPar.Value = ProjectID
+        cmdSQL.Parameters.Add(prmPar)
+
         prmPar = New SqlParameter("@Datum", SqlDbType.SmallDateTime)
         prmPar.Value = Datum
         cmdSQL.Parameters.Add(prmPar)
@@ -332,23 +336,26 @@ Partial Public Class UpitnaDatumiFrom
         Return ReturnValue
 
     End Function
-    Private Function Get_Izvori_Plan(ByVal IzvorID As Integer, ByVal Godina As Integer) As Double
+    Private Function Get_Izvori_Plan(ByVal IzvorID As Integer, ByVal ProjectID As Integer, ByVal Godina As Integer) As Double
         Dim ReturnValue As Double
         Dim SQL As String = ""
         Dim cmdSQL As SqlCommand
 
-        ' All matching rows are summed. There is no project filter, so if several projects
-        ' budget the same source for one year, every row counts. When no row matches, the sum is
-        ' NULL. A row with any NULL quarter is left out of the sum.
+        ' All matching rows of the project are summed. When no row matches, the sum is NULL. A
+        ' row with any NULL quarter is left out of the sum.
         SQL = "SELECT SUM(Q1 + Q2 + Q3 + Q4) AS IZNOS "
         SQL = SQL & "FROM dbo.tblBudget "
-        SQL = SQL & "WHERE (Konto = @IzvorID) AND (Godina = @Godina) "
+        SQL = SQL & "WHERE (Konto = @IzvorID) AND (ProjectID = @ProjectID) AND (Godina = @Godina) "
 
         cmdSQL = New SqlCommand(SQL, AppGetDB)
         cmdSQL.CommandType = CommandType.Text
 
         Dim prmPar As SqlParameter = New SqlParameter("@IzvorID", SqlDbType.Int)
         prmPar.Value = IzvorID
+        cmdSQL.Parameters.Add(prmPar)
+
+        prmPar = New SqlParameter("@ProjectID", SqlDbType.Int)
+        prmPar.Value = ProjectID
         cmdSQL.Parameters.Add(prmPar)
 
         prmPar = New SqlParameter("@Godina", SqlDbType.Int)
@@ -361,7 +368,7 @@ Partial Public Class UpitnaDatumiFrom
         Return ReturnValue
 
     End Function
-    Private Function Get_Kategorije_Real(ByVal KategorijaID As Integer, ByVal Datum As Date) As Double
+    Private Function Get_Kategorije_Real(ByVal KategorijaID As Integer, ByVal ProjectID As Integer, ByVal Datum As Date) As Double
         Dim ReturnValue As Double
         Dim SQL As String = ""
         Dim cmdSQL As SqlCommand
@@ -370,7 +377,7 @@ Partial Public Class UpitnaDatumiFrom
         SQL = SQL & " FROM dbo.tblGkMaster INNER JOIN "
         SQL = SQL & " dbo.tblKonta ON dbo.tblGkMaster.KONTO = dbo.tblKonta.Konto INNER JOIN "
         SQL = SQL & " dbo.tblTroskovi ON dbo.tblGkMaster.TrosakID = dbo.tblTroskovi.TrosakID "
-        SQL = SQL & " WHERE (dbo.tblGkMaster.TRANS = 5 OR "
+        SQL = SQL & " WHERE (dbo.tblGkMaster.ProjectID = @ProjectID) AND (dbo.tblGkMaster.TRANS = 5 OR "
         SQL = SQL & " dbo.tblGkMaster.TRANS = 55) AND (dbo.tblKonta.KontoTypeID = 3 OR "
         ' The category is matched through the cost group of each cost entry, not a column on
         ' tblGkMaster.
@@ -381,6 +388,10 @@ Partial Public Class UpitnaDatumiFrom
 
         Dim prmPar As SqlParameter = New SqlParameter("@KategorijaID", SqlDbType.Int)
         prmPar.Value = KategorijaID
+        cmdSQL.Parameters.Add(prmPar)
+
+        prmPar = New SqlParameter("@ProjectID", SqlDbType.Int)
+        prmPar.Value = ProjectID
         cmdSQL.Parameters.Add(prmPar)
 
         prmPar = New SqlParameter("@Datum", SqlDbType.SmallDateTime)
@@ -394,22 +405,25 @@ Partial Public Class UpitnaDatumiFrom
         Return ReturnValue
 
     End Function
-    Private Function Get_Kategorije_Plan(ByVal KategorijaID As Integer, ByVal Godina As Integer) As Double
+    Private Function Get_Kategorije_Plan(ByVal KategorijaID As Integer, ByVal ProjectID As Integer, ByVal Godina As Integer) As Double
         Dim ReturnValue As Double
         Dim SQL As String = ""
         Dim cmdSQL As SqlCommand
 
-        ' As with the source plan, all matching rows are summed, and there is no project
-        ' filter.
+        ' As with the source plan, all matching rows of the project are summed.
         SQL = "SELECT SUM(Q1 + Q2 + Q3 + Q4) AS IZNOS "
         SQL = SQL & "FROM dbo.tblBudgetKategorije  "
-        SQL = SQL & "WHERE (KategorijaID = @KategorijaID) AND (Godina = @Godina) "
+        SQL = SQL & "WHERE (KategorijaID = @KategorijaID) AND (ProjectID = @ProjectID) AND (Godina = @Godina) "
 
         cmdSQL = New SqlCommand(SQL, AppGetDB)
         cmdSQL.CommandType = CommandType.Text
 
         Dim prmPar As SqlParameter = New SqlParameter("@KategorijaID", SqlDbType.Int)
         prmPar.Value = KategorijaID
+        cmdSQL.Parameters.Add(prmPar)
+
+        prmPar = New SqlParameter("@ProjectID", SqlDbType.Int)
+        prmPar.Value = ProjectID
         cmdSQL.Parameters.Add(prmPar)
 
         prmPar = New SqlParameter("@Godina", SqlDbType.Int)
