@@ -8,7 +8,7 @@ GO
 CREATE PROCEDURE dbo.TenderiSingleKredit
 	@TenderID int
 AS
-SELECT t.TenderID, t.ProjectID, t.WBCode, t.NazivLoc, t.NazivEng, t.PartnerID, p.PartnerName, t.SignedOn,
+SELECT t.TenderID, t.ProjectID, pr.ProjectShortName, t.WBCode, t.NazivLoc, t.NazivEng, t.PartnerID, p.PartnerName, t.SignedOn,
 	ISNULL(t.Ugovoreno, 0) AS Ugovoreno, ISNULL(t.Aneks, 0) AS Aneks,
 	CAST(ISNULL(t.KR_Metod, 0) AS nvarchar(64)) AS KR_METOD, CAST(ISNULL(t.KR_VrstaObracuna, 0) AS nvarchar(64)) AS KR_VrstaObracuna,
 	t.KR_Kamata, t.KR_EurBor, t.KR_NoPayments, t.KR_PrvaGlavnica, t.KR_PrvaKamata,
@@ -18,7 +18,8 @@ SELECT t.TenderID, t.ProjectID, t.WBCode, t.NazivLoc, t.NazivEng, t.PartnerID, p
 	ISNULL(o.Glavnica, 0) + ISNULL(o.Kamata, 0) + ISNULL(o.KNS, 0) AS Rata, o.Napomena
 FROM dbo.tblTenderi t INNER JOIN
 	dbo.tblTenderiOtplatni o ON o.TenderID = t.TenderID LEFT OUTER JOIN
-	dbo.tblPartners p ON p.PartnerID = t.PartnerID
+	dbo.tblPartners p ON p.PartnerID = t.PartnerID LEFT OUTER JOIN
+	dbo.tblProjects pr ON pr.ProjectID = t.ProjectID
 WHERE t.TenderID = @TenderID
 ORDER BY o.Datum, o.RBr
 GO
