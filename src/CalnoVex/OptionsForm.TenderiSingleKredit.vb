@@ -130,6 +130,7 @@ Partial Public Class OptionsForm
         Dim myparam As SqlClient.SqlParameter
         Dim iRowCntr As Integer = 0
         Dim iRBr As Integer = 0
+        Dim sKvartal As String = ""
         Dim testDate As Date
         Dim dt As DataTable
 
@@ -209,9 +210,13 @@ Partial Public Class OptionsForm
                 If iRBr = 0 Then
                     iRBr = 1
                 End If
-                ' This relies on rows arriving ordered by Datum. The number advances only after a
-                ' March, June, September or December row, so repayments in Jan, Feb, Mar, Apr get
-                ' 1, 1, 1, 2.
+                ' This relies on rows arriving ordered by Datum. The number advances at the first
+                ' repayment in a later month than a March, June, September or December row, so
+                ' repayments in Jan, Feb, Mar, Mar, Apr get 1, 1, 1, 1, 2.
+                If sKvartal <> "" And sKvartal <> Format(CDate(myds.Rows(iRowCntr).Item("Datum")), "yyyyMM") Then
+                    iRBr += 1
+                    sKvartal = ""
+                End If
                 myds.Rows(iRowCntr).Item("RBR") = iRBr
                 'provjera da li je u pitanju 3,6,9 i 12 mjesec,ako je ne povecavamo redni broj
                 Select Case Month(CDate(myds.Rows(iRowCntr).Item("Datum")))
@@ -220,7 +225,7 @@ Partial Public Class OptionsForm
                     Continue For
                 End Select
 
-                iRBr += 1
+                sKvartal = Format(CDate(myds.Rows(iRowCntr).Item("Datum")), "yyyyMM")
             End If
         Next iRowCntr
         '3.St.Algoritam
@@ -233,7 +238,8 @@ Partial Public Class OptionsForm
                 Select Case Month(CDate(myds.Rows(iRowCntr).Item("Datum")))
                 Case 3, 6, 9, 12
                     'zadnji datum je kad treba da promjenimo
-                    testDate = CDate(myds.Rows(iRowCntr).Item("Datum"))
+                    ' Entries of one such month all take its last date, so they stay one due date.
+                    If Format(testDate, "yyyyMM") <> Format(CDate(myds.Rows(iRowCntr).Item("Datum")), "yyyyMM") Then testDate = CDate(myds.Rows(iRowCntr).Item("Datum"))
                 Case Else
                 End Select
                 myds.Rows(iRowCntr).Item("Datum") = testDate

@@ -296,6 +296,32 @@ Public Class MenuTechBTests
         End Using
     End Sub
 
+    ' The loan's plan by due dates (the loan prints window, opened as its callers open it): a paid-out loan of a project
+    ' of its own, with repayments in February, on 10 and 31 March and in April, gives one due date for the first
+    ' quarter, 31 March, and the next number to April.
+    <Fact>
+    Public Sub DueDatePlanKeepsTheEntriesOfAQuarterEndMonthUnderOneDueDate()
+        Dim y = Year(Now) - 2
+        Dim p = StandIn.NewID("tblProjects", "ProjectID", "ProjectShortName, ProjectLongNameLoc, ProjectLongNameEng, Krediti, Web", "TBDUE", "TB dospjeca", "TB due", 1, 0)
+        Dim t = StandIn.NewID("tblTenderi", "TenderID", "ProjectID, NazivLoc, NazivEng, WBCode, PartnerID, SignedOn, Ugovoreno, Aneks, KR_Privremeni, KR_Metod, KR_VrstaObracuna, KR_Kamata, KR_EurBor", p, "TB dospjeca", "TB due", "TB-DUE", PartnerID, New Date(y, 1, 10), 300, 0, 0, 1, 3, 5, 0)
+        For Each r In {New Object() {0, New Date(y, 1, 10), 300, 0}, New Object() {1, New Date(y, 2, 10), 0, 100}, New Object() {2, New Date(y, 3, 10), 0, 100}, New Object() {0, New Date(y, 3, 31), 0, 20}, New Object() {3, New Date(y, 4, 10), 0, 80}}
+            StandIn.Exec("INSERT INTO dbo.tblTenderiOtplatni (TenderID, RBr, Datum, Isplata, Glavnica, Kamata, KNS, Zatvoreno, Balance) VALUES (@p0, @p1, @p2, @p3, @p4, 0, 0, 0, 0)", t, r(0), r(1), r(2), r(3))
+        Next
+        Using ui As New Ui
+            Dim o = CalnoVex.My.MyProject.Forms.OptionsForm
+            o.Owner = Ui.MainWindow()
+            o.SetPosiljalac("TenderiSingle", t)
+            o.Show()
+            Ui.Pump()
+            o.rb6.Checked = True
+            o.cmdPrint.PerformClick()
+            Dim text = Ui.ReportText()
+            Assert.Matches(vbTab & "1" & vbTab & Ui.D(New Date(y, 3, 31)) & "[^\t]*\t\t0\t0\t220\t", text)
+            Assert.Matches(vbTab & "2" & vbTab & Ui.D(New Date(y, 4, 10)) & "[^\t]*\t\t0\t0\t80\t", text)
+            Assert.Empty(ui.Messages)
+        End Using
+    End Sub
+
     ' ---- loan posting ----
 
     <Fact>
