@@ -488,14 +488,6 @@ Public Class PlaceXMLForm
                 .WriteStartElement("PaketniUvozObrazaca")
                 .WriteAttributeString("xmlns", Nothing, Nothing, "urn:PaketniUvozObrazaca_V1_0.xsd")
 
-                ' root element
-                .WriteStartElement("PodaciOPoslodavcu")
-                .WriteElementString("JIBPoslodavca", MojaFirma.JIB)
-                .WriteElementString("NazivPoslodavca", MojaFirma.Name)
-                .WriteElementString("BrojZahtjeva", numfilestotal + 1)
-                .WriteElementString("DatumPodnosenja", XMLDatum(CDate(txtDatumPodnosenja.Text)))
-                .WriteEndElement() ' root element
-
                 ' Periods are keyed as yyyymm. For GodinaGIP 2023 the procedure gets 202301 to
                 ' 202312, the whole year.
                 Dim OdPeriod As Integer = GodinaGIP * 100 + 1
@@ -529,6 +521,21 @@ Public Class PlaceXMLForm
 
                 dvGip1022 = New DataView(ds.Tables("GIP1022"))
 
+                ' BrojZahtjeva counts the checked employees with pay rows in GodinaGIP, the only ones
+                ' that get an Obrazac1022 below.
+                Dim BrojZahtjeva As Integer = 0
+                For numfiles = 0 To numfilestotal
+                    dvGip1022.RowFilter = "UserID=" & LV.CheckedItems(numfiles).Text
+                    If dvGip1022.Count > 0 Then BrojZahtjeva += 1
+                Next
+
+                ' root element
+                .WriteStartElement("PodaciOPoslodavcu")
+                .WriteElementString("JIBPoslodavca", MojaFirma.JIB)
+                .WriteElementString("NazivPoslodavca", MojaFirma.Name)
+                .WriteElementString("BrojZahtjeva", BrojZahtjeva)
+                .WriteElementString("DatumPodnosenja", XMLDatum(CDate(txtDatumPodnosenja.Text)))
+                .WriteEndElement() ' root element
 
                 For numfiles = 0 To numfilestotal
                     Me.Text = "..." & numfiles & "/" & numfilestotal & "..."
@@ -536,8 +543,8 @@ Public Class PlaceXMLForm
                     ' The ListView item text is the UserID, which is numeric, so it goes into the
                     ' filter unquoted. This view filter replaces a separate query per employee.
                     dvGip1022.RowFilter = "UserID=" & LV.CheckedItems(numfiles).Text
-                    ' Employees with no pay rows in GodinaGIP get no Obrazac1022 element.
-                    ' BrojZahtjeva above still counts every checked employee.
+                    ' Employees with no pay rows in GodinaGIP get no Obrazac1022 element and
+                    ' are not counted in BrojZahtjeva.
                     If dvGip1022.Count > 0 Then
 
                         ' The totals are declared once outside the employee loop, so they must be
